@@ -1,0 +1,55 @@
+Partial Class Dshbord
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TableLayoutPanel3 As TableLayoutPanel
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents panl6 As System.Windows.Forms.Panel
+    Friend WithEvents barTitl As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Safy_SL As System.Windows.Forms.Label
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents TlpHom As TableLayoutPanel
+    Friend WithEvents ChartBindingSource As BindingSource
+    Friend WithEvents ChartDof As DataVisualization.Charting.Chart
+    Friend WithEvents AqrData As LeaseDataSet
+    Friend WithEvents DatTpMn As DateTimePicker
+    Friend WithEvents DatTpTo As DateTimePicker
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents TableLayoutPanel4 As TableLayoutPanel
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Kbd_N As Label
+    Friend WithEvents Kbd_B As Label
+    Friend WithEvents TableLayoutPanel5 As TableLayoutPanel
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Srf_N As Label
+    Friend WithEvents Srf_B As Label
+    Friend WithEvents TableLayoutPanel6 As TableLayoutPanel
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Rsd_N As Label
+    Friend WithEvents Rsd_B As Label
+    Friend WithEvents TableLayoutPanel7 As TableLayoutPanel
+    Friend WithEvents TableLayoutPanel13 As TableLayoutPanel
+    Friend WithEvents TableLayoutPanel8 As TableLayoutPanel
+    Friend WithEvents TableLayoutPanel9 As TableLayoutPanel
+    Friend WithEvents EjarLb As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents BeaLb As Label
+    Friend WithEvents TableLayoutPanel10 As TableLayoutPanel
+    Friend WithEvents Label13 As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents EjarMLb As Label
+    Friend WithEvents EjarNLb As Label
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents Panel7 As Panel
+    Friend WithEvents TableLayoutPanel11 As TableLayoutPanel
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label18 As Label
+    Friend WithEvents BeaMLb As Label
+End Class

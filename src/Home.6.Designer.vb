@@ -1,0 +1,49 @@
+Partial Class Home
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SerchTx As TextBox
+    Friend WithEvents ViewContextMenu As ContextMenuStrip
+    Friend WithEvents ViewMenuItem As ToolStripMenuItem
+    Friend WithEvents ID2 As DataGridViewTextBoxColumn
+    Friend WithEvents AkdNo2 As DataGridViewTextBoxColumn
+    Friend WithEvents AqarNam2 As DataGridViewTextBoxColumn
+    Friend WithEvents MalkNam2 As DataGridViewTextBoxColumn
+    Friend WithEvents MalkMobil2 As DataGridViewTextBoxColumn
+    Friend WithEvents AmelNam2 As DataGridViewTextBoxColumn
+    Friend WithEvents AmelMobil2 As DataGridViewTextBoxColumn
+    Friend WithEvents Adres2 As DataGridViewTextBoxColumn
+    Friend WithEvents Nots2 As DataGridViewTextBoxColumn
+    Friend WithEvents NotSel2 As DataGridViewTextBoxColumn
+    Friend WithEvents PricEgarBtn As Button
+    Friend WithEvents AppraisalContextMenu As ContextMenuStrip
+    Friend WithEvents PricEgarT1 As ToolStripMenuItem
+    Friend WithEvents PricEgarT2 As ToolStripMenuItem
+    Friend WithEvents TableLayoutPanel4 As TableLayoutPanel
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents TableLayoutPanel6 As TableLayoutPanel
+    Friend WithEvents TabqCB As ComboBox
+    Friend WithEvents AqarNoTx As TextBox
+    Friend WithEvents TableLayoutPanel7 As TableLayoutPanel
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label16 As Label
+    Friend WithEvents Elec3dadTx As TextBox
+    Friend WithEvents Watr3dadTx As TextBox
+    Friend WithEvents TypCB As ComboBox
+    Friend WithEvents Label18 As Label
+    Friend WithEvents TaminMontTx As TextBox
+    Friend WithEvents ZydaNsbaTx As TextBox
+    Friend WithEvents BuildNamTx As TextBox
+    Friend WithEvents AqarNamTx As Label
+    Friend WithEvents FLPnl As FlowLayoutPanel
+    Friend WithEvents FLShqa As FlowLayoutPanel
+    Friend WithEvents PnlShqa As Panel
+    Friend WithEvents BildTitl As Label
+    Friend WithEvents TableLayoutPanel11 As TableLayoutPanel
+    Friend WithEvents TableLayoutPanel17 As TableLayoutPanel
+    Friend WithEvents Label20 As Label
+    Friend WithEvents UntLb As LinkLabel
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents Label23 As Label
+End Class

@@ -1,0 +1,216 @@
+Partial Class LeaseDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AqodDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AqodRow)
+        
+        Private _idColumn As Global.System.Data.DataColumn
+        
+        Private _aqarNameColumn As Global.System.Data.DataColumn
+        
+        Private _buildNameColumn As Global.System.Data.DataColumn
+        
+        Private _typeColumn As Global.System.Data.DataColumn
+        
+        Private _aqarNumberColumn As Global.System.Data.DataColumn
+        
+        Private _tabqColumn As Global.System.Data.DataColumn
+        
+        Private _addressColumn As Global.System.Data.DataColumn
+        
+        Private _typeAkdColumn As Global.System.Data.DataColumn
+        
+        Private _moagrColumn As Global.System.Data.DataColumn
+        
+        Private _akdNumberColumn As Global.System.Data.DataColumn
+        
+        Private _dateColumn As Global.System.Data.DataColumn
+        
+        Private _dateTextColumn As Global.System.Data.DataColumn
+        
+        Private _rentPriceColumn As Global.System.Data.DataColumn
+        
+        Private _questPriceColumn As Global.System.Data.DataColumn
+        
+        Private _taminMontColumn As Global.System.Data.DataColumn
+        
+        Private _zydaNsbaColumn As Global.System.Data.DataColumn
+        
+        Private _zydaYearColumn As Global.System.Data.DataColumn
+        
+        Private _aqarIdColumn As Global.System.Data.DataColumn
+        
+        Private _mainIdColumn As Global.System.Data.DataColumn
+        
+        Private _startEgarColumn As Global.System.Data.DataColumn
+        
+        Private _startEgarTextColumn As Global.System.Data.DataColumn
+        
+        Private _endEgarColumn As Global.System.Data.DataColumn
+        
+        Private _endEgarTextColumn As Global.System.Data.DataColumn
+        
+        Private _periodQuantityColumn As Global.System.Data.DataColumn
+        
+        Private _periodTypeColumn As Global.System.Data.DataColumn
+        
+        Private _electricityColumn As Global.System.Data.DataColumn
+        
+        Private _waterColumn As Global.System.Data.DataColumn
+        
+        Private _notesColumn As Global.System.Data.DataColumn
+        
+        Private _noteSelectionColumn As Global.System.Data.DataColumn
+        
+        Private _smsColumn As Global.System.Data.DataColumn
+        
+        Private _waColumn As Global.System.Data.DataColumn
+        
+        Private _agentMobileColumn As Global.System.Data.DataColumn
+        
+        Private _agentNameColumn As Global.System.Data.DataColumn
+        
+        Private _ownerMobileColumn As Global.System.Data.DataColumn
+        
+        Private _ownerNameColumn As Global.System.Data.DataColumn
+        
+        Private _strIdColumn As Global.System.Data.DataColumn
+        
+        Private _searchColumn As Global.System.Data.DataColumn
+        
+        Private _typeAkdTextColumn As Global.System.Data.DataColumn
+        
+        Private _moagrTextColumn As Global.System.Data.DataColumn
+        
+        Private _priceColumn As Global.System.Data.DataColumn
+        
+        Private _balanceColumn As Global.System.Data.DataColumn
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event AqodRowDeleted As AqodRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overloads Sub AddAqodRow(ByVal row As AqodRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overloads Function AddAqodRow( _
+                    ByVal AqarNam As String,  _
+                    ByVal BuildNam As String,  _
+                    ByVal Typ As String,  _
+                    ByVal AqarNo As Integer,  _
+                    ByVal Tabq As String,  _
+                    ByVal Adres As String,  _
+                    ByVal TypAkd As Integer,  _
+                    ByVal Moagr As Boolean,  _
+                    ByVal AkdNo As String,  _
+                    ByVal Dat As Date,  _
+                    ByVal DatTx As String,  _
+                    ByVal PricEgar As Double,  _
+                    ByVal PricQst As Double,  _
+                    ByVal TaminMont As Double,  _
+                    ByVal ZydaNsba As Double,  _
+                    ByVal ZydaYear As Integer,  _
+                    ByVal ID_A As Integer,  _
+                    ByVal ID_M As Integer,  _
+                    ByVal StartEgar As Date,  _
+                    ByVal StartEgarTx As String,  _
+                    ByVal EndEgar As Date,  _
+                    ByVal EndEgarTx As String,  _
+                    ByVal PirodRqm As Integer,  _
+                    ByVal PirodTyp As String,  _
+                    ByVal Elec3dad As String,  _
+                    ByVal Watr3dad As String,  _
+                    ByVal Nots As String,  _
+                    ByVal NotSel As String,  _
+                    ByVal Smss As Integer,  _
+                    ByVal Wa As Integer,  _
+                    ByVal AmelMobil As String,  _
+                    ByVal AmelNam As String,  _
+                    ByVal MalkMobil As String,  _
+                    ByVal MalkNam As String,  _
+                    ByVal StrID As String,  _
+                    ByVal Srch As String,  _
+                    ByVal TypAkdTx As String,  _
+                    ByVal MoagrTx As String,  _
+                    ByVal Pid As Double,  _
+                    ByVal Blnc As Double) As AqodRow
+            Dim rowAqodRow As AqodRow = CType(Me.NewRow,AqodRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, AqarNam, BuildNam, Typ, AqarNo, Tabq, Adres, TypAkd, Moagr, AkdNo, Dat, DatTx, PricEgar, PricQst, TaminMont, ZydaNsba, ZydaYear, ID_A, ID_M, StartEgar, StartEgarTx, EndEgar, EndEgarTx, PirodRqm, PirodTyp, Elec3dad, Watr3dad, Nots, NotSel, Smss, Wa, AmelMobil, AmelNam, MalkMobil, MalkNam, StrID, Srch, TypAkdTx, MoagrTx, Pid, Blnc}
+            rowAqodRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAqodRow)
+            Return rowAqodRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function FindByID(ByVal ID As Integer) As AqodRow
+            Return CType(Me.Rows.Find(New Object() {ID}),AqodRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As AqodDataTable = CType(MyBase.Clone,AqodDataTable)
+            cln.InitColumns
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New AqodDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitColumns()
+            Me._idColumn = MyBase.Columns(Localization.StringLookup.GetString(1856))
+            Me._aqarNameColumn = MyBase.Columns(Localization.StringLookup.GetString(13230))
+            Me._buildNameColumn = MyBase.Columns(Localization.StringLookup.GetString(13248))
+            Me._typeColumn = MyBase.Columns(Localization.StringLookup.GetString(13268))
+            Me._aqarNumberColumn = MyBase.Columns(Localization.StringLookup.GetString(13278))
+            Me._tabqColumn = MyBase.Columns(Localization.StringLookup.GetString(13294))
+            Me._addressColumn = MyBase.Columns(Localization.StringLookup.GetString(13306))
+            Me._typeAkdColumn = MyBase.Columns(Localization.StringLookup.GetString(13320))
+            Me._moagrColumn = MyBase.Columns(Localization.StringLookup.GetString(13336))
+            Me._akdNumberColumn = MyBase.Columns(Localization.StringLookup.GetString(13350))
+            Me._dateColumn = MyBase.Columns(Localization.StringLookup.GetString(13364))
+            Me._dateTextColumn = MyBase.Columns(Localization.StringLookup.GetString(13374))
+            Me._rentPriceColumn = MyBase.Columns(Localization.StringLookup.GetString(13388))
+            Me._questPriceColumn = MyBase.Columns(Localization.StringLookup.GetString(13408))
+            Me._taminMontColumn = MyBase.Columns(Localization.StringLookup.GetString(13426))
+            Me._zydaNsbaColumn = MyBase.Columns(Localization.StringLookup.GetString(13448))
+            Me._zydaYearColumn = MyBase.Columns(Localization.StringLookup.GetString(13468))
+            Me._aqarIdColumn = MyBase.Columns(Localization.StringLookup.GetString(13488))
+            Me._mainIdColumn = MyBase.Columns(Localization.StringLookup.GetString(13500))
+            Me._startEgarColumn = MyBase.Columns(Localization.StringLookup.GetString(13512))
+            Me._startEgarTextColumn = MyBase.Columns(Localization.StringLookup.GetString(13534))
+            Me._endEgarColumn = MyBase.Columns(Localization.StringLookup.GetString(13560))
+            Me._endEgarTextColumn = MyBase.Columns(Localization.StringLookup.GetString(13578))
+            Me._periodQuantityColumn = MyBase.Columns(Localization.StringLookup.GetString(13600))
+            Me._periodTypeColumn = MyBase.Columns(Localization.StringLookup.GetString(13620))
+            Me._electricityColumn = MyBase.Columns(Localization.StringLookup.GetString(13640))
+            Me._waterColumn = MyBase.Columns(Localization.StringLookup.GetString(13660))
+            Me._notesColumn = MyBase.Columns(Localization.StringLookup.GetString(13680))
+            Me._noteSelectionColumn = MyBase.Columns(Localization.StringLookup.GetString(13692))
+            Me._smsColumn = MyBase.Columns(Localization.StringLookup.GetString(1202))
+            Me._waColumn = MyBase.Columns(Localization.StringLookup.GetString(1316))
+            Me._agentMobileColumn = MyBase.Columns(Localization.StringLookup.GetString(13708))
+            Me._agentNameColumn = MyBase.Columns(Localization.StringLookup.GetString(13730))
+            Me._ownerMobileColumn = MyBase.Columns(Localization.StringLookup.GetString(13748))
+            Me._ownerNameColumn = MyBase.Columns(Localization.StringLookup.GetString(13770))
+            Me._strIdColumn = MyBase.Columns(Localization.StringLookup.GetString(13788))
+            Me._searchColumn = MyBase.Columns(Localization.StringLookup.GetString(13802))
+            Me._typeAkdTextColumn = MyBase.Columns(Localization.StringLookup.GetString(13814))
+            Me._moagrTextColumn = MyBase.Columns(Localization.StringLookup.GetString(13834))
+            Me._priceColumn = MyBase.Columns(Localization.StringLookup.GetString(13852))
+            Me._balanceColumn = MyBase.Columns(Localization.StringLookup.GetString(13862))
+        End Sub
+        
+    End Class
+    
+End Class

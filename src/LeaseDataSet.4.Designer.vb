@@ -1,0 +1,199 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class LeaseDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class CompanyDataTable
+        Inherits Global.System.Data.TypedTableBase(Of CompanyRow)
+        
+        Private _columnSlot01 As Global.System.Data.DataColumn
+        
+        Private _branchIdColumn As Global.System.Data.DataColumn
+        
+        Private _columnSlot03 As Global.System.Data.DataColumn
+        
+        Private _columnSlot04 As Global.System.Data.DataColumn
+        
+        Private _adressAColumn As Global.System.Data.DataColumn
+        
+        Private _adressEColumn As Global.System.Data.DataColumn
+        
+        Private _columnSlot07 As Global.System.Data.DataColumn
+        
+        Private _columnSlot08 As Global.System.Data.DataColumn
+        
+        Private _columnSlot09 As Global.System.Data.DataColumn
+        
+        Private _columnSlot10 As Global.System.Data.DataColumn
+        
+        Private _columnSlot11 As Global.System.Data.DataColumn
+        
+        Private _columnSlot12 As Global.System.Data.DataColumn
+        
+        Private _columnSlot13 As Global.System.Data.DataColumn
+        
+        Private _columnSlot14 As Global.System.Data.DataColumn
+        
+        Private _columnSlot15 As Global.System.Data.DataColumn
+        
+        Private _columnSlot16 As Global.System.Data.DataColumn
+        
+        Private _columnSlot17 As Global.System.Data.DataColumn
+        
+        Private _columnSlot18 As Global.System.Data.DataColumn
+        
+        Private _columnSlot19 As Global.System.Data.DataColumn
+        
+        Private _columnSlot20 As Global.System.Data.DataColumn
+        
+        Private _columnSlot21 As Global.System.Data.DataColumn
+        
+        Private _columnSlot22 As Global.System.Data.DataColumn
+        
+        Private _columnSlot23 As Global.System.Data.DataColumn
+        
+        Private _columnSlot24 As Global.System.Data.DataColumn
+        
+        Private _columnSlot25 As Global.System.Data.DataColumn
+        
+        Private _columnSlot26 As Global.System.Data.DataColumn
+        
+        Private _columnSlot27 As Global.System.Data.DataColumn
+        
+        Private _columnSlot28 As Global.System.Data.DataColumn
+        
+        Private _columnSlot29 As Global.System.Data.DataColumn
+        
+        Private _columnSlot30 As Global.System.Data.DataColumn
+        
+        Private _columnSlot31 As Global.System.Data.DataColumn
+        
+        Private _columnSlot32 As Global.System.Data.DataColumn
+        
+        Private _columnSlot33 As Global.System.Data.DataColumn
+        
+        Private _columnSlot34 As Global.System.Data.DataColumn
+        
+        Private _columnSlot35 As Global.System.Data.DataColumn
+        
+        Private _columnSlot36 As Global.System.Data.DataColumn
+        
+        Private _columnSlot37 As Global.System.Data.DataColumn
+        
+        Private _columnSlot38 As Global.System.Data.DataColumn
+        
+        Private _columnSlot39 As Global.System.Data.DataColumn
+        
+        Private _columnSlot40 As Global.System.Data.DataColumn
+        
+        Private _columnSlot41 As Global.System.Data.DataColumn
+        
+        Private _columnSlot42 As Global.System.Data.DataColumn
+        
+        Private _columnSlot43 As Global.System.Data.DataColumn
+        
+        Private _columnSlot44 As Global.System.Data.DataColumn
+        
+        Private _columnSlot45 As Global.System.Data.DataColumn
+        
+        Private _columnSlot46 As Global.System.Data.DataColumn
+        
+        Private _columnSlot47 As Global.System.Data.DataColumn
+        
+        Private _columnSlot48 As Global.System.Data.DataColumn
+        
+        Private _columnSlot49 As Global.System.Data.DataColumn
+        
+        Private _columnSlot50 As Global.System.Data.DataColumn
+        
+        Private _columnSlot51 As Global.System.Data.DataColumn
+        
+        Private _columnSlot52 As Global.System.Data.DataColumn
+        
+        Private _columnSlot53 As Global.System.Data.DataColumn
+        
+        Private _columnSlot54 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function FindByID(ByVal ID As Integer) As CompanyRow
+            Return CType(Me.Rows.Find(New Object() {ID}),CompanyRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim t As CompanyDataTable = CType(MyBase.Clone,CompanyDataTable)
+            t.InitVars
+            Return t
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CompanyDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars
+            Me._columnSlot01 = MyBase.Columns(Localization.StringLookup.GetString(1856))
+            Me._branchIdColumn = MyBase.Columns(Localization.StringLookup.GetString(18620))
+            Me._columnSlot03 = MyBase.Columns(Localization.StringLookup.GetString(18640))
+            Me._columnSlot04 = MyBase.Columns(Localization.StringLookup.GetString(18658))
+            Me._adressAColumn = MyBase.Columns(Localization.StringLookup.GetString(18676))
+            Me._adressEColumn = MyBase.Columns(Localization.StringLookup.GetString(18694))
+            Me._columnSlot07 = MyBase.Columns(Localization.StringLookup.GetString(18712))
+            Me._columnSlot08 = MyBase.Columns(Localization.StringLookup.GetString(18724))
+            Me._columnSlot09 = MyBase.Columns(Localization.StringLookup.GetString(18736))
+            Me._columnSlot10 = MyBase.Columns(Localization.StringLookup.GetString(18746))
+            Me._columnSlot11 = MyBase.Columns(Localization.StringLookup.GetString(18758))
+            Me._columnSlot12 = MyBase.Columns(Localization.StringLookup.GetString(18768))
+            Me._columnSlot13 = MyBase.Columns(Localization.StringLookup.GetString(18778))
+            Me._columnSlot14 = MyBase.Columns(Localization.StringLookup.GetString(18790))
+            Me._columnSlot15 = MyBase.Columns(Localization.StringLookup.GetString(18802))
+            Me._columnSlot16 = MyBase.Columns(Localization.StringLookup.GetString(18816))
+            Me._columnSlot17 = MyBase.Columns(Localization.StringLookup.GetString(18828))
+            Me._columnSlot18 = MyBase.Columns(Localization.StringLookup.GetString(18840))
+            Me._columnSlot19 = MyBase.Columns(Localization.StringLookup.GetString(18854))
+            Me._columnSlot20 = MyBase.Columns(Localization.StringLookup.GetString(18868))
+            Me._columnSlot21 = MyBase.Columns(Localization.StringLookup.GetString(147272))
+            Me._columnSlot22 = MyBase.Columns(Localization.StringLookup.GetString(125920))
+            Me._columnSlot23 = MyBase.Columns(Localization.StringLookup.GetString(13364))
+            Me._columnSlot24 = MyBase.Columns(Localization.StringLookup.GetString(18886))
+            Me._columnSlot25 = MyBase.Columns(Localization.StringLookup.GetString(18898))
+            Me._columnSlot26 = MyBase.Columns(Localization.StringLookup.GetString(18912))
+            Me._columnSlot27 = MyBase.Columns(Localization.StringLookup.GetString(18926))
+            Me._columnSlot28 = MyBase.Columns(Localization.StringLookup.GetString(18940))
+            Me._columnSlot29 = MyBase.Columns(Localization.StringLookup.GetString(18954))
+            Me._columnSlot30 = MyBase.Columns(Localization.StringLookup.GetString(18968))
+            Me._columnSlot31 = MyBase.Columns(Localization.StringLookup.GetString(18982))
+            Me._columnSlot32 = MyBase.Columns(Localization.StringLookup.GetString(18996))
+            Me._columnSlot33 = MyBase.Columns(Localization.StringLookup.GetString(19010))
+            Me._columnSlot34 = MyBase.Columns(Localization.StringLookup.GetString(19024))
+            Me._columnSlot35 = MyBase.Columns(Localization.StringLookup.GetString(19040))
+            Me._columnSlot36 = MyBase.Columns(Localization.StringLookup.GetString(19056))
+            Me._columnSlot37 = MyBase.Columns(Localization.StringLookup.GetString(19072))
+            Me._columnSlot38 = MyBase.Columns(Localization.StringLookup.GetString(19088))
+            Me._columnSlot39 = MyBase.Columns(Localization.StringLookup.GetString(19104))
+            Me._columnSlot40 = MyBase.Columns(Localization.StringLookup.GetString(19120))
+            Me._columnSlot41 = MyBase.Columns(Localization.StringLookup.GetString(19136))
+            Me._columnSlot42 = MyBase.Columns(Localization.StringLookup.GetString(19152))
+            Me._columnSlot43 = MyBase.Columns(Localization.StringLookup.GetString(19168))
+            Me._columnSlot44 = MyBase.Columns(Localization.StringLookup.GetString(19184))
+            Me._columnSlot45 = MyBase.Columns(Localization.StringLookup.GetString(19200))
+            Me._columnSlot46 = MyBase.Columns(Localization.StringLookup.GetString(19216))
+            Me._columnSlot47 = MyBase.Columns(Localization.StringLookup.GetString(19232))
+            Me._columnSlot48 = MyBase.Columns(Localization.StringLookup.GetString(19248))
+            Me._columnSlot49 = MyBase.Columns(Localization.StringLookup.GetString(19264))
+            Me._columnSlot50 = MyBase.Columns(Localization.StringLookup.GetString(19280))
+            Me._columnSlot51 = MyBase.Columns(Localization.StringLookup.GetString(19296))
+            Me._columnSlot52 = MyBase.Columns(Localization.StringLookup.GetString(19312))
+            Me._columnSlot53 = MyBase.Columns(Localization.StringLookup.GetString(19328))
+            Me._columnSlot54 = MyBase.Columns(Localization.StringLookup.GetString(19344))
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,122 @@
+Imports System.Data.OleDb
+Imports App.Persistence
+
+Partial Public Class OptionSys
+    Inherits System.Windows.Forms.Form
+
+    Private ReadOnly _openFileDialog As New OpenFileDialog()
+    Private ReadOnly _queryHelper As New ClssQyery
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Public Sub New(methodName As String, size As Size, location As Point, formStartPosition As FormStartPosition)
+        InitializeComponent()
+        SharedState.SearchText = methodName
+        SharedState.FormSize = size
+        SharedState.FormLocation = location
+        SharedState.StartPosition = formStartPosition
+    End Sub
+
+    Private Sub SaveRecord()
+        Try
+            ' Text that does not parse, or any ID below 1, gives 0 and the record is inserted
+            ' rather than updated.
+            Dim recordId As Long = SharedState.ToLongSafe(IDTx.Text, 0)
+            If recordId < 1 Then
+                _previousTarget = "INSERT INTO InvSp ([InvName],QR_Tx,[Img1],[Img2]) Values " &
+                     "(?,?,?,?)"
+            Else
+                _previousTarget = "UPDATE [InvSp] SET [InvName]=?,QR_Tx=?,[Img1]=?,[Img2]=? WHERE ID=?"
+            End If
+            Dim sqlCmd As New OleDbCommand(_previousTarget, SharedState.AccessConnection)
+            SharedState.AccessConnection.Open()
+            ' OLE DB binds parameters by position, not by name, so these adds must follow the
+            ' order of the ? marks, with ID added last for the UPDATE.
+            sqlCmd.Parameters.AddWithValue("@InvName", Trim(ComNamATx.Text))
+            sqlCmd.Parameters.AddWithValue("@QR_Tx", Trim(QR_Tx.Text))
+            ' If ImageToBytes gives Nothing, the bytes already stored in the current bound row are
+            ' written back, so an empty picture box does not erase a saved image.
+            sqlCmd.Parameters.AddWithValue("@Img1", If(ImageToBytes(header_img.Image), GetBindingSource().Current("Img1")))
+            sqlCmd.Parameters.AddWithValue("@Img2", If(ImageToBytes(QR_Img.Image), GetBindingSource().Current("Img2")))
+            If recordId >= 1 Then sqlCmd.Parameters.AddWithValue("@ID", recordId)
+            ' An empty _currentTarget means the save succeeded; on an exception it holds the error
+            ' text, and if no row was affected it keeps its old value.
+            If sqlCmd.ExecuteNonQuery > 0 Then _currentTarget = ""
+        Catch ex As Exception
+            _currentTarget = ex.Message
+        Finally
+            SharedState.AccessConnection.Close()
+        End Try
+    End Sub
+
+
+    Private Sub OnCancelClick(sender As Object, e As EventArgs) Handles Cancel_Button.Click
+        DialogResult = DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+    Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            Me.NoApptx.Visible = False
+            NoApptx.Value = SharedState.ToLongSafe(My.Settings.NoApp, 0)
+            Currency1.Text = SharedState.CurrencySymbol
+            Currency2.Text = SharedState.DefaultCategory
+            MySubCb.Checked = SharedState.SessionTimeout
+            AkodEndInt.Value = SharedState.ReminderDays
+            DofatInt.Value = SharedState.ExpiryDays
+            CodD.Text = SharedState.NumberPrefix
+            NumM.Value = SharedState.LastDigitsCount
+            SecWaTx.Value = SharedState.DelaySeconds
+            TaxTx.Value = SharedState.ToDoubleSafe(SharedState.LocalIni.GetString("Settings", "TaxVal", "0"))
+            ' Missing INI keys fall back to backup mode 1 and default form 1.
+            BakMdh.SelectedIndex = SharedState.LocalIni.GetInteger("backUp", "BckMd", 1)
+            PatchBukbTx.Text = SharedState.LocalIni.GetString("backUp", "BckPth", "")
+            DBPtchTx.Text = SharedState.LocalIni.GetString("Settings", "DBPath", SharedState.AccessDbPath)
+            HigryRB.Checked = SharedState.LocalIni.GetInteger("Settings", "Higry", 0) <> 0
+            DefltForm.SelectedIndex = SharedState.LocalIni.GetInteger("Settings", "Forms", 1)
+            UpdateAppCB.Checked = SharedState.LocalIni.GetInteger("Settings", "UpAPP", 1) <> 0
+            QR_Sa.Checked = SharedState.LocalIni.GetInteger("Settings", "QRShw", 1) <> 0
+            BillNoTx.Text = SharedState.LocalIni.GetString("Settings", "Bis", 0)
+            CurCbox.SelectedIndex = SharedState.LocalIni.GetInteger("Settings", "Currency", 0)
+            attchTx.Text = SharedState.SmsSenderName
+            ' The handler is attached only after SelectedIndex is set from the INI file, so
+            ' loading does not fire OnCurrencyChanged.
+            AddHandler CurCbox.SelectedIndexChanged, AddressOf OnCurrencyChanged
+            ' Any failure from here on jumps to the Catch, which skips the printer list, the
+            ' Company fill and the saved printer choice, and clears both images.
+            Dim objOpenOffice As Object = GetObject("com.sun.star.ServiceManager")
+            Dim moDesktop As Object = objOpenOffice.createInstance("com.sun.star.frame.Desktop", 1)
+
+            PrintReportCB.Items.Clear()
+            PrintReportCB.Items.Add("Default")
+            For Each objPrinter As Object In moDesktop
+                PrintReportCB.Items.Add(objPrinter.Name)
+            Next
+
+            Me.AQR_DS.Company.Rows.Clear()
+            GetDataAdapter().SelectCommand.Connection = SharedState.AccessConnection
+            GetDataAdapter().SelectCommand.CommandText = "Select * From Company"
+            _openFileDialog.FileName = ""
+            GetDataAdapter().Fill(Me.AQR_DS.Company)
+
+            moDesktop = Nothing
+            objOpenOffice = Nothing
+
+            Dim Pname = SharedState.LocalIni.GetString("Printers", "Name", "")
+            ' An empty stored name selects the "Default" entry added above.
+            If Pname = "" Then
+                PrintReportCB.Text = "Default"
+            Else
+                PrintReportCB.Text = Pname
+            End If
+
+
+        Catch ex As Exception
+            Me.header_img.Image = Nothing
+            Me.QR_Img.Image = Nothing
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,48 @@
+Partial Class StatMent
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStr As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItemC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents DatePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DatePicker2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents _tableAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents _command17 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents _command18 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents _command19 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents _command20 As System.Data.OleDb.OleDbCommand
+
+    Friend WithEvents Label1 As Label
+    Friend WithEvents TableLayoutPanel6 As TableLayoutPanel
+    Friend WithEvents NamBros As Button
+    Friend WithEvents TableLayoutPanel4 As TableLayoutPanel
+    Friend WithEvents AqrBros As Button
+    Friend WithEvents NameLabel As Label
+    Friend WithEvents Moqabl As DataGridViewTextBoxColumn
+    Friend WithEvents PricEgar As DataGridViewTextBoxColumn
+    Friend WithEvents Debt As DataGridViewTextBoxColumn
+    Friend WithEvents Credt As DataGridViewTextBoxColumn
+    Friend WithEvents IdColumn As DataGridViewTextBoxColumn
+    Friend WithEvents StrID As DataGridViewTextBoxColumn
+    Friend WithEvents BalanceCheckBox As CheckBox
+    Friend WithEvents _printContextMenu As ContextMenuStrip
+    Friend WithEvents PrintMenuItem1 As ToolStripMenuItem
+    Friend WithEvents PrintMenuItem2 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents TableLayoutPanel5 As TableLayoutPanel
+    Friend WithEvents contLb As Label
+    Friend WithEvents contV As Label
+    Friend WithEvents AkdLabel As Label
+    Friend WithEvents AkdValue As Label
+    Friend WithEvents KbdLabel As Label
+    Friend WithEvents SrfLabel As Label
+    Friend WithEvents KbdValue As Label
+    Friend WithEvents SrfValue As Label
+    Friend WithEvents BalanceLabel As Label
+End Class
