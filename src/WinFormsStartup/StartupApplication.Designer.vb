@@ -3,8 +3,8 @@ Option Explicit On
 
 
 Imports EjarPro
-Namespace Global.WinFormsStartup
-    Partial Friend Class StartupApplication
+Namespace Global.My
+    Partial Friend Class MyApplication
         Inherits Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase
 
         <Global.System.Diagnostics.DebuggerHiddenAttribute()> _

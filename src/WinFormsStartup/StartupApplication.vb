@@ -1,6 +1,6 @@
 Imports EjarPro
-Namespace Global.WinFormsStartup
-Partial Friend Class StartupApplication
+Namespace Global.My
+Partial Friend Class MyApplication
 
     Private Sub MyApplication_Startup(sender As Object, e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
         Environment()
