@@ -65,7 +65,7 @@ Partial Public Class APPSMS
         Try
             ' Exceptions are stored as the result rather than thrown, so the caller always has
             ' something to compare or show.
-            _lastApiResult = SharedState.SendSms(MobilTx.Text, ResourceStrings.StringTable.GetString(10366))
+            _lastApiResult = SharedState.SendSmsToNumbers(MobilTx.Text, ResourceStrings.StringTable.GetString(10366))
         Catch ex As Exception
             _lastApiResult = ex.Message
         End Try
@@ -125,7 +125,7 @@ Partial Public Class APPSMS
 
         Select Case BDisc.Text
             Case ResourceStrings.StringTable.GetString(8442)
-                Call ConnectModem()
+                Call ConnectPort()
             Case ResourceStrings.StringTable.GetString(9850)
                 ' DisconnectPort runs only when a port object exists.
                 If Not SharedState.GsmModemPort Is Nothing Then

@@ -5,7 +5,7 @@ Imports DeviceAccess
 Partial Public Class APPSMS
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnFormLoad(sender As Object, e As EventArgs)
+    Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles Me.Load
         Try
 
 

@@ -22,7 +22,7 @@ Partial Public Class APPSMS
         End Try
     End Sub
 
-    Private Sub LoadSettingsIntoForm(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LoadSettingsIntoForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
 
         Try
@@ -176,7 +176,7 @@ Partial Public Class APPSMS
     ''' </summary>
     Private Sub RunSendJob()
         Try
-            Dim readResult As String = SharedState.SendSms(CStr(_pendingValue), CStr(_savedSettings))
+            Dim readResult As String = SharedState.SendSmsToNumbers(CStr(_pendingValue), CStr(_savedSettings))
             If readResult = StringTable.GetString(220) Then
                 _lastValue = StringTable.GetString(10158)
             Else

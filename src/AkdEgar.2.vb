@@ -4,7 +4,7 @@ Partial Public Class AkdEgar
     Inherits System.Windows.Forms.Form
 
 #Region "Method"
-    Private Sub ShowExpiringContracts(e As Object, m As EventArgs)
+    Private Sub ShowExpiringContracts(e As Object, m As EventArgs) Handles MyBase.Load
         Try
             ButMaximize.PerformClick()
             CodeDatePicker.Value = Now.AddDays(SharedState.ReminderDays)
@@ -23,7 +23,7 @@ Partial Public Class AkdEgar
         End Try
     End Sub
 
-    Private Sub OnEnterKeyDown(e As Object, m As KeyEventArgs)
+    Private Sub OnEnterKeyDown(e As Object, m As KeyEventArgs) Handles MyBase.KeyDown
         On Error Resume Next
         Select Case m.KeyCode
             Case Keys.Enter
@@ -132,7 +132,7 @@ Partial Public Class AkdEgar
 
     Private Sub ToggleSortOrder(e As Object, m As EventArgs) Handles AkodEgarDGV.Sorted
         If GetContractBindingSource().Sort = "[" & AkodEgarDGV.SortedColumn.DataPropertyName & "] desc" Then
-            GetContractBindingSource().Sort = "[" & AkodEgarDGV.SortedColumn.DataPropertyName & "] desc"
+            GetContractBindingSource().Sort = "[" & AkodEgarDGV.SortedColumn.DataPropertyName & "] asc"
         Else
             GetContractBindingSource().Sort = "[" & AkodEgarDGV.SortedColumn.DataPropertyName & "] desc"
         End If

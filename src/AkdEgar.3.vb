@@ -15,8 +15,8 @@ Partial Public Class AkdEgar
                 Tstr = Replace(Tstr, "Quat1", AkodEgarDGV.Item(StringTable.GetString(13730), _selectedIndex).Value.ToString)
                 Tstr = Replace(Tstr, "Quat2", AkodEgarDGV.Item(StringTable.GetString(13350), _selectedIndex).Value.ToString)
                 Tstr = Replace(Tstr, "adfmm", FormatNumber(AkodEgarDGV.Item(StringTable.GetString(13388), _selectedIndex).Value, 0) + "" + SharedState.CurrencySymbol)
-                Tstr = Replace(Tstr, "Date", Format(AkodEgarDGV.Item(StringTable.GetString(13512), _selectedIndex).Value, SharedState.DateFormat))
-                Tstr = Replace(Tstr, "Date3", Format(AkodEgarDGV.Item(StringTable.GetString(13560), _selectedIndex).Value, SharedState.DateFormat))
+                Tstr = Replace(Tstr, "Date", Format(AkodEgarDGV.Item(StringTable.GetString(13512), _selectedIndex).Value, SharedState.ShortDateFormat))
+                Tstr = Replace(Tstr, "Date3", Format(AkodEgarDGV.Item(StringTable.GetString(13560), _selectedIndex).Value, SharedState.ShortDateFormat))
                 SharedState.SendSmsViaBrowser(SharedState.GetLastDigits(AkodEgarDGV.Item(StringTable.GetString(13708), _selectedIndex).Value.ToString), Tstr)
             Else
                 MsgBox("عذرا لا يوجد بيانات تسوية بعد المغادره ", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight,
@@ -58,17 +58,17 @@ Partial Public Class AkdEgar
                     cRes = "And" + " T2." + fieldName + "=" + valueBox.Text + "|"
                 End If
             ElseIf button.Text.Contains("مبلغ الايجار") Then
-                If SharedState.ParseLong(valueBox.Text, 0) > 0 Then
-                    cRes = "And" + " T2." + fieldName + ">=" + CStr(SharedState.ParseLong(valueBox.Text, 0))
+                If SharedState.ToDoubleSafe(valueBox.Text) > 0 Then
+                    cRes = "And" + " T2." + fieldName + ">=" + CStr(SharedState.ToDoubleSafe(valueBox.Text))
                 End If
             ElseIf button.Text.Contains("مبلغ الاجمالي") Then
-                If SharedState.ParseLong(valueBox.Text, 0) > 0 Then
-                    cRes = "And" + " T2." + fieldName + ">=" + CStr(SharedState.ParseLong(valueBox.Text, 0))
+                If SharedState.ToDoubleSafe(valueBox.Text) > 0 Then
+                    cRes = "And" + " T2." + fieldName + ">=" + CStr(SharedState.ToDoubleSafe(valueBox.Text))
                 End If
             ElseIf button.Text.Contains("اقل من او يساوي") Then
-                If SharedState.ParseLong(valueBox.Text, 0) < SharedState.ParseLong(upperBox.Text, 0) Then
-                    cRes = "And" + " T2." + fieldName + ">=" + CStr(SharedState.ParseLong(valueBox.Text, 0)) + StringTable.GetString(39726) +
-                           CStr(SharedState.ParseLong(upperBox.Text, 0))
+                If SharedState.ToDoubleSafe(valueBox.Text) < SharedState.ToDoubleSafe(upperBox.Text) Then
+                    cRes = "And" + " T2." + fieldName + ">=" + CStr(SharedState.ToDoubleSafe(valueBox.Text)) + StringTable.GetString(39726) +
+                           CStr(SharedState.ToDoubleSafe(upperBox.Text))
                 End If
             Else
                 If Trim(valueBox.Text) <> "" Then
@@ -94,7 +94,7 @@ Partial Public Class AkdEgar
             _accumulatedText = " And  T2.Youmi=Fasle "
 
             If DataCheckBox.Checked Then
-                _accumulatedText += "And T2.Dateend>=" + CodeDatePicker.Value.ToString(SharedState.DateFormat)
+                _accumulatedText += "And T2.Dateend>=" + CodeDatePicker.Value.ToString(SharedState.ShortDateFormat)
                 str += " And T0.DateEnded>=" + SharedState.FormatDateForReport(CStr(CodeDatePicker.Value)) + " "
             End If
 
@@ -252,7 +252,7 @@ Partial Public Class AkdEgar
         End Try
     End Sub
 
-    Private Sub OnFormKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub OnFormKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles MyBase.KeyPress
         On Error Resume Next
         Select Case Me.ActiveControl.Name
             Case "No1", "Mont1", "Mont2"

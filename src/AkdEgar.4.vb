@@ -32,35 +32,35 @@ Partial Public Class AkdEgar
         End Try
     End Sub
 
-    Private Sub OnTodayClick(ByVal sender As Object, ByVal e As EventArgs) Handles TSM0.Click
+    Private Sub OnTodayClick(ByVal sender As Object, ByVal e As EventArgs) Handles OpenMenuItem.Click
         ApplyDateFilter(0, "")
     End Sub
 
-    Private Sub OnLastWeekClick(ByVal sender As Object, ByVal e As EventArgs) Handles TSM7.Click
+    Private Sub OnLastWeekClick(ByVal sender As Object, ByVal e As EventArgs) Handles SaveMenuItem.Click
         ApplyDateFilter(7, "")
     End Sub
 
-    Private Sub OnLastTwoWeeksClick(ByVal sender As Object, ByVal e As EventArgs) Handles TSM14.Click
+    Private Sub OnLastTwoWeeksClick(ByVal sender As Object, ByVal e As EventArgs) Handles PrintMenuItem.Click
         ApplyDateFilter(14, "")
     End Sub
 
-    Private Sub OnLastMonthClick(ByVal sender As Object, ByVal e As EventArgs) Handles TSM30.Click
+    Private Sub OnLastMonthClick(ByVal sender As Object, ByVal e As EventArgs) Handles ExportMenuItem.Click
         ApplyDateFilter(30, "")
     End Sub
 
-    Private Sub OnThisMonthClick(ByVal sender As Object, ByVal e As EventArgs) Handles TSMmm.Click
+    Private Sub OnThisMonthClick(ByVal sender As Object, ByVal e As EventArgs) Handles SearchMenuItem.Click
         ApplyDateFilter(0, "mo")
     End Sub
 
-    Private Sub OnThisYearClick(ByVal sender As Object, ByVal e As EventArgs) Handles TSMyy.Click
+    Private Sub OnThisYearClick(ByVal sender As Object, ByVal e As EventArgs) Handles HelpMenuItem.Click
         ApplyDateFilter(0, "yo")
     End Sub
 
-    Private Sub OnCustomRangeClick(ByVal sender As Object, ByVal e As EventArgs) Handles TSMmlgy.Click
+    Private Sub OnCustomRangeClick(ByVal sender As Object, ByVal e As EventArgs) Handles ReportMenuItem.Click
         ApplyDateFilter(0, "egarz")
     End Sub
 
-    Private Sub OnSearchClick(ByVal sender As Object, ByVal e As EventArgs) Handles BPrnt.Click
+    Private Sub OnSearchClick(ByVal sender As Object, ByVal e As EventArgs) Handles PrintButton.Click
 
         Try
             My.Forms.FrmRepV.GetDataAdapter().SelectCommand.CommandText = "SELECT [UserFinalView].* FROM [UserFinalView] " & GBox.Text & ""

@@ -68,16 +68,16 @@ Partial Class AkdEgar
         Me.ButMinimize = New System.Windows.Forms.Button()
         Me.Panel5 = New System.Windows.Forms.Panel()
         Me.Panel6 = New System.Windows.Forms.Panel()
-        Me.ContextMenuStrip4 = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.GridContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.WSUP = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OleDbDataAdapter1 = New System.Data.OleDb.OleDbDataAdapter()
-        Me.OleDbDeleteCommand1 = New System.Data.OleDb.OleDbCommand()
-        Me.OleDbInsertCommand1 = New System.Data.OleDb.OleDbCommand()
-        Me.OleDbSelectCommand1 = New System.Data.OleDb.OleDbCommand()
-        Me.OleDbUpdateCommand1 = New System.Data.OleDb.OleDbCommand()
-        Me.ContextMenuStrip7 = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.ContractDataAdapter = New System.Data.OleDb.OleDbDataAdapter()
+        Me.DeleteCommand = New System.Data.OleDb.OleDbCommand()
+        Me.InsertCommand = New System.Data.OleDb.OleDbCommand()
+        Me.SelectCommand = New System.Data.OleDb.OleDbCommand()
+        Me.UpdateCommand = New System.Data.OleDb.OleDbCommand()
+        Me.AMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.TSMAll = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -89,7 +89,7 @@ Partial Class AkdEgar
         Me.ReportMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.BClos = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ContextMenuStrip3 = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.JMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.EditMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DeleteMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RefreshMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -127,9 +127,9 @@ Partial Class AkdEgar
         CType(Me.AkodEgarDGV, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.barTitl.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.ContextMenuStrip4.SuspendLayout()
-        Me.ContextMenuStrip7.SuspendLayout()
-        Me.ContextMenuStrip3.SuspendLayout()
+        Me.GridContextMenu.SuspendLayout()
+        Me.AMenu.SuspendLayout()
+        Me.JMenu.SuspendLayout()
         CType(Me.AkodEgarBS, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ContractDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -810,14 +810,14 @@ Partial Class AkdEgar
         '
         'ContextMenuStrip4
         '
-        Me.ContextMenuStrip4.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.ContextMenuStrip4.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.ContextMenuStrip4.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WSUP, Me.ToolStripSeparator4, Me.ToolStripMenuItem8})
-        Me.ContextMenuStrip4.Name = "ContextMenuStrip4"
-        Me.ContextMenuStrip4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.ContextMenuStrip4.ShowCheckMargin = True
-        Me.ContextMenuStrip4.ShowImageMargin = False
-        Me.ContextMenuStrip4.Size = New System.Drawing.Size(159, 58)
+        Me.GridContextMenu.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.GridContextMenu.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.GridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WSUP, Me.ToolStripSeparator4, Me.ToolStripMenuItem8})
+        Me.GridContextMenu.Name = "ContextMenuStrip4"
+        Me.GridContextMenu.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.GridContextMenu.ShowCheckMargin = True
+        Me.GridContextMenu.ShowImageMargin = False
+        Me.GridContextMenu.Size = New System.Drawing.Size(159, 58)
         '
         'WSUP
         '
@@ -841,21 +841,21 @@ Partial Class AkdEgar
         '
         'OleDbDataAdapter1
         '
-        Me.OleDbDataAdapter1.DeleteCommand = Me.OleDbDeleteCommand1
-        Me.OleDbDataAdapter1.InsertCommand = Me.OleDbInsertCommand1
-        Me.OleDbDataAdapter1.SelectCommand = Me.OleDbSelectCommand1
-        Me.OleDbDataAdapter1.UpdateCommand = Me.OleDbUpdateCommand1
+        Me.ContractDataAdapter.DeleteCommand = Me.DeleteCommand
+        Me.ContractDataAdapter.InsertCommand = Me.InsertCommand
+        Me.ContractDataAdapter.SelectCommand = Me.SelectCommand
+        Me.ContractDataAdapter.UpdateCommand = Me.UpdateCommand
         '
         'ContextMenuStrip7
         '
-        Me.ContextMenuStrip7.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.ContextMenuStrip7.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.ContextMenuStrip7.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.ContextMenuStrip7.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSMAll, Me.OpenMenuItem, Me.SaveMenuItem, Me.PrintMenuItem, Me.ExportMenuItem, Me.SearchMenuItem, Me.HelpMenuItem, Me.ToolStripSeparator2, Me.ReportMenuItem, Me.ToolStripSeparator1, Me.BClos})
-        Me.ContextMenuStrip7.Name = "ContextMenuStrip4"
-        Me.ContextMenuStrip7.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.ContextMenuStrip7.ShowImageMargin = False
-        Me.ContextMenuStrip7.Size = New System.Drawing.Size(194, 232)
+        Me.AMenu.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.AMenu.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.AMenu.ImageScalingSize = New System.Drawing.Size(20, 20)
+        Me.AMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSMAll, Me.OpenMenuItem, Me.SaveMenuItem, Me.PrintMenuItem, Me.ExportMenuItem, Me.SearchMenuItem, Me.HelpMenuItem, Me.ToolStripSeparator2, Me.ReportMenuItem, Me.ToolStripSeparator1, Me.BClos})
+        Me.AMenu.Name = "ContextMenuStrip4"
+        Me.AMenu.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.AMenu.ShowImageMargin = False
+        Me.AMenu.Size = New System.Drawing.Size(194, 232)
         '
         'TSMAll
         '
@@ -932,14 +932,14 @@ Partial Class AkdEgar
         '
         'ContextMenuStrip3
         '
-        Me.ContextMenuStrip3.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.ContextMenuStrip3.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.ContextMenuStrip3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EditMenuItem, Me.DeleteMenuItem, Me.RefreshMenuItem, Me.ImportMenuItem, Me.ExitMenuItem, Me.SettingsMenuItem, Me.ToolStr, Me.CopyMenuItem})
-        Me.ContextMenuStrip3.Name = "ContextMenuStrip4"
-        Me.ContextMenuStrip3.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.ContextMenuStrip3.ShowCheckMargin = True
-        Me.ContextMenuStrip3.ShowImageMargin = False
-        Me.ContextMenuStrip3.Size = New System.Drawing.Size(149, 178)
+        Me.JMenu.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.JMenu.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.JMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EditMenuItem, Me.DeleteMenuItem, Me.RefreshMenuItem, Me.ImportMenuItem, Me.ExitMenuItem, Me.SettingsMenuItem, Me.ToolStr, Me.CopyMenuItem})
+        Me.JMenu.Name = "ContextMenuStrip4"
+        Me.JMenu.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.JMenu.ShowCheckMargin = True
+        Me.JMenu.ShowImageMargin = False
+        Me.JMenu.Size = New System.Drawing.Size(149, 178)
         '
         'EditMenuItem
         '
@@ -1155,9 +1155,9 @@ Partial Class AkdEgar
         CType(Me.AkodEgarDGV, System.ComponentModel.ISupportInitialize).EndInit()
         Me.barTitl.ResumeLayout(False)
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ContextMenuStrip4.ResumeLayout(False)
-        Me.ContextMenuStrip7.ResumeLayout(False)
-        Me.ContextMenuStrip3.ResumeLayout(False)
+        Me.GridContextMenu.ResumeLayout(False)
+        Me.AMenu.ResumeLayout(False)
+        Me.JMenu.ResumeLayout(False)
         CType(Me.AkodEgarBS, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ContractDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

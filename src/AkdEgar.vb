@@ -86,4 +86,24 @@ Partial Public Class AkdEgar
     Private Shared Sub SendMessage(ByVal hWnd As IntPtr, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer)
     End Sub
 
+    Private Function GetContractDataAdapter() As OleDb.OleDbDataAdapter
+        Return ContractDataAdapter
+    End Function
+
+    Private Function GetContractBindingSource() As BindingSource
+        Return AkodEgarBS
+    End Function
+
+    Private Function GetGridContextMenu() As ContextMenuStrip
+        Return GridContextMenu
+    End Function
+
+    Private Function GetRowContextMenu() As ContextMenuStrip
+        Return JMenu
+    End Function
+
+    Private Function GetContextMenu() As ContextMenuStrip
+        Return AMenu
+    End Function
+
 End Class

@@ -114,9 +114,9 @@ Public Class AlbumAll
             CustIDTx.Text = SharedState.WorkerCount
             O_aqarid = 0
             O_OldPath = ""
-            ' The new aqarid is the query result plus one. ToLong falls back to 0, so a customer
+            ' The new aqarid is the query result plus one. ToLongSafe falls back to 0, so a customer
             ' with no rows starts at 1.
-            AqarIdLabel.Text = SharedState.ToLong(CStr(_Qery.IntFn("Select aqarid from Album Where CustID=" & SharedState.ToLong(CStr(CustomerId), 0), False)), 0) + 1L
+            AqarIdLabel.Text = SharedState.ToLongSafe(CStr(_Qery.GetInt("Select aqarid from Album Where CustID=" & SharedState.ToLongSafe(CStr(CustomerId), 0), False)), 0) + 1L
             FormEdite(False, True)
             Bros.PerformClick()
         Catch ex As Exception
@@ -137,11 +137,11 @@ Public Class AlbumAll
             ' LastIndexOf gives 6, so Mid(s, 7) keeps the backslash and the target ends in
             ' Album\5_3\a.jpg. A path with no backslash makes Mid fail, and the Catch below
             ' reports that through msg.
-            pic = SharedState.SmsSenderName & "Album\" & CustomerId & "_" & SharedState.ToLong(AqarIdLabel.Text, 0) & Mid(PicFileTx.Text, PicFileTx.Text.LastIndexOf("\") + 1)
+            pic = SharedState.SmsSenderName & "Album\" & CustomerId & "_" & SharedState.ToLongSafe(AqarIdLabel.Text, 0) & Mid(PicFileTx.Text, PicFileTx.Text.LastIndexOf("\") + 1)
             ' Add_New.Text is the mode flag. Edit_Click sets "AddNEdi", which means update; any
             ' other value means insert.
             If Add_New.Text = "AddNEdi" Then
-                msg = _Qery.RunDml("Update Album Set CustID=" & CustomerId & ", aqarid=" & SharedState.ToLong(AqarIdLabel.Text, 0) & ",NamFile='" & NamFileTx.Text.Replace("'", "''") & "',PicFile='" & pic.Replace("'", "''") & "' where id=" & IdLabel.Text, False)
+                msg = _Qery.RunDml("Update Album Set CustID=" & CustomerId & ", aqarid=" & SharedState.ToLongSafe(AqarIdLabel.Text, 0) & ",NamFile='" & NamFileTx.Text.Replace("'", "''") & "',PicFile='" & pic.Replace("'", "''") & "' where id=" & IdLabel.Text, False)
                 If msg <> ClsMsg.Sucssec Then
                     Exit Sub
                 End If
@@ -151,7 +151,7 @@ Public Class AlbumAll
                     File.Delete(O_OldPath)
                 End If
             Else
-                msg = _Qery.RunDml("Insert into Album (CustID,AqarID,NamFile,PicFile) values (" & CustomerId & "," & SharedState.ToLong(AqarIdLabel.Text, 0) & ",'" & NamFileTx.Text.Replace("'", "''") & "','" & pic.Replace("'", "''") & "')", False)
+                msg = _Qery.RunDml("Insert into Album (CustID,AqarID,NamFile,PicFile) values (" & CustomerId & "," & SharedState.ToLongSafe(AqarIdLabel.Text, 0) & ",'" & NamFileTx.Text.Replace("'", "''") & "','" & pic.Replace("'", "''") & "')", False)
                 If msg <> ClsMsg.Sucssec Then
                     Exit Sub
                 End If
@@ -172,7 +172,7 @@ Public Class AlbumAll
             ' Reset so that an error from an earlier save or delete is not reported again.
             msg = ClsMsg.Sucssec
 
-            If SharedState.ToLong(AqarIdLabel.Text, 0) = 0 Then
+            If SharedState.ToLongSafe(AqarIdLabel.Text, 0) = 0 Then
                 SharedState.ShowMessageDialog("يرجى اختيار اللقطة", False, False, ImageResources.BitmapResource39(), Color.Blue)
                 AqarIdLabel.Focus()
                 Exit Sub
@@ -191,9 +191,9 @@ Public Class AlbumAll
 
             ' The duplicate check runs only when aqarid differs from the value taken at edit
             ' start. Otherwise an unchanged edit would collide with its own row.
-            If SharedState.ToLong(AqarIdLabel.Text, 0) <> O_aqarid Then
-                If _Qery.IntFn("Select Count(*) from Album Where CustID=" & CustomerId & " and AqarID=" & SharedState.ToLong(AqarIdLabel.Text, 0), False) >= 1 Then
-                    AqarIdLabel.Text = _Qery.IntFn("Select aqarid from Album Where CustID=" & CustomerId, False) + 1
+            If SharedState.ToLongSafe(AqarIdLabel.Text, 0) <> O_aqarid Then
+                If _Qery.GetInt("Select Count(*) from Album Where CustID=" & CustomerId & " and AqarID=" & SharedState.ToLongSafe(AqarIdLabel.Text, 0), False) >= 1 Then
+                    AqarIdLabel.Text = _Qery.GetInt("Select aqarid from Album Where CustID=" & CustomerId, False) + 1
                 End If
             End If
 
@@ -203,7 +203,7 @@ Public Class AlbumAll
             If msg = ClsMsg.Sucssec Then
                 ' Refill reuses the SelectCommand text set in Load, which is filtered by
                 ' CustomerId.
-                IdLabel.Text = _Qery.IntFn("Select ID from Album Where CustID=" & CustomerId & " and AqarID=" & SharedState.ToLong(AqarIdLabel.Text, 0), False)
+                IdLabel.Text = _Qery.GetInt("Select ID from Album Where CustID=" & CustomerId & " and AqarID=" & SharedState.ToLongSafe(AqarIdLabel.Text, 0), False)
                 AppDataSet.Album.Rows.Clear()
                 DataAdapter.Fill(AppDataSet.Album)
 
@@ -222,7 +222,7 @@ Public Class AlbumAll
         Try
             ' Holds the stored path so Save can tell whether a new picture was picked.
             O_OldPath = PicFileTx.Text
-            O_aqarid = CInt(SharedState.ToLong(AqarIdLabel.Text, 0))
+            O_aqarid = CInt(SharedState.ToLongSafe(AqarIdLabel.Text, 0))
             Add_New.Text = "AddNEdi"
             FormEdite(False, True)
         Catch ex As Exception
@@ -293,8 +293,8 @@ Public Class AlbumAll
                 Dim NamFolder As String = RecordsGrid.Item("PicFile", e.RowIndex).Value.ToString
                 ' Must build the path exactly as run_PicSave does, or the link opens a different
                 ' file.
-                Clipboard.SetText(SharedState.SmsSenderName & "Album\" & CustomerId & "_" & SharedState.ToLong(AqarIdLabel.Text, 0) & Mid(NamFolder, NamFolder.LastIndexOf("\") + 1))
-                Process.Start(SharedState.SmsSenderName & "Album\" & CustomerId & "_" & SharedState.ToLong(AqarIdLabel.Text, 0) & Mid(NamFolder, NamFolder.LastIndexOf("\") + 1))
+                Clipboard.SetText(SharedState.SmsSenderName & "Album\" & CustomerId & "_" & SharedState.ToLongSafe(AqarIdLabel.Text, 0) & Mid(NamFolder, NamFolder.LastIndexOf("\") + 1))
+                Process.Start(SharedState.SmsSenderName & "Album\" & CustomerId & "_" & SharedState.ToLongSafe(AqarIdLabel.Text, 0) & Mid(NamFolder, NamFolder.LastIndexOf("\") + 1))
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqr.Text)

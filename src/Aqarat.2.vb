@@ -3,11 +3,11 @@ Imports App.Persistence
 Partial Public Class Aqarat
     Inherits Form
 
-    Private ReadOnly _propertyQuery As ClssQyery
+    Private ReadOnly _propertyQuery As New ClssQyery
     Private _searchText As String
     Private _pageIndex As Integer
     Private _clickCount As Integer
-    Private _colorRandom As Random
+    Private _colorRandom As New Random()
 
     Private Sub LoadButtons()
         On Error Resume Next
@@ -39,7 +39,7 @@ Partial Public Class Aqarat
         FlowPanel.Visible = True
     End Sub
 
-    Private Sub RunReport(ByVal sender As Object, ByVal e As EventArgs) Handles TMprnt1.Click
+    Private Sub RunReport(ByVal sender As Object, ByVal e As EventArgs) Handles PrintMenuItem1.Click
         Try
             Dim ttt As String = GBox.Tag.ToString
             Dim WhrRprD As String
@@ -78,7 +78,7 @@ Partial Public Class Aqarat
                 WhrRprD = ""
             End If
 
-            FrmRepV.AqodAdapter.SelectCommand.CommandText = ResourceStrings.StringTable.GetString(40108) & Now.ToString(SharedState.DateTimeFormat) & ResourceStrings.StringTable.GetString(45316) & GBox.Text & ResourceStrings.StringTable.GetString(45342) & TxtFindNm & ResourceStrings.StringTable.GetString(45372) & TxtFindAdd1 & ResourceStrings.StringTable.GetString(45402) & TxtFindAdd2 & ResourceStrings.StringTable.GetString(45432) & TxtFindWly & ResourceStrings.StringTable.GetString(45462) & TxtFindDist & ResourceStrings.StringTable.GetString(45490) & TxtFindRg & ResourceStrings.StringTable.GetString(45520) & TxtFindStr & ResourceStrings.StringTable.GetString(45550) & TxtFindCurent & ResourceStrings.StringTable.GetString(45580) & TxtFindConfir & ResourceStrings.StringTable.GetString(45610) & TxtFindConfir2 & ResourceStrings.StringTable.GetString(45642) & TxtFindSum & ResourceStrings.StringTable.GetString(45674)
+            FrmRepV.GetHeaderAdapter().SelectCommand.CommandText = ResourceStrings.StringTable.GetString(40108) & Now.ToString(SharedState.DateTimeFormat) & ResourceStrings.StringTable.GetString(45316) & GBox.Text & ResourceStrings.StringTable.GetString(45342) & TxtFindNm & ResourceStrings.StringTable.GetString(45372) & TxtFindAdd1 & ResourceStrings.StringTable.GetString(45402) & TxtFindAdd2 & ResourceStrings.StringTable.GetString(45432) & TxtFindWly & ResourceStrings.StringTable.GetString(45462) & TxtFindDist & ResourceStrings.StringTable.GetString(45490) & TxtFindRg & ResourceStrings.StringTable.GetString(45520) & TxtFindStr & ResourceStrings.StringTable.GetString(45550) & TxtFindCurent & ResourceStrings.StringTable.GetString(45580) & TxtFindConfir & ResourceStrings.StringTable.GetString(45610) & TxtFindConfir2 & ResourceStrings.StringTable.GetString(45642) & TxtFindSum & ResourceStrings.StringTable.GetString(45674)
 
             SharedState.ShowReport(ResourceStrings.StringTable.GetString(36260), 0, ResourceStrings.StringTable.GetString(4186), ResourceStrings.StringTable.GetString(41400) & WhrRprD & ResourceStrings.StringTable.GetString(45726), _searchText, FrmRepV.ReportDataSet.Aqod, ResourceStrings.StringTable.GetString(40222), True, ItemBindings.Sort, Nothing)
         Catch ex As Exception
@@ -86,7 +86,7 @@ Partial Public Class Aqarat
         End Try
     End Sub
 
-    Private Sub RefreshReport(ByVal sender As Object, ByVal e As EventArgs) Handles TMprnt2.Click
+    Private Sub RefreshReport(ByVal sender As Object, ByVal e As EventArgs) Handles PrintMenuItem2.Click
         Try
             Dim ttt As String = GBox.Tag.ToString
             BFind.PerformClick()
@@ -97,7 +97,7 @@ Partial Public Class Aqarat
                 WhrRprD = ResourceStrings.StringTable.GetString(220)
             End If
 
-            FrmRepV.AqodAdapter.SelectCommand.CommandText = ResourceStrings.StringTable.GetString(40108) & Now.ToString(SharedState.DateTimeFormat) & ResourceStrings.StringTable.GetString(45316) & GBox.Text & ResourceStrings.StringTable.GetString(40148)
+            FrmRepV.GetHeaderAdapter().SelectCommand.CommandText = ResourceStrings.StringTable.GetString(40108) & Now.ToString(SharedState.DateTimeFormat) & ResourceStrings.StringTable.GetString(45316) & GBox.Text & ResourceStrings.StringTable.GetString(40148)
 
             SharedState.ShowReport(ResourceStrings.StringTable.GetString(36260), 0, ResourceStrings.StringTable.GetString(4186), ResourceStrings.StringTable.GetString(41400) & WhrRprD & ResourceStrings.StringTable.GetString(45726), _searchText, FrmRepV.ReportDataSet.Aqod, ResourceStrings.StringTable.GetString(40222), True, ItemBindings.Sort, Nothing)
         Catch ex As Exception
@@ -170,6 +170,46 @@ Partial Public Class Aqarat
             wh.TextMsg.Text = MsgCntn
         End If
         wh.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Fills the grid from the properties statement with the given condition; the statement is
+    ''' kept in _searchText for the reports.
+    ''' </summary>
+    Private Sub LoadProperties(ByVal where As String)
+        Try
+            _searchText = "SELECT ARO.* FROM Aqar AS ARO WHERE 1 = 1" & where
+            AqrDataSet.Aqod.Rows.Clear()
+            FormDataAdapter.SelectCommand.Connection = SharedState.AccessConnection
+            FormDataAdapter.SelectCommand.CommandText = _searchText
+            FormDataAdapter.Fill(AqrDataSet.Aqod)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqr.Text)
+        End Try
+    End Sub
+
+    Private Sub CloseForm(ByVal sender As Object, ByVal e As EventArgs) Handles ButClose.Click, BClos.Click
+        Close()
+    End Sub
+
+    Private Sub MaximizeForm(ByVal sender As Object, ByVal e As EventArgs) Handles ButMaximize.Click
+        Dock = DockStyle.Fill
+        ButMaximize.Visible = False
+        ButNormal.Visible = True
+    End Sub
+
+    Private Sub RestoreForm(ByVal sender As Object, ByVal e As EventArgs) Handles ButNormal.Click
+        Dock = DockStyle.None
+        ButNormal.Visible = False
+        ButMaximize.Visible = True
+    End Sub
+
+    Private Sub MinimizeForm(ByVal sender As Object, ByVal e As EventArgs) Handles ButMinimize.Click
+        WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub ToggleOnDoubleClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PictureBox1.MouseDown, titlForm.MouseDown
+        If e.Clicks = 2 Then If ButNormal.Visible Then ButNormal.PerformClick() Else ButMaximize.PerformClick()
     End Sub
 
 End Class

@@ -23,15 +23,15 @@ Partial Public Class Aqarat
             ElseIf e.Text.Contains(ChrW(1580) & ChrW(1586) & ChrW(1585)) Then
                 If Trim(m.Text) <> "" Then SqlStr = " AND " & o & " = N'" & Replace(m.Text, "'", "''") & "'"
             ElseIf e.Text.Contains(ChrW(1607) & ChrW(1575) & ChrW(1578) & ChrW(1601)) Then
-                ' ToNum falls back to 0, so blank, non-numeric or zero input adds no condition.
-                If SharedState.ToNum(m.Text, 0) > 0 Then SqlStr = " AND " & o & " = " & SharedState.ToNum(m.Text, 0)
+                ' ToLongSafe falls back to 0, so blank, non-numeric or zero input adds no condition.
+                If SharedState.ToLongSafe(m.Text, 0) > 0 Then SqlStr = " AND " & o & " = " & SharedState.ToLongSafe(m.Text, 0)
             ElseIf e.Text.Contains(ChrW(1740) & ChrW(1745) & ChrW(1605) & ChrW(1610) & ChrW(1604)) Then
-                If SharedState.ToNum(m.Text, 0) > 0 Then SqlStr = " AND " & o & " = " & SharedState.ToNum(m.Text, 0)
+                If SharedState.ToLongSafe(m.Text, 0) > 0 Then SqlStr = " AND " & o & " = " & SharedState.ToLongSafe(m.Text, 0)
             ElseIf e.Text.Contains(ChrW(1605) & ChrW(1576) & ChrW(1604) & ChrW(1594)) Then
                 ' A range is added only when the first bound is strictly below the second; for
                 ' example 5 and 10 give " BETWEEN 5 AND 10", while equal or reversed bounds add
                 ' nothing.
-                If SharedState.ToNum(m.Text, 0) < SharedState.ToNum(s.Text, 0) Then SqlStr = " AND " & o & " BETWEEN " & SharedState.ToNum(m.Text, 0) & " AND " & SharedState.ToNum(s.Text, 0)
+                If SharedState.ToDoubleSafe(m.Text) < SharedState.ToDoubleSafe(s.Text) Then SqlStr = " AND " & o & " BETWEEN " & SharedState.ToDoubleSafe(m.Text) & " AND " & SharedState.ToDoubleSafe(s.Text)
             Else
                 If Trim(m.Text) <> "" Then
                     ' An unrecognised marker with text entered shows a dialog and returns this

@@ -52,7 +52,7 @@ Partial Public Class ContractsForm
             Exit Sub
         End If
         If EndDatePicker.Enabled Then
-            _filterText += StringTable.GetString(83690) & StartDatePicker.Value.ToString(DateFormat) & StringTable.GetString(52946) & EndDatePicker.Value.ToString(DateFormat)
+            _filterText += StringTable.GetString(83690) & StartDatePicker.Value.ToString(ShortDateFormat) & StringTable.GetString(52946) & EndDatePicker.Value.ToString(ShortDateFormat)
             filter = StringTable.GetString(88062) & FormatDateForReport(CStr(StartDatePicker.Value)) & StringTable.GetString(53026) & FormatDateForReport(CStr(EndDatePicker.Value)) & StringTable.GetString(38514)
         End If
         If PayTypCb.SelectedIndex > 0 Then filter &= StringTable.GetString(86336) & PayTypCb.Text & StringTable.GetString(39678)
@@ -74,7 +74,7 @@ Partial Public Class ContractsForm
         End Try
     End Sub
 
-    Private Sub ContractsForm_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub ContractsForm_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -144,7 +144,7 @@ Partial Public Class ContractsForm
         End If
     End Sub
 
-    Private Sub SetDateRange(startOffset As Integer, endOffset As Integer, title As String, Optional period As String = "")
+    Private Sub DatSelect(startOffset As Integer, endOffset As Integer, title As String, Optional period As String = "")
         Try
             If Not DateCheckBox.Checked Then DateCheckBox.Checked = True
             StartDatePicker.Value = Today.AddDays(startOffset)

@@ -5,18 +5,18 @@ Imports App.ImageAssets
 Partial Public Class ContractsForm
     Inherits Form
 
-    Private Sub ShowReport(sender As Object, e As EventArgs) Handles BPrnt.Click
+    Private Sub ShowReport(sender As Object, e As EventArgs) Handles PrintButton.Click
         Try
-            Dim reportCommand As IDbCommand = ReportAdapters.ReportDataAdapter.SelectCommand
+            Dim reportCommand As IDbCommand = FrmRepV.ReportDataAdapter.SelectCommand
             reportCommand.CommandText = "EXEC Printdr_Ms @ReportDate, @FilterText"
             ' The adapter's command is reused, so old parameters must be cleared or each print
             ' would add duplicates.
             reportCommand.Parameters.Clear()
-            AddCommandParameter(reportCommand, "@ReportDate", Now.ToString(SharedState.System_Date))
+            AddCommandParameter(reportCommand, "@ReportDate", Now.ToString(SharedState.DateTimeFormat))
             AddCommandParameter(reportCommand, "@FilterText", GBox.Text)
             ' The binding source's current sort is passed along so the printout follows the same
             ' order.
-            SharedState.ShowReport("", CStr(0), "", "", _filterText2, ReportAdapters.ReportDataSet.SndK_Rep, "", True, GetItemsBindingSource().Sort, Nothing)
+            SharedState.ShowReport("", CStr(0), "", "", _filterText2, FrmRepV.ReportDataSet.SndK_Rep, "", True, GetItemsBindingSource().Sort, Nothing)
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation + vbMsgBoxRight, MainAqr.Text)
         End Try
@@ -67,10 +67,10 @@ Partial Public Class ContractsForm
         DatSelect(0, 0, SettingsAdvancedMenuItem.Text, "MONTH(CURRENT_TIMESTAMP)")
     End Sub
 
-    Private Sub ResetFilters(sender As Object, e As EventArgs)
+    Private Sub ResetFilters(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ButMaximize.PerformClick()
-            PayTypCb.SelectedIndex = 0 : LoadData()
+            PayTypCb.SelectedIndex = 0 : LoadReport()
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation + vbMsgBoxRight, MainAqr.Text)
         End Try
@@ -93,14 +93,14 @@ Partial Public Class ContractsForm
             ElseIf C.Text.Contains("يبدأ ب") Then
                 If Trim(N.Text) <> "" Then Query = " And " + t + " Like N'" + Replace(N.Text, "'", "''") + "%'"
             ElseIf C.Text.Contains("يساوي عدد") Then
-                If SharedState.ToNumber(N.Text, 0) > 0 Then Query = " And " + t + " Like N'" + CStr(SharedState.ToNumber(N.Text, 0))
+                If SharedState.ToDoubleSafe(N.Text) > 0 Then Query = " And " + t + " Like N'" + CStr(SharedState.ToDoubleSafe(N.Text))
             ElseIf C.Text.Contains("يبدأ ب") Then
-                If SharedState.ToNumber(N.Text, 0) > 0 Then Query = " And " + t + " LIKE '" + CStr(SharedState.ToNumber(N.Text, 0))
+                If SharedState.ToDoubleSafe(N.Text) > 0 Then Query = " And " + t + " LIKE '" + CStr(SharedState.ToDoubleSafe(N.Text))
             ElseIf C.Text.Contains("أكبر من عدد") Then
                 ' A range clause is built only when the first number is strictly below the second;
                 ' e.g. 100 and 500 give " And M1.c4 BETWEEN 100 AND 500", while equal or reversed
                 ' values give no clause.
-                If SharedState.ToNumber(N.Text, 0) < SharedState.ToNumber(n1.Text, 0) Then Query = " And " + t + " BETWEEN " + CStr(SharedState.ToNumber(N.Text, 0)) + " AND " + CStr(SharedState.ToNumber(n1.Text, 0))
+                If SharedState.ToDoubleSafe(N.Text) < SharedState.ToDoubleSafe(n1.Text) Then Query = " And " + t + " BETWEEN " + CStr(SharedState.ToDoubleSafe(N.Text)) + " AND " + CStr(SharedState.ToDoubleSafe(n1.Text))
             Else
                 ' An unrecognised criterion with text entered returns the "Error" sentinel that
                 ' ApplyFilters checks for; with an empty box it returns "" and is skipped.
@@ -133,7 +133,7 @@ Partial Public Class ContractsForm
             _filterBuffer += Query
             Query = BuildFilterClause(FifthActionButton, NotTx, "M1.c5", SecondNumberTextBox) : If Query = "Error" Then FifthActionButton.PerformClick() : Return
             _filterBuffer += Query
-            ApplyQuery() : GBox.Text = _filterText
+            LoadReport() : GBox.Text = _filterText
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation + vbMsgBoxRight, MainAqr.Text)
         End Try
@@ -246,7 +246,7 @@ Partial Public Class ContractsForm
         End Try
     End Sub
 
-    Private Sub HandleFilterKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub HandleFilterKeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress
         On Error Resume Next
         ' Only these control names get numeric-only key filtering; other keys pass unchanged.
         Select Case Me.ActiveControl.Name

@@ -31,7 +31,7 @@ Partial Public Class ContractsForm
             End If
             Dim contractForm As New RentalContractForm
             contractForm.FilterId = _pageIndex
-            contractForm.PublishedContractNo = SharedState.ParseNumber(DofatDGV.Item("SndNo", _currentRow).Value.ToString, 0)
+            contractForm.PublishedContractNo = SharedState.ToLongSafe(DofatDGV.Item("SndNo", _currentRow).Value.ToString, 0)
             contractForm.ShowDialog()
             ' Reloads after the modal form closes so the list shows any edits made there.
             BFind.PerformClick()
@@ -43,10 +43,10 @@ Partial Public Class ContractsForm
 
         ' Each Sorted event flips the stored sort to the other direction. Any value other than the
         ' "desc" form, including the first sort, becomes "desc".
-        If GetItemsBindingSource().Sort = "order by " & DofatDGV.SortedColumn.DataPropertyName & " desc" Then
-            GetItemsBindingSource().Sort = "order by " & DofatDGV.SortedColumn.DataPropertyName & " asc"
+        If GetItemsBindingSource().Sort = DofatDGV.SortedColumn.DataPropertyName & " desc" Then
+            GetItemsBindingSource().Sort = DofatDGV.SortedColumn.DataPropertyName & " asc"
         Else
-            GetItemsBindingSource().Sort = "order by " & DofatDGV.SortedColumn.DataPropertyName & " desc"
+            GetItemsBindingSource().Sort = DofatDGV.SortedColumn.DataPropertyName & " desc"
         End If
 
     End Sub
@@ -57,7 +57,7 @@ Partial Public Class ContractsForm
 
             Dim MSGHOL As String
             MSGHOL = "اضافة المستخدمين الى النظام لن يتم"
-            SharedState.ShowMessageDialog("تنبيه سيتم حذف السند رقم :" & SharedState.ParseNumber(DofatDGV.Item("SndNo", _currentRow).Value.ToString, 0) & vbCrLf & "بتاريخ" & DofatDGV.Item("StaDat", _currentRow).Value.ToString, False, True, ImageResources.BitmapResource22(), Color.Red)
+            SharedState.ShowMessageDialog("تنبيه سيتم حذف السند رقم :" & SharedState.ToLongSafe(DofatDGV.Item("SndNo", _currentRow).Value.ToString, 0) & vbCrLf & "بتاريخ" & DofatDGV.Item("StaDat", _currentRow).Value.ToString, False, True, ImageResources.BitmapResource22(), Color.Red)
 
             If DialogMsg.DialogResult = Windows.Forms.DialogResult.OK Then
 
@@ -67,7 +67,7 @@ Partial Public Class ContractsForm
                     Case ""
                         _filterText2 = "DELETE  FROM    SndK WHERE id_sndk  =" & _pageIndex
                     Case "8sqd"
-                        _filterText2 = "DELETE  FROM    sqdhura WHERE auto_key_sqdhura  =" & SharedState.ParseNumber(CStr(_pageIndex), 0)
+                        _filterText2 = "DELETE  FROM    sqdhura WHERE auto_key_sqdhura  =" & SharedState.ToLongSafe(CStr(_pageIndex), 0)
                     Case "3sqd"
                         _filterText2 = "DELETE  FROM    sqdsakn WHERE auto_key_sqdsak  =" & _pageIndex
                 End Select
@@ -88,17 +88,17 @@ Partial Public Class ContractsForm
         End Try
     End Sub
 
-    Private Sub RefreshSelectionQuery(sender As Object, e As EventArgs) Handles BPrntSK.Click
+    Private Sub RefreshSelectionQuery(sender As Object, e As EventArgs) Handles PrintMenuItem.Click
         Try
             If DofatDGV.Item("TypSnd", _currentRow).Value.ToString = "" Then
-                Dim ss As String = _query.TxtFn(("select QabdHand from SndK where id_sndk=" & _pageIndex), False)
+                Dim ss As String = _query.GetText(("select QabdHand from SndK where id_sndk=" & _pageIndex), False)
                 ' CDbl throws if QabdHand is empty or not numeric. The Catch below then shows the
                 ' message and no report opens.
                 FrmRepV.GetReportAdapter().SelectCommand.CommandText = "EXEC SP_A_qbod 0,1, '" & Now.ToString(SharedState.DateTimeFormat) & "', " & AmountInWords.ConvertToWords(CDbl(ss)) & ", '"
 
-                SharedState.ShowReport("", CStr(_pageIndex), "SndKR", "", "" & SharedState.ParseNumber(CStr(_pageIndex), 0), FrmRepV.GetReportDataSet().Dofat, "RPT/SndKRep.rdlc", False, "", Nothing)
+                SharedState.ShowReport("", CStr(_pageIndex), "SndKR", "", "" & SharedState.ToLongSafe(CStr(_pageIndex), 0), FrmRepV.GetReportDataSet().Dofat, "RPT/SndKRep.rdlc", False, "", Nothing)
             Else
-                FrmRepV.GetReportAdapter().SelectCommand.CommandText = "EXEC SP_A_qbod 0,1, '" & Now.ToString(SharedState.DateTimeFormat) & "', " & AmountInWords.ConvertToWords(SharedState.ParseNumber(DofatDGV.Item("SndNo", _currentRow).Value.ToString, 0)) & ", '"
+                FrmRepV.GetReportAdapter().SelectCommand.CommandText = "EXEC SP_A_qbod 0,1, '" & Now.ToString(SharedState.DateTimeFormat) & "', " & AmountInWords.ConvertToWords(SharedState.ToLongSafe(DofatDGV.Item("SndNo", _currentRow).Value.ToString, 0)) & ", '"
 
                 SharedState.ShowReport("", CStr(_pageIndex), "SndKR", "", "" & _pageIndex, FrmRepV.GetReportDataSet().SndK, "RPT/SndKRep.rdlc", False, "", Nothing)
             End If
@@ -161,13 +161,13 @@ Partial Public Class ContractsForm
             If DofatDGV.Item("TypSnd", _currentRow).Value.ToString = "" Then
                 ' Gets the count and the id of the SndK rows whose notPub equals the current
                 ' SndNo. Both are passed on as the range to print.
-                Dim Fok As Integer = _query.IntFn(("select  count(id_sndk) from sndk  where notPub=" & SharedState.ParseNumber(CStr(GetItemsBindingSource().Current("SndNo")), 0)), False)
-                Dim Fok1 As Integer = _query.IntFn(("select  id_sndk from sndk  where notPub=" & SharedState.ParseNumber(CStr(GetItemsBindingSource().Current("SndNo")), 0)), False)
+                Dim Fok As Integer = _query.GetInt(("select  count(id_sndk) from sndk  where notPub=" & SharedState.ToLongSafe(CStr(GetItemsBindingSource().Current("SndNo")), 0)), False)
+                Dim Fok1 As Integer = _query.GetInt(("select  id_sndk from sndk  where notPub=" & SharedState.ToLongSafe(CStr(GetItemsBindingSource().Current("SndNo")), 0)), False)
                 SharedState.ProcessSaleRows(DofatDGV, ("SndkPays"), "", Fok1, Fok, True)
             Else
                 ' Only sqdhura rows with a nonzero LNaw2y are counted.
-                Dim Ok As Long = SharedState.ParseNumber(CStr(_query.IntFn(("select  count(auto_key_sqdhura) from sqdhura  where NO_BILL_WSl=" & GetItemsBindingSource().Current("SndNo") & " and LNaw2y<>0"), False)), 0)
-                Dim Ok1 As Integer = _query.IntFn(("select  auto_key_sqdhura from sqdhura  where NO_BILL_WSl=" & GetItemsBindingSource().Current("SndNo") & " and LNaw2y<>0"), False)
+                Dim Ok As Long = SharedState.ToLongSafe(CStr(_query.GetInt(("select  count(auto_key_sqdhura) from sqdhura  where NO_BILL_WSl=" & GetItemsBindingSource().Current("SndNo") & " and LNaw2y<>0"), False)), 0)
+                Dim Ok1 As Integer = _query.GetInt(("select  auto_key_sqdhura from sqdhura  where NO_BILL_WSl=" & GetItemsBindingSource().Current("SndNo") & " and LNaw2y<>0"), False)
                 SharedState.ProcessSaleRows(DofatDGV, ("SndkPays"), "", Ok1, CType(Ok, Integer), True)
             End If
 
@@ -185,7 +185,7 @@ Partial Public Class ContractsForm
                     _currentRow = e.RowIndex
                     ' Every menu handler reads these two fields, so they act on the row last
                     ' clicked here.
-                    _pageIndex = SharedState.ParseNumber(DofatDGV.Item("id_sndk", _currentRow).Value.ToString, 0)
+                    _pageIndex = SharedState.ToLongSafe(DofatDGV.Item("id_sndk", _currentRow).Value.ToString, 0)
                     ' Rows whose id is zero or negative, such as the -2 rows styled above, get no
                     ' menu.
                     If _pageIndex > 0 Then

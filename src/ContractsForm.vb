@@ -68,7 +68,7 @@ Partial Public Class ContractsForm
     ''' this class. Its object can still change state, but the reference itself stays fixed after
     ''' construction.
     ''' </summary>
-    Private ReadOnly _query As ClssQyery
+    Private ReadOnly _query As New ClssQyery
     ''' <summary>
     ''' None of these fields has an initializer. The Integer fields start at 0, and the String,
     ''' Control and TextBox fields start as Nothing. Any code that reads them before assigning them
@@ -100,4 +100,76 @@ Partial Public Class ContractsForm
     <DllImport("user32.dll", EntryPoint:="SendMessage")>
     Private Shared Sub SendMessage(hWnd As IntPtr, msg As Integer, wParam As Integer, lParam As Integer)
     End Sub
+    Private Function GetItemsBindingSource() As BindingSource
+        Return FormBindingSource
+    End Function
+
+    Private Sub SetItemsBindingSource(value As BindingSource)
+        FormBindingSource = value
+    End Sub
+
+    Private Function GetGridContextMenu() As ContextMenuStrip
+        Return OptionsContextMenu
+    End Function
+
+    Private Sub SetGridContextMenu(value As ContextMenuStrip)
+        OptionsContextMenu = value
+    End Sub
+
+    Private Function GetRowContextMenu() As ContextMenuStrip
+        Return RowContextMenu
+    End Function
+
+    Private Sub SetRowContextMenu(value As ContextMenuStrip)
+        RowContextMenu = value
+    End Sub
+
+    Private Function GetSearchContextMenu() As ContextMenuStrip
+        Return FilterContextMenu
+    End Function
+
+    Private Sub SetSearchContextMenu(value As ContextMenuStrip)
+        FilterContextMenu = value
+    End Sub
+
+    Private Function GetDataAdapter() As OleDb.OleDbDataAdapter
+        Return FormDataAdapter
+    End Function
+
+    Private Sub SetDataAdapter(value As OleDb.OleDbDataAdapter)
+        FormDataAdapter = value
+    End Sub
+
+    Private Function GetSelectCommand() As OleDb.OleDbCommand
+        Return FilterCommand
+    End Function
+
+    Private Sub SetSelectCommand(value As OleDb.OleDbCommand)
+        FilterCommand = value
+    End Sub
+
+    Private Function GetInsertCommand() As OleDb.OleDbCommand
+        Return InsertCommand
+    End Function
+
+    Private Sub SetInsertCommand(value As OleDb.OleDbCommand)
+        InsertCommand = value
+    End Sub
+
+    Private Function GetUpdateCommand() As OleDb.OleDbCommand
+        Return SearchCommand
+    End Function
+
+    Private Sub SetUpdateCommand(value As OleDb.OleDbCommand)
+        SearchCommand = value
+    End Sub
+
+    Private Function GetDeleteCommand() As OleDb.OleDbCommand
+        Return UpdateCommand
+    End Function
+
+    Private Sub SetDeleteCommand(value As OleDb.OleDbCommand)
+        UpdateCommand = value
+    End Sub
+
 End Class

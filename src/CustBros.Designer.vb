@@ -116,9 +116,8 @@ Partial Class CustBros
         'BrosDataBS
         '
         Me.BrosDataBS.AllowNew = False
-        Me.BrosDataBS.DataMember = "BrosDataTbl"
+        Me.BrosDataBS.DataMember = Localization.StringLookup.GetString(308)
         Me.BrosDataBS.DataSource = Me.BrosData_DS
-        Me.BrosDataBS.Sort = "BrosNam"
         '
         'TableLayoutPanel2
         '
@@ -308,6 +307,8 @@ Partial Class CustBros
         Me.TableLayoutPanel3.ResumeLayout(False)
         Me.TableLayoutPanel3.PerformLayout()
         CType(Me.BrosData_DS, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Mono's BindingSource refuses a sort until the dataset's and its own EndInit have bound its list.
+        Me.BrosDataBS.Sort = "BrosNam"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

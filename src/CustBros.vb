@@ -62,4 +62,21 @@ Public Class CustBros
             BrosDataBS.Sort = "BrosNam"
         End If
     End Sub
+
+    ' The names SharedState.ShowCustomerBrowser reaches the browser's parts by.
+    Public Function xpbmitEfctY() As LeaseDataSet
+        Return BrosData_DS
+    End Function
+
+    Public Function Br2miIIwQ68() As System.Data.OleDb.OleDbDataAdapter
+        Return BrosDataTblA
+    End Function
+
+    Public Function KDZmioFOesT() As BindingSource
+        Return BrosDataBS
+    End Function
+
+    Public Function TblNam() As TextBox
+        Return TableNameBox
+    End Function
 End Class

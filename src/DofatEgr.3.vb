@@ -72,7 +72,7 @@ Partial Public Class DofatEgr
         End Try
     End Sub
 
-    Private Sub RunSearch2(e As Object, m As EventArgs) Handles BPrnt.Click
+    Private Sub RunSearch2(e As Object, m As EventArgs) Handles PrintButton.Click
         Try
             Dim reportName As String = GetString(59518)
             Dim filterText As String = _activeFilterText
@@ -82,7 +82,7 @@ Partial Public Class DofatEgr
                 filterText = ReportFilter
                 isMainFilter = False
             End If
-            My.Forms.FrmRepV.GetHeaderAdapter().SelectCommand.CommandText = GetString(40108) & Now.ToString(SharedState.DateFormat) & GetString(45316) & GBox.Text & GetString(59582)
+            My.Forms.FrmRepV.GetHeaderAdapter().SelectCommand.CommandText = GetString(40108) & Now.ToString(SharedState.DateTimeFormat) & GetString(45316) & GBox.Text & GetString(59582)
             SharedState.ShowReport(GetString(59632), 0, GetString(12894), reportName, filterText, My.Forms.FrmRepV.GetReportDataSet().Dofat, GetString(40222), isMainFilter, GetClientBindingSource().Sort, Nothing)
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation + vbOKOnly + vbMsgBoxRight, My.Forms.MainAqr.Text)
@@ -92,9 +92,9 @@ Partial Public Class DofatEgr
 
     Private Sub ShowDetails(e As Object, m As EventArgs) Handles SandK.Click
         Try
-            Dim amount As String = _query.TxtFn(GetString(59662) & _rowCount, False)
-            My.Forms.FrmRepV.GetHeaderAdapter().SelectCommand.CommandText = GetString(40108) & Now.ToString(SharedState.DateFormat) & GetString(45316) & NumberWords.AmountInWords.ConvertToWords(amount) & GetString(59582)
-            SharedState.ShowReport(GetString(59748), _rowCount, GetString(12894), GetString(59766), GetString(59794) & SharedState.ToLong(_rowCount, 0), My.Forms.FrmRepV.GetReportDataSet().Dofat, GetString(40222), False, GetClientBindingSource().Sort, Nothing)
+            Dim amount As String = _query.GetText(GetString(59662) & _rowCount, False)
+            My.Forms.FrmRepV.GetHeaderAdapter().SelectCommand.CommandText = GetString(40108) & Now.ToString(SharedState.DateTimeFormat) & GetString(45316) & NumberWords.AmountInWords.ConvertToWords(amount) & GetString(59582)
+            SharedState.ShowReport(GetString(59748), _rowCount, GetString(12894), GetString(59766), GetString(59794) & SharedState.ToLongSafe(_rowCount, 0), My.Forms.FrmRepV.GetReportDataSet().Dofat, GetString(40222), False, GetClientBindingSource().Sort, Nothing)
 
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation + vbOKOnly + vbMsgBoxRight, My.Forms.MainAqr.Text)
@@ -107,10 +107,10 @@ Partial Public Class DofatEgr
             If m.Button = Windows.Forms.MouseButtons.Left Then
                 If m.RowIndex >= 0 And m.ColumnIndex > 0 Then
                     _pageIndex = m.RowIndex
-                    _rowCount = SharedState.ToLong(DofatDGV(GetString(1856), _pageIndex).Value.ToString(), 0)
+                    _rowCount = SharedState.ToLongSafe(DofatDGV(GetString(1856), _pageIndex).Value.ToString(), 0)
                     If _rowCount > 0 Then
-                        If SharedState.ToLong(DofatDGV(GetString(14346), _pageIndex).Value, 0) > 0 And
-                        SharedState.ToLong(DofatDGV(GetString(14234), _pageIndex).Value, 0) = 0 Then
+                        If SharedState.ToDoubleSafe(DofatDGV(GetString(14346), _pageIndex).Value) > 0 And
+                        SharedState.ToDoubleSafe(DofatDGV(GetString(14234), _pageIndex).Value) = 0 Then
                             SandK.Visible = False
                             GetRowContextMenu().Show(DofatDGV, m.Location)
                             GetRowContextMenu().Show(Cursor.Position)
@@ -161,7 +161,7 @@ Partial Public Class DofatEgr
             Dim phoneNumber As String = DofatDGV(GetString(13708), _pageIndex).Value.ToString()
             Dim messageText As String = SharedState.BuildReceiptText(DofatDGV, _pageIndex, DofatDGV(GetString(13230), _pageIndex).Value.ToString(), DofatDGV(GetString(13350), _pageIndex).Value.ToString(), DofatDGV(GetString(13730), _pageIndex).Value.ToString())
 
-            If senderType = GetString(1202) Then messageText = SharedState.SendWhatsAppMessage(phoneNumber, messageText) Else If senderType = GetString(1316) Then messageText = SharedState.SendSmsViaBrowser(phoneNumber, messageText)
+            If senderType = GetString(1202) Then messageText = SharedState.SendSmsToNumbers(phoneNumber, messageText) Else If senderType = GetString(1316) Then messageText = SharedState.SendSmsViaBrowser(phoneNumber, messageText)
 
             If messageText = GetString(220) Then
                 messageText = _query.RunDml(GetString(59892) & senderType & GetString(59936) & senderType & GetString(59952) & _rowCount, False)

@@ -31,19 +31,19 @@ Partial Public Class DofatEgr
             ElseIf operatorButton.Text.Contains("≤") Then
                 ' A value of zero or one that does not parse gives 0 here, so it adds no
                 ' condition.
-                If SharedState.ToLongValue(valueBox.Text, 0) > 0 Then
-                    filter = " And " + fieldExpression + " <= " + CStr(SharedState.ToLongValue(valueBox.Text, 0))
+                If SharedState.ToDoubleSafe(valueBox.Text) > 0 Then
+                    filter = " And " + fieldExpression + " <= " + CStr(SharedState.ToDoubleSafe(valueBox.Text))
                 End If
             ElseIf operatorButton.Text.Contains("≥") Then
-                If SharedState.ToLongValue(valueBox.Text, 0) > 0 Then
-                    filter = " And " + fieldExpression + " >= " + CStr(SharedState.ToLongValue(valueBox.Text, 0))
+                If SharedState.ToDoubleSafe(valueBox.Text) > 0 Then
+                    filter = " And " + fieldExpression + " >= " + CStr(SharedState.ToDoubleSafe(valueBox.Text))
                 End If
             ElseIf operatorButton.Text.Contains("ب") Then
                 ' Requires the first bound to be strictly smaller. For example, 100 and 500 give
                 ' "between 100 and 500", while 500 and 100, or 100 and 100, add nothing.
-                If SharedState.ToLongValue(valueBox.Text, 0) < SharedState.ToLongValue(secondValueBox.Text, 0) Then
+                If SharedState.ToDoubleSafe(valueBox.Text) < SharedState.ToDoubleSafe(secondValueBox.Text) Then
                     filter = " And " + fieldExpression + " between " +
-                         CStr(SharedState.ToLongValue(valueBox.Text, 0)) + " and " + CStr(SharedState.ToLongValue(secondValueBox.Text, 0))
+                         CStr(SharedState.ToDoubleSafe(valueBox.Text)) + " and " + CStr(SharedState.ToDoubleSafe(secondValueBox.Text))
                 End If
             Else
                 If Trim(valueBox.Text) <> "" Then
@@ -68,7 +68,7 @@ Partial Public Class DofatEgr
             Dim part As String = ""
             filterDescription = " لفترة :"
             If DataCheckBox.Checked = True Then
-                filterDescription += " من تاريخ " & DofatDPMn.Value.ToString(SharedState.DisplayDateFormat) & " إلى تاريخ " & DofatDP.Value.ToString(SharedState.DisplayDateFormat)
+                filterDescription += " من تاريخ " & DofatDPMn.Value.ToString(SharedState.ShortDateFormat) & " إلى تاريخ " & DofatDP.Value.ToString(SharedState.ShortDateFormat)
                 whereClause = " Inv_Date >= " & SharedState.FormatDateForReport(CStr(DofatDPMn.Value)) & " and Inv_Date <= " & SharedState.FormatDateForReport(CStr(DofatDP.Value)) & " "
             End If
 
@@ -113,7 +113,7 @@ Partial Public Class DofatEgr
                 DofatDataGrid.Visible = False
             ElseIf BFind.Tag = "True" Then
                 DataCheckBox.Checked = True
-                GBox.Text = " لتاريخ : " + DofatDP.Value.ToString(SharedState.DisplayDateFormat)
+                GBox.Text = " لتاريخ : " + DofatDP.Value.ToString(SharedState.ShortDateFormat)
                 ReportFilter = " and Inv_Date = " + SharedState.FormatDateForReport(CStr(DofatDP.Value)) + " "
                 DofatFill(ReportFilter, True)
                 DofatDGV.Visible = False
@@ -297,23 +297,23 @@ Partial Public Class DofatEgr
         End Try
     End Sub
 
-    Private Sub OnTodayClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSM0.Click
+    Private Sub OnTodayClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstMenuItem.Click
         ApplyDateRange(0, "")
     End Sub
 
-    Private Sub OnSevenDaysClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSM7.Click
+    Private Sub OnSevenDaysClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondMenuItem.Click
         ApplyDateRange(7, "")
     End Sub
 
-    Private Sub OnFourteenDaysClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSM14.Click
+    Private Sub OnFourteenDaysClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirdMenuItem.Click
         ApplyDateRange(14, "")
     End Sub
 
-    Private Sub OnThirtyDaysClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSM30.Click
+    Private Sub OnThirtyDaysClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourthMenuItem.Click
         ApplyDateRange(30, "")
     End Sub
 
-    Private Sub OnMonthModeClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMmm.Click
+    Private Sub OnMonthModeClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FifthMenuItem.Click
         ApplyDateRange(0, "Daily")
     End Sub
 

@@ -8,8 +8,8 @@ Partial Public Class DofatEgr
     Private Sub Bill_Click(e As Object, m As EventArgs) Handles Bill.Click
         Try
             Dim y, m1 As Integer
-            y = _query.GetInt(StringTable.GetString(61506) & CStr(ConvertValue(CStr(GetClientBindingSource().Current(StringTable.GetString(14122))), 0)), False)
-            m1 = _query.GetInt(StringTable.GetString(61588) & CStr(ConvertValue(CStr(GetClientBindingSource().Current(StringTable.GetString(14122))), 0)), False)
+            y = _query.GetInt(StringTable.GetString(61506) & CStr(ToLongSafe(CStr(GetClientBindingSource().Current(StringTable.GetString(14122))), 0)), False)
+            m1 = _query.GetInt(StringTable.GetString(61588) & CStr(ToLongSafe(CStr(GetClientBindingSource().Current(StringTable.GetString(14122))), 0)), False)
             ProcessSaleRows(DofatDGV, "", "", m1, y, True)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqr.Text)
@@ -30,7 +30,7 @@ Partial Public Class DofatEgr
         BFind.Tag = StringTable.GetString(516)
     End Sub
 
-    Private Sub TSMyy_Click(e As Object, m As EventArgs) Handles TSMyy.Click
+    Private Sub TSMyy_Click(e As Object, m As EventArgs) Handles SixthMenuItem.Click
         ApplyDateRange(0, StringTable.GetString(40092))
     End Sub
 

@@ -31,7 +31,7 @@ Partial Public Class DofatEgr
     ''' ReadOnly allows assignment only in a constructor or initializer, so one query instance
     ''' serves the form for its whole lifetime.
     ''' </summary>
-    Private ReadOnly _query As ClssQyery
+    Private ReadOnly _query As New ClssQyery
     Private _activeFilterText As String
     Private _pageIndex As Integer
     Private _rowCount As Integer
@@ -41,7 +41,7 @@ Partial Public Class DofatEgr
     Private ReportFilter As String
     Private TargetControl As Control
     Private TargetTextBox As TextBox
-    Private _random As Random
+    Private _random As New Random()
 
 #Region " Drag Form "
 

@@ -40,4 +40,38 @@ Partial Class Dshbord
     Friend WithEvents PictureBox1 As PictureBox
     Friend WithEvents titlForm As Label
     Friend WithEvents Titl_B As Label
+
+    Private Function GetContextMenuA() As ContextMenuStrip
+        Return HrakaCMS
+    End Function
+    Private Sub SetContextMenuA(ByVal value As ContextMenuStrip)
+        HrakaCMS = value
+    End Sub
+    Private Function ContextMenuStripHrkat() As ContextMenuStrip
+        Return HrakaCMS
+    End Function
+    Private Function GetSecondContextMenu() As ContextMenuStrip
+        Return PirodCMS
+    End Function
+    Private Sub SetSecondContextMenu(ByVal value As ContextMenuStrip)
+        PirodCMS = value
+    End Sub
+    Private Function GetBindingSource() As BindingSource
+        Return DofBS
+    End Function
+    Private Sub SetBindingSource(ByVal value As BindingSource)
+        DofBS = value
+    End Sub
+    Private Function GetBindingSource2() As BindingSource
+        Return ChrtAqrBS
+    End Function
+    Private Sub SetBindingSource2(ByVal value As BindingSource)
+        ChrtAqrBS = value
+    End Sub
+    Private Function GetBindingSource3() As BindingSource
+        Return StatBS
+    End Function
+    Private Sub SetBindingSource3(ByVal value As BindingSource)
+        StatBS = value
+    End Sub
 End Class

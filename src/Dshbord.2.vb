@@ -5,14 +5,6 @@ Imports App.Persistence
 Partial Public Class Dshbord
     Inherits System.Windows.Forms.Form
 
-    <DllImport("user32.dll", EntryPoint:="ReleaseCapture")>
-    Private Shared Sub ReleaseCapture()
-    End Sub
-
-    <DllImport("user32.dll", EntryPoint:="SendMessage")>
-    Private Shared Sub SendMessage(ByVal hWnd As IntPtr, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer)
-    End Sub
-
     Private Sub ButClose_Click(sender As Object, e As EventArgs) Handles ButClose.Click
         Try
             Me.Close()
@@ -112,25 +104,25 @@ Partial Public Class Dshbord
             MsgBox(ex.Message, vbInformation + vbMsgBoxRight, MainAqr.Text)
         End Try
     End Sub
-    Private Sub TSMd1_Click(sender As Object, e As EventArgs) Handles TSMd1.Click
+    Private Sub TSMd1_Click(sender As Object, e As EventArgs) Handles MenuItemDate1.Click
         LoadCharts(0, "   (مقبوض - مدفوع)  المالية    ")
     End Sub
-    Private Sub TSMw1_Click(sender As Object, e As EventArgs) Handles TSMw1.Click
+    Private Sub TSMw1_Click(sender As Object, e As EventArgs) Handles MenuItemWindow1.Click
         LoadCharts(1, "   (مقبوض - مدفوع)  المالية    ")
     End Sub
-    Private Sub TSMd15_Click(sender As Object, e As EventArgs) Handles TSMd15.Click
+    Private Sub TSMd15_Click(sender As Object, e As EventArgs) Handles MenuItemDate15.Click
         LoadCharts(2, " الحركات التى تمت بالتفصيل  ")
     End Sub
     Private Sub MenuItemMain1_Click(sender As Object, e As EventArgs) Handles MenuItemMain1.Click
         LoadCharts(3, "  (المضخة)  من تاريخ  ")
     End Sub
-    Private Sub TSMm3_Click(sender As Object, e As EventArgs) Handles TSMm3.Click
+    Private Sub TSMm3_Click(sender As Object, e As EventArgs) Handles MenuItemMain3.Click
         LoadCharts(4, "   (طنبورة أوسمة) من تاريخ  ")
     End Sub
-    Private Sub TSMm6_Click(sender As Object, e As EventArgs) Handles TSMm6.Click
+    Private Sub TSMm6_Click(sender As Object, e As EventArgs) Handles MenuItemMain6.Click
         LoadCharts(5, "         (سنابك / الكوبانى) من تاريخ  ")
     End Sub
-    Private Sub TSMy1_Click(sender As Object, e As EventArgs) Handles TSMy1.Click
+    Private Sub TSMy1_Click(sender As Object, e As EventArgs) Handles MenuItemYear1.Click
         LoadCharts(6, "  الحركات السنوية من تاريخ  ")
     End Sub
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click

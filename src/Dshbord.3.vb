@@ -57,22 +57,22 @@ Partial Public Class Dshbord
                 Next
                 ' Each combined total is cash plus bank, and each balance is receipts minus
                 ' payments.
-                KeyboardLabel.Text = FormatNumberSafe(ToNumberSafe(Kbd_N.Text, 0) + ToNumberSafe(Kbd_B.Text, 0), 0)
-                SurfaceLabel.Text = FormatNumberSafe(ToNumberSafe(Srf_N.Text, 0) + ToNumberSafe(Srf_B.Text, 0), 0)
+                KeyboardLabel.Text = FormatNumberSafe(ToDoubleSafe(Kbd_N.Text) + ToDoubleSafe(Kbd_B.Text), 0)
+                SurfaceLabel.Text = FormatNumberSafe(ToDoubleSafe(Srf_N.Text) + ToDoubleSafe(Srf_B.Text), 0)
                 ResultDataLabel.Text = FormatNumberSafe(KeyboardLabel.Text - SurfaceLabel.Text, 0)
-                Rsd_N.Text = FormatNumberSafe(ToNumberSafe(Kbd_N.Text, 0) - ToNumberSafe(Srf_N.Text, 0), 0)
-                Rsd_B.Text = FormatNumberSafe(ToNumberSafe(Kbd_B.Text, 0) - ToNumberSafe(Srf_B.Text, 0), 0)
+                Rsd_N.Text = FormatNumberSafe(ToDoubleSafe(Kbd_N.Text) - ToDoubleSafe(Srf_N.Text), 0)
+                Rsd_B.Text = FormatNumberSafe(ToDoubleSafe(Kbd_B.Text) - ToDoubleSafe(Srf_B.Text), 0)
             End If
             ' None of these calls uses whereClause, so these figures do not change with the chosen
             ' period.
-            NkdyCPB.Text = FormatNumberSafe(_classQuery.IntFn(StringTable.GetString(55866), False), 0)
-            BnkCPB.Text = FormatNumberSafe(_classQuery.IntFn(StringTable.GetString(55990), False), 0)
-            EjarLb.Text = _classQuery.IntFn(StringTable.GetString(56114), False)
-            EjarMLb.Text = _classQuery.IntFn(StringTable.GetString(56206), False)
-            EjarNLb.Text = _classQuery.IntFn(StringTable.GetString(56332), False)
-            BeaLb.Text = _classQuery.IntFn(StringTable.GetString(56460), False)
-            BeaMLb.Text = _classQuery.IntFn(StringTable.GetString(56552), False)
-            BeaNLb.Text = _classQuery.IntFn(StringTable.GetString(56678), False)
+            NkdyCPB.Text = FormatNumberSafe(_classQuery.GetInt(StringTable.GetString(55866), False), 0)
+            BnkCPB.Text = FormatNumberSafe(_classQuery.GetInt(StringTable.GetString(55990), False), 0)
+            EjarLb.Text = _classQuery.GetInt(StringTable.GetString(56114), False)
+            EjarMLb.Text = _classQuery.GetInt(StringTable.GetString(56206), False)
+            EjarNLb.Text = _classQuery.GetInt(StringTable.GetString(56332), False)
+            BeaLb.Text = _classQuery.GetInt(StringTable.GetString(56460), False)
+            BeaMLb.Text = _classQuery.GetInt(StringTable.GetString(56552), False)
+            BeaNLb.Text = _classQuery.GetInt(StringTable.GetString(56678), False)
         Catch ex As Exception
             ' Errors are only shown, not rethrown, so the labels may be left partly filled.
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqr.Text)
@@ -122,7 +122,7 @@ Partial Public Class Dshbord
     Private Sub BFind_Click(sender As Object, e As System.EventArgs) Handles BFind.Click
         Try
             LoadPeriodTotals(-Now.DayOfYear + 1, 0, MenuItemYy.Text, StringTable.GetString(56828))
-            RefreshSection(3, StringTable.GetString(55472))
+            LoadCharts(3, StringTable.GetString(55472))
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqr.Text)
         End Try

@@ -1559,6 +1559,9 @@ Partial Class Dshbord
         Me.RightToLeftLayout = True
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "EjarPro"
+        AddHandler Me.Load, AddressOf Me.InitDashboard
+        AddHandler Me.GetContextMenuA().ItemClicked, AddressOf Me.PeriodMenu_ItemClicked
+        AddHandler Me.GetSecondContextMenu().ItemClicked, AddressOf Me.SecondMenu_ItemClicked
         Me.GetContextMenuA().ResumeLayout(False)
         Me.GetSecondContextMenu().ResumeLayout(False)
         Me.TableLayoutPanel2.ResumeLayout(False)

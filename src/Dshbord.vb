@@ -27,21 +27,20 @@ Partial Public Class Dshbord
     Friend WithEvents BFind As System.Windows.Forms.Button
 
     ''' <summary>
-    ''' The query helper is ReadOnly too, so it is fixed once construction ends. It stays Nothing if
-    ''' no constructor sets it.
+    ''' The query helper is ReadOnly too, so it is fixed once construction ends.
     ''' </summary>
-    Private ReadOnly _classQuery As ClssQyery
+    Private ReadOnly _classQuery As New ClssQyery
     ''' <summary>
     ''' Both names share the String type and start as Nothing. As Public fields, any code holding
     ''' the form may overwrite them between uses.
     ''' </summary>
     Public SQlTxt, SQlTxt2 As String
     ''' <summary>
-    ''' One As clause types all three names, so each is an OleDbDataAdapter. ReadOnly means they can
-    ''' be assigned only here or in a constructor of this class. Until then each is Nothing, and no
-    ''' method can swap in another adapter later.
+    ''' One As New clause gives each of the three names its own OleDbDataAdapter. ReadOnly means
+    ''' they can be assigned only here or in a constructor of this class, so no method can swap in
+    ''' another adapter later.
     ''' </summary>
-    Private ReadOnly _dataAdapter, _secondAdapter, _thirdAdapter As OleDbDataAdapter
+    Private ReadOnly _dataAdapter, _secondAdapter, _thirdAdapter As New OleDbDataAdapter
     Private _dragStartX As Integer 'X Location
     Private _dragStartY As Integer 'y location
 

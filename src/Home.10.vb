@@ -318,23 +318,23 @@ Partial Public Class Home
 
     Private Sub SaveDefaultStateOn(ByVal e As Object, ByVal m As EventArgs) Handles sortid.Click
         ' Both sort choices write to the same settings key.
-        SharedState.SortColumn = StringTable.GetString(77766)
+        SharedState.DisplayOption = StringTable.GetString(77766)
 
-        SharedState.LocalIni.WriteString(StringTable.GetString(58362), StringTable.GetString(77812), SharedState.SortColumn)
+        SharedState.LocalIni.WriteString(StringTable.GetString(58362), StringTable.GetString(77812), SharedState.DisplayOption)
     End Sub
 
     Private Sub SaveDefaultStateOff(ByVal e As Object, ByVal m As EventArgs) Handles sortid2.Click
 
         ' This is the same column name that ClearSearchAndFind passes to Find.
-        SharedState.SortColumn = StringTable.GetString(1856)
-        SharedState.LocalIni.WriteString(StringTable.GetString(58362), StringTable.GetString(77812), SharedState.SortColumn)
+        SharedState.DisplayOption = StringTable.GetString(1856)
+        SharedState.LocalIni.WriteString(StringTable.GetString(58362), StringTable.GetString(77812), SharedState.DisplayOption)
     End Sub
 
     Private Sub SyncAqarMenuChecks(ByVal e As Object, ByVal m As System.ComponentModel.CancelEventArgs)
         Try
 
             ' Only this exact value checks item 1. Any other stored value checks item 0.
-            If SharedState.SortColumn = StringTable.GetString(1856) Then
+            If SharedState.DisplayOption = StringTable.GetString(1856) Then
                 CType(GetSortMenu().Items(0), System.Windows.Forms.ToolStripMenuItem).Checked = False
                 CType(GetSortMenu().Items(1), System.Windows.Forms.ToolStripMenuItem).Checked = True
             Else

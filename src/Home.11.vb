@@ -217,31 +217,31 @@ Partial Public Class Home
             Dim buildingId = SqlLiteral(BildTitl.Text)
             buildingFilter = " AND dbo.Buildings.ID_B = " & buildingId
 
-            UntLb.Text = CurrentQuery.TxtFn("SELECT SUM(Units.UnitC) AS totalUnit  FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ") and dbo.Units.ID_B = " & buildingId, False)
-            ManagerLinkFirst.Text = CurrentQuery.TxtFn("SELECT COUNT(*) AS expr1 from Units where (ID_Aqr = " & ID_Aqar & ")  AND Buildings.ID_B = " & buildingId & " AND (Statu = 1)", False)
+            UntLb.Text = CurrentQuery.GetText("SELECT SUM(Units.UnitC) AS totalUnit  FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ") and dbo.Units.ID_B = " & buildingId, False)
+            ManagerLinkFirst.Text = CurrentQuery.GetText("SELECT COUNT(*) AS expr1 from Units where (ID_Aqr = " & ID_Aqar & ")  AND Buildings.ID_B = " & buildingId & " AND (Statu = 1)", False)
             ' Rows whose Statu is NULL match neither "= 1" nor "<> 1" in SQL, so they are left out
             ' of both counts.
-            ManagerLinkSecond.Text = CurrentQuery.TxtFn("SELECT COUNT(*) AS expr1 from Units where (ID_Aqr = " & ID_Aqar & ")  AND Buildings.ID_B = " & buildingId & " AND (Statu <> 1)", False)
-            MontT.Text = FormatNumber(SharedState.ToDoubleSafe(CurrentQuery.TxtFn("SELECT SUM(Units.AmelMntT)   FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ") and dbo.Units.ID_B = " & buildingId, False)), 2)
+            ManagerLinkSecond.Text = CurrentQuery.GetText("SELECT COUNT(*) AS expr1 from Units where (ID_Aqr = " & ID_Aqar & ")  AND Buildings.ID_B = " & buildingId & " AND (Statu <> 1)", False)
+            MontT.Text = FormatNumber(SharedState.ToDoubleSafe(CurrentQuery.GetText("SELECT SUM(Units.AmelMntT)   FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ") and dbo.Units.ID_B = " & buildingId, False)), 2)
             ' Paid is summed per unit as AmelMntT minus AmelMnt1, not read from a paid column.
-            MontP.Text = FormatNumber(SharedState.ToDoubleSafe(CurrentQuery.TxtFn("SELECT SUM(Units.AmelMntT - Units.AmelMnt1)   FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ") and dbo.Units.ID_B = " & buildingId, False)), 2)
+            MontP.Text = FormatNumber(SharedState.ToDoubleSafe(CurrentQuery.GetText("SELECT SUM(Units.AmelMntT - Units.AmelMnt1)   FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ") and dbo.Units.ID_B = " & buildingId, False)), 2)
             ' Balance is due minus paid, using the two-decimal totals. For example, due 12,000.00
             ' and paid 9,500.00 gives 2,500.00.
             Montb.Text = FormatNumber((SharedState.ToDoubleSafe(MontT.Text) - SharedState.ToDoubleSafe(MontP.Text)), 2)
-            TbqLinkLabel.Text = CurrentQuery.TxtFn("SELECT dbo.Buildings.tbqzTnkt  FROM                         dbo.Buildings WHERE        (dbo.Buildings.ID_Aqr = " & ID_Aqar & ") and dbo.Buildings.ID_B = " & buildingId & "", False)
+            TbqLinkLabel.Text = CurrentQuery.GetText("SELECT dbo.Buildings.tbqzTnkt  FROM                         dbo.Buildings WHERE        (dbo.Buildings.ID_Aqr = " & ID_Aqar & ") and dbo.Buildings.ID_B = " & buildingId & "", False)
         Else
-            UntLb.Text = CurrentQuery.TxtFn("SELECT SUM(Units.UnitC) AS totalUnit  FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ")", False)
-            ManagerLinkFirst.Text = CurrentQuery.TxtFn("SELECT COUNT(*) AS expr1 from Units where (ID_Aqr = " & ID_Aqar & ")  AND (Statu = 1)", False)
-            ManagerLinkSecond.Text = CurrentQuery.TxtFn("SELECT COUNT(*) AS expr1 from Units where (ID_Aqr = " & ID_Aqar & ")  AND (Statu <> 1)", False)
-            MontT.Text = FormatNumber(SharedState.ToDoubleSafe(CurrentQuery.TxtFn("SELECT SUM(Units.AmelMntT)   FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ")", False)), 2)
-            MontP.Text = FormatNumber(SharedState.ToDoubleSafe(CurrentQuery.TxtFn("SELECT SUM(Units.AmelMntT - Units.AmelMnt1)  FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ")", False)), 2)
+            UntLb.Text = CurrentQuery.GetText("SELECT SUM(Units.UnitC) AS totalUnit  FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ")", False)
+            ManagerLinkFirst.Text = CurrentQuery.GetText("SELECT COUNT(*) AS expr1 from Units where (ID_Aqr = " & ID_Aqar & ")  AND (Statu = 1)", False)
+            ManagerLinkSecond.Text = CurrentQuery.GetText("SELECT COUNT(*) AS expr1 from Units where (ID_Aqr = " & ID_Aqar & ")  AND (Statu <> 1)", False)
+            MontT.Text = FormatNumber(SharedState.ToDoubleSafe(CurrentQuery.GetText("SELECT SUM(Units.AmelMntT)   FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ")", False)), 2)
+            MontP.Text = FormatNumber(SharedState.ToDoubleSafe(CurrentQuery.GetText("SELECT SUM(Units.AmelMntT - Units.AmelMnt1)  FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ")", False)), 2)
             Montb.Text = FormatNumber((SharedState.ToDoubleSafe(MontT.Text) - SharedState.ToDoubleSafe(MontP.Text)), 2)
             TbqLinkLabel.Text = ""
 
         End If
 
-        ' OrderClause is appended after the WHERE, so it must be an ordering clause or empty.
-        Dim Cbamtzg As New OleDbCommand("SELECT dbo.Buildings.ID_B,dbo.Buildings.Titl,dbo.Buildings.amel,dbo.Buildings.typStopot   FROM                         dbo.Buildings WHERE        (dbo.Buildings.ID_Aqr = " & ID_Aqar & ") " & buildingFilter & " " & SharedState.OrderClause, SharedState.AccessConnection)
+        ' OrderByClause is appended after the WHERE, so it must be an ordering clause or empty.
+        Dim Cbamtzg As New OleDbCommand("SELECT dbo.Buildings.ID_B,dbo.Buildings.Titl,dbo.Buildings.amel,dbo.Buildings.typStopot   FROM                         dbo.Buildings WHERE        (dbo.Buildings.ID_Aqr = " & ID_Aqar & ") " & buildingFilter & " " & SharedState.OrderByClause, SharedState.AccessConnection)
         SharedState.AccessConnection.Open()
         Dim mtzgDr = Cbamtzg.ExecuteReader
         Dim mtzgLsh As Integer = 0

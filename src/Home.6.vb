@@ -84,13 +84,13 @@ Partial Public Class Home
                         SharedState.ShowMessageDialog(StringTable.GetString(70048), False, False, ImageResources.BitmapResource39(), Color.Blue) : BPirod.PerformClick() : Exit Sub
                     End If
                     _draftNumber = PirodTypCB.Text
-                    StartEgarTx.Text = StartEgarDP.Value.ToString(SharedState.DateFormat)
-                    EndEgarTx.Text = EndEgarDP.Value.ToString(SharedState.DateFormat)
+                    StartEgarTx.Text = StartEgarDP.Value.ToString(SharedState.ShortDateFormat)
+                    EndEgarTx.Text = EndEgarDP.Value.ToString(SharedState.ShortDateFormat)
                 Else
-                    StartEgarTx.Text = DatDb.Value.ToString(SharedState.DateFormat)
-                    EndEgarTx.Text = DatDb.Value.ToString(SharedState.DateFormat)
+                    StartEgarTx.Text = DatDb.Value.ToString(SharedState.ShortDateFormat)
+                    EndEgarTx.Text = DatDb.Value.ToString(SharedState.ShortDateFormat)
                 End If
-                DatTx.Text = DatDb.Value.ToString(SharedState.DateFormat)
+                DatTx.Text = DatDb.Value.ToString(SharedState.ShortDateFormat)
                 Dim rCount As Integer = 0
                 Dim clCount As Integer = 0
                 If SharedState.ToLongSafe(TypeComboBox.SelectedIndex, 0) = 0 Then

@@ -200,8 +200,8 @@ Partial Public Class Home
             End If
             Dim rowIndex As Integer = Aqod_DofDGV.CurrentRow.Index
             Aqod_DofDGV.Item(StringTable.GetString(14138), rowIndex).Value = SharedState.ToDoubleSafe(DofatNoTx.Text)
-            Aqod_DofDGV.Item(StringTable.GetString(14170), rowIndex).Value = Format(DatMnP.Value, SharedState.DateFormat)
-            Aqod_DofDGV.Item(StringTable.GetString(14202), rowIndex).Value = Format(DatToP.Value, SharedState.DateFormat)
+            Aqod_DofDGV.Item(StringTable.GetString(14170), rowIndex).Value = Format(DatMnP.Value, SharedState.ShortDateFormat)
+            Aqod_DofDGV.Item(StringTable.GetString(14202), rowIndex).Value = Format(DatToP.Value, SharedState.ShortDateFormat)
             Aqod_DofDGV.Item(StringTable.GetString(14220), rowIndex).Value = SharedState.ToDoubleSafe(MonteTx.Text)
             ' The column that the delete check reads is reset to 0 here, so any row saved through
             ' this panel passes that check afterwards.

@@ -78,8 +78,8 @@ Partial Public Class Home
                                      ImageResources.BitmapResource22(), Color.Blue)
             If My.Forms.DialogAsk.DialogResult = DialogResult.OK Then
 
-                Dim EjrE As String = CurrentQuery.TxtFn(ResourceStrings.StringTable.GetString(59662) & CStr(idrow), False)
-                My.Forms.FrmRepV.DofatAdapter.SelectCommand.CommandText = ResourceStrings.StringTable.GetString(40108) & Now.ToString(SharedState.DateFormat) & ResourceStrings.StringTable.GetString(45316) & AmountInWords.ConvertToWords(EjrE) & ResourceStrings.StringTable.GetString(59582)
+                Dim EjrE As String = CurrentQuery.GetText(ResourceStrings.StringTable.GetString(59662) & CStr(idrow), False)
+                My.Forms.FrmRepV.DofatAdapter.SelectCommand.CommandText = ResourceStrings.StringTable.GetString(40108) & Now.ToString(SharedState.DateTimeFormat) & ResourceStrings.StringTable.GetString(45316) & AmountInWords.ConvertToWords(EjrE) & ResourceStrings.StringTable.GetString(59582)
                 SharedState.ShowReport(ResourceStrings.StringTable.GetString(59748), idrow, ResourceStrings.StringTable.GetString(12894), ResourceStrings.StringTable.GetString(59766), ResourceStrings.StringTable.GetString(75584) & SharedState.ToLongSafe(idrow, 0), My.Forms.FrmRepV.ReportDataSet.Dofat, ResourceStrings.StringTable.GetString(40222), False, ResourceStrings.StringTable.GetString(75660), Nothing)
             End If
 
@@ -146,7 +146,7 @@ Partial Public Class Home
             reslt = SharedState.BuildReceiptText(Aqod_DofDGV, RowIndx, AqarNamTx.Text, AkdNoTx.Text, AmelNamTx.Text)
 
             If sT = ResourceStrings.StringTable.GetString(1202) Then
-                reslt = SharedState.SendWhatsAppMessage(AmelMobilTx.Text, reslt)
+                reslt = SharedState.SendSmsToNumbers(AmelMobilTx.Text, reslt)
             ElseIf sT = ResourceStrings.StringTable.GetString(1316) Then
                 reslt = SharedState.SendSmsViaBrowser(AmelMobilTx.Text, reslt)
             End If

@@ -46,9 +46,9 @@ Partial Public Class Home
             End If
             '******************************************************************************************* 
             If CurrentQuery.GetInt(StringTable.Lookup(76422) & SqlText(TypCB.Text) & StringTable.Lookup(39678), False) < 1 Then TypAkd = StringTable.Lookup(76508)
-            My.Forms.ReportAdapters.MainAdapter().SelectCommand.CommandText = StringTable.Lookup(76526) & DatDb.Value.ToString(SharedState.DateFormat) & StringTable.Lookup(45316) & SharedState.FormatDateWithCalendar(Now, SharedState.DateFormat) & StringTable.Lookup(76568) & SqlText(AkdNo) & StringTable.Lookup(45342) & SqlText(MoagrNam) & StringTable.Lookup(45372) & SqlText(MalkNam) & StringTable.Lookup(45402) & SqlText(AqarNam) & StringTable.Lookup(45432) & SqlText(TminNam) & StringTable.Lookup(45462) & SqlText(StartEgar) & StringTable.Lookup(45490) & SqlText(EndEgar) & StringTable.Lookup(45520) & SqlText(MontEgar) & StringTable.Lookup(45550) & SqlText(PaymentPeriodEgar) & StringTable.Lookup(45580) & SqlText(AmelNam) & StringTable.Lookup(45610) & SqlText(TaminMont) & StringTable.Lookup(45642) & SqlText(Remarks) & StringTable.Lookup(76596) & SqlText(ZydaNsbaTx.Text) & StringTable.Lookup(76628)
-            My.Forms.ReportAdapters.GetDataAdapter().SelectCommand.CommandText = StringTable.Lookup(76680) & SharedState.ToLongSafe(IdLabel.Text, 0)
-            My.Forms.ReportAdapters.DetailsAdapter().SelectCommand.CommandText = StringTable.Lookup(76756) & SqlText(TypAkd) & StringTable.Lookup(76838) & SharedState.ToLongSafe(CStr(TypeComboBox.SelectedIndex), 0)
+            My.Forms.FrmRepV.MainAdapter().SelectCommand.CommandText = StringTable.Lookup(76526) & DatDb.Value.ToString(SharedState.ShortDateFormat) & StringTable.Lookup(45316) & SharedState.FormatDateWithCalendar(Now, SharedState.ShortDateFormat) & StringTable.Lookup(76568) & SqlText(AkdNo) & StringTable.Lookup(45342) & SqlText(MoagrNam) & StringTable.Lookup(45372) & SqlText(MalkNam) & StringTable.Lookup(45402) & SqlText(AqarNam) & StringTable.Lookup(45432) & SqlText(TminNam) & StringTable.Lookup(45462) & SqlText(StartEgar) & StringTable.Lookup(45490) & SqlText(EndEgar) & StringTable.Lookup(45520) & SqlText(MontEgar) & StringTable.Lookup(45550) & SqlText(PaymentPeriodEgar) & StringTable.Lookup(45580) & SqlText(AmelNam) & StringTable.Lookup(45610) & SqlText(TaminMont) & StringTable.Lookup(45642) & SqlText(Remarks) & StringTable.Lookup(76596) & SqlText(ZydaNsbaTx.Text) & StringTable.Lookup(76628)
+            My.Forms.FrmRepV.GetDataAdapter().SelectCommand.CommandText = StringTable.Lookup(76680) & SharedState.ToLongSafe(IdLabel.Text, 0)
+            My.Forms.FrmRepV.DetailsAdapter().SelectCommand.CommandText = StringTable.Lookup(76756) & SqlText(TypAkd) & StringTable.Lookup(76838) & SharedState.ToLongSafe(CStr(TypeComboBox.SelectedIndex), 0)
 
             ' Without a positive tax percent the tax part of the QR text is the literal "0".
             Dim taxLine As String = CStr(0)
@@ -57,7 +57,7 @@ Partial Public Class Home
             ' Only types with index above 0 add the extra filter text to the report.
             If TypeComboBox.SelectedIndex > 0 Then SubFilter = StringTable.Lookup(77072)
 
-            SharedState.ShowReport(StringTable.Lookup(68160), AkdNoTx.Text, StringTable.Lookup(12808), StringTable.Lookup(77078) & SubFilter & StringTable.Lookup(45726), QrToRep, My.Forms.ReportAdapters.ReportDataSet().Aqod_Dof, StringTable.Lookup(254), False, "", Nothing)
+            SharedState.ShowReport(StringTable.Lookup(68160), AkdNoTx.Text, StringTable.Lookup(12808), StringTable.Lookup(77078) & SubFilter & StringTable.Lookup(45726), QrToRep, My.Forms.FrmRepV.ReportDataSet().Aqod_Dof, StringTable.Lookup(254), False, "", Nothing)
         Catch ex As Exception
             ' Any failure while building the queries shows its message and no report is opened.
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqr.Text)
@@ -66,8 +66,8 @@ Partial Public Class Home
     '****************************************************************************************************
     Private Sub RunSearchReport(sender As Object, e As EventArgs) Handles PrntDitls.Click
         Try
-            My.Forms.ReportAdapters.MainAdapter().SelectCommand.CommandText = StringTable.Lookup(76526) & Now.ToString(SharedState.DateFormat) & StringTable.Lookup(45316) & SqlText(Trim(AqarNamTx.Text)) & StringTable.Lookup(45342) & SqlText(MalkNamTx.Text) & StringTable.Lookup(45372) & SqlText(AmelNamTx.Text) & StringTable.Lookup(45402) & SqlText(StartEgarTx.Text) & StringTable.Lookup(45432) & SqlText(EndEgarTx.Text) & StringTable.Lookup(45462) & SqlText(Trim(AkdNoTx.Text)) & StringTable.Lookup(45490) & SqlText(MonteDG.Text) & StringTable.Lookup(45520) & SqlText(NotsTx.Text) & StringTable.Lookup(77098)
-            SharedState.ShowReport(StringTable.Lookup(59632), IdLabel.Text, StringTable.Lookup(12808), StringTable.Lookup(77148), StringTable.Lookup(77190) & SharedState.ToLongSafe(IdLabel.Text, 0), My.Forms.ReportAdapters.ReportDataSet().Aqod_Dof, StringTable.Lookup(40222), False, StringTable.Lookup(75660), Nothing)
+            My.Forms.FrmRepV.MainAdapter().SelectCommand.CommandText = StringTable.Lookup(76526) & Now.ToString(SharedState.ShortDateFormat) & StringTable.Lookup(45316) & SqlText(Trim(AqarNamTx.Text)) & StringTable.Lookup(45342) & SqlText(MalkNamTx.Text) & StringTable.Lookup(45372) & SqlText(AmelNamTx.Text) & StringTable.Lookup(45402) & SqlText(StartEgarTx.Text) & StringTable.Lookup(45432) & SqlText(EndEgarTx.Text) & StringTable.Lookup(45462) & SqlText(Trim(AkdNoTx.Text)) & StringTable.Lookup(45490) & SqlText(MonteDG.Text) & StringTable.Lookup(45520) & SqlText(NotsTx.Text) & StringTable.Lookup(77098)
+            SharedState.ShowReport(StringTable.Lookup(59632), IdLabel.Text, StringTable.Lookup(12808), StringTable.Lookup(77148), StringTable.Lookup(77190) & SharedState.ToLongSafe(IdLabel.Text, 0), My.Forms.FrmRepV.ReportDataSet().Aqod_Dof, StringTable.Lookup(40222), False, StringTable.Lookup(75660), Nothing)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqr.Text)

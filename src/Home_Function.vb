@@ -90,10 +90,10 @@ Partial Public Class Home
             For Newer As Object = FindRow To PeriodsCount + FindRow - 1
                 DetailBindingSource.AddNew()
                 Aqod_DofDGV.Item(StringTable.GetText(14138), Newer).Value = Newer + 1
-                Aqod_DofDGV.Item(StringTable.GetText(14170), Newer).Value = DateAdd(IntervalName, FesDaysN * DltCtr, StartTwoDayDp.Value).ToString(SharedState.DisplayDateFormat)
+                Aqod_DofDGV.Item(StringTable.GetText(14170), Newer).Value = DateAdd(IntervalName, FesDaysN * DltCtr, StartTwoDayDp.Value).ToString(SharedState.ShortDateFormat)
                 ' Each row ends one day before the next row starts, so the rows leave no gaps and
                 ' never overlap.
-                Aqod_DofDGV.Item(StringTable.GetText(14202), Newer).Value = DateAdd(IntervalName, FesDaysN * (DltCtr + 1), StartTwoDayDp.Value).AddDays(-1).ToString(SharedState.DisplayDateFormat)
+                Aqod_DofDGV.Item(StringTable.GetText(14202), Newer).Value = DateAdd(IntervalName, FesDaysN * (DltCtr + 1), StartTwoDayDp.Value).AddDays(-1).ToString(SharedState.ShortDateFormat)
                 ' Once a row's end passes the current threshold, the rent goes up by the
                 ' percentage, and the threshold moves on by the Tag step. Increases compound, so
                 ' 1000 at 10% becomes 1100 and then 1210.
@@ -109,7 +109,7 @@ Partial Public Class Home
             If Remainder > 0 Then
                 ' The last row always ends on the contract end date, even when the period
                 ' arithmetic would stop earlier.
-                Aqod_DofDGV.Item(StringTable.GetText(14202), PeriodsCount + FindRow - 1).Value = EndEgarDP.Value.ToString(SharedState.DisplayDateFormat)
+                Aqod_DofDGV.Item(StringTable.GetText(14202), PeriodsCount + FindRow - 1).Value = EndEgarDP.Value.ToString(SharedState.ShortDateFormat)
                 ' The last row takes back the fractions the other rows dropped. For example, 0.33
                 ' × 3 + 333 gives 334, so with no increase the rows add up to 1000.
                 Aqod_DofDGV.Item(StringTable.GetText(14220), PeriodsCount + FindRow - 1).Value = Remainder * PeriodsCount + RowAmount

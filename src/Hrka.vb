@@ -40,7 +40,7 @@ Public Class Hrka
         Dim Hash As String = "#"
         Dim OpeningQuery As String, PrevDayLiteral As String, PrevDayText As String
         PrevDayLiteral = Hash & SharedState.FormatDateForReport(CStr(StartDatePicker.Value.AddDays(-1))) & "#"
-        PrevDayText = StartDatePicker.Value.AddDays(-1).ToString(SharedState.DateFormat)
+        PrevDayText = StartDatePicker.Value.AddDays(-1).ToString(SharedState.ShortDateFormat)
         ' The synthetic carried-forward row gets StrID 0, so under the grid's StrID sort it comes
         ' before any dated row. The query ends in UNION so the main SELECT can be appended
         ' directly.
@@ -197,8 +197,8 @@ Public Class Hrka
             ReportQuery = UnionParts
             ' Quotes in the caption are doubled so the header literal stays valid SQL. The header
             ' shows the print time and the current filter caption.
-            ReportAdapters.HeaderAdapter.SelectCommand.CommandText = "SELECT '" & Now.ToString(SharedState.DateFormat) & "' AS DTP,'" & Replace(GBox.Text, "'", "''") & "' AS DT2P"
-            Call SharedState.ShowReport("Hrka", CStr(0), "Hrka", "RepHrka", ReportQuery, ReportAdapters.ReportDataSet.Hrka, "Call 'Hrka'", True, Me.BindingSource.Sort, Nothing)
+            FrmRepV.HeaderAdapter.SelectCommand.CommandText = "SELECT '" & Now.ToString(SharedState.DateTimeFormat) & "' AS DTP,'" & Replace(GBox.Text, "'", "''") & "' AS DT2P"
+            Call SharedState.ShowReport("Hrka", CStr(0), "Hrka", "RepHrka", ReportQuery, FrmRepV.ReportDataSet.Hrka, "Call 'Hrka'", True, Me.BindingSource.Sort, Nothing)
         Catch ex As Exception
             Call MsgBox(ex.Message, vbMsgBoxRight + vbInformation, MainAqr.Text)
             Exit Sub
@@ -325,7 +325,7 @@ Public Class Hrka
                 Exit Sub
             End If
             Fltr &= FilterPart
-            FilterCaption &= " " & "من " & StartDatePicker.Value.ToString(SharedState.DateFormat) & " الى " & EndDatePicker.Value.ToString(SharedState.DateFormat)
+            FilterCaption &= " " & "من " & StartDatePicker.Value.ToString(SharedState.ShortDateFormat) & " الى " & EndDatePicker.Value.ToString(SharedState.ShortDateFormat)
             LoadData(Fltr)
 
             ' The caption is set only after LoadData succeeds. A failed query leaves the previous

@@ -51,7 +51,7 @@ Public Class KeyAdd
             End If
             ' IdLabel is bound to Acc_ID and starts at "0", so a missing row takes the INSERT
             ' path.
-            If SharedState.NumberEz(IdLabel.Text, 0) < 1 Then
+            If SharedState.ToLongSafe(IdLabel.Text, 0) < 1 Then
                 ' Single quotes are doubled to stay inside the SQL literals. ActVPas only ever
                 ' holds "" or "@".
                 SQLx = "INSERT INTO Company " +

@@ -33,6 +33,32 @@ Partial Public Class LeaseDataSet
         
         Private _bankColumn As Global.System.Data.DataColumn
         
+        Public Sub New()
+            MyBase.New
+            Me.TableName = Localization.StringLookup.GetString(13018)
+            Me.BeginInit
+            Me.CreateColumns
+            Me.EndInit
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        Public Event HrkaRowChanging As HrkaRowChangeEventHandler
+        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event HrkaRowChanged As HrkaRowChangeEventHandler
         
@@ -294,7 +320,7 @@ Partial Public Class LeaseDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "Chrt"
+            Me.TableName = Localization.StringLookup.GetString(13030)
             Me.BeginInit
             Me.InitializeSchema
             Me.EndInit
@@ -333,6 +359,30 @@ Partial Public Class LeaseDataSet
             End Get
         End Property
         
+        Friend Sub InitializeColumns()
+            Me._idColumn = MyBase.Columns("ID")
+            Me._column2 = MyBase.Columns("Expr1")
+            Me._column3 = MyBase.Columns("Expr2")
+            Me._column4 = MyBase.Columns("TrgmDate")
+            Me._bankColumn = MyBase.Columns("Bank")
+        End Sub
+        
+        Private Sub InitializeSchema()
+            Me._idColumn = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._idColumn)
+            Me._column2 = New Global.System.Data.DataColumn("Expr1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._column2)
+            Me._column3 = New Global.System.Data.DataColumn("Expr2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._column3)
+            Me._column4 = New Global.System.Data.DataColumn("TrgmDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._column4)
+            Me._bankColumn = New Global.System.Data.DataColumn("Bank", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._bankColumn)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ChrtAqrRow(builder)
+        End Function
     End Class
     
 End Class

@@ -89,6 +89,180 @@ Partial Class LeaseDataSet
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event AqodRowDeleted As AqodRowChangeEventHandler
         
+        Public Sub New()
+            MyBase.New
+            Me.TableName = Localization.StringLookup.GetString(4186)
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._idColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property AqarNamColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._aqarNameColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property BuildNamColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._buildNameColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property TypColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._typeColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property AqarNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._aqarNumberColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property TabqColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._tabqColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property AdresColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._addressColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property TypAkdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._typeAkdColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property MoagrColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._moagrColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property AkdNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._akdNumberColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property DatColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._dateColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property DatTxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._dateTextColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property PricEgarColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._rentPriceColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property PricQstColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._questPriceColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property TaminMontColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._taminMontColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property ZydaNsbaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._zydaNsbaColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property ZydaYearColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._zydaYearColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property ID_AColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._aqarIdColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property ID_MColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._mainIdColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property StartEgarColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._startEgarColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property StartEgarTxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._startEgarTextColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property EndEgarColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._endEgarColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property EndEgarTxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._endEgarTextColumn
+            End Get
+        End Property
+        
+        Public ReadOnly Property PirodRqmColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._periodQuantityColumn
+            End Get
+        End Property
+        
+        Public Event AqodRowChanging As AqodRowChangeEventHandler
+        
+        Public Event AqodRowChanged As AqodRowChangeEventHandler
+        
+        Public Event AqodRowDeleting As AqodRowChangeEventHandler
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overloads Sub AddAqodRow(ByVal row As AqodRow)

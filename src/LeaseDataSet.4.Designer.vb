@@ -25,7 +25,7 @@ Partial Public Class LeaseDataSet
         
         Private _columnSlot09 As Global.System.Data.DataColumn
         
-        Private _columnSlot10 As Global.System.Data.DataColumn
+        Private columnDirectorate_Ar As Global.System.Data.DataColumn
         
         Private _columnSlot11 As Global.System.Data.DataColumn
         
@@ -41,7 +41,7 @@ Partial Public Class LeaseDataSet
         
         Private _columnSlot17 As Global.System.Data.DataColumn
         
-        Private _columnSlot18 As Global.System.Data.DataColumn
+        Private columnLogo_Name As Global.System.Data.DataColumn
         
         Private _columnSlot19 As Global.System.Data.DataColumn
         
@@ -61,7 +61,7 @@ Partial Public Class LeaseDataSet
         
         Private _columnSlot27 As Global.System.Data.DataColumn
         
-        Private _columnSlot28 As Global.System.Data.DataColumn
+        Private columnShow_OwnerDetailNational As Global.System.Data.DataColumn
         
         Private _columnSlot29 As Global.System.Data.DataColumn
         
@@ -81,7 +81,7 @@ Partial Public Class LeaseDataSet
         
         Private _columnSlot37 As Global.System.Data.DataColumn
         
-        Private _columnSlot38 As Global.System.Data.DataColumn
+        Private columnShow_Directorate_Ar As Global.System.Data.DataColumn
         
         Private _columnSlot39 As Global.System.Data.DataColumn
         
@@ -89,11 +89,11 @@ Partial Public Class LeaseDataSet
         
         Private _columnSlot41 As Global.System.Data.DataColumn
         
-        Private _columnSlot42 As Global.System.Data.DataColumn
+        Private columnShow_Email As Global.System.Data.DataColumn
         
         Private _columnSlot43 As Global.System.Data.DataColumn
         
-        Private _columnSlot44 As Global.System.Data.DataColumn
+        Private columnShow_Sign_Img As Global.System.Data.DataColumn
         
         Private _columnSlot45 As Global.System.Data.DataColumn
         
@@ -107,13 +107,41 @@ Partial Public Class LeaseDataSet
         
         Private _columnSlot50 As Global.System.Data.DataColumn
         
-        Private _columnSlot51 As Global.System.Data.DataColumn
+        Private Columnaqal As Global.System.Data.DataColumn
         
         Private _columnSlot52 As Global.System.Data.DataColumn
         
-        Private _columnSlot53 As Global.System.Data.DataColumn
+        Private columnShow_Municipal_Expiry As Global.System.Data.DataColumn
         
-        Private _columnSlot54 As Global.System.Data.DataColumn
+        Private columnShow_Commercial_Acive As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = Localization.StringLookup.GetString(12858)
+            Me.BeginInit
+            Me.InitializeCompanyColumns
+            Me.EndInit
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        Public Event CompanyRowChanging As CompanyRowChangeEventHandler
+        
+        Public Event CompanyRowChanged As CompanyRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -147,7 +175,7 @@ Partial Public Class LeaseDataSet
             Me._columnSlot07 = MyBase.Columns(Localization.StringLookup.GetString(18712))
             Me._columnSlot08 = MyBase.Columns(Localization.StringLookup.GetString(18724))
             Me._columnSlot09 = MyBase.Columns(Localization.StringLookup.GetString(18736))
-            Me._columnSlot10 = MyBase.Columns(Localization.StringLookup.GetString(18746))
+            Me.columnDirectorate_Ar = MyBase.Columns(Localization.StringLookup.GetString(18746))
             Me._columnSlot11 = MyBase.Columns(Localization.StringLookup.GetString(18758))
             Me._columnSlot12 = MyBase.Columns(Localization.StringLookup.GetString(18768))
             Me._columnSlot13 = MyBase.Columns(Localization.StringLookup.GetString(18778))
@@ -155,7 +183,7 @@ Partial Public Class LeaseDataSet
             Me._columnSlot15 = MyBase.Columns(Localization.StringLookup.GetString(18802))
             Me._columnSlot16 = MyBase.Columns(Localization.StringLookup.GetString(18816))
             Me._columnSlot17 = MyBase.Columns(Localization.StringLookup.GetString(18828))
-            Me._columnSlot18 = MyBase.Columns(Localization.StringLookup.GetString(18840))
+            Me.columnLogo_Name = MyBase.Columns(Localization.StringLookup.GetString(18840))
             Me._columnSlot19 = MyBase.Columns(Localization.StringLookup.GetString(18854))
             Me._columnSlot20 = MyBase.Columns(Localization.StringLookup.GetString(18868))
             Me._columnSlot21 = MyBase.Columns(Localization.StringLookup.GetString(147272))
@@ -165,7 +193,7 @@ Partial Public Class LeaseDataSet
             Me._columnSlot25 = MyBase.Columns(Localization.StringLookup.GetString(18898))
             Me._columnSlot26 = MyBase.Columns(Localization.StringLookup.GetString(18912))
             Me._columnSlot27 = MyBase.Columns(Localization.StringLookup.GetString(18926))
-            Me._columnSlot28 = MyBase.Columns(Localization.StringLookup.GetString(18940))
+            Me.columnShow_OwnerDetailNational = MyBase.Columns(Localization.StringLookup.GetString(18940))
             Me._columnSlot29 = MyBase.Columns(Localization.StringLookup.GetString(18954))
             Me._columnSlot30 = MyBase.Columns(Localization.StringLookup.GetString(18968))
             Me._columnSlot31 = MyBase.Columns(Localization.StringLookup.GetString(18982))
@@ -175,23 +203,23 @@ Partial Public Class LeaseDataSet
             Me._columnSlot35 = MyBase.Columns(Localization.StringLookup.GetString(19040))
             Me._columnSlot36 = MyBase.Columns(Localization.StringLookup.GetString(19056))
             Me._columnSlot37 = MyBase.Columns(Localization.StringLookup.GetString(19072))
-            Me._columnSlot38 = MyBase.Columns(Localization.StringLookup.GetString(19088))
+            Me.columnShow_Directorate_Ar = MyBase.Columns(Localization.StringLookup.GetString(19088))
             Me._columnSlot39 = MyBase.Columns(Localization.StringLookup.GetString(19104))
             Me._columnSlot40 = MyBase.Columns(Localization.StringLookup.GetString(19120))
             Me._columnSlot41 = MyBase.Columns(Localization.StringLookup.GetString(19136))
-            Me._columnSlot42 = MyBase.Columns(Localization.StringLookup.GetString(19152))
+            Me.columnShow_Email = MyBase.Columns(Localization.StringLookup.GetString(19152))
             Me._columnSlot43 = MyBase.Columns(Localization.StringLookup.GetString(19168))
-            Me._columnSlot44 = MyBase.Columns(Localization.StringLookup.GetString(19184))
+            Me.columnShow_Sign_Img = MyBase.Columns(Localization.StringLookup.GetString(19184))
             Me._columnSlot45 = MyBase.Columns(Localization.StringLookup.GetString(19200))
             Me._columnSlot46 = MyBase.Columns(Localization.StringLookup.GetString(19216))
             Me._columnSlot47 = MyBase.Columns(Localization.StringLookup.GetString(19232))
             Me._columnSlot48 = MyBase.Columns(Localization.StringLookup.GetString(19248))
             Me._columnSlot49 = MyBase.Columns(Localization.StringLookup.GetString(19264))
             Me._columnSlot50 = MyBase.Columns(Localization.StringLookup.GetString(19280))
-            Me._columnSlot51 = MyBase.Columns(Localization.StringLookup.GetString(19296))
+            Me.Columnaqal = MyBase.Columns(Localization.StringLookup.GetString(19296))
             Me._columnSlot52 = MyBase.Columns(Localization.StringLookup.GetString(19312))
-            Me._columnSlot53 = MyBase.Columns(Localization.StringLookup.GetString(19328))
-            Me._columnSlot54 = MyBase.Columns(Localization.StringLookup.GetString(19344))
+            Me.columnShow_Municipal_Expiry = MyBase.Columns(Localization.StringLookup.GetString(19328))
+            Me.columnShow_Commercial_Acive = MyBase.Columns(Localization.StringLookup.GetString(19344))
         End Sub
         
     End Class

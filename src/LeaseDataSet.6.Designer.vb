@@ -71,6 +71,44 @@ Partial Public Class LeaseDataSet
         
         Private _aqarNoColumn As Global.System.Data.DataColumn
         
+        Public Sub New()
+            MyBase.New
+            Me.TableName = Localization.StringLookup.GetString(12894)
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        Public ReadOnly Property AqodIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._akodEgarIdColumn
+            End Get
+        End Property
+        
+        Public Event DofatRowChanging As DofatRowChangeEventHandler
+        
+        Public Event DofatRowChanged As DofatRowChangeEventHandler
+        
+        Public Event DofatRowDeleting As DofatRowChangeEventHandler
+        
+        Public Event DofatRowDeleted As DofatRowChangeEventHandler
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overloads Sub AddDofatRow(ByVal row As DofatRow)

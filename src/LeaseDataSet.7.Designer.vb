@@ -34,6 +34,30 @@ Partial Public Class LeaseDataSet
         
         Private _strIdColumn As Global.System.Data.DataColumn
         
+        Public Sub New()
+            MyBase.New
+            Me.TableName = Localization.StringLookup.kdZO4PlS5Wc(12928)
+            Me.BeginInit
+            Me.CreateColumns
+            Me.EndInit
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event SndKRowChanging As SndKRowChangeEventHandler
         

@@ -35,6 +35,32 @@ Partial Public Class LeaseDataSet
         
         Private _typColumn As Global.System.Data.DataColumn
         
+        Public Sub New()
+            MyBase.New
+            Me.TableName = ResourceStrings.StringTable.kdZO4PlS5Wc(12952)
+            Me.BeginInit
+            Me.CreateColumns
+            Me.EndInit
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        Public Event SndK_RepRowChanging As SndK_RepRowChangeEventHandler
+        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event SndK_RepRowChanged As SndK_RepRowChangeEventHandler
         
@@ -330,6 +356,48 @@ Partial Public Class LeaseDataSet
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
         
+        Friend Sub BindColumns()
+            Me._datColumn = MyBase.Columns("Dat")
+            Me._datTxColumn = MyBase.Columns("DatTx")
+            Me._aqarNamColumn = MyBase.Columns("AqarNam")
+            Me._amelNamColumn = MyBase.Columns("AmelNam")
+            Me._malkNamColumn = MyBase.Columns("MalkNam")
+            Me._detailsColumn = MyBase.Columns("Details")
+            Me._debtColumn = MyBase.Columns("Debt")
+            Me._credtColumn = MyBase.Columns("Credt")
+            Me._moqablColumn = MyBase.Columns("Moqabl")
+            Me._idColumn = MyBase.Columns("ID")
+            Me._statementTypeColumn = MyBase.Columns("StatementType")
+        End Sub
+        
+        Private Sub CreateColumns()
+            Me._datColumn = New Global.System.Data.DataColumn("Dat", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._datColumn)
+            Me._datTxColumn = New Global.System.Data.DataColumn("DatTx", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._datTxColumn)
+            Me._aqarNamColumn = New Global.System.Data.DataColumn("AqarNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._aqarNamColumn)
+            Me._amelNamColumn = New Global.System.Data.DataColumn("AmelNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._amelNamColumn)
+            Me._malkNamColumn = New Global.System.Data.DataColumn("MalkNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._malkNamColumn)
+            Me._detailsColumn = New Global.System.Data.DataColumn("Details", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._detailsColumn)
+            Me._debtColumn = New Global.System.Data.DataColumn("Debt", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._debtColumn)
+            Me._credtColumn = New Global.System.Data.DataColumn("Credt", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._credtColumn)
+            Me._moqablColumn = New Global.System.Data.DataColumn("Moqabl", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._moqablColumn)
+            Me._idColumn = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._idColumn)
+            Me._statementTypeColumn = New Global.System.Data.DataColumn("StatementType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._statementTypeColumn)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New StatMentRow(builder)
+        End Function
     End Class
     
 End Class

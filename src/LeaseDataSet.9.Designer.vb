@@ -43,6 +43,59 @@ Partial Public Class LeaseDataSet
         
         Private _extra9Column As Global.System.Data.DataColumn
         
+        Public Sub New()
+            MyBase.New
+            Me.TableName = ResourceStrings.StringTable.GetString(12992)
+            Me.BeginInit
+            Me.InitializeColumns
+            Me.EndInit
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        Friend Sub InitColumns()
+            Me._idColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(1856))
+            Me._nameColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(11440))
+            Me._mobileColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(18802))
+            Me._textColumn4 = MyBase.Columns(ResourceStrings.StringTable.GetString(13268))
+            Me._billDataColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(23696))
+            Me._addressColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(13306))
+            Me._notesColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(13680))
+            Me._strIdColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(13788))
+            Me._amountColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(23714))
+            Me._extra1Column = MyBase.Columns(ResourceStrings.StringTable.GetString(23726))
+            Me._extra2Column = MyBase.Columns(ResourceStrings.StringTable.GetString(23736))
+            Me._extra3Column = MyBase.Columns(ResourceStrings.StringTable.GetString(23746))
+            Me._extra4Column = MyBase.Columns(ResourceStrings.StringTable.GetString(23756))
+            Me._extra5Column = MyBase.Columns(ResourceStrings.StringTable.GetString(23766))
+            Me._extra6Column = MyBase.Columns(ResourceStrings.StringTable.GetString(23776))
+            Me._extra7Column = MyBase.Columns(ResourceStrings.StringTable.GetString(23786))
+            Me._extra8Column = MyBase.Columns(ResourceStrings.StringTable.GetString(23796))
+            Me._extra9Column = MyBase.Columns(ResourceStrings.StringTable.GetString(23806))
+        End Sub
+        
+        Public Event CustRowChanging As CustRowChangeEventHandler
+        
+        Public Event CustRowChanged As CustRowChangeEventHandler
+        
+        Public Event CustRowDeleting As CustRowChangeEventHandler
+        
+        Public Event CustRowDeleted As CustRowChangeEventHandler
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitializeColumns()
@@ -345,6 +398,30 @@ Partial Public Class LeaseDataSet
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event ShrotRowDeleting As ShrotRowChangeEventHandler
         
+        Friend Sub InitializeColumns()
+            Me._idColumn = MyBase.Columns("ID")
+            Me._noTxColumn = MyBase.Columns("NoTx")
+            Me._bayanColumn = MyBase.Columns("Bayan")
+            Me._typColumn = MyBase.Columns("Typ")
+            Me._typAkdColumn = MyBase.Columns("TypAkd")
+        End Sub
+        
+        Private Sub BuildSchema()
+            Me._idColumn = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._idColumn)
+            Me._noTxColumn = New Global.System.Data.DataColumn("NoTx", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._noTxColumn)
+            Me._bayanColumn = New Global.System.Data.DataColumn("Bayan", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._bayanColumn)
+            Me._typColumn = New Global.System.Data.DataColumn("Typ", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._typColumn)
+            Me._typAkdColumn = New Global.System.Data.DataColumn("TypAkd", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._typAkdColumn)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ShrotRow(builder)
+        End Function
     End Class
     
 End Class

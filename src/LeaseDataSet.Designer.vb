@@ -43,6 +43,123 @@ Partial Public Class LeaseDataSet
     
     Private ThirdTableRelation As Global.System.Data.DataRelation
     
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        AddHandler MyBase.Tables.CollectionChanged, AddressOf Me.OnTablesCollectionChanged
+        AddHandler MyBase.Relations.CollectionChanged, AddressOf Me.OnTablesCollectionChanged
+        Me.EndInit
+    End Sub
+    
+    Public ReadOnly Property Aqod() As AqodDataTable
+        Get
+            Return Me.AqodTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property Aqod_Dof() As Aqod_DofDataTable
+        Get
+            Return Me.AqodDofTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property dbo_DofatFals() As dbo_DofatFalsDataTable
+        Get
+            Return Me.Dbany_DofatFalsTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property Bros() As BrosDataTable
+        Get
+            Return Me.BrosTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property Company() As CompanyDataTable
+        Get
+            Return Me.CompanyTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property BrosNum() As BrosNumDataTable
+        Get
+            Return Me.BrosNumTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property Dofat() As DofatDataTable
+        Get
+            Return Me.DofatTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property AkodEgar() As AkodEgarDataTable
+        Get
+            Return Me.AkodEgarTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property SndK() As SndKDataTable
+        Get
+            Return Me.SndKTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property SndS() As SndSDataTable
+        Get
+            Return Me.SndSTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property SndK_Rep() As SndK_RepDataTable
+        Get
+            Return Me.SndKRepTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property StatMent() As StatMentDataTable
+        Get
+            Return Me.StatMentTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property Cust() As CustDataTable
+        Get
+            Return Me.CustTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property Shrot() As ShrotDataTable
+        Get
+            Return Me.ShrotTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property Album() As AlbumDataTable
+        Get
+            Return Me.AlbumTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property Hrka() As HrkaDataTable
+        Get
+            Return Me.HrkaTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property ChrtAqr() As ChrtAqrDataTable
+        Get
+            Return Me.ChrtAqrTable
+        End Get
+    End Property
+    
+    Public ReadOnly Property DofChrt() As DofChrtDataTable
+        Get
+            Return Me.DofChrtTable
+        End Get
+    End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)

@@ -47,6 +47,67 @@ Partial Public Class LeaseDataSet
         
         Private _ordinalColumn As Global.System.Data.DataColumn
         
+        Public Sub New()
+            MyBase.New
+            Me.TableName = ResourceStrings.StringTable.GetString(12808)
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        Friend Sub InitColumns()
+            Me._idColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(1856))
+            Me._aqodIdColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14122))
+            Me._codeColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14138))
+            Me._datMnColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14156))
+            Me._datMnTxColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14170))
+            Me._datToColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14188))
+            Me._datToTxColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14202))
+            Me._monteColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14220))
+            Me._endDateColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14234))
+            Me._flagColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14246))
+            Me._sndDatColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14258))
+            Me._monthColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14274))
+            Me._countColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14294))
+            Me._notesColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(13680))
+            Me._descriptionColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14308))
+            Me._payTypColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14318))
+            Me._addressColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14334))
+            Me._baqyColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14346))
+            Me._sequenceColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(1202))
+            Me._ordinalColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(1316))
+        End Sub
+        
+        Public ReadOnly Property AqodIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._aqodIdColumn
+            End Get
+        End Property
+        
+        Public Event Aqod_DofRowChanging As Aqod_DofRowChangeEventHandler
+        
+        Public Event Aqod_DofRowChanged As Aqod_DofRowChangeEventHandler
+        
+        Public Event Aqod_DofRowDeleting As Aqod_DofRowChangeEventHandler
+        
+        Public Event Aqod_DofRowDeleted As Aqod_DofRowChangeEventHandler
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
@@ -386,6 +447,24 @@ Partial Public Class LeaseDataSet
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event dbo_DofatFalsRowChanged As dbo_DofatFalsRowChangeEventHandler
         
+        Friend Sub InitVars()
+            Me._dofatIdColumn = MyBase.Columns("DofatID")
+            Me._sumMontColumn = MyBase.Columns("SumMont")
+            Me._contDofaColumn = MyBase.Columns("ContDofa")
+        End Sub
+        
+        Private Sub InitClass()
+            Me._dofatIdColumn = New Global.System.Data.DataColumn("DofatID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dofatIdColumn)
+            Me._sumMontColumn = New Global.System.Data.DataColumn("SumMont", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._sumMontColumn)
+            Me._contDofaColumn = New Global.System.Data.DataColumn("ContDofa", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._contDofaColumn)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New dbo_DofatFalsRow(builder)
+        End Function
     End Class
     
 End Class

@@ -21,7 +21,7 @@ Partial Public Class MainAqr
         End If
     End Sub
 
-    Private Sub OpenAkdEgarForm(sender As Object, e As EventArgs) Handles ButAkd.Click
+    Private Sub OpenAkdEgarForm(sender As Object, e As EventArgs) Handles AcceptButton.Click
         FormPnlFill(Of AkdEgar)()
     End Sub
     Private Sub OpenAqaratForm(sender As Object, e As EventArgs) Handles ButReport.Click
@@ -40,7 +40,7 @@ Partial Public Class MainAqr
         Try
             ' Any query failure counts as 0, so the payment alert is hidden rather than reported.
             ' The argument is appended to the query text as given.
-            Return _queryRunner.IntFn(ResourceStrings.StringTable.GetString(69638) & SharedState.FormatDateForReport(CStr(Now.AddDays(SharedState.ExpiryDays))) & ResourceStrings.StringTable.GetString(41536) & e, False)
+            Return _queryRunner.GetInt(ResourceStrings.StringTable.GetString(69638) & SharedState.FormatDateForReport(CStr(Now.AddDays(SharedState.ExpiryDays))) & ResourceStrings.StringTable.GetString(41536) & e, False)
         Catch ex As Exception
             Return 0
         End Try
@@ -48,7 +48,7 @@ Partial Public Class MainAqr
 
     Private Function GetAkdCount(e As String) As Integer
         Try
-            Return _queryRunner.IntFn(ResourceStrings.StringTable.GetString(82534) & SharedState.FormatDateForReport(CStr(Now.AddDays(SharedState.ReminderDays))) & ResourceStrings.StringTable.GetString(41536) & e, False)
+            Return _queryRunner.GetInt(ResourceStrings.StringTable.GetString(82534) & SharedState.FormatDateForReport(CStr(Now.AddDays(SharedState.ReminderDays))) & ResourceStrings.StringTable.GetString(41536) & e, False)
         Catch ex As Exception
             Return 0
         End Try
@@ -74,7 +74,7 @@ Partial Public Class MainAqr
                 AkdDateLabel.Visible = True
                 TitlAkd.Visible = True
                 AkdPanel.Visible = True
-                AkdDateLabel.Text = ResourceStrings.StringTable.GetString(82656) & Now.AddDays(SharedState.ReminderDays).ToString(SharedState.DateFormat)
+                AkdDateLabel.Text = ResourceStrings.StringTable.GetString(82656) & Now.AddDays(SharedState.ReminderDays).ToString(SharedState.ShortDateFormat)
                 TitlAkd.Text = ResourceStrings.StringTable.GetString(82668) & Akd
                 ' PnlEsharShow is only ever made visible in this method. A panel shown by an
                 ' earlier call stays up, and the sound below still plays, until Clos2 hides it.
@@ -88,7 +88,7 @@ Partial Public Class MainAqr
                 DofDate.Visible = True
                 TitlDof.Visible = True
                 DofPanel.Visible = True
-                DofDate.Text = ResourceStrings.StringTable.GetString(82656) & Now.AddDays(SharedState.ExpiryDays).ToString(SharedState.DateFormat)
+                DofDate.Text = ResourceStrings.StringTable.GetString(82656) & Now.AddDays(SharedState.ExpiryDays).ToString(SharedState.ShortDateFormat)
                 TitlDof.Text = ResourceStrings.StringTable.GetString(82704) & Dof
                 PnlEsharShow.Visible = True
             End If
@@ -120,7 +120,7 @@ Partial Public Class MainAqr
             ' StartForm is shown modally and must close before the key check and the opening
             ' screen.
             My.Forms.StartForm.ShowDialog()
-            If _queryRunner.TxtFn(ResourceStrings.StringTable.GetString(82862), False) = ResourceStrings.StringTable.GetString(82976) Then
+            If _queryRunner.GetText(ResourceStrings.StringTable.GetString(82862), False) = ResourceStrings.StringTable.GetString(82976) Then
                 ' When the query returns the matching text, the main window closes unless the key
                 ' dialog returns OK.
                 If My.Forms.Key.ShowDialog() <> Windows.Forms.DialogResult.OK Then Me.Close() : Exit Sub
@@ -134,7 +134,7 @@ Partial Public Class MainAqr
                     ButHome.PerformClick()
             End Select
             EsharViow()
-            get_ContextMenu().Renderer = New ToolStripProfessionalRenderer(New HotTrackCls)
+            ContextMenu.Renderer = New ToolStripProfessionalRenderer(New HotTrackCls)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, Me.Text)
             ' Any failure during load closes the main window.
@@ -216,11 +216,11 @@ Partial Public Class MainAqr
         Try
             BSand.BackColor = SystemColors.ControlDarkDark
             If Pnl_menu.Width = _expandedMenuWidth Then
-                get_ContextMenu().Show(BSand, Pnl_menu.Location)
+                ContextMenu.Show(BSand, Pnl_menu.Location)
             Else
                 ' When the menu panel is collapsed, the drop-down is shifted 132 pixels right of
                 ' the panel's left edge.
-                get_ContextMenu().Show(BSand, Pnl_menu.Location.X + 132, Pnl_menu.Location.Y)
+                ContextMenu.Show(BSand, Pnl_menu.Location.X + 132, Pnl_menu.Location.Y)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, Me.Text)
@@ -296,7 +296,7 @@ Partial Public Class MainAqr
             If ShmalBakop = 1 Then ShmalBakop = 0
             ' With no last-backup date recorded, the default of 35 days ago makes any interval up
             ' to 30 days due on the first check.
-            Dim LasBack As String = SharedState.LocalIni.GetString(ResourceStrings.StringTable.GetString(83106), ResourceStrings.StringTable.GetString(83140), Now.AddDays(-35).ToString(SharedState.DateFormat))
+            Dim LasBack As String = SharedState.LocalIni.GetString(ResourceStrings.StringTable.GetString(83106), ResourceStrings.StringTable.GetString(83140), Now.AddDays(-35).ToString(SharedState.ShortDateFormat))
             Dim SoursBac As String = SharedState.LocalIni.GetString(ResourceStrings.StringTable.GetString(83106), ResourceStrings.StringTable.GetString(83160), "")
             Dim DirectoryBac As String = SharedState.LocalIni.GetString(ResourceStrings.StringTable.GetString(58362), ResourceStrings.StringTable.GetString(83174), SharedState.AccessDbPath)
             ' A backup folder setting of 5 characters or fewer, including empty, turns scheduled
@@ -312,7 +312,7 @@ Partial Public Class MainAqr
                     System.IO.File.Copy(File1, SoursBac & ResourceStrings.StringTable.GetString(83252) & Trim(My.Settings.NoApp) & ResourceStrings.StringTable.GetString(5170) & Now.ToString(ResourceStrings.StringTable.GetString(83264)) & ResourceStrings.StringTable.GetString(83302), True)
                     ' The last-backup date is written only after the copy returns. A failed copy
                     ' leaves the old date, so the next check tries again.
-                    SharedState.LocalIni.WriteString(ResourceStrings.StringTable.GetString(83106), ResourceStrings.StringTable.GetString(83140), Now.ToString(SharedState.DateFormat))
+                    SharedState.LocalIni.WriteString(ResourceStrings.StringTable.GetString(83106), ResourceStrings.StringTable.GetString(83140), Now.ToString(SharedState.ShortDateFormat))
                 End If
             End If
             ' _errorMessage holds the outcome of this check: a string-table text when it gets

@@ -143,7 +143,7 @@ Partial Public Class MainAqr
                     MesgCondi = Replace(MesgCondi, Transl.kdZO4PlS5Wc(7850), TamDr(Transl.kdZO4PlS5Wc(13350)).ToString)
                     MesgCondi = Replace(MesgCondi, Transl.kdZO4PlS5Wc(8230), TamDr(Transl.kdZO4PlS5Wc(13578)).ToString)
                     If _messageText = Transl.kdZO4PlS5Wc(1202) Then
-                        PhonBook = SharedState.pF4WrEdco3(TamDr(Transl.kdZO4PlS5Wc(13708)).ToString, MesgCondi)
+                        PhonBook = SharedState.SendSmsToNumbers(TamDr(Transl.kdZO4PlS5Wc(13708)).ToString, MesgCondi)
                     ElseIf _messageText = Transl.kdZO4PlS5Wc(1316) Then
                         PhonBook = SharedState.SendSmsViaBrowser(TamDr(Transl.kdZO4PlS5Wc(13708)).ToString, MesgCondi)
                     End If
@@ -153,7 +153,7 @@ Partial Public Class MainAqr
                         _expandedWidth += 1
                         ' Writes back the row's current count in the mode column plus one, so each
                         ' contract keeps a running total of reminders.
-                        _lastDmlResult = _queryRunner.RunDml(Transl.kdZO4PlS5Wc(84570) & _messageText & Transl.kdZO4PlS5Wc(84606) & SharedState.NALWedsq9V(TamDr(_messageText).ToString, 0) + 1 & Transl.kdZO4PlS5Wc(84616) & TamDr(Transl.kdZO4PlS5Wc(1856)).ToString, False)
+                        _lastDmlResult = _queryRunner.RunDml(Transl.kdZO4PlS5Wc(84570) & _messageText & Transl.kdZO4PlS5Wc(84606) & SharedState.ToLongSafe(TamDr(_messageText).ToString, 0) + 1 & Transl.kdZO4PlS5Wc(84616) & TamDr(Transl.kdZO4PlS5Wc(1856)).ToString, False)
                     Else
                         _errorCount += 1
                     End If

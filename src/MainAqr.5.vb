@@ -54,17 +54,17 @@ Partial Public Class MainAqr
                     message = Replace(message, "Dtm4Gen.Dir.Mdrff", row("Mdrff").ToString, 1, -1)     ' اسم المدينه
                     message = Replace(message, "Dtm4Gen.Dir.NAhya", row("NAhya").ToString, 1, -1)     '-- اسم الحي
                     If _messageText = "CustID" Then
-                        sendResult = SharedState.SendSmsViaApi(row("Cidbox").ToString, message)
+                        sendResult = SharedState.SendSmsToNumbers(row("Cidbox").ToString, message)
                     ElseIf _messageText = "Cnamee" Then
                         sendResult = SharedState.SendSmsViaBrowser(row("Cidbox").ToString, message)
                     End If
-                    ' Only the exact string "True" counts as success. Any other reply, including
+                    ' Only the success value of the senders counts as success. Any other reply, including
                     ' an empty one, is an error.
-                    If sendResult = "True" Then
+                    If sendResult = ResourceStrings.StringTable.GetString(220) Then
                         _expandedWidth += 1
                         ' Only rows that were sent get updated, matched by Cidbox as a quoted
                         ' literal.
-                        _lastDmlResult = _queryRunner.RunDml("Update DirectSale   Set  DtSend =getdate(),	SendCont=" & _messageText & "," & "SendNum = " & (SharedState.ParseLong(row(_messageText).ToString, 0) + 1) & "  where Cidbox=" & ToSqlStringLiteral(row("Cidbox").ToString), False)
+                        _lastDmlResult = _queryRunner.RunDml("Update DirectSale   Set  DtSend =getdate(),	SendCont=" & _messageText & "," & "SendNum = " & (SharedState.ToLongSafe(row(_messageText).ToString, 0) + 1) & "  where Cidbox=" & ToSqlStringLiteral(row("Cidbox").ToString), False)
                     Else
                         _errorCount += 1
                     End If
@@ -156,7 +156,7 @@ Partial Public Class MainAqr
     Private Sub OnActivateClick(sender As Object, e As EventArgs) Handles closPass.Click
         Try
             ' The count comes back as text, so it is compared to "0".
-            If _queryRunner.TxtFn("select count(*) from Chechtable where CsegneKey='Keyxdd'", False) = "0" Then
+            If _queryRunner.GetText("select count(*) from Chechtable where CsegneKey='Keyxdd'", False) = "0" Then
                 Dim keyForm = New Key
                 keyForm.ShowDialog()
             Else
@@ -173,7 +173,7 @@ Partial Public Class MainAqr
         Try
             ' Modifiers must equal Alt exactly, so Ctrl+Alt+F1 does not open the dialog.
             If e.KeyCode = Keys.F1 AndAlso e.Modifiers = Keys.Alt Then
-                QryCod.ShowDialog()
+                QueryForm.ShowDialog()
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, Text)

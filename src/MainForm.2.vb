@@ -31,7 +31,7 @@ Partial Public Class MainForm
             Exit Sub
         End If
         If EndDatePicker.Enabled = True Then
-            _currentFilter &= " And I3.MDDT BETWEEN CONVERT(DATETIME,'" & StartDatePicker.Value.ToString(SharedState.Dayformat) & "',103) AND CONVERT(DATETIME,'" & EndDatePicker.Value.ToString(SharedState.Dayformat)
+            _currentFilter &= " And I3.MDDT BETWEEN CONVERT(DATETIME,'" & StartDatePicker.Value.ToString(SharedState.ShortDateFormat) & "',103) AND CONVERT(DATETIME,'" & EndDatePicker.Value.ToString(SharedState.ShortDateFormat)
             FilterStr = " AND I3.MDDT BETWEEN '" & SharedState.FormatDateForReport(StartDatePicker.Value) & "' AND '" & SharedState.FormatDateForReport(EndDatePicker.Value) & "' "
         End If
         If PayTypCb.SelectedIndex > 0 Then
@@ -147,7 +147,7 @@ Partial Public Class MainForm
     End Sub
     Private Sub ExportReport(ByVal e As Object, ByVal m As System.EventArgs) Handles PrintButton.Click
         Try
-            FrmRepV.CompanyInfoAdapter.SelectCommand.CommandText = "Select * from     Company_Info        WHERE CurrentTimeStamp = CONVERT(DATETIME,'" & Now.ToString(SharedState.Dayformat) & "',103)" & GBox.Text & ""
+            FrmRepV.CompanyInfoAdapter.SelectCommand.CommandText = "Select * from     Company_Info        WHERE CurrentTimeStamp = CONVERT(DATETIME,'" & Now.ToString(SharedState.ShortDateFormat) & "',103)" & GBox.Text & ""
 
             SharedState.ShowReport("SndK_Rep.rpt", 0, "", "", _deleteSql, FrmRepV.ReportDataSet.SndK_Rep, "", True, GetDataBindingSource().Sort, Nothing)
         Catch ex As Exception

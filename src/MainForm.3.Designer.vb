@@ -43,4 +43,14 @@ Partial Class MainForm
     Friend WithEvents CustomMenuItem As ToolStripMenuItem
     Friend WithEvents Adapter As OleDb.OleDbDataAdapter
     Friend WithEvents Command As OleDb.OleDbCommand
+    Friend WithEvents SummaryCommand As OleDb.OleDbCommand
+    Friend WithEvents ExportCommand As OleDb.OleDbCommand
+    Friend WithEvents TotalCommand As OleDb.OleDbCommand
+
+    Private Function GetDataBindingSource() As System.Windows.Forms.BindingSource
+        Return DataBindingSource
+    End Function
+    Private Function GetRowContextMenu() As ContextMenuStrip
+        Return RowContextMenu
+    End Function
 End Class

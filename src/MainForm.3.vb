@@ -49,16 +49,16 @@ Partial Public Class MainForm
 
             ElseIf e.Text.Contains(StringTable.GetText(37032)) Then
 
-                If SharedState.ToLongOrDefault(m.Text, 0) > 0 Then MyStrCommand = StringTable.GetText(39606) & o & StringTable.GetText(39684) & CStr(SharedState.ToLongOrDefault(m.Text, 0))
+                If SharedState.ToDoubleSafe(m.Text) > 0 Then MyStrCommand = StringTable.GetText(39606) & o & StringTable.GetText(39684) & CStr(SharedState.ToDoubleSafe(m.Text))
 
             ElseIf e.Text.Contains(StringTable.GetText(37062)) Then
 
-                If SharedState.ToLongOrDefault(m.Text, 0) > 0 Then MyStrCommand = StringTable.GetText(39606) & o & StringTable.GetText(39694) & CStr(SharedState.ToLongOrDefault(m.Text, 0))
+                If SharedState.ToDoubleSafe(m.Text) > 0 Then MyStrCommand = StringTable.GetText(39606) & o & StringTable.GetText(39694) & CStr(SharedState.ToDoubleSafe(m.Text))
 
             ElseIf e.Text.Contains(StringTable.GetText(37092)) Then
 
-                If SharedState.ToLongOrDefault(m.Text, 0) < SharedState.ToLongOrDefault(s.Text, 0) Then MyStrCommand = StringTable.GetText(39606) & o & StringTable.GetText(39704) _
-                    & CStr(SharedState.ToLongOrDefault(m.Text, 0)) & StringTable.GetText(39726) & CStr(SharedState.ToLongOrDefault(s.Text, 0))
+                If SharedState.ToDoubleSafe(m.Text) < SharedState.ToDoubleSafe(s.Text) Then MyStrCommand = StringTable.GetText(39606) & o & StringTable.GetText(39704) _
+                    & CStr(SharedState.ToDoubleSafe(m.Text)) & StringTable.GetText(39726) & CStr(SharedState.ToDoubleSafe(s.Text))
 
             Else
 
@@ -229,7 +229,7 @@ Partial Public Class MainForm
 
     Private Sub OpenRecordDetailDialog(e As Object, m As EventArgs) Handles BEdit.Click
         Try
-            Dim Ed As New VoucherEntryForm With {.IDFltr = _rowCount, .SndNoPub = CInt(SharedState.ToLongOrDefault(DofatDGV(StringTable.GetText(14294), _selectedRowIndex).Value.ToString, 0))}
+            Dim Ed As New VoucherEntryForm With {.IDFltr = _rowCount, .SndNoPub = CInt(SharedState.ToLongSafe(DofatDGV(StringTable.GetText(14294), _selectedRowIndex).Value.ToString, 0))}
             Ed.ShowDialog()
 
             SearchByDateRange()
@@ -252,12 +252,12 @@ Partial Public Class MainForm
         Try
             Dim respns As String = StringTable.GetText(3558)
 
-            SharedState.ShowMessageDialog(StringTable.GetText(88934) & CStr(SharedState.ToLongOrDefault(DofatDGV(StringTable.GetText(14294), _selectedRowIndex).Value.ToString, 0)) & StringTable.GetText(88994) _
+            SharedState.ShowMessageDialog(StringTable.GetText(88934) & CStr(SharedState.ToLongSafe(DofatDGV(StringTable.GetText(14294), _selectedRowIndex).Value.ToString, 0)) & StringTable.GetText(88994) _
                 & DofatDGV(StringTable.GetText(11440), _selectedRowIndex).Value.ToString, False, True, ImageResources.BitmapResource22(), Color.Red)
 
             If My.Forms.DialogMsg.DialogResult = DialogResult.OK Then
 
-                _deleteSql = StringTable.GetText(89024) & CStr(SharedState.ToLongOrDefault(CStr(_rowCount), 0))
+                _deleteSql = StringTable.GetText(89024) & CStr(SharedState.ToLongSafe(CStr(_rowCount), 0))
                 respns = _queryRunner.RunDml(_deleteSql, False)
 
                 If respns = StringTable.GetText(3558) Then

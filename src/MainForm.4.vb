@@ -1,14 +1,14 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub BuildReportQuery(sender As Object, e As EventArgs) Handles BPrntSK.Click
+    Private Sub BuildReportQuery(sender As Object, e As EventArgs) Handles PrintMenuItem.Click
         Try
 
             ' The amount in words and the report both come from the row and count stored by the
             ' last left-click. If Print is used before any row is clicked, row 0 and a count of 0
             ' are used.
-            My.Forms.ReportAdapters.VoucherReportAdapter().SelectCommand.CommandText = ResourceStrings.StringTable.GetString(40108) & Now.ToString(App.Persistence.SharedState.DfDate) & ResourceStrings.StringTable.GetString(45316) & NumberWords.AmountInWords.ConvertToWords(App.Persistence.SharedState.NumFrmt(DofatDGV(ResourceStrings.StringTable.GetString(22282), _selectedRowIndex).Value.ToString, 0)) & ResourceStrings.StringTable.GetString(59582)
-            App.Persistence.SharedState.ShowReport(ResourceStrings.StringTable.GetString(59748), CStr(_rowCount), ResourceStrings.StringTable.GetString(12940), ResourceStrings.StringTable.GetString(89082), ResourceStrings.StringTable.GetString(89104) & _rowCount, My.Forms.ReportAdapters.ReportDataSet().SndS, ResourceStrings.StringTable.GetString(40222), False, ResourceStrings.StringTable.GetString(89184), Nothing)
+            My.Forms.FrmRepV.VoucherReportAdapter().SelectCommand.CommandText = ResourceStrings.StringTable.GetString(40108) & Now.ToString(App.Persistence.SharedState.DateTimeFormat) & ResourceStrings.StringTable.GetString(45316) & NumberWords.AmountInWords.ConvertToWords(App.Persistence.SharedState.ToDoubleSafe(DofatDGV(ResourceStrings.StringTable.GetString(22282), _selectedRowIndex).Value.ToString)) & ResourceStrings.StringTable.GetString(59582)
+            App.Persistence.SharedState.ShowReport(ResourceStrings.StringTable.GetString(59748), CStr(_rowCount), ResourceStrings.StringTable.GetString(12940), ResourceStrings.StringTable.GetString(89082), ResourceStrings.StringTable.GetString(89104) & _rowCount, My.Forms.FrmRepV.ReportDataSet().SndS, ResourceStrings.StringTable.GetString(40222), False, ResourceStrings.StringTable.GetString(89184), Nothing)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqr.Text)
         End Try
@@ -76,7 +76,7 @@ Partial Public Class MainForm
                     ' This reads the same column that HighlightRowsOnFormat styles. The menu
                     ' appears only when its value is positive, so highlighted rows with negative
                     ' codes get no menu.
-                    _rowCount = CInt(App.Persistence.SharedState.NumFrmt(DofatDGV(ResourceStrings.StringTable.GetString(1856), _selectedRowIndex).Value.ToString, 0))
+                    _rowCount = CInt(App.Persistence.SharedState.ToLongSafe(DofatDGV(ResourceStrings.StringTable.GetString(1856), _selectedRowIndex).Value.ToString, 0))
                     If _rowCount > 0 Then
                         GridMenu.Show(DofatDGV, m.Location)
                         GridMenu.Show(System.Windows.Forms.Cursor.Position)

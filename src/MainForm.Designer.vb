@@ -1133,6 +1133,12 @@ Partial Class MainForm
         Me.RightToLeftLayout = True
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "سندات صرف"
+        AddHandler Me.Load, AddressOf Me.ResetFormState
+        AddHandler Me.KeyDown, AddressOf Me.HandleKeyDown
+        AddHandler Me.Mont1.KeyPress, AddressOf Me.HandleFilterKeyPress
+        AddHandler Me.Mont2.KeyPress, AddressOf Me.HandleFilterKeyPress
+        AddHandler Me.NumberTextBoxOne.KeyPress, AddressOf Me.HandleFilterKeyPress
+        AddHandler Me.NumberTextBoxTwo.KeyPress, AddressOf Me.HandleFilterKeyPress
         Me.HomeLayout.ResumeLayout(False)
         Me.Panel1.ResumeLayout(False)
         Me.TableLayoutPanel6.ResumeLayout(False)

@@ -45,7 +45,7 @@ Partial Public Class MainForm
     ''' ReadOnly, so this field can only be assigned in a constructor or its initializer. It cannot
     ''' be replaced after the form is built.
     ''' </summary>
-    Private ReadOnly _queryRunner As ClssQyery
+    Private ReadOnly _queryRunner As New ClssQyery
     Dim _deleteSql As String
     Dim _selectedRowIndex As Integer
     Dim _rowCount As Integer

@@ -205,7 +205,7 @@ Partial Public Class MonthYearPicker
                                 If IsDropedDown = True Then G.FillRectangle(ArrowBrush, UpDownRect)
                                 ' A BorderSize of 0, the default, draws no border.
                                 If BorderSize >= 1 Then G.DrawRectangle(BorderPen, ControlRectangle.X, ControlRectangle.Y, ControlRectangle.Width, ControlRectangle.Height)
-                                G.DrawImage(DownImage, CSng(SharedState.RoundValue(CStr(Me.Width - DownImage.Width - 9), 0)), CSng(SharedState.RoundValue(CStr((Me.Height - DownImage.Height) / 2), 0)))
+                                G.DrawImage(DownImage, CSng(SharedState.ToLongSafe(CStr(Me.Width - DownImage.Width - 9), 0)), CSng(SharedState.ToLongSafe(CStr((Me.Height - DownImage.Height) / 2), 0)))
                             End Using
                         End Using
                     End Using
@@ -263,6 +263,16 @@ Partial Public Class MonthYearPicker
     Public Enum SelectionViewMode As Integer
         Year = 2
         Month = 1
+    End Enum
+
+    ''' <summary>
+    ''' The calendar's views as the native control numbers them (MCMV_MONTH to MCMV_CENTURY).
+    ''' </summary>
+    Public Enum PickerView As Integer
+        Month = 0
+        Year = 1
+        Decade = 2
+        Century = 3
     End Enum
 
     ''' <summary>

@@ -46,4 +46,59 @@ Partial Class OptionSys
     Friend WithEvents DBPtchTx As System.Windows.Forms.TextBox
     Friend WithEvents BrosDB As System.Windows.Forms.Button
     Friend WithEvents BEdt As System.Windows.Forms.Button
+
+    Private Function GetBindingSource() As System.Windows.Forms.BindingSource
+        Return _formBindingSource
+    End Function
+    Private Sub SetBindingSource(ByVal value As System.Windows.Forms.BindingSource)
+        _formBindingSource = value
+    End Sub
+    Private Function GetPrintDocument() As Drawing.Printing.PrintDocument
+        Return _printDocument
+    End Function
+    Private Sub SetPrintDocument(ByVal value As Drawing.Printing.PrintDocument)
+        _printDocument = value
+    End Sub
+    Private Function GetDataAdapter() As System.Data.OleDb.OleDbDataAdapter
+        Return _formDataAdapter
+    End Function
+    Private Sub SetDataAdapter(ByVal value As System.Data.OleDb.OleDbDataAdapter)
+        _formDataAdapter = value
+    End Sub
+    Private Function GetSelectCommand() As System.Data.OleDb.OleDbCommand
+        Return _oleDbSelectCommand1
+    End Function
+    Private Sub SetSelectCommand(ByVal value As System.Data.OleDb.OleDbCommand)
+        _oleDbSelectCommand1 = value
+    End Sub
+    Private Function GetInsertCommand() As System.Data.OleDb.OleDbCommand
+        Return _oleDbInsertCommand1
+    End Function
+    Private Sub SetInsertCommand(ByVal value As System.Data.OleDb.OleDbCommand)
+        _oleDbInsertCommand1 = value
+    End Sub
+    Private Function GetUpdateCommand() As System.Data.OleDb.OleDbCommand
+        Return _oleDbUpdateCommand1
+    End Function
+    Private Sub SetUpdateCommand(ByVal value As System.Data.OleDb.OleDbCommand)
+        _oleDbUpdateCommand1 = value
+    End Sub
+    Private Function GetDeleteCommand() As System.Data.OleDb.OleDbCommand
+        Return _oleDbDeleteCommand1
+    End Function
+    Private Sub SetDeleteCommand(ByVal value As System.Data.OleDb.OleDbCommand)
+        _oleDbDeleteCommand1 = value
+    End Sub
+    Private Function GetToolTip1() As ToolTip
+        Return ToolTip1
+    End Function
+    Private Sub SetToolTip1(ByVal value As ToolTip)
+        ToolTip1 = value
+    End Sub
+    Private Sub OnCurrencyChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Currency1.Text = CurCbox.Text
+    End Sub
+    Private Sub SaveCurrencySetting()
+        App.Persistence.SharedState.LocalIni.WriteInteger("Settings", "Currency", CurCbox.SelectedIndex)
+    End Sub
 End Class

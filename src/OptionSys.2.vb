@@ -95,11 +95,11 @@ Partial Public Class OptionSys
                 PrintReportCB.Items.Add(objPrinter.Name)
             Next
 
-            Me.AQR_DS.Company.Rows.Clear()
+            Me.AppDataSet.Company.Rows.Clear()
             GetDataAdapter().SelectCommand.Connection = SharedState.AccessConnection
             GetDataAdapter().SelectCommand.CommandText = "Select * From Company"
             _openFileDialog.FileName = ""
-            GetDataAdapter().Fill(Me.AQR_DS.Company)
+            GetDataAdapter().Fill(Me.AppDataSet.Company)
 
             moDesktop = Nothing
             objOpenOffice = Nothing

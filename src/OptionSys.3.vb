@@ -53,23 +53,23 @@ Partial Public Class OptionSys
                 SharedState.LocalIni.WriteInteger(
                                    PagSetup.PrintrTyp,
                                    "All_Papersurc_Setup",
-                                   CInt(SharedState.ParseNumber(CStr(PagSetup.PaperSourc.SelectedValue), 0)))
+                                   CInt(SharedState.ToLongSafe(CStr(PagSetup.PaperSourc.SelectedValue), 0)))
 
                 SharedState.LocalIni.WriteInteger(
                                    PagSetup.PrintrTyp,
                                    "All_Papersiz_Setup",
-                                   CInt(SharedState.ParseNumber(CStr(PagSetup.PaperSizCB.SelectedValue), 0)))
+                                   CInt(SharedState.ToLongSafe(CStr(PagSetup.PaperSizCB.SelectedValue), 0)))
 
                 ' Index and value are both stored; SelectedIndex is -1 when nothing is selected.
                 SharedState.LocalIni.WriteInteger(
                                    PagSetup.PrintrTyp,
                                    "All_PaperSourcIndex",
-                                   CInt(SharedState.ParseNumber(CStr(PagSetup.PaperSourc.SelectedIndex), 0)))
+                                   CInt(SharedState.ToLongSafe(CStr(PagSetup.PaperSourc.SelectedIndex), 0)))
 
                 SharedState.LocalIni.WriteInteger(
                                    PagSetup.PrintrTyp,
                                    "PaperSizCBindex",
-                                   CInt(SharedState.ParseNumber(CStr(PagSetup.PaperSizCB.SelectedIndex), 0)))
+                                   CInt(SharedState.ToLongSafe(CStr(PagSetup.PaperSizCB.SelectedIndex), 0)))
 
                 SharedState.LocalIni.WriteInteger(
                                    PagSetup.PrintrTyp,
@@ -115,8 +115,8 @@ Partial Public Class OptionSys
 
             Case Keys.Enter
 
-                ' Amf_AutoNumber keeps Enter for itself; every other control moves focus.
-                If Not Me.ActiveControl.Name = Amf_AutoNumber.Name Then
+                ' CurCbox keeps Enter for itself; every other control moves focus.
+                If Not Me.ActiveControl.Name = CurCbox.Name Then
 
                     ' Suppressing the key stops Enter reaching the control before Tab moves focus.
                     m.SuppressKeyPress = True

@@ -218,6 +218,16 @@ Partial Public Class OptionSys
         End Try
     End Sub
 
+    Private Sub OnRestoreClick(sender As Object, e As EventArgs) Handles BRestor.Click
+        _openFileDialog.FileName = ""
+        If _openFileDialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+        _pendingTarget = _openFileDialog.FileName
+        Using Wait As New WaitForm(New Action(AddressOf RestoreDatabase))
+            Wait.ShowDialog(Me)
+        End Using
+        If _backupError <> StringTable.GetString(3558) Then MsgBox(_backupError, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, My.Forms.MainAqr.Text)
+    End Sub
+
     Private Sub RestoreDatabase()
         Try
             ' The chosen backup overwrites the live database file at the path built as in

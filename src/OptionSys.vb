@@ -24,10 +24,6 @@ Partial Class OptionSys
 
     Friend WithEvents FormBS As BindingSource
     Friend WithEvents PrintDoc As Printing.PrintDocument
-    Friend WithEvents OleDbSelectCommand1 As OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand1 As OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand1 As OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand1 As OleDb.OleDbCommand
     Friend WithEvents FormTA As OleDb.OleDbDataAdapter
     Friend WithEvents Bbackup As Button
     Friend WithEvents BRestor As Button

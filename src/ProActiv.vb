@@ -44,7 +44,7 @@ Public Class ProActiv
             Dim EmilTxE As String
             ' A result below 1 counts as no existing row for this exact set of seven hardware
             ' values; otherwise a second request for the same machine is refused.
-            Dim q As Integer = DBClass.IntFn("Select * from com_inf_tbl Where " &
+            Dim q As Integer = DBClass.RunScalarInt("Select * from com_inf_tbl Where " &
                                        "pcntrew='" & SqlText(SharedState.ReceiptPrefix) & "'  AND " &
                                        "driver='" & SqlText(SharedState.ActivationPartB) & "' AND " &
                                        "memmoryid='" & SqlText(SharedState.ActivationPartA) & "' AND " &
@@ -56,8 +56,8 @@ Public Class ProActiv
 
                 EmilTxE = Replace(SharedState.ActivationPartA & SharedState.ActivationPartC & SharedState.ActivationPartB & SharedState.ActivationPartD, "", "")
                 ' The new id is one above the largest id_cr among rows with Activ='0'.
-                Dim n As Integer = DBClass.IntFn("Select max(id_cr) from com_inf_tbl Where Activ='0'", True) + 1
-                ResultMsg = DBClass.RunDml("Insert into com_inf_tbl values('" & SharedState.FormatSerial(n, 0) & "', " &
+                Dim n As Integer = DBClass.RunScalarInt("Select max(id_cr) from com_inf_tbl Where Activ='0'", True) + 1
+                ResultMsg = DBClass.RunDml("Insert into com_inf_tbl values('" & SharedState.ToLongSafe(n, 0) & "', " &
                     "'" & SqlText(MobilTx.Text) & "','" & SqlText(ComNamATx.Text) & "','EEPRO-" & SqlText(MobilTx.Text) & "','" & SqlText(EmilTx.Text) & "','" &
                      SqlText(EmilTxE) & "','" & SqlText(SharedState.ReceiptPrefix) & "','" & SqlText(SharedState.ActivationPartB) & "','" & SqlText(SharedState.ActivationPartA) & "','" & SqlText(SharedState.ActivationPartD) & "','" &
                      SqlText(SharedState.ReportTitle) & "','" & SqlText(SharedState.ReportFooter) & "','" & SqlText(SharedState.ActivationPartC) & "') ",

@@ -10,7 +10,7 @@ Public Class Ptchsiting
                 DatabasePathTextBox.Text = dbfile.FileName
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, vbRight + vbInformation, My.Forms.MainAqr.Text)
+            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + vbInformation, My.Forms.MainAqr.Text)
         End Try
     End Sub
 

@@ -1,5 +1,5 @@
 Public Class QueryForm
-    Private ReadOnly mQry As ClssQyery
+    Private ReadOnly mQry As New ClssQyery
 
     Public Sub New()
         mQry = New ClssQyery
@@ -14,7 +14,7 @@ Public Class QueryForm
                 ' Lines of nine or fewer characters after trimming are skipped and not counted.
                 If Trim(ff).Length > 9 Then
                     rz = mQry.RunDml(ff, False)
-                    If rz = "" Then
+                    If rz = ResourceStrings.StringTable.GetString(3558) Then
                         suc += 1
                     Else
                         flr += 1
@@ -23,7 +23,7 @@ Public Class QueryForm
             Next
             ' Only the last statement's result reaches here, so a failure on the last line
             ' replaces the counts. If no line ran, rz is Nothing, which VB treats as equal to "".
-            If rz <> "" Then  ' Err
+            If rz <> "" And rz <> ResourceStrings.StringTable.GetString(3558) Then  ' Err
                 Global.App.Persistence.SharedState.ShowMessageDialog(rz, False, False, Global.App.ImageAssets.ImageResources.BitmapResource39(), Color.Blue)
                 Return
             End If

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class ReportForm
+Partial Class FrmRepV
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -27,7 +27,7 @@ Partial Class ReportForm
         Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
         Dim ReportDataSource3 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
         Dim ReportDataSource4 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ReportForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmRepV))
         Me.ReportData = New LeaseDataSet()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.ReportV = New Microsoft.Reporting.WinForms.ReportViewer()
@@ -170,17 +170,17 @@ Partial Class ReportForm
         '
         'ComBindingSource
         '
-        Me.ComBindingSource.DataMember = "Table1"
+        Me.ComBindingSource.DataMember = Localization.StringLookup.GetString(12858)
         Me.ComBindingSource.DataSource = Me.ReportData
         '
         'ShrotBindingSource
         '
-        Me.ShrotBindingSource.DataMember = "Table2"
+        Me.ShrotBindingSource.DataMember = Localization.StringLookup.GetString(13004)
         Me.ShrotBindingSource.DataSource = Me.ReportData
         '
         'AqodBindingSource
         '
-        Me.AqodBindingSource.DataMember = "ContractDetails"
+        Me.AqodBindingSource.DataMember = Localization.StringLookup.GetString(4186)
         Me.AqodBindingSource.DataSource = Me.ReportData
         '
         'ReportForm

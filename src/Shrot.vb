@@ -140,9 +140,9 @@ Public Class Shrot
         If FormBS.Count < 1 Then
             SharedState.ShowMessageDialog("لايوجد فواتير " + TypCb.Text + " غير مدونة !", False, True, ImageResources.BitmapResource22(), Color.Blue)
             If DialogMsg.DialogResult = Windows.Forms.DialogResult.OK Then
-                TypAqr.ShowDialog()
-                If TypAqr.DialogResult = DialogResult.OK Then
-                    Dim fatura As String = TypAqr.TypCb.Text
+                TypeSelectForm.ShowDialog()
+                If TypeSelectForm.DialogResult = DialogResult.OK Then
+                    Dim fatura As String = TypeSelectForm.TypeCombo.Text
                     If fatura = "بضاعة راكدة" Then fatura = "راكدة"
                     Dim DataT As DataTable = ClQr.RunQuery("select top 1 nofatw from Fatwarhar where ed=3 and SUBSTRING(DateNtAar, 4, 7)=" & Replace(fatura, "'", "''") & "order by nofatw desc" & CStr(TypAkdCb.SelectedIndex), True)
                     If DataT.Rows.Count > 0 Then
@@ -194,7 +194,7 @@ Public Class Shrot
                         Bayan = FromDGV.Item("Bayan", CRw).Value.ToString
                         ' A missing or non-numeric ID gives 0, so the row is inserted rather than
                         ' updated.
-                        Ccau = CInt(SharedState.ToNumber(FromDGV.Item("ID", CRw).Value.ToString, 0))
+                        Ccau = CInt(SharedState.ToLongSafe(FromDGV.Item("ID", CRw).Value.ToString, 0))
                         If Ccau > 0 Then
                             ArwTx = ArwTx + "Update Shrot SET NoTx ='" + Replace(NaK, "'", "''") + "', NoN ='" + Replace(RawasExA, "'", "''") + "', AcyTso =" + CStr(RawasArd) + ", Bayan = '" + Replace(Bayan, "'", "''") + "' WHERE ID =" & Ccau
                         Else
@@ -209,13 +209,13 @@ Public Class Shrot
             ' Text under 9 characters means there is nothing to run, and the form stays in edit
             ' mode.
             If Trim(ArwTx).Length < 9 Then Exit Sub
-            ' Statements run one at a time. The first result other than "ok" stops the loop, and
+            ' Statements run one at a time. The first result other than success stops the loop, and
             ' the statements before it are already applied.
             Dim LinsC As String() = ArwTx.Split(Chr(13))
             For Each Lki In LinsC
                 If Len(Trim(Lki)) > 9 Then
                     RunRes = ClQr.RunDml(Trim(Lki), False)
-                    If RunRes <> "ok" Then
+                    If RunRes <> ResourceStrings.StringTable.GetString(3558) Then
                         MsgBox(RunRes)
                         Exit Sub
                     End If
@@ -266,7 +266,7 @@ Public Class Shrot
                     RoVo = e.RowIndex
                     CM_Sadad.Show(FromDGV, e.Location)
                     CM_Sadad.Show(Windows.Forms.Cursor.Position)
-                    Ccau = CInt(SharedState.ToNumber(FromDGV.Item("ID", RoVo).Value.ToString, 0))
+                    Ccau = CInt(SharedState.ToLongSafe(FromDGV.Item("ID", RoVo).Value.ToString, 0))
                 End If
             End If
         Catch

@@ -112,13 +112,13 @@ Partial Public Class StatMent
         ' run.
         If Trim(TsnifTx.Text).Length > 1 Then
             If ExportButton.Text.Contains("") Then
-                categoryId = _dataQuery.IntFn("" & TsnifTx.Text.Replace("'", "''") & "", False)
+                categoryId = _dataQuery.GetInt("" & TsnifTx.Text.Replace("'", "''") & "", False)
             ElseIf ExportButton.Text.Contains("") Then
-                categoryId = _dataQuery.IntFn("" & TsnifTx.Text.Replace("'", "''") & "", False)
+                categoryId = _dataQuery.GetInt("" & TsnifTx.Text.Replace("'", "''") & "", False)
             ElseIf ExportButton.Text.Contains("") Then
-                categoryId = _dataQuery.IntFn("" & TsnifTx.Text.Replace("'", "''") & "", False)
+                categoryId = _dataQuery.GetInt("" & TsnifTx.Text.Replace("'", "''") & "", False)
             End If
-            _categoryName = _dataQuery.TxtFn("" & CStr(categoryId), False)
+            _categoryName = _dataQuery.GetText("" & CStr(categoryId), False)
         End If
         ' These are reset on every run so that text from an earlier balance does not carry over
         ' when the conditions below fail.
@@ -134,7 +134,7 @@ Partial Public Class StatMent
             _categoryName = Trim(NameTextBox.Text)
         End If
         If Trim(_categoryName).Length > 1 Then
-            commissionBase = SharedState.ToDoubleSafe(_dataQuery.TxtFn("" & Trim(_categoryName).Replace("'", "''") & "", False))
+            commissionBase = SharedState.ToDoubleSafe(_dataQuery.GetText("" & Trim(_categoryName).Replace("'", "''") & "", False))
             If commissionBase > 0 And SharedState.ToDoubleSafe(CStr(_commissionRate)) > 0 Then
                 ' For example, a base of 5000 at a rate of 2.5 gives a commission of 125.00.
                 _commissionText = FormatNumber(commissionBase / 100 * SharedState.ToDoubleSafe(CStr(_commissionRate)), 2)

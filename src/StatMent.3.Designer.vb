@@ -45,4 +45,65 @@ Partial Class StatMent
     Friend WithEvents KbdValue As Label
     Friend WithEvents SrfValue As Label
     Friend WithEvents BalanceLabel As Label
+
+    Private Function GetBindingSource() As System.Windows.Forms.BindingSource
+        Return BindingSource
+    End Function
+    Private Sub SetBindingSource(ByVal value As System.Windows.Forms.BindingSource)
+        BindingSource = value
+    End Sub
+    Private Function GetDataAdapter() As System.Data.OleDb.OleDbDataAdapter
+        Return _tableAdapter
+    End Function
+    Private Sub SetDataAdapter(ByVal value As System.Data.OleDb.OleDbDataAdapter)
+        _tableAdapter = value
+    End Sub
+    Private Function GetCommand1() As System.Data.OleDb.OleDbCommand
+        Return _command17
+    End Function
+    Private Sub SetCommand1(ByVal value As System.Data.OleDb.OleDbCommand)
+        _command17 = value
+    End Sub
+    Private Function GetCommand2() As System.Data.OleDb.OleDbCommand
+        Return _command18
+    End Function
+    Private Sub SetCommand2(ByVal value As System.Data.OleDb.OleDbCommand)
+        _command18 = value
+    End Sub
+    Private Function GetCommand3() As System.Data.OleDb.OleDbCommand
+        Return _command19
+    End Function
+    Private Sub SetCommand3(ByVal value As System.Data.OleDb.OleDbCommand)
+        _command19 = value
+    End Sub
+    Private Function GetCommand4() As System.Data.OleDb.OleDbCommand
+        Return _command20
+    End Function
+    Private Sub SetCommand4(ByVal value As System.Data.OleDb.OleDbCommand)
+        _command20 = value
+    End Sub
+    Private Function GetGridContextMenu() As ContextMenuStrip
+        Return GridContextMenu
+    End Function
+    Private Sub SetGridContextMenu(ByVal value As ContextMenuStrip)
+        GridContextMenu = value
+    End Sub
+    Private Function GetTabContextMenu() As ContextMenuStrip
+        Return TabContextMenu
+    End Function
+    Private Sub SetTabContextMenu(ByVal value As ContextMenuStrip)
+        TabContextMenu = value
+    End Sub
+    Private Function GetContextMenu() As ContextMenuStrip
+        Return _printContextMenu
+    End Function
+    Private Sub SetContextMenu(ByVal value As ContextMenuStrip)
+        _printContextMenu = value
+    End Sub
+    Private Function GetHelpTips() As ToolTip
+        Return ToolTip1
+    End Function
+    Private Sub SetHelpTips(ByVal value As ToolTip)
+        ToolTip1 = value
+    End Sub
 End Class

@@ -14,9 +14,9 @@ Partial Public Class StatMent
             If BalanceCheckBox.Checked Then
 
                 Dim Difsdate As String = StringTable.GetString(86416) & SharedState.FormatDateForReport(DatePicker1.Value) & StringTable.GetString(41536)
-                Dim Difdeb As Double = SharedState.ToDoubleSafe(_dataQuery.IntFn(StringTable.GetString(95240) & numSql & Difsdate & itmSql & exchnSql, False))
-                Dim Difcdit As Double = SharedState.ToDoubleSafe(_dataQuery.IntFn(StringTable.GetString(95304) & numSql & Difsdate & itmSql & exchnSql, False))
-                Dim Difexc As Double = SharedState.ToDoubleSafe(_dataQuery.IntFn(StringTable.GetString(95370) & numSql & Difsdate & itmSql & exchnSql, False))
+                Dim Difdeb As Double = SharedState.ToDoubleSafe(_dataQuery.GetText(StringTable.GetString(95240) & numSql & Difsdate & itmSql & exchnSql, False))
+                Dim Difcdit As Double = SharedState.ToDoubleSafe(_dataQuery.GetText(StringTable.GetString(95304) & numSql & Difsdate & itmSql & exchnSql, False))
+                Dim Difexc As Double = SharedState.ToDoubleSafe(_dataQuery.GetText(StringTable.GetString(95370) & numSql & Difsdate & itmSql & exchnSql, False))
                 Dim up As String = StringTable.GetString(38514) &
                     SharedState.FormatDateForReport(DatePicker1.Value.AddDays(-1)) & StringTable.GetString(38514)
 
@@ -29,8 +29,8 @@ Partial Public Class StatMent
             Dim CurDateq As String = StringTable.GetString(55596) & SharedState.FormatDateForReport(DatePicker1.Value) & StringTable.GetString(53026) & SharedState.FormatDateForReport(DatePicker2.Value) & StringTable.GetString(38514)
 
             _filterText2 = DifDateq & StringTable.GetString(95696) & numSql & CurDateq & itmSql & exchnSql & StringTable.GetString(88850)
-            _commissionRate = SharedState.ToDoubleSafe(_dataQuery.IntFn(StringTable.GetString(95240) & numSql & CurDateq & itmSql & exchnSql, False))
-            _totalAmount = SharedState.ToDoubleSafe(_dataQuery.IntFn(StringTable.GetString(95304) & numSql & CurDateq & itmSql & exchnSql, False))
+            _commissionRate = SharedState.ToDoubleSafe(_dataQuery.GetText(StringTable.GetString(95240) & numSql & CurDateq & itmSql & exchnSql, False))
+            _totalAmount = SharedState.ToDoubleSafe(_dataQuery.GetText(StringTable.GetString(95304) & numSql & CurDateq & itmSql & exchnSql, False))
 
             If BFind.Tag = 1 Then FormDGV.Columns(StringTable.GetString(13388)).Visible = False : AkdLabel.Visible = False : AkdValue.Visible = False _
             Else FormDGV.Columns(StringTable.GetString(13388)).Visible = True : AkdLabel.Visible = True : AkdValue.Visible = True
@@ -73,16 +73,16 @@ Partial Public Class StatMent
                     StStr = StringTable.GetString(39606) & Fld & StringTable.GetString(39666) & txtb.Text & StringTable.GetString(39678)
                 End If
             ElseIf Cbx.Text.Contains(StringTable.GetString(37032)) Then
-                If SharedState.IntSql(txtb.Text, 0) > 0 Then
-                    StStr = StringTable.GetString(39606) & Fld & StringTable.GetString(39684) & SharedState.IntSql(txtb.Text, 0)
+                If SharedState.ToDoubleSafe(txtb.Text) > 0 Then
+                    StStr = StringTable.GetString(39606) & Fld & StringTable.GetString(39684) & SharedState.ToDoubleSafe(txtb.Text)
                 End If
             ElseIf Cbx.Text.Contains(StringTable.GetString(37062)) Then
-                If SharedState.IntSql(txtb.Text, 0) > 0 Then
-                    StStr = StringTable.GetString(39606) & Fld & StringTable.GetString(39694) & SharedState.IntSql(txtb.Text, 0)
+                If SharedState.ToDoubleSafe(txtb.Text) > 0 Then
+                    StStr = StringTable.GetString(39606) & Fld & StringTable.GetString(39694) & SharedState.ToDoubleSafe(txtb.Text)
                 End If
             ElseIf Cbx.Text.Contains(StringTable.GetString(37092)) Then
-                If SharedState.IntSql(txtb.Text, 0) < SharedState.IntSql(TxtB1.Text, 0) Then
-                    StStr = StringTable.GetString(39606) & Fld & StringTable.GetString(39704) & SharedState.IntSql(txtb.Text, 0) & StringTable.GetString(39726) & SharedState.IntSql(TxtB1.Text, 0)
+                If SharedState.ToDoubleSafe(txtb.Text) < SharedState.ToDoubleSafe(TxtB1.Text) Then
+                    StStr = StringTable.GetString(39606) & Fld & StringTable.GetString(39704) & SharedState.ToDoubleSafe(txtb.Text) & StringTable.GetString(39726) & SharedState.ToDoubleSafe(TxtB1.Text)
                 End If
             Else
                 If Trim(txtb.Text) <> "" Then
@@ -110,7 +110,7 @@ Partial Public Class StatMent
                 Exit Sub
             End If
             _filterText = BViow.Text
-            _filterText = _filterText & StringTable.GetString(83690) & DatePicker1.Value.ToString(SharedState.DateFormat) & StringTable.GetString(52946) & DatePicker2.Value.ToString(SharedState.DateFormat)
+            _filterText = _filterText & StringTable.GetString(83690) & DatePicker1.Value.ToString(SharedState.ShortDateFormat) & StringTable.GetString(52946) & DatePicker2.Value.ToString(SharedState.ShortDateFormat)
 
             If NameLabel.Text.Contains(StringTable.GetString(45784)) Then
                 srchtxtt = StringTable.GetString(95870) & Trim(NameTextBox.Text) & StringTable.GetString(39678)
@@ -128,16 +128,16 @@ Partial Public Class StatMent
 
             GBox.Text = _filterText
             LoadStatement(srchtxt, srchtxttt, exchnSql)
-            SharedState.LocalIni.WriteString(StringTable.GetString(12972), StringTable.GetString(14156), DatePicker1.Value.ToString(SharedState.DateFormat))
+            SharedState.LocalIni.WriteString(StringTable.GetString(12972), StringTable.GetString(14156), DatePicker1.Value.ToString(SharedState.ShortDateFormat))
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqr.Text)
         End Try
     End Sub
-    Private Sub OnSummaryClick(sender As Object, e As EventArgs) Handles TMprnt1.Click
+    Private Sub OnSummaryClick(sender As Object, e As EventArgs) Handles PrintMenuItem1.Click
         BFind.Tag = 1 : SearchStatement(StringTable.GetString(96014))
     End Sub
-    Private Sub OnDetailClick(sender As Object, e As EventArgs) Handles TMprnt2.Click
+    Private Sub OnDetailClick(sender As Object, e As EventArgs) Handles PrintMenuItem2.Click
         BFind.Tag = 2 : SearchStatement("")
     End Sub
     Private Sub OnFindMenuClick(sender As Object, e As EventArgs) Handles BFind.Click

@@ -29,15 +29,15 @@ Partial Public Class StatMent
         End Try
 
     End Sub
-    Private Sub OnModeOneClick(sender As System.Object, e As System.EventArgs) Handles TSM_M.Click
+    Private Sub OnModeOneClick(sender As System.Object, e As System.EventArgs) Handles MenuNewItem.Click
         ApplyMode(ResourceStrings.StringTable.GetString(46330))
     End Sub
 
-    Private Sub OnModeTwoClick(sender As System.Object, e As System.EventArgs) Handles TSM_C.Click
+    Private Sub OnModeTwoClick(sender As System.Object, e As System.EventArgs) Handles MenuCloseItem.Click
         ApplyMode(ResourceStrings.StringTable.GetString(45784))
     End Sub
 
-    Private Sub PrintStatement(sender As System.Object, e As System.EventArgs) Handles BPrnt.Click
+    Private Sub PrintStatement(sender As System.Object, e As System.EventArgs) Handles PrintButton.Click
         Try
 
 
@@ -49,8 +49,8 @@ Partial Public Class StatMent
             End If
 
 
-            ReportAdapters.GetStatementAdapter().SelectCommand.CommandText = ResourceStrings.StringTable.GetString(40108) & Now.ToString(App.Persistence.SharedState.DateFormat) & ResourceStrings.StringTable.GetString(45316) & GBox.Text & ResourceStrings.StringTable.GetString(45342) & _accountCode & ResourceStrings.StringTable.GetString(45372) & _branchCode & ResourceStrings.StringTable.GetString(45402) & _commissionRate & ResourceStrings.StringTable.GetString(45432) & _commissionText & ResourceStrings.StringTable.GetString(96200) & _netText & ResourceStrings.StringTable.GetString(45490) & _remark & ResourceStrings.StringTable.GetString(96230)
-            App.Persistence.SharedState.ShowReport(ResourceStrings.StringTable.GetString(36260), 0, ResourceStrings.StringTable.GetString(12972), ResourceStrings.StringTable.GetString(96280) & str & ResourceStrings.StringTable.GetString(45726), _filterText2, ReportAdapters.GetReportDataSet().StatMent, ResourceStrings.StringTable.GetString(40222), IsZero, GetBindingSource().Sort, Nothing)
+            FrmRepV.GetStatementAdapter().SelectCommand.CommandText = ResourceStrings.StringTable.GetString(40108) & Now.ToString(App.Persistence.SharedState.DateTimeFormat) & ResourceStrings.StringTable.GetString(45316) & GBox.Text & ResourceStrings.StringTable.GetString(45342) & _accountCode & ResourceStrings.StringTable.GetString(45372) & _branchCode & ResourceStrings.StringTable.GetString(45402) & _commissionRate & ResourceStrings.StringTable.GetString(45432) & _commissionText & ResourceStrings.StringTable.GetString(96200) & _netText & ResourceStrings.StringTable.GetString(45490) & _remark & ResourceStrings.StringTable.GetString(96230)
+            App.Persistence.SharedState.ShowReport(ResourceStrings.StringTable.GetString(36260), 0, ResourceStrings.StringTable.GetString(12972), ResourceStrings.StringTable.GetString(96280) & str & ResourceStrings.StringTable.GetString(45726), _filterText2, FrmRepV.GetReportDataSet().StatMent, ResourceStrings.StringTable.GetString(40222), IsZero, GetBindingSource().Sort, Nothing)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqr.Text)
@@ -148,8 +148,8 @@ Partial Public Class StatMent
         Else
             S.srfTsnif = ResourceStrings.StringTable.GetString(97680)
         End If
-        S.srfbyn = ResourceStrings.StringTable.GetString(97716) & DatePicker1.Value.ToString(App.Persistence.SharedState.DateFormat) & ResourceStrings.StringTable.GetString(52946) & DatePicker2.Value.ToString(App.Persistence.SharedState.DateFormat)
-        S.srfbynAmola = ResourceStrings.StringTable.GetString(97794) & DatePicker1.Value.ToString(App.Persistence.SharedState.DateFormat) & ResourceStrings.StringTable.GetString(52946) & DatePicker2.Value.ToString(App.Persistence.SharedState.DateFormat)
+        S.srfbyn = ResourceStrings.StringTable.GetString(97716) & DatePicker1.Value.ToString(App.Persistence.SharedState.ShortDateFormat) & ResourceStrings.StringTable.GetString(52946) & DatePicker2.Value.ToString(App.Persistence.SharedState.ShortDateFormat)
+        S.srfbynAmola = ResourceStrings.StringTable.GetString(97794) & DatePicker1.Value.ToString(App.Persistence.SharedState.ShortDateFormat) & ResourceStrings.StringTable.GetString(52946) & DatePicker2.Value.ToString(App.Persistence.SharedState.ShortDateFormat)
         S.ShowDialog()
         If BFind.Tag = 1 Then
             PrintMenuItem1.PerformClick()

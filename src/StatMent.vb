@@ -36,7 +36,7 @@ Partial Public Class StatMent
     ''' ReadOnly means only a constructor or this declaration can set it, so every query on this
     ''' form goes through the same instance.
     ''' </summary>
-    Private ReadOnly _dataQuery As ClssQyery
+    Private ReadOnly _dataQuery As New ClssQyery
     ''' <summary>
     ''' Declared without a return type, so SendMessage's reply value is dropped; the call returns
     ''' only after the target window has handled the message. ReleaseCapture gives up mouse capture

@@ -133,7 +133,7 @@ Public Class VoucherEntryForm
                     AqarNamTx.Focus()
                     Exit Sub
                 ElseIf SndNoTx.Text <> SndNoPub Then
-                    If ClssSql.IntFn(Str9NotsTA1.chkSndNo & SharedState.ToLongSafe(SndNoTx.Text, 0), False) >= 1 Then
+                    If ClssSql.GetInt(Str9NotsTA1.chkSndNo & SharedState.ToLongSafe(SndNoTx.Text, 0), False) >= 1 Then
                         SharedState.ShowMessageDialog("رقم السند موجود مسبقا", False, False, ImageResources.BitmapResource39, Color.Blue)
                         SndNoTx.Focus()
                         Exit Sub
@@ -150,14 +150,14 @@ Public Class VoucherEntryForm
                 End If
                 ' ID_CTx must already hold the tenant ID, because an unknown property falls back
                 ' to a value looked up by that tenant.
-                AqarIDTx.Text = SharedState.ToLongSafe(ClssSql.IntFn(Str9NotsTA1.AqarIDSmyTsnif & SqlEsc(Trim(AqarNamTx.Text)) & "'", False), 0)
+                AqarIDTx.Text = SharedState.ToLongSafe(ClssSql.GetInt(Str9NotsTA1.AqarIDSmyTsnif & SqlEsc(Trim(AqarNamTx.Text)) & "'", False), 0)
                 If SharedState.ToLongSafe(AqarIDTx.Text, 0) < 1 Then
                     Dim TsnifIDTx As Long
-                    TsnifIDTx = SharedState.ToLongSafe(ClssSql.IntFn(Str9NotsTA1.TsnifMaxIDAqarNew & SharedState.ToLongSafe(ID_CTx.Text, 0), False), 0)
+                    TsnifIDTx = SharedState.ToLongSafe(ClssSql.GetInt(Str9NotsTA1.TsnifMaxIDAqarNew & SharedState.ToLongSafe(ID_CTx.Text, 0), False), 0)
                     AqarIDTx.Text = TsnifIDTx
                 End If
                 ' Formatted once so both date columns get the same value.
-                Dim FltrDte12 As String = DatDP.Value.ToString(SharedState.DateFormat)
+                Dim FltrDte12 As String = DatDP.Value.ToString(SharedState.ShortDateFormat)
                 ' Snd_ID below 1 means this row has not been saved yet, so it is inserted.
                 ' Otherwise it is updated by Snd_ID.
                 If SharedState.ToLongSafe(IDTx.Text, 0) < 1 Then
@@ -177,7 +177,7 @@ Public Class VoucherEntryForm
                 ' rather than inserts.
                 If Rslt = okTostr Then
                     If SharedState.ToLongSafe(IDTx.Text, 0) < 1 Then
-                        IDTx.Text = ClssSql.IntFn(Str9NotsTA1.MaxIDsndS, False)
+                        IDTx.Text = ClssSql.GetInt(Str9NotsTA1.MaxIDsndS, False)
                     End If
                     ' The database was already written by the SQL above. This only commits the
                     ' bound row.
@@ -221,7 +221,7 @@ Public Class VoucherEntryForm
             If SharedState.ToLongSafe(IDTx.Text, 0) < 1 Then
                 Beep()
             Else
-                FrmRepV.ReportAdapter.SelectCommand.CommandText = Str9NotsTA1.slctSndS & Now.ToString(SharedState.DateFormat) & "' AND SndS.Snd_ID=" & NumberWords.AmountInWords.ConvertToWords(CDbl(MontTx.Text)) & "'"
+                FrmRepV.ReportAdapter.SelectCommand.CommandText = Str9NotsTA1.slctSndS & Now.ToString(SharedState.DateTimeFormat) & "' AND SndS.Snd_ID=" & NumberWords.AmountInWords.ConvertToWords(CDbl(MontTx.Text)) & "'"
                 SharedState.ShowReport("RepSndS", IDTx.Text, "SndS", "سند", "سند رقم " & SharedState.ToLongSafe(IDTx.Text, 0), FrmRepV.ReportDataSet.SndS, "DataSet1", False, "", Nothing)
             End If
         Catch ex As Exception
@@ -239,7 +239,7 @@ Public Class VoucherEntryForm
                 Dim MblSrt As String = Trim(MobilTx.Text)
                 If MblSrt.Length >= SharedState.LastDigitsCount Then
                     MobilTx.Text = MblSrt
-                    MblSrt = ClssSql.TxtFn(Str9NotsTA1.FndMstkrOnMobil & SqlEsc(MblSrt) & "'", False)
+                    MblSrt = ClssSql.GetText(Str9NotsTA1.FndMstkrOnMobil & SqlEsc(MblSrt) & "'", False)
                     If MblSrt.Length > 1 Then NamTx.Text = MblSrt
                 End If
             End If
@@ -293,7 +293,7 @@ Public Class VoucherEntryForm
         Try
             If Trim(NamTx.Text).Length > 3 And BSav.Enabled = True Then
                 Dim AqarNamA As String = AqarNamTx.Text
-                Dim MblSrt As String = ClssSql.TxtFn(Str9NotsTA1.FndMstkrOnNam & SqlEsc(Trim(NamTx.Text)) & "'", False)
+                Dim MblSrt As String = ClssSql.GetText(Str9NotsTA1.FndMstkrOnNam & SqlEsc(Trim(NamTx.Text)) & "'", False)
                 If MblSrt.Length > 8 Then
                     MobilTx.Text = MblSrt
                 End If
@@ -311,7 +311,7 @@ Public Class VoucherEntryForm
     Private Sub BNew_Click(sender As Object, e As EventArgs) Handles BNew.Click
         Try
             FormBS.AddNew()
-            SndNoTx.Text = SharedState.ToLongSafe(ClssSql.TxtFn(Str9NotsTA1.MaxSndNo, False), 0) + 1
+            SndNoTx.Text = SharedState.ToLongSafe(ClssSql.GetText(Str9NotsTA1.MaxSndNo, False), 0) + 1
             DatDP.Value = Now
             MontTx.Focus()
             BTMstAjr(False, True)
@@ -350,7 +350,7 @@ Public Class VoucherEntryForm
         End If
         If srfNam.Length > 0 Then
             NamTx.Text = srfNam
-            MobilTx.Text = ClssSql.TxtFn(Str9NotsTA1.FndMstkrOnNam & SqlEsc(Trim(NamTx.Text)) & "'", False)
+            MobilTx.Text = ClssSql.GetText(Str9NotsTA1.FndMstkrOnNam & SqlEsc(Trim(NamTx.Text)) & "'", False)
         End If
         If srfTsnif.Length > 0 Then AqarNamTx.Text = srfTsnif
 

@@ -31,7 +31,7 @@ Public Class WorkTable
         Cmd.Parameters.Clear()
         Cmd.Parameters.AddWithValue("?", CStr(SharedState.MessageCounter))
         Cmd.Parameters.AddWithValue("?", CStr(SharedState.InvoiceCounter))
-        Cmd.Parameters.AddWithValue("?", "" & SharedState.NALWedsq9V(CStr(Nomt), 0))
+        Cmd.Parameters.AddWithValue("?", "" & SharedState.ToLongSafe(CStr(Nomt), 0))
         Cmd.Parameters.AddWithValue("?", CStr(Now))
         Cmd.Parameters.AddWithValue("?", If(Cption, ""))
         Cmd.Parameters.AddWithValue("?", If(Typ, ""))
@@ -50,7 +50,7 @@ Public Class WorkTable
             Cmd.CommandText = Stm_w
             SharedState.AccessConnection.Open()
             Cmd.ExecuteNonQuery()
-            Txt = "OK"
+            Txt = ResourceStrings.StringTable.GetString(3558)
         Catch ex As OleDbException
             Txt = "ERROR: " & ex.Message
         Finally
@@ -61,7 +61,7 @@ Public Class WorkTable
     ''' <summary>
     ''' Shows the wait dialog only when thread_ok is set and IsReady is true; otherwise runs on the
     ''' calling thread. Parameters already on Cmd are sent with the statement and are not cleared
-    ''' here. Returns "OK", an error text, or "" if another exception escapes.
+    ''' here. Returns StringTable.GetString(3558), an error text, or "" if another exception escapes.
     ''' </summary>
     Public Function RunDml(ByVal Stml As String, Optional thread_ok As Boolean = False) As String
         Try
@@ -197,5 +197,7 @@ End Class
 
 Public Class ClssQyery
     Inherits WorkTable
+    ''' <summary>What RunDml returns on success.</summary>
+    Public Shared ReadOnly SUCCRSLT As String = ResourceStrings.StringTable.GetString(3558)
 
 End Class

@@ -62,6 +62,14 @@ Module SerialPortHelper
             Return table
         End Try
     End Function
+    Function Get_PortName() As DataTable
+        Dim table As New DataTable
+        table.Columns.Add("PortName")
+        For Each name As String In SerialPort.GetPortNames()
+            table.Rows.Add(name)
+        Next
+        Return table
+    End Function
     Function SendCommand(ByVal port As SerialPort, ByVal command As String, ByVal timeout As Integer) As String
         Try
             ' Stale bytes and an already-set signal are cleared so they cannot count as the reply

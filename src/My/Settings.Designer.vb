@@ -90,6 +90,18 @@ Namespace My
                 Me("batchStr") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("DejaVu Sans")>  _
+        Public Property SystemFont() As String
+            Get
+                Return CType(Me("SystemFont"),String)
+            End Get
+            Set
+                Me("SystemFont") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

@@ -3,7 +3,7 @@ Option Explicit On
 
 
 Imports EjarPro
-Namespace Global.My
+Namespace My
     Partial Friend Class MyApplication
         Inherits Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase
 

@@ -1,5 +1,5 @@
 Imports EjarPro
-Namespace Global.My
+Namespace My
 Partial Friend Class MyApplication
 
     Private Sub MyApplication_Startup(sender As Object, e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup

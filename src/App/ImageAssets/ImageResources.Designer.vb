@@ -593,5 +593,12 @@ Namespace Global.App.ImageAssets
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
+
+        Friend ReadOnly Property Lock_30px() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("Lock_30px", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace

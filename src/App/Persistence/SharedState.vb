@@ -165,7 +165,7 @@ Namespace Global.App.Persistence
                     Dim n As String
                     For Each n In NumRe
                         If Trim(n).Length > 4 Then
-                            If SerialPortHelper.SendSms(GsmModemPort, FormatPhoneNumbers(n, False), Msg) = "OK" Then
+                            If SerialPortHelper.SendSms(GsmModemPort, FormatPhoneNumbers(n, False), Msg) = "1" Then
                                 iSucc += 1
                             Else
                                 iFault += 1
@@ -199,7 +199,7 @@ Namespace Global.App.Persistence
 
             End Select
 
-            Return sResult
+            Return If(sResult = "OK", StringTable.kdZO4PlS5Wc(220), sResult)
         End Function
 
         Public Function SendSmsViaBrowser(ByVal Numbers As String, ByVal Msg As String) As String
@@ -215,7 +215,7 @@ Namespace Global.App.Persistence
                     End If
                     Threading.Thread.Sleep(1000 * DelaySeconds)
                     SendKeys.Send("{ENTER}")
-                    sResult = "OK"
+                    sResult = StringTable.kdZO4PlS5Wc(220)
                 End If
                 Return sResult
             Catch ex As Exception
@@ -265,9 +265,9 @@ Namespace Global.App.Persistence
                 NmbRnwa = 109 + ((NmbRnwa) * 24)
                 If strCount > 700 Then strCount = 700
                 If NmbRnwa > 600 Then NmbRnwa = 600
-                My.Forms.DialogAsk.TxtMsg.Text = Displaymessage
+                My.Forms.DialogAsk.MessageText.Text = Displaymessage
                 My.Forms.DialogAsk.AskName = TextAsk
-                My.Forms.DialogAsk.TxtMsg.ForeColor = CharColor
+                My.Forms.DialogAsk.MessageText.ForeColor = CharColor
 
                 My.Forms.DialogAsk.ClientSize = New Size(strCount, NmbRnwa)
                 My.Forms.DialogAsk.ImagMsg.Image = Image
@@ -291,10 +291,10 @@ Namespace Global.App.Persistence
                     Dim PayTyp As String = grid.Item(StringTable.kdZO4PlS5Wc(14202), rowIndex).Value.ToString
                     Dim PaidCh As String = grid.Item(StringTable.kdZO4PlS5Wc(14308), rowIndex).Value.ToString
                     Dim nwt As String = Now()
-                    InsertCounter = ToLongSafe(My.Forms.Home.AQodQ.TxtFn(StringTable.kdZO4PlS5Wc(93222), False)) + 1
+                    InsertCounter = ToLongSafe(My.Forms.Home.CurrentQuery.GetText(StringTable.kdZO4PlS5Wc(93222), False)) + 1
                     If TranType = 0 Then StrSqlLast = StringTable.kdZO4PlS5Wc(131908) & SndNo & StringTable.kdZO4PlS5Wc(131944) & RenNumb & StringTable.kdZO4PlS5Wc(131968) & TotVal & StringTable.kdZO4PlS5Wc(52946) & PayTyp & StringTable.kdZO4PlS5Wc(131994) & RefNum
                     If TranType = 1 Then StrSqlLast = PaidCh & StringTable.kdZO4PlS5Wc(132016) & RenNumb & StringTable.kdZO4PlS5Wc(131994) & RefNum
-                    LastErrorMessage = My.Forms.Home.AQodQ.RunDml(StringTable.kdZO4PlS5Wc(132042) & ToLongSafe(InsertCounter) & StringTable.kdZO4PlS5Wc(132122) & ToDoubleSafe(grid.Item(StringTable.kdZO4PlS5Wc(14220), rowIndex).Value.ToString) & StringTable.kdZO4PlS5Wc(71930) & FormatDateForSql(Today.ToString(ShortDateFormat), StringTable.kdZO4PlS5Wc(61758)) & StringTable.kdZO4PlS5Wc(71954) & Today.ToString(ShortDateFormat) & StringTable.kdZO4PlS5Wc(71986) & StrSqlLast & StringTable.kdZO4PlS5Wc(132144) & ExecutePaidAgro, False)
+                    LastErrorMessage = My.Forms.Home.CurrentQuery.RunDml(StringTable.kdZO4PlS5Wc(132042) & ToLongSafe(InsertCounter) & StringTable.kdZO4PlS5Wc(132122) & ToDoubleSafe(grid.Item(StringTable.kdZO4PlS5Wc(14220), rowIndex).Value.ToString) & StringTable.kdZO4PlS5Wc(71930) & FormatDateForSql(Today.ToString(ShortDateFormat), StringTable.kdZO4PlS5Wc(61758)) & StringTable.kdZO4PlS5Wc(71954) & Today.ToString(ShortDateFormat) & StringTable.kdZO4PlS5Wc(71986) & StrSqlLast & StringTable.kdZO4PlS5Wc(132144) & ExecutePaidAgro, False)
 
                 End If
             Catch ex As Exception
@@ -354,7 +354,7 @@ Namespace Global.App.Persistence
                     DatePay = grid.Item(DateColumn, rowIndex).Value
                 End If
 
-                If InsertCounter < 1 Then InsertCounter = ToLongSafe(My.Forms.Home.AQodQ.TxtFn(StringTable.kdZO4PlS5Wc(93222), False)) + 1
+                If InsertCounter < 1 Then InsertCounter = ToLongSafe(My.Forms.Home.CurrentQuery.GetText(StringTable.kdZO4PlS5Wc(93222), False)) + 1
 
                 ReazForPay = grid.Item(StringTable.kdZO4PlS5Wc(13680), rowIndex).Value.ToString
 
@@ -381,10 +381,10 @@ Namespace Global.App.Persistence
                 payForm.ShowDialog()
 
                 If payForm.DialogResult = DialogResult.OK Then
-                    LastErrorMessage = My.Forms.Home.AQodQ.RunDml(StringTable.kdZO4PlS5Wc(132042) & ToLongSafe(payForm.SndNoTx.Text) & StringTable.kdZO4PlS5Wc(71910) & ToDoubleSafe(payForm.P_Tx.Text) & StringTable.kdZO4PlS5Wc(132388) & ToDoubleSafe(payForm.P_Tx.Text) & StringTable.kdZO4PlS5Wc(71930) & FormatDateForSql(payForm.DatDP.Value.ToString(ShortDateFormat), StringTable.kdZO4PlS5Wc(61758)) & StringTable.kdZO4PlS5Wc(71954) & payForm.DatDP.Value.ToString(ShortDateFormat) & StringTable.kdZO4PlS5Wc(71986) & payForm.Not_Tx.Text & StringTable.kdZO4PlS5Wc(132410) & payForm.PayTypCb.Text & StringTable.kdZO4PlS5Wc(132438) & payForm.BankTx.Text & StringTable.kdZO4PlS5Wc(3530) & ExecutePaidAgro, False)
+                    LastErrorMessage = My.Forms.Home.CurrentQuery.RunDml(StringTable.kdZO4PlS5Wc(132042) & ToLongSafe(payForm.SndNoTx.Text) & StringTable.kdZO4PlS5Wc(71910) & ToDoubleSafe(payForm.P_Tx.Text) & StringTable.kdZO4PlS5Wc(132388) & ToDoubleSafe(payForm.P_Tx.Text) & StringTable.kdZO4PlS5Wc(71930) & FormatDateForSql(payForm.DatDP.Value.ToString(ShortDateFormat), StringTable.kdZO4PlS5Wc(61758)) & StringTable.kdZO4PlS5Wc(71954) & payForm.DatDP.Value.ToString(ShortDateFormat) & StringTable.kdZO4PlS5Wc(71986) & payForm.Not_Tx.Text & StringTable.kdZO4PlS5Wc(132410) & payForm.PayTypCb.Text & StringTable.kdZO4PlS5Wc(132438) & payForm.BankTx.Text & StringTable.kdZO4PlS5Wc(3530) & ExecutePaidAgro, False)
 
                     If ToDoubleSafe(payForm.P_Tx.Text) < ToDoubleSafe(payForm.M_Tx.Text) Then
-                        LastErrorMessage = My.Forms.Home.AQodQ.RunDml(StringTable.kdZO4PlS5Wc(132462) & ToDoubleSafe(payForm.B_Tx.Text) & StringTable.kdZO4PlS5Wc(132742) & ExecutePaidAgro, False)
+                        LastErrorMessage = My.Forms.Home.CurrentQuery.RunDml(StringTable.kdZO4PlS5Wc(132462) & ToDoubleSafe(payForm.B_Tx.Text) & StringTable.kdZO4PlS5Wc(132742) & ExecutePaidAgro, False)
                     End If
                 End If
 
@@ -1051,7 +1051,7 @@ Namespace Global.App.Persistence
                 If Trim(AddrID).Length > 1 Then
                     AddrID = StringTable.kdZO4PlS5Wc(142848) & Trim(AddrID) & " "
                 End If
-                Return ToLongSafe(My.Forms.Home.AQodQ.IntFn(StringTable.kdZO4PlS5Wc(48506) & AddrID, False))
+                Return ToLongSafe(My.Forms.Home.CurrentQuery.GetInt(StringTable.kdZO4PlS5Wc(48506) & AddrID, False))
 
             Catch Ex As Exception
                 Return 0
@@ -1091,6 +1091,10 @@ Namespace Global.App.Persistence
             Catch ex As Exception
                 Return StringTable.kdZO4PlS5Wc(5170)
             End Try
+        End Function
+
+        Public Function OrderByClause() As String
+            Return " ORDER BY " & DisplayOption
         End Function
 
         Public Function GetIniIntegerText(ByVal StrChck As String) As String
@@ -1231,7 +1235,7 @@ Namespace Global.App.Persistence
                 Dim dattb4 As DataTable
                 Dim dr4 As DataRow
 
-                dattb4 = My.Forms.Home.AQodQ.RunQuery(StringTable.kdZO4PlS5Wc(46880) & FirstPartyId, False)
+                dattb4 = My.Forms.Home.CurrentQuery.RunQuery(StringTable.kdZO4PlS5Wc(46880) & FirstPartyId, False)
                 If Not dattb4.Rows.Count < 1 Then
                     dr4 = dattb4.Rows(0)
                     FirstPartyName = dr4(StringTable.kdZO4PlS5Wc(11440)).ToString
@@ -1249,7 +1253,7 @@ Namespace Global.App.Persistence
                 End If
 
                 If SecondPartyId > 0 Then
-                    dattb4 = My.Forms.Home.AQodQ.RunQuery(StringTable.kdZO4PlS5Wc(46880) & SecondPartyId, False)
+                    dattb4 = My.Forms.Home.CurrentQuery.RunQuery(StringTable.kdZO4PlS5Wc(46880) & SecondPartyId, False)
                     If Not dattb4.Rows.Count < 1 Then
                         dr4 = dattb4.Rows(0)
                         SecondPartyName = dr4(StringTable.kdZO4PlS5Wc(11440)).ToString
@@ -1270,8 +1274,8 @@ Namespace Global.App.Persistence
                     EndDateText = SecondPartyNo
                 End If
                 If LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(121110), 1) = 0 Or SecondPartyId < 1 Then
-                    StartDateText = My.Forms.Home.AQodQ.TxtFn(StringTable.kdZO4PlS5Wc(143942), False)
-                    EndDateText = My.Forms.Home.AQodQ.TxtFn(StringTable.kdZO4PlS5Wc(144012), False)
+                    StartDateText = My.Forms.Home.CurrentQuery.GetText(StringTable.kdZO4PlS5Wc(143942), False)
+                    EndDateText = My.Forms.Home.CurrentQuery.GetText(StringTable.kdZO4PlS5Wc(144012), False)
                     SecondPartyName = StartDateText
                     SecondPartyNo = EndDateText
                     SecondPartyPhones = ""
@@ -1402,13 +1406,13 @@ Namespace Global.App.Persistence
                 Dim costumCont As String = ""
                 Dim tx4 As String = ""
 
-                Dim toSndNo As Integer = My.Forms.Home.AQodQ.IntFn(StringTable.kdZO4PlS5Wc(61588) & CStr(ToLongSafe(AdrNo)), False)
+                Dim toSndNo As Integer = My.Forms.Home.CurrentQuery.GetInt(StringTable.kdZO4PlS5Wc(61588) & CStr(ToLongSafe(AdrNo)), False)
                 ReceiptNo = LocalIni.GetString(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(122442), CStr(0))
                 ReceiptNo = Replace(ReceiptNo, ExtractDigitsSum(ReceiptNo), CStr(ToLongSafe(ExtractDigitsSum(ReceiptNo)) + 1))
 
                 Dim dattb4 As DataTable
                 Dim dr4 As DataRow
-                dattb4 = My.Forms.Home.AQodQ.RunQuery(StringTable.kdZO4PlS5Wc(46880) & toSndNo, False)
+                dattb4 = My.Forms.Home.CurrentQuery.RunQuery(StringTable.kdZO4PlS5Wc(46880) & toSndNo, False)
                 If Not dattb4.Rows.Count < 1 Then
                     dr4 = dattb4.Rows(0)
                     FirstPartyName = dr4(StringTable.kdZO4PlS5Wc(11440)).ToString
@@ -1424,8 +1428,8 @@ Namespace Global.App.Persistence
 
                 End If
 
-                toSndNo = My.Forms.Home.AQodQ.IntFn(StringTable.kdZO4PlS5Wc(61506) & CStr(ToLongSafe(AdrNo)), False)
-                dattb4 = My.Forms.Home.AQodQ.RunQuery(StringTable.kdZO4PlS5Wc(46880) & toSndNo, False)
+                toSndNo = My.Forms.Home.CurrentQuery.GetInt(StringTable.kdZO4PlS5Wc(61506) & CStr(ToLongSafe(AdrNo)), False)
+                dattb4 = My.Forms.Home.CurrentQuery.RunQuery(StringTable.kdZO4PlS5Wc(46880) & toSndNo, False)
                 If Not dattb4.Rows.Count < 1 Then
                     dr4 = dattb4.Rows(0)
                     SecondPartyName = dr4(StringTable.kdZO4PlS5Wc(11440)).ToString

@@ -1,0 +1,27 @@
+''' <summary>
+''' Menu colours for ToolStripProfessionalRenderer: the selected item in the program's HotTrack blue.
+''' </summary>
+Public Class HotTrackCls
+    Inherits ProfessionalColorTable
+
+    Public Overrides ReadOnly Property MenuItemSelected As Color
+        Get
+            Return SystemColors.HotTrack
+        End Get
+    End Property
+    Public Overrides ReadOnly Property MenuItemBorder As Color
+        Get
+            Return SystemColors.HotTrack
+        End Get
+    End Property
+    Public Overrides ReadOnly Property MenuItemSelectedGradientBegin As Color
+        Get
+            Return SystemColors.HotTrack
+        End Get
+    End Property
+    Public Overrides ReadOnly Property MenuItemSelectedGradientEnd As Color
+        Get
+            Return SystemColors.HotTrack
+        End Get
+    End Property
+End Class
