@@ -997,9 +997,8 @@ Partial Class AkdEgar
         '
         'AkodEgarBS
         '
-        Me.AkodEgarBS.DataMember = "AkodEgar"
+        Me.AkodEgarBS.DataMember = Me.ContractDataSet.AkodEgar.TableName
         Me.AkodEgarBS.DataSource = Me.ContractDataSet
-        Me.AkodEgarBS.Sort = "StrID"
         '
         'ContractDataSet
         '
@@ -1159,6 +1158,7 @@ Partial Class AkdEgar
         Me.AMenu.ResumeLayout(False)
         Me.JMenu.ResumeLayout(False)
         CType(Me.AkodEgarBS, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AkodEgarBS.Sort = "StrID"
         CType(Me.ContractDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 

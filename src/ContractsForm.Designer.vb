@@ -369,9 +369,8 @@ Partial Class ContractsForm
         '
         'ItemsBindingSource
         '
-        Me.GetItemsBindingSource().DataMember = "SndTb"
+        Me.GetItemsBindingSource().DataMember = Me.ReportData.SndK_Rep.TableName
         Me.GetItemsBindingSource().DataSource = Me.ReportData
-        Me.GetItemsBindingSource().Sort = "StrID"
         '
         'ReportData
         '
@@ -1182,6 +1181,7 @@ Partial Class ContractsForm
         Me.TableLayoutPanel6.ResumeLayout(False)
         CType(Me.DofatDGV, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GetItemsBindingSource(), System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GetItemsBindingSource().Sort = ResourceStrings.StringTable.GetString(13788)
         CType(Me.ReportData, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TableLayoutPanel11.ResumeLayout(False)
         Me.GBox.ResumeLayout(False)

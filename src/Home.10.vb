@@ -29,10 +29,10 @@ Partial Public Class Home
     Private Sub ApplySearchFilter(ByVal e As Object, ByVal m As EventArgs) Handles SerchTx.TextChanged
         ' Single quotes are doubled so that typed text cannot end the quoted literal in the filter
         ' expression.
-        get_MainBindingSource().Filter = StringTable.GetString(77532) & Replace(SerchTx.Text, "'", "''") & StringTable.GetString(39638)
+        MainBindingSource.Filter = StringTable.GetString(77532) & Replace(SerchTx.Text, "'", "''") & StringTable.GetString(39638)
         ' This runs after the filter is set, so blank or whitespace-only input shows all rows
         ' instead of filtering on empty text.
-        If Trim(SerchTx.Text).Length < 1 Then get_MainBindingSource().Filter = ""
+        If Trim(SerchTx.Text).Length < 1 Then MainBindingSource.Filter = ""
     End Sub
 
     Private Sub ShowRowMenu(ByVal e As Object, ByVal m As DataGridViewCellMouseEventArgs) Handles ResultsGrid.CellMouseUp
@@ -56,15 +56,15 @@ Partial Public Class Home
     End Sub
 
 
-    Private Sub ClearSearchAndFind(ByVal e As Object, ByVal m As EventArgs) Handles BViw.Click
+    Private Sub ClearSearchAndFind(ByVal e As Object, ByVal m As EventArgs) Handles ViewMenuItem.Click
         ' Clearing the text fires TextChanged, which removes the filter. Find then searches every
         ' row, not just the visible ones.
         SerchTx.Text = ""
-        Dim x As Integer = get_MainBindingSource().Find(StringTable.GetString(1856), _selectedRowKey)
+        Dim x As Integer = MainBindingSource.Find(StringTable.GetString(1856), _selectedRowKey)
         ' If the key is not found, the position stays where it was and the search panel stays
         ' open.
         If x <> -1 Then
-            get_MainBindingSource().Position = x
+            MainBindingSource.Position = x
             SearchPanel.Visible = False
         End If
 
@@ -111,16 +111,16 @@ Partial Public Class Home
                 Case StringTable.GetString(13230)
                     ' For this column the order flips between two fixed sort strings on every
                     ' Sorted event. The grid's own SortOrder is ignored.
-                    If get_MainBindingSource().Sort = StringTable.GetString(77560) Then
-                        get_MainBindingSource().Sort = StringTable.GetString(77630)
+                    If MainBindingSource.Sort = StringTable.GetString(77560) Then
+                        MainBindingSource.Sort = StringTable.GetString(77630)
                     Else
-                        get_MainBindingSource().Sort = StringTable.GetString(77560)
+                        MainBindingSource.Sort = StringTable.GetString(77560)
                     End If
 
                 Case Else
                     ' The sort is built from the column name and the SortOrder enum name
                     ' ("Ascending" or "Descending"), with a table string removed.
-                    get_MainBindingSource().Sort = ResultsGrid.SortedColumn.DataPropertyName & StringTable.GetString(5170) & Replace(ResultsGrid.SortOrder.ToString, StringTable.GetString(60160), "")
+                    MainBindingSource.Sort = ResultsGrid.SortedColumn.DataPropertyName & StringTable.GetString(5170) & Replace(ResultsGrid.SortOrder.ToString, StringTable.GetString(60160), "")
 
             End Select
         Catch ex As Exception
@@ -230,7 +230,7 @@ Partial Public Class Home
     Private Sub SetZydaModeFive(ByVal e As Object, ByVal m As EventArgs) Handles YearT5.Click
         ZydaNsbaTx.Tag = 5
     End Sub
-    Private Sub UpdateZydaMenuChecks(ByVal e As Object, ByVal m As System.ComponentModel.CancelEventArgs)
+    Private Sub UpdateZydaMenuChecks(ByVal e As Object, ByVal m As System.ComponentModel.CancelEventArgs) Handles _yearContextMenu.Opening
         Try
 
             ' Tag values 1 to 5 map to menu items 0 to 4; for example, Tag 3 checks item 2. A Tag
@@ -269,7 +269,7 @@ Partial Public Class Home
                 End If
             Next
 
-            get_HelpHints().SetToolTip(ZydaNsbaTx, KadrYsetMa)
+            HelpHints.SetToolTip(ZydaNsbaTx, KadrYsetMa)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqr.Text)
@@ -280,7 +280,7 @@ Partial Public Class Home
         RunBatchOperation(100)
     End Sub
 
-    Private Sub SyncPriceMenuChecks(ByVal e As Object, ByVal m As System.ComponentModel.CancelEventArgs)
+    Private Sub SyncPriceMenuChecks(ByVal e As Object, ByVal m As System.ComponentModel.CancelEventArgs) Handles AppraisalContextMenu.Opening
         Try
 
 
@@ -330,7 +330,7 @@ Partial Public Class Home
         SharedState.LocalIni.WriteString(StringTable.GetString(58362), StringTable.GetString(77812), SharedState.DisplayOption)
     End Sub
 
-    Private Sub SyncAqarMenuChecks(ByVal e As Object, ByVal m As System.ComponentModel.CancelEventArgs)
+    Private Sub SyncAqarMenuChecks(ByVal e As Object, ByVal m As System.ComponentModel.CancelEventArgs) Handles _sortContextMenu.Opening
         Try
 
             ' Only this exact value checks item 1. Any other stored value checks item 0.

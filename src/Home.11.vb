@@ -59,7 +59,7 @@ Partial Public Class Home
     ''' The details item shows only when the id label for the current mode parses to a positive
     ''' number. Any other mode keeps it hidden.
     ''' </summary>
-    Private Sub UpdateDetailsVisibility(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub UpdateDetailsVisibility(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles _customerContextMenu.Opening
         Try
             TMDetlis.Visible = False
             If PopupMode = "I_Owner" Then
@@ -84,7 +84,7 @@ Partial Public Class Home
     End Sub
 
     Private Sub ClearZeroAqarNo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AqarNoTx.Validated
-        If AqarNoTx.Text = 0 Then AqarNoTx.Text = ""
+        If AqarNoTx.Text = "0" Then AqarNoTx.Text = ""
     End Sub
     Private Sub OnFindTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles findTx.TextChanged
 

@@ -6,8 +6,6 @@ Imports App.Persistence
 Partial Public Class Home
     Inherits System.Windows.Forms.Form
 
-    Private Declare Sub ReleaseCapture Lib "user32.dll" ()
-    Private Declare Sub SendMessage Lib "user32.dll" (ByVal p0 As IntPtr, ByVal p1 As Integer, ByVal p2 As Integer, ByVal p3 As Integer)
 
     Private Sub OnCloseClick(sender As Object, e As EventArgs) Handles ButClose.Click
         Close()

@@ -14,7 +14,7 @@ Partial Public Class Home
             ' row.
             Dim AgrdTyp As String = TypCB.Text, buildNam As String = BuildNamTx.Text, typIndex As String = TypeComboBox.SelectedIndex, malkMobil As String = MalkMobilTx.Text, malkNam As String = MalkNamTx.Text
             Dim adres As String = AdresTx.Text, nots As String = NotsTx.Text : LastAqarName = AqarNamTx.Text : PendingCode = ""
-            get_MainBindingSource().AddNew() : get_DetailBindingSource().AddNew() : BuildNamTx.Focus()
+            MainBindingSource.AddNew() : DetailBindingSource.AddNew() : BuildNamTx.Focus()
             ' The building, owner and address are carried over only when repeat is checked.
             ' The number is then one past the current highest.
             If CBrepet.Checked Then
@@ -93,7 +93,7 @@ Partial Public Class Home
 
     Private Sub ShowMalkMenu(e As Object, m As EventArgs) Handles MalkBros.Click
         Try
-            PopupMode = "Malk" : GetPersonMenu().Show(MalkBros, MalkBros.Width, MalkBros.Height)
+            PopupMode = "I_Owner" : GetPersonMenu().Show(MalkBros, MalkBros.Width, MalkBros.Height)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqr.Text)
         End Try
@@ -121,7 +121,7 @@ Partial Public Class Home
 
     Private Sub ShowAmelMenu(e As Object, m As EventArgs) Handles AmelBros.Click
         Try
-            PopupMode = "Amel" : GetPersonMenu().Show(AmelBros, AmelBros.Width, AmelBros.Height)
+            PopupMode = "I_Tenant" : GetPersonMenu().Show(AmelBros, AmelBros.Width, AmelBros.Height)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqr.Text)
         End Try
@@ -143,10 +143,10 @@ Partial Public Class Home
     Private Sub ToggleSort(e As Object, m As EventArgs) Handles Aqod_DofDGV.Sorted
         ' Each Sorted event flips the binding source between Asc and Desc on the sorted
         ' column's property. A newly chosen column starts Asc.
-        If get_DetailBindingSource().Sort = Aqod_DofDGV.SortedColumn.DataPropertyName & " Asc" Then
-            get_DetailBindingSource().Sort = Aqod_DofDGV.SortedColumn.DataPropertyName & " Desc"
+        If DetailBindingSource.Sort = Aqod_DofDGV.SortedColumn.DataPropertyName & " Asc" Then
+            DetailBindingSource.Sort = Aqod_DofDGV.SortedColumn.DataPropertyName & " Desc"
         Else
-            get_DetailBindingSource().Sort = Aqod_DofDGV.SortedColumn.DataPropertyName & " Asc"
+            DetailBindingSource.Sort = Aqod_DofDGV.SortedColumn.DataPropertyName & " Asc"
         End If
     End Sub
 #Region "Button Choose Aqapir Date"
@@ -219,46 +219,46 @@ Partial Public Class Home
         End Try
     End Sub
 
-    Private Sub ApplyOneMonth(e As Object, m As EventArgs) Handles LstM.Click
+    Private Sub ApplyOneMonth(e As Object, m As EventArgs) Handles ListMenuItemOne.Click
         ApplyPeriod("Month", 1)
     End Sub
 
-    Private Sub ApplyTwoMonths(e As Object, m As EventArgs) Handles Lst2M.Click
+    Private Sub ApplyTwoMonths(e As Object, m As EventArgs) Handles ListMenuItemTwo.Click
         ApplyPeriod("Month", 2)
     End Sub
 
-    Private Sub ApplyThreeMonths(e As Object, m As EventArgs) Handles Lst3M.Click
+    Private Sub ApplyThreeMonths(e As Object, m As EventArgs) Handles ListMenuItemThree.Click
         ApplyPeriod("Month", 3)
     End Sub
 
-    Private Sub ApplyFourMonths(e As Object, m As EventArgs) Handles Lst4M.Click
+    Private Sub ApplyFourMonths(e As Object, m As EventArgs) Handles ListMenuItemFour.Click
         ApplyPeriod("Month", 4)
     End Sub
 
-    Private Sub ApplySixMonths(e As Object, m As EventArgs) Handles Lst6M.Click
+    Private Sub ApplySixMonths(e As Object, m As EventArgs) Handles ListMenuItemSix.Click
         ApplyPeriod("Month", 6)
     End Sub
 
     ''' <summary>
     ''' Passes "Year", so this applies one year, as do the handlers below with 2 to 5 years.
     ''' </summary>
-    Private Sub ApplyOneDay(e As Object, m As EventArgs) Handles LstY.Click
+    Private Sub ApplyOneDay(e As Object, m As EventArgs) Handles ListMenuItemFive.Click
         ApplyPeriod("Year", 1)
     End Sub
 
-    Private Sub ApplyTwoDays(e As Object, m As EventArgs) Handles Lst2Y.Click
+    Private Sub ApplyTwoDays(e As Object, m As EventArgs) Handles ListMenuItemSeven.Click
         ApplyPeriod("Year", 2)
     End Sub
 
-    Private Sub ApplyThreeDays(e As Object, m As EventArgs) Handles Lst3Y.Click
+    Private Sub ApplyThreeDays(e As Object, m As EventArgs) Handles ListMenuItemEight.Click
         ApplyPeriod("Year", 3)
     End Sub
 
-    Private Sub ApplyFourDays(e As Object, m As EventArgs) Handles Lst4Y.Click
+    Private Sub ApplyFourDays(e As Object, m As EventArgs) Handles ListMenuItemNine.Click
         ApplyPeriod("Year", 4)
     End Sub
 
-    Private Sub ApplyFiveDays(e As Object, m As EventArgs) Handles Lst5Y.Click
+    Private Sub ApplyFiveDays(e As Object, m As EventArgs) Handles ListMenuItemTen.Click
         ApplyPeriod("Year", 5)
     End Sub
 

@@ -11,7 +11,7 @@ Partial Public Class Home
     '-------------Aqar Store--------------------
     Dim _periodTypeText As String '      PirodqmTx & PirodTypCB
     Dim _malkMobileKey As String '      MalkMobile
-    Private Sub OnSaveClicked(sender As Object, e As EventArgs) Handles BSav.Click
+    Private Sub OnSaveClicked(sender As Object, e As EventArgs) Handles SaveButton.Click
         Try
             _lastResult = StringTable.GetString(3558)
             If Trim(BuildNamTx.Text).Length < 3 Then
@@ -133,7 +133,7 @@ Partial Public Class Home
                 neweInputBox.ShowDialog(Me)
             End Using
             If _lastResult = StringTable.GetString(3558) Then
-                get_MainBindingSource().Current(StringTable.GetString(13320)) = SharedState.ToLongSafe(TypeComboBox.SelectedIndex, 0) : get_MainBindingSource().EndEdit()
+                MainBindingSource.Current(StringTable.GetString(13320)) = SharedState.ToLongSafe(TypeComboBox.SelectedIndex, 0) : MainBindingSource.EndEdit()
                 LoadAqodDofData()
                 SetEditState(True, False) : LoadAutoCompleteSources()
             Else
@@ -162,8 +162,8 @@ Partial Public Class Home
             If DialogMsg.DialogResult = Windows.Forms.DialogResult.OK Then
                 _lastResult = CurrentQuery.RunDml(StringTable.GetString(74064) & IdLabel.Text, False)
                 If _lastResult = StringTable.GetString(3558) Then
-                    get_MainBindingSource().RemoveCurrent()
-                    If get_MainBindingSource().Count = 0 Then BNew.PerformClick()
+                    MainBindingSource.RemoveCurrent()
+                    If MainBindingSource.Count = 0 Then BNew.PerformClick()
                 Else
                     MsgBox(_lastResult, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqr.Text)
                 End If
@@ -208,13 +208,13 @@ Partial Public Class Home
         Catch ex As Exception : MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqr.Text)
         End Try
     End Sub
-    Private Sub OnPeriodOneClicked(sender As Object, e As EventArgs) Handles MO1.Click
+    Private Sub OnPeriodOneClicked(sender As Object, e As EventArgs) Handles MenuItemOne.Click
         ApplyPeriod(2, 1)
     End Sub
-    Private Sub OnPeriodTwoClicked(sender As Object, e As EventArgs) Handles MO2.Click
+    Private Sub OnPeriodTwoClicked(sender As Object, e As EventArgs) Handles MenuItemTwo.Click
         ApplyPeriod(2, 2)
     End Sub
-    Private Sub OnPeriodThreeClicked(sender As Object, e As EventArgs) Handles MO3.Click
+    Private Sub OnPeriodThreeClicked(sender As Object, e As EventArgs) Handles MenuItemThree.Click
         ApplyPeriod(2, 3)
     End Sub
 End Class

@@ -5,13 +5,13 @@ Imports App.ImageAssets
 Partial Public Class Home
     Inherits System.Windows.Forms.Form
 
-    Private Sub SetTabGroupTwoFour(sender As Object, e As EventArgs) Handles MO4.Click
+    Private Sub SetTabGroupTwoFour(sender As Object, e As EventArgs) Handles MenuItemFour.Click
         ApplyPeriod(2, 4)
     End Sub
-    Private Sub SetTabGroupTwoSix(sender As Object, e As EventArgs) Handles MO6.Click
+    Private Sub SetTabGroupTwoSix(sender As Object, e As EventArgs) Handles MenuItemFive2.Click
         ApplyPeriod(2, 6)
     End Sub
-    Private Sub SetTabGroupThreeOne(sender As Object, e As EventArgs) Handles YER1.Click
+    Private Sub SetTabGroupThreeOne(sender As Object, e As EventArgs) Handles PrimaryMenuItem.Click
         ApplyPeriod(3, 1)
     End Sub
     Private Sub EnablePirodControls(sender As Object, e As EventArgs) Handles Custm.Click
@@ -35,13 +35,13 @@ Partial Public Class Home
             MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqr.Text)
         End Try
     End Sub
-    Private Sub RunBatchOfOne(sender As Object, e As EventArgs) Handles TSM1.Click
+    Private Sub RunBatchOfOne(sender As Object, e As EventArgs) Handles MenuItemOne2.Click
         RunBatchOperation(1)
     End Sub
-    Private Sub RunBatchOfFive(sender As Object, e As EventArgs) Handles TSM5.Click
+    Private Sub RunBatchOfFive(sender As Object, e As EventArgs) Handles MenuItemFive.Click
         RunBatchOperation(5)
     End Sub
-    Private Sub RunBatchOfTen(sender As Object, e As EventArgs) Handles TSM10.Click
+    Private Sub RunBatchOfTen(sender As Object, e As EventArgs) Handles MenuItemTen.Click
         RunBatchOperation(10)
     End Sub
     Private Sub OnGridMouseMove(sender As Object, e As MouseEventArgs) Handles Aqod_DofDGV.MouseClick
@@ -117,7 +117,7 @@ Partial Public Class Home
             Aqod_DofDGV.Rows(e.RowIndex).DefaultCellStyle.ForeColor = Color.Black
         End Try
     End Sub
-    Private Sub RefreshDetailFields(sender As Object, e As EventArgs)
+    Private Sub RefreshDetailFields(sender As Object, e As EventArgs) Handles DetailBindingSource.CurrentChanged
         Try
             If SaveButton.Enabled Then
                 DofatNoTx.Text = SharedState.ToLongSafe(DetailBindingSource.Current(StringTable.GetString(14138)).ToString, 0)

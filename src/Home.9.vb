@@ -16,7 +16,7 @@ Partial Public Class Home
         Return Replace(value, "'", "''")
     End Function
 
-    Private Sub BuildAndRunReport(sender As Object, e As EventArgs) Handles PrntAkd.Click
+    Private Sub BuildAndRunReport(sender As Object, e As EventArgs) Handles PrintAddMenuItem.Click
         Try
             Dim AkdNo As String = "", MoagrNam As String = "", MalkNam As String = "", AqarNam As String = "", TminNam As String = "", AmelNam As String = "",
                StartEgar As String = "", EndEgar As String = "", MontEgar As String = "", PaymentPeriodEgar As String = "", TaminMont As String = "", Remarks As String = "", SubFilter As String = "", TypAkd As String = TypCB.Text
@@ -94,7 +94,7 @@ Partial Public Class Home
         End Try
     End Sub
     '****************************************************************************************************
-    Private Sub FilterKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub FilterKeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress
         On Error Resume Next
         ' Only the amount fields use mode "I". The name fields and every other control fall
         ' through to the "" call after End Select.
@@ -118,11 +118,11 @@ Partial Public Class Home
     End Sub
 
     '*************************************************************************************************************************************************
-    Private Sub RestoreFormState(sender As Object, e As EventArgs)
+    Private Sub RestoreFormState(sender As Object, e As EventArgs) Handles MainBindingSource.CurrentChanged
         On Error Resume Next
         ' A non-numeric DateNoe falls back to index 0. Setting SelectedIndex raises OnTypeChanged,
         ' so the layout follows the restored type.
-        Dim typeIndex = SharedState.ToLongSafe(MainBindingSource.Current("DateNoe").ToString, False)
+        Dim typeIndex = SharedState.ToLongSafe(MainBindingSource.Current(StringTable.Lookup(13320)).ToString, False)
         TypeComboBox.SelectedIndex = typeIndex
 
         ' FormatNumber with 2 decimals, e.g. 1500 shows as 1,500.00 under a comma-grouping locale.
@@ -163,7 +163,7 @@ Partial Public Class Home
 
         End If
     End Sub
-    Private Sub OnFormLoaded(sender As Object, e As EventArgs)
+    Private Sub OnFormLoaded(sender As Object, e As EventArgs) Handles MyBase.Shown
         LoadAutoCompleteSources()
 
         ' Runs only when BtnEdt was set before the form loaded, entering edit mode before the

@@ -38,7 +38,6 @@ Partial Public Class Home
     Friend WithEvents OleDbSelectCommand1 As OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand1 As OleDb.OleDbCommand
     Friend WithEvents Aqod_DofTA As OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbCommand1 As OleDb.OleDbCommand
     Friend WithEvents CM_ReNew As ContextMenuStrip
     Friend WithEvents CMPrnt As ContextMenuStrip
     Friend WithEvents HrkaBS As BindingSource

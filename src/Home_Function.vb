@@ -18,7 +18,7 @@ Partial Public Class Home
             If DateDiff(StringTable.GetText(39290), StartEgarDP.Value, EndEgarDP.Value) < 1 Then SharedState.ShowMessageDialog(StringTable.GetText(69882), False, False, ImageResources.BitmapResource39(), Color.Blue) : BMdh.PerformClick() : Exit Sub
             If SharedState.ToLongSafe(CStr(PirodRqmTx.Value), 0) < 1 Or PirodTypCB.Text = "" Then SharedState.ShowMessageDialog(StringTable.GetText(70048), False, False, ImageResources.BitmapResource39(), Color.Blue) : BPirod.PerformClick() : Exit Sub
             Dim FesDaysN As Integer = CInt(SharedState.ToLongSafe(PeriodCount, 0))
-            Select Case PeriodTypeName
+            Select Case PirodTypCB.Text
                 Case StringTable.GetText(55448) : IntervalName = StringTable.GetText(39290)
                 Case StringTable.GetText(65138) : IntervalName = StringTable.GetText(70096)
                 Case StringTable.GetText(55472) : IntervalName = StringTable.GetText(61486)
@@ -128,7 +128,7 @@ Partial Public Class Home
     Private Sub ShowSecondMenu(e As Object, m As EventArgs) Handles BPirod.Click
         Try : TrayMenu.Show(BPirod, BPirod.Width, BPirod.Height) : Catch ex As Exception : MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqr.Text) : End Try
     End Sub
-    Private Sub OnFormLoad(e As Object, m As EventArgs)
+    Private Sub OnFormLoad(e As Object, m As EventArgs) Handles MyBase.Load
         Try
             TrayMenu.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls) : GetContextMenu().Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls) : GetMainMenu().Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls)
             PricEgarBtn.Text = SharedState.LocalIni.GetString(StringTable.GetText(58362), StringTable.GetText(13388), PricEgarT1.Text)
@@ -160,7 +160,7 @@ Partial Public Class Home
             End If
         Catch ex As Exception : MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqr.Text) : End Try
     End Sub
-    Private Sub HandleShortcutKeys(e As Object, m As KeyEventArgs)
+    Private Sub HandleShortcutKeys(e As Object, m As KeyEventArgs) Handles MyBase.KeyDown
         ' Any error in the key handler is skipped, including when no control is active.
         On Error Resume Next
         Select Case m.KeyCode

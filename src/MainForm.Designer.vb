@@ -336,7 +336,6 @@ Partial Class MainForm
         '
         Me.DataBindingSource.DataMember = "Dofat"
         Me.DataBindingSource.DataSource = Me.Dataset
-        Me.DataBindingSource.Sort = "StrID"
         '
         'Dataset
         '
@@ -1145,6 +1144,8 @@ Partial Class MainForm
         CType(Me.DofatDGV, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Dataset, System.ComponentModel.ISupportInitialize).EndInit()
+        'Set once the binding source and its dataset are initialized: Mono's BindingSource refuses a sort before.
+        Me.DataBindingSource.Sort = "StrID"
         Me.TableLayoutPanel11.ResumeLayout(False)
         Me.GBox.ResumeLayout(False)
         Me.TableLayoutPanel1.ResumeLayout(False)

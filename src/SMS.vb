@@ -9,20 +9,20 @@ Public Class SmsWeb
             Dim myResponse As Net.WebResponse
             Dim sr As StreamReader
 
-            Dim UrlWithAttributes As String = Replace(SharedState.SmsTemplate, vbLf, SharedState.SmsGatewayAccount, 1, -1, CompareMethod.Binary)
-            UrlWithAttributes = Replace(UrlWithAttributes, vbCr, SharedState.SmsGatewaySecret, 1, -1, CompareMethod.Binary)
-            UrlWithAttributes = Replace(UrlWithAttributes, vbCrLf, SharedState.SmsSenderId, 1, -1, CompareMethod.Binary)
-            UrlWithAttributes = Replace(UrlWithAttributes, vbCrLf + vbLf, Numbers, 1, -1, CompareMethod.Binary)
-            UrlWithAttributes = Replace(UrlWithAttributes, vbCr + vbLf, Message, 1, -1, CompareMethod.Binary)
+            Dim UrlWithAttributes As String = Replace(SharedState.SmsTemplate, "{User}", SharedState.SmsGatewayAccount, 1, -1, CompareMethod.Binary)
+            UrlWithAttributes = Replace(UrlWithAttributes, "{Password}", SharedState.SmsGatewaySecret, 1, -1, CompareMethod.Binary)
+            UrlWithAttributes = Replace(UrlWithAttributes, "{Emetteur}", SharedState.SmsSenderId, 1, -1, CompareMethod.Binary)
+            UrlWithAttributes = Replace(UrlWithAttributes, "{PhoneNumber}", Numbers, 1, -1, CompareMethod.Binary)
+            UrlWithAttributes = Replace(UrlWithAttributes, "{Msg}", Message, 1, -1, CompareMethod.Binary)
 
             myRequest = Net.WebRequest.Create(UrlWithAttributes)
 
             If SharedState.SmsMaxLength <> 0 Then
-                Dim UrlFull As String = Replace(SharedState.SmsReplyNumber, vbLf, SharedState.SmsGatewayAccount, 1, -1, CompareMethod.Binary)
-                UrlFull = Replace(UrlFull, vbCr, SharedState.SmsGatewaySecret, 1, -1, CompareMethod.Binary)
-                UrlFull = Replace(UrlFull, vbCrLf, SharedState.SmsSenderId, 1, -1, CompareMethod.Binary)
-                UrlFull = Replace(UrlFull, vbCrLf + vbLf, Numbers, 1, -1, CompareMethod.Binary)
-                UrlFull = Replace(UrlFull, vbCr + vbLf, Message, 1, -1, CompareMethod.Binary)
+                Dim UrlFull As String = Replace(SharedState.SmsReplyNumber, "{User}", SharedState.SmsGatewayAccount, 1, -1, CompareMethod.Binary)
+                UrlFull = Replace(UrlFull, "{Password}", SharedState.SmsGatewaySecret, 1, -1, CompareMethod.Binary)
+                UrlFull = Replace(UrlFull, "{Emetteur}", SharedState.SmsSenderId, 1, -1, CompareMethod.Binary)
+                UrlFull = Replace(UrlFull, "{PhoneNumber}", Numbers, 1, -1, CompareMethod.Binary)
+                UrlFull = Replace(UrlFull, "{Msg}", Message, 1, -1, CompareMethod.Binary)
                 myRequest = Net.WebRequest.Create(SharedState.SmsTemplate)
 
                 myRequest.Credentials = New Net.NetworkCredential(SharedState.SmsGatewayAccount, SharedState.SmsGatewaySecret)

@@ -42,6 +42,8 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
+        ''' <summary>A missing database file is refused, as the engine refuses it; so is the vendor's
+        ''' registration server (SecondaryConnection), whose wholly hidden string names no file.</summary>
         Public Overrides Sub Open()
             Dim path = DataSource
             If Not IO.File.Exists(path) Then Throw New OleDbException("Could not find file '" & path & "'.")
@@ -349,9 +351,10 @@ Namespace Global.System.Data.OleDb
             For i = 0 To parts.Length - 1 Step 2
                 Dim p = parts(i)
                 p = Regex.Replace(p, "\[?dbo\]?\.", "", RegexOptions.IgnoreCase)
-                p = Regex.Replace(p, "\b(getdate|Now)\(\)", "datetime('now','localtime')", RegexOptions.IgnoreCase)
+                p = Regex.Replace(p, "\bgetdate\(\)", "datetime('now','localtime')", RegexOptions.IgnoreCase)
                 p = Regex.Replace(p, "CAST\(([^()]+?)\s+AS\s+DATE\)", "date($1)", RegexOptions.IgnoreCase)
                 p = p.Replace("&", "||")
+                p = Regex.Replace(p, "(?<=[^;\s])\s+(?=(UPDATE|INSERT|DELETE)\s)", "; ", RegexOptions.IgnoreCase)
                 If i > 0 Then p = Regex.Replace(p, "^\s*\+", " ||")
                 If i < parts.Length - 1 Then
                     p = Regex.Replace(p, "\bN$", "")
@@ -362,13 +365,12 @@ Namespace Global.System.Data.OleDb
             Return String.Concat(parts)
         End Function
 
-        ''' <summary>An Access or dd/MM/yyyy date as SQLite's text form; text that is no date stays
-        ''' as it was.</summary>
+        ''' <summary>An Access (#M/d/yyyy#) or dd/MM/yyyy date in SQLite's text form; text that is
+        ''' no date stays as it was.</summary>
         Private Function DateLiteral(text As String, original As String, Optional format As String = Nothing) As String
             Dim d As Date
             If Not (format IsNot Nothing AndAlso Date.TryParseExact(text, format, CultureInfo.InvariantCulture, DateTimeStyles.None, d)) AndAlso
-               Not Date.TryParse(text, CultureInfo.InvariantCulture, DateTimeStyles.None, d) AndAlso
-               Not Date.TryParse(text, d) Then Return original
+               Not Date.TryParse(text, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then Return original
             Return "'" & d.ToString(If(d.TimeOfDay.Ticks = 0, "yyyy-MM-dd", "yyyy-MM-dd HH:mm:ss"), CultureInfo.InvariantCulture) & "'"
         End Function
 

@@ -107,8 +107,9 @@ Module SerialPortHelper
         Dim received As String = String.Empty
         Try
             Do
-                ' The signal is an AutoResetEvent, so each wait consumes one Chars event.
-                If DataReceivedSignal.WaitOne(timeout, False) Then
+                ' The signal is an AutoResetEvent, so each wait consumes one Chars event. Mono never
+                ' raises DataReceived, so bytes already waiting at the end of the wait count too.
+                If DataReceivedSignal.WaitOne(timeout, False) OrElse port.BytesToRead > 0 Then
                     Dim chunk As String = port.ReadExisting()
                     received += chunk
                 Else

@@ -11,10 +11,10 @@ Module AmountInWords
         Dim hundreds(9), tens(9), units(9), groupDigits, formatted, digit, hundredsWord, tensWord, unitsWord, elevenWord As String
         Dim twelveWord, groupWords, thousandsPart, millionsPart, billionsPart, unitsPart, fractionPart, prefix, conjunction, dig1 As String
         Dim Dig3 = "000"
-        ' A zero SessionTimeout shortens the mask to three digits. It also makes the fifth group
-        ' pad its two digits on the left rather than the right.
+        ' A zero SessionTimeout makes the fifth group pad its two decimal digits on the left
+        ' (hundredths); otherwise they are padded on the right (thousandths).
         If SharedState.SessionTimeout = 0 Then
-            dig1 = "000"
+            dig1 = "0"
             Dig3 = ""
         End If
         If amount > 999999999999 Then
@@ -58,9 +58,9 @@ Module AmountInWords
         units(8) = "ثمانية"
         units(9) = "تسعة"
 
-        ' Format rounds to a whole number and pads with leading zeros to the mask width, e.g.
-        ' 1234.4 with "000000" gives "001234".
-        formatted = Format(amount, "000" & Dig3)
+        ' Format pads with leading zeros to twelve whole digits and rounds to two decimals, e.g.
+        ' 1234.4 gives "000000001234.40".
+        formatted = Format(amount, "000000000000.00")
         Dim i As Integer = 0
         ' Passes run at i = 0, 3, 6, 9 and 12. The first four take three characters starting at i
         ' + 1; the fifth takes two characters starting at position 14.
@@ -117,7 +117,7 @@ Module AmountInWords
                     End If
                 End If
 
-                If i = 0 And groupWords <> "" Then    '------------الألوف
+                If i = 6 And groupWords <> "" Then    '------------الألوف
                     ' One and two use the bare singular and dual forms ("ألف", "ألفين") instead of
                     ' a number followed by the unit word.
                     If Mid(groupDigits, 1, 3) > 10 Then
@@ -147,7 +147,7 @@ Module AmountInWords
                     End If
                 End If
 
-                If i = 6 And groupWords <> "" Then         '-------------مليار
+                If i = 0 And groupWords <> "" Then         '-------------مليار
                     If Mid(groupDigits, 1, 3) > 10 Then
                         billionsPart = groupWords + " مليار "
                     Else
@@ -173,20 +173,20 @@ Module AmountInWords
 
         ' Each part gets a trailing "و" only when some part printed after it is non-empty, so no
         ' part ends in a dangling conjunction.
-        If thousandsPart <> "" Then
-            If millionsPart <> "" Or billionsPart <> "" Or unitsPart <> "" Then
-                thousandsPart += conjunction ' " و "
+        If billionsPart <> "" Then
+            If millionsPart <> "" Or thousandsPart <> "" Or unitsPart <> "" Then
+                billionsPart += conjunction ' " و "
             End If
 
         End If
         If millionsPart <> "" Then
-            If billionsPart <> "" Or unitsPart <> "" Then
+            If thousandsPart <> "" Or unitsPart <> "" Then
                 millionsPart += conjunction ' " و "
             End If
         End If
-        If billionsPart <> "" Then
+        If thousandsPart <> "" Then
             If unitsPart <> "" Then
-                billionsPart += conjunction ' " و "
+                thousandsPart += conjunction ' " و "
             End If
         End If
 
@@ -195,12 +195,12 @@ Module AmountInWords
         If fractionPart <> "" Then
             If thousandsPart <> "" Or millionsPart <> "" Or billionsPart <> "" Or unitsPart <> "" Then
 
-                Return prefix & thousandsPart & millionsPart & billionsPart & unitsPart & " ريال " & SharedState.CurrencySymbol & conjunction & fractionPart & " ريال " & SharedState.DefaultCategory
+                Return prefix & billionsPart & millionsPart & thousandsPart & unitsPart & " ريال " & SharedState.CurrencySymbol & conjunction & fractionPart & " ريال " & SharedState.DefaultCategory
             End If
             Return prefix & fractionPart & " ريال " & SharedState.DefaultCategory
         End If
 
-        Return prefix & thousandsPart & millionsPart & billionsPart & unitsPart & " ريال " & SharedState.CurrencySymbol
+        Return prefix & billionsPart & millionsPart & thousandsPart & unitsPart & " ريال " & SharedState.CurrencySymbol
     End Function
 End Module
 End Namespace
