@@ -12,9 +12,11 @@ CREATE TABLE InvSp (ID INTEGER PRIMARY KEY AUTOINCREMENT, InvName TEXT, QR_Tx TE
 CREATE TABLE MySys (Mysystem TEXT, MySys_Time TEXT, ID TEXT, Capn TEXT, Dat TEXT, idtyp TEXT, bayn TEXT, bottun TEXT);
 CREATE TABLE LogReport (LogUserId INTEGER, ReportName TEXT, ReportNo TEXT);
 CREATE TABLE Chechtable (CsegneKey TEXT);
+-- Emptied before compacting (My.Resources.Q_Temp_Table).
+CREATE TABLE Temp_Table (ID INTEGER);
 
 -- Properties, buildings, units, people.
-CREATE TABLE Aqar (AqarNo INTEGER, NamMalk TEXT, Adres TEXT);
+CREATE TABLE Aqar (AqarNo INTEGER, NamMalk TEXT, Adres TEXT, qrarcarbl_id INTEGER, qraralarmTyp TEXT, qrarpersno TEXT, qrarbldg TEXT, qrarrem TEXT);
 CREATE TABLE AqarTnfza (NamTnfza TEXT);
 CREATE TABLE Buildings (ID_B INTEGER PRIMARY KEY AUTOINCREMENT, ID_Aqr INTEGER, Titl TEXT, typAqr TEXT, amel TEXT, typStopot BIT, tbqzTnkt TEXT);
 CREATE TABLE Units (ID_Aqr INTEGER, ID_B INTEGER, UnitC INTEGER, Statu INTEGER, AmelMntT REAL, AmelMnt1 REAL);

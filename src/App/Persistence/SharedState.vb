@@ -754,7 +754,7 @@ Namespace Global.App.Persistence
 
             NameSuggestions = New AutoCompleteStringCollection()
             CodeSuggestions = New AutoCompleteStringCollection()
-            While reader.Read
+            While reader IsNot Nothing AndAlso reader.Read
                 NameSuggestions.Add(reader.GetString(0))
                 CodeSuggestions.Add(reader.GetString(1))
             End While
