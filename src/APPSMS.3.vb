@@ -11,7 +11,7 @@ Partial Public Class APPSMS
 
             ' A missing key yields an empty string, which matches neither provider and falls
             ' through to Case Else, so the send tabs are hidden.
-            SharedState.SmsProvider = SharedState.LocalIni.GetString(DialougeKey, vbNullString, "")
+            SharedState.SmsProvider = SharedState.LocalIni.GetString(DialougeKey, ResourceStrings.StringTable.GetString(9900), "")
             PortNameCb.DataSource = SerialPortHelper.Get_PortName
             PortNameCb.DisplayMember = "PortName"
             PortNameCb.ValueMember = "PortName"

@@ -947,7 +947,7 @@ Partial Class AkdEgar
         Me.EditMenuItem.ForeColor = System.Drawing.Color.Black
         Me.EditMenuItem.Name = "Tsm1"
         Me.EditMenuItem.Size = New System.Drawing.Size(148, 24)
-        Me.EditMenuItem.Text = "تجديد العقد"
+        Me.EditMenuItem.Text = "ايجار سنوي"
         '
         'DeleteMenuItem
         '
@@ -955,13 +955,13 @@ Partial Class AkdEgar
         Me.DeleteMenuItem.ForeColor = System.Drawing.Color.Black
         Me.DeleteMenuItem.Name = "Tsm2"
         Me.DeleteMenuItem.Size = New System.Drawing.Size(148, 24)
-        Me.DeleteMenuItem.Text = "تعديل البيانات"
+        Me.DeleteMenuItem.Text = "اسم الايجار"
         '
         'RefreshMenuItem
         '
         Me.RefreshMenuItem.Name = "Tsm3"
         Me.RefreshMenuItem.Size = New System.Drawing.Size(148, 24)
-        Me.RefreshMenuItem.Text = "إلغاء التجديد"
+        Me.RefreshMenuItem.Text = "عدد الايجار"
         '
         'ImportMenuItem
         '
@@ -969,19 +969,19 @@ Partial Class AkdEgar
         Me.ImportMenuItem.ForeColor = System.Drawing.Color.Black
         Me.ImportMenuItem.Name = "Tsm4"
         Me.ImportMenuItem.Size = New System.Drawing.Size(148, 24)
-        Me.ImportMenuItem.Text = "الدفعات"
+        Me.ImportMenuItem.Text = "مبلغ الايجار"
         '
         'ExitMenuItem
         '
         Me.ExitMenuItem.Name = "Tsm5"
         Me.ExitMenuItem.Size = New System.Drawing.Size(148, 24)
-        Me.ExitMenuItem.Text = "حذف من الجدول"
+        Me.ExitMenuItem.Text = "مبلغ الاجمالي"
         '
         'SettingsMenuItem
         '
         Me.SettingsMenuItem.Name = "Tsm6"
         Me.SettingsMenuItem.Size = New System.Drawing.Size(148, 24)
-        Me.SettingsMenuItem.Text = "حذف من القاعدة"
+        Me.SettingsMenuItem.Text = "اقل من او يساوي"
         '
         'ToolStr
         '
@@ -1158,8 +1158,8 @@ Partial Class AkdEgar
         Me.AMenu.ResumeLayout(False)
         Me.JMenu.ResumeLayout(False)
         CType(Me.AkodEgarBS, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.AkodEgarBS.Sort = "StrID"
         CType(Me.ContractDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AkodEgarBS.Sort = "StrID"
         Me.ResumeLayout(False)
 
     End Sub

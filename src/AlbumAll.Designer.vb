@@ -147,7 +147,7 @@ Partial Class AlbumAll
         '
         'FormBindingSource
         '
-        Me.FormBindingSource.DataMember = "Album"
+        Me.FormBindingSource.DataMember = Me.AppDataSet.Album.TableName
         Me.FormBindingSource.DataSource = Me.AppDataSet
         Me.FormBindingSource.Sort = ""
         '

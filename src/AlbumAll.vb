@@ -157,8 +157,10 @@ Public Class AlbumAll
                 End If
             End If
             ' On insert O_OldPath is empty, so the copy always runs. On an edit that keeps the
-            ' same picture, the copy is skipped. An existing target is overwritten.
+            ' same picture, the copy is skipped. The album folder is made when missing; an
+            ' existing target is overwritten.
             If O_OldPath <> PicFileTx.Text Then
+                Directory.CreateDirectory(Mid(pic, 1, pic.LastIndexOf("\")))
                 File.Copy(PicFileTx.Text, pic, True)
             End If
 

@@ -276,7 +276,7 @@ Partial Public Class Aqarat
         GBox.Tag = A.Tag
         TsnifTx.Text = A.Tag
         ButtonThree.Text = ChrW(1573) & ChrW(1582) & ChrW(1578) & ChrW(1575) & ChrW(1585) & ChrW(1604) & ChrW(1606) & ChrW(1608) & ChrW(1593) & ChrW(32) & ChrW(1575) & ChrW(1604) & ChrW(1593) & ChrW(1602) & ChrW(1575) & ChrW(1585) & ChrW(32)
-        LoadProperties(" AND qrarcarbl_id = " & A.Tag & ChrW(39))
+        LoadProperties(" AND qrarcarbl_id = '" & A.Tag & ChrW(39))
         ' The panel is hidden before printing, and the tag set above routes the print to
         ' PrintMenuItem1.
         FlowPanel.Visible = False

@@ -20,7 +20,7 @@ Partial Public Class ContractsForm
                 ' reload. Other messages are shown only if longer than five characters after
                 ' trimming.
                 SharedState.SavePaymentRecord(DofatDGV, _currentRow, _pageIndex, "", "", -1)
-                If Trim(SharedState.LastErrorMessage) = "اضافة المستخدمين الى النظام لن يتم" Then
+                If Trim(SharedState.LastErrorMessage) = ClssQyery.SUCCRSLT Then
                     BFind.PerformClick()
                 Else
                     If Trim(SharedState.LastErrorMessage).Length > 5 Then
@@ -76,7 +76,7 @@ Partial Public Class ContractsForm
                 MSGHOL = _query.RunDml(_filterText2, False)
                 ' The row is removed from the list only when the delete returns the success text,
                 ' so no reload is needed.
-                If MSGHOL = "اضافة المستخدمين الى النظام لن يتم" Then
+                If MSGHOL = ClssQyery.SUCCRSLT Then
                     GetItemsBindingSource().RemoveCurrent()
                 Else
                     MsgBox(MSGHOL, vbInformation + vbMsgBoxRight, MainAqr.Text)

@@ -236,7 +236,7 @@ Partial Class ContractsForm
         Me.ID.DataPropertyName = "ID"
         Me.ID.HeaderText = "ID"
         Me.ID.MinimumWidth = 2
-        Me.ID.Name = "ID"
+        Me.ID.Name = "id_sndk"
         Me.ID.ReadOnly = True
         Me.ID.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
         Me.ID.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
@@ -310,7 +310,7 @@ Partial Class ContractsForm
         Me.Dat.DataPropertyName = "Dat"
         Me.Dat.HeaderText = "التاريخ"
         Me.Dat.MinimumWidth = 2
-        Me.Dat.Name = "Dat"
+        Me.Dat.Name = "StaDat"
         Me.Dat.ReadOnly = True
         Me.Dat.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
         Me.Dat.Visible = False
@@ -321,7 +321,7 @@ Partial Class ContractsForm
         Me.Typ.DataPropertyName = "Typ"
         Me.Typ.HeaderText = ""
         Me.Typ.MinimumWidth = 2
-        Me.Typ.Name = "Typ"
+        Me.Typ.Name = "TypSnd"
         Me.Typ.ReadOnly = True
         Me.Typ.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
         Me.Typ.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
@@ -1111,7 +1111,7 @@ Partial Class ContractsForm
         Me.FirstMenuItem.ForeColor = System.Drawing.Color.Black
         Me.FirstMenuItem.Name = "Tsm1"
         Me.FirstMenuItem.Size = New System.Drawing.Size(148, 24)
-        Me.FirstMenuItem.Text = "سند قبض"
+        Me.FirstMenuItem.Text = "ناجم"
         '
         'SecondMenuItem
         '
@@ -1119,13 +1119,13 @@ Partial Class ContractsForm
         Me.SecondMenuItem.ForeColor = System.Drawing.Color.Black
         Me.SecondMenuItem.Name = "Tsm2"
         Me.SecondMenuItem.Size = New System.Drawing.Size(148, 24)
-        Me.SecondMenuItem.Text = "سند صرف"
+        Me.SecondMenuItem.Text = "يساوي"
         '
         'ThirdMenuItem
         '
         Me.ThirdMenuItem.Name = "Tsm3"
         Me.ThirdMenuItem.Size = New System.Drawing.Size(148, 24)
-        Me.ThirdMenuItem.Text = "تفاصيل السند"
+        Me.ThirdMenuItem.Text = "يبدأ ب"
         '
         'FourthMenuItem
         '
@@ -1133,19 +1133,19 @@ Partial Class ContractsForm
         Me.FourthMenuItem.ForeColor = System.Drawing.Color.Black
         Me.FourthMenuItem.Name = "Tsm4"
         Me.FourthMenuItem.Size = New System.Drawing.Size(148, 24)
-        Me.FourthMenuItem.Text = "حجز مباشر"
+        Me.FourthMenuItem.Text = "يساوي عدد"
         '
         'FifthMenuItem
         '
         Me.FifthMenuItem.Name = "Tsm5"
         Me.FifthMenuItem.Size = New System.Drawing.Size(148, 24)
-        Me.FifthMenuItem.Text = "طباعة سند"
+        Me.FifthMenuItem.Text = "يبدأ ب"
         '
         'SixthMenuItem
         '
         Me.SixthMenuItem.Name = "Tsm6"
         Me.SixthMenuItem.Size = New System.Drawing.Size(148, 24)
-        Me.SixthMenuItem.Text = "طباعة إيصال"
+        Me.SixthMenuItem.Text = "أكبر من عدد"
         '
         'ToolStr
         '
@@ -1181,8 +1181,8 @@ Partial Class ContractsForm
         Me.TableLayoutPanel6.ResumeLayout(False)
         CType(Me.DofatDGV, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GetItemsBindingSource(), System.ComponentModel.ISupportInitialize).EndInit()
-        Me.GetItemsBindingSource().Sort = ResourceStrings.StringTable.GetString(13788)
         CType(Me.ReportData, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GetItemsBindingSource().Sort = ResourceStrings.StringTable.GetString(13788)
         Me.TableLayoutPanel11.ResumeLayout(False)
         Me.GBox.ResumeLayout(False)
         Me.TableLayoutPanel1.ResumeLayout(False)

@@ -107,11 +107,11 @@ Partial Public Class DofatEgr
             GBox.Text = filterDescription
             ' A Tag of "True" discards the built clause and filters only on DofatDP's day into the
             ' single-day grid. A Tag other than "True" or "False" only updates the caption.
-            If BFind.Tag = "False" Then
+            If BFind.Tag = ResourceStrings.StringTable.GetString(516) Then
                 DofatFill(whereClause, False)
                 DofatDGV.Visible = True
                 DofatDataGrid.Visible = False
-            ElseIf BFind.Tag = "True" Then
+            ElseIf BFind.Tag = ResourceStrings.StringTable.GetString(60314) Then
                 DataCheckBox.Checked = True
                 GBox.Text = " لتاريخ : " + DofatDP.Value.ToString(SharedState.ShortDateFormat)
                 ReportFilter = " and Inv_Date = " + SharedState.FormatDateForReport(CStr(DofatDP.Value)) + " "

@@ -269,7 +269,7 @@ Partial Public Class DofatEgr
         Me.Label1.Name = "Label1"
         Me.BFind.Dock = System.Windows.Forms.DockStyle.Fill
         Me.BFind.Name = "BFind"
-        Me.BFind.Tag = "False"
+        Me.BFind.Tag = ResourceStrings.StringTable.GetString(516)
         Me.BFind.Text = "BFind"
         Me.PrintButton.Dock = System.Windows.Forms.DockStyle.Fill
         Me.PrintButton.Name = "BPrnt"
@@ -377,10 +377,10 @@ Partial Public Class DofatEgr
         Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
         Me.WSUP.Name = "WSUP"
         Me.WSUP.Text = "WSUP"
-        Me.WSUP.ToolTipText = ResourceStrings.StringTable.GetString(1202)
+        Me.WSUP.ToolTipText = ResourceStrings.StringTable.GetString(1316)
         Me.BSms.Name = "BSms"
         Me.BSms.Text = "BSms"
-        Me.BSms.ToolTipText = ResourceStrings.StringTable.GetString(1316)
+        Me.BSms.ToolTipText = ResourceStrings.StringTable.GetString(1202)
         Me.ToolStripMenuItem8.Name = "ToolStripMenuItem8"
         Me.ToolStripMenuItem8.Text = "ToolStripMenuItem8"
         'ContextMenuStrip2: the operators of the filters

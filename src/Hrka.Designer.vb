@@ -330,9 +330,8 @@ Partial Class Hrka
         '
         'BindingSource
         '
-        Me.BindingSource.DataMember = "Hrka"
+        Me.BindingSource.DataMember = Me.FormDataSet.Hrka.TableName
         Me.BindingSource.DataSource = Me.FormDataSet
-        Me.BindingSource.Sort = "StrID"
         '
         'FormDataSet
         '
@@ -920,6 +919,7 @@ Partial Class Hrka
         CType(Me.DofatDGV, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FormDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BindingSource.Sort = "StrID"
         Me.TableLayoutPanel11.ResumeLayout(False)
         Me.GBox.ResumeLayout(False)
         Me.TableLayoutPanel1.ResumeLayout(False)

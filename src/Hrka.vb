@@ -24,8 +24,8 @@ Public Class Hrka
         ' opening rows built below.
         Dim PrevFilter As String = " AND StrID < #" & SharedState.FormatDateForReport(CStr(StartDatePicker.Value)) & "# "
         Dim FLTR_QQUERY As String = " AND StrID >= #" & SharedState.FormatDateForReport(CStr(StartDatePicker.Value)) & "# And StrID < #" & SharedState.FormatDateForReport(CStr(EndDatePicker.Value)) & "#"
-        SumDebt_F = SharedState.ToDoubleSafe(CStr(QueryHelper.GetInt("SELECT SUM(Debt) FROM Hrka WHERE 1=1 And  Nots<>'رصيد افتتاحى'" & PrevFilter & ApndSIQ, False)))
-        SumCredt_F = SharedState.ToDoubleSafe(CStr(QueryHelper.GetInt("SELECT SUM(Credt) FROM Hrka WHERE 1=1 And  Nots<>'رصيد افتتاحى' " & PrevFilter & ApndSIQ, False)))
+        SumDebt_F = SharedState.ToDoubleSafe(CStr(QueryHelper.GetText("SELECT SUM(Debt) FROM Hrka WHERE 1=1 And  Nots<>'رصيد افتتاحى'" & PrevFilter & ApndSIQ, False)))
+        SumCredt_F = SharedState.ToDoubleSafe(CStr(QueryHelper.GetText("SELECT SUM(Credt) FROM Hrka WHERE 1=1 And  Nots<>'رصيد افتتاحى' " & PrevFilter & ApndSIQ, False)))
         ' The sums before the period are netted so only one side carries the carried-forward
         ' balance. For example, debit 500 and credit 300 become debit 200 and credit 0. Equal sums
         ' leave both at zero.

@@ -393,6 +393,8 @@ Partial Public Class LeaseDataSet
             MyBase.Columns.Add(Me._idColumn)
             Me._statementTypeColumn = New Global.System.Data.DataColumn("StatementType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._statementTypeColumn)
+            MyBase.Columns.Add("PricEgar", GetType(Double))
+            MyBase.Columns.Add("StrID", GetType(String))
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow

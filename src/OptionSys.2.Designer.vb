@@ -98,7 +98,4 @@ Partial Class OptionSys
     Private Sub OnCurrencyChanged(ByVal sender As Object, ByVal e As EventArgs)
         Currency1.Text = CurCbox.Text
     End Sub
-    Private Sub SaveCurrencySetting()
-        App.Persistence.SharedState.LocalIni.WriteInteger("Settings", "Currency", CurCbox.SelectedIndex)
-    End Sub
 End Class

@@ -1,5 +1,6 @@
 Imports System.Data.OleDb
 Imports App.Persistence
+Imports ResourceStrings
 
 Partial Public Class OptionSys
     Inherits System.Windows.Forms.Form
@@ -41,9 +42,9 @@ Partial Public Class OptionSys
             sqlCmd.Parameters.AddWithValue("@Img1", If(ImageToBytes(header_img.Image), GetBindingSource().Current("Img1")))
             sqlCmd.Parameters.AddWithValue("@Img2", If(ImageToBytes(QR_Img.Image), GetBindingSource().Current("Img2")))
             If recordId >= 1 Then sqlCmd.Parameters.AddWithValue("@ID", recordId)
-            ' An empty _currentTarget means the save succeeded; on an exception it holds the error
+            ' The success value means the save succeeded; on an exception it holds the error
             ' text, and if no row was affected it keeps its old value.
-            If sqlCmd.ExecuteNonQuery > 0 Then _currentTarget = ""
+            If sqlCmd.ExecuteNonQuery > 0 Then _currentTarget = StringTable.GetString(3558)
         Catch ex As Exception
             _currentTarget = ex.Message
         Finally
@@ -69,17 +70,17 @@ Partial Public Class OptionSys
             CodD.Text = SharedState.NumberPrefix
             NumM.Value = SharedState.LastDigitsCount
             SecWaTx.Value = SharedState.DelaySeconds
-            TaxTx.Value = SharedState.ToDoubleSafe(SharedState.LocalIni.GetString("Settings", "TaxVal", "0"))
+            TaxTx.Value = SharedState.ToDoubleSafe(SharedState.LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(77706), "0"))
             ' Missing INI keys fall back to backup mode 1 and default form 1.
-            BakMdh.SelectedIndex = SharedState.LocalIni.GetInteger("backUp", "BckMd", 1)
-            PatchBukbTx.Text = SharedState.LocalIni.GetString("backUp", "BckPth", "")
-            DBPtchTx.Text = SharedState.LocalIni.GetString("Settings", "DBPath", SharedState.AccessDbPath)
-            HigryRB.Checked = SharedState.LocalIni.GetInteger("Settings", "Higry", 0) <> 0
-            DefltForm.SelectedIndex = SharedState.LocalIni.GetInteger("Settings", "Forms", 1)
-            UpdateAppCB.Checked = SharedState.LocalIni.GetInteger("Settings", "UpAPP", 1) <> 0
-            QR_Sa.Checked = SharedState.LocalIni.GetInteger("Settings", "QRShw", 1) <> 0
-            BillNoTx.Text = SharedState.LocalIni.GetString("Settings", "Bis", 0)
-            CurCbox.SelectedIndex = SharedState.LocalIni.GetInteger("Settings", "Currency", 0)
+            BakMdh.SelectedIndex = SharedState.LocalIni.GetInteger(StringTable.GetString(83106), StringTable.GetString(83126), 1)
+            PatchBukbTx.Text = SharedState.LocalIni.GetString(StringTable.GetString(83106), StringTable.GetString(83160), "")
+            DBPtchTx.Text = SharedState.LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(83174), SharedState.AccessDbPath)
+            HigryRB.Checked = SharedState.LocalIni.GetInteger(StringTable.GetString(58362), StringTable.GetString(58388), 0) <> 0
+            DefltForm.SelectedIndex = SharedState.LocalIni.GetInteger(StringTable.GetString(58362), StringTable.GetString(70272), 1)
+            UpdateAppCB.Checked = SharedState.LocalIni.GetInteger(StringTable.GetString(58362), StringTable.GetString(122420), 1) <> 0
+            QR_Sa.Checked = SharedState.LocalIni.GetInteger(StringTable.GetString(58362), StringTable.GetString(121110), 1) <> 0
+            BillNoTx.Text = SharedState.LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(122442), 0)
+            CurCbox.SelectedIndex = SharedState.LocalIni.GetInteger(StringTable.GetString(58362), StringTable.GetString(120978), 0)
             attchTx.Text = SharedState.SmsSenderName
             ' The handler is attached only after SelectedIndex is set from the INI file, so
             ' loading does not fire OnCurrencyChanged.
@@ -104,7 +105,7 @@ Partial Public Class OptionSys
             moDesktop = Nothing
             objOpenOffice = Nothing
 
-            Dim Pname = SharedState.LocalIni.GetString("Printers", "Name", "")
+            Dim Pname = SharedState.LocalIni.GetString(StringTable.GetString(40222), StringTable.GetString(122604), "")
             ' An empty stored name selects the "Default" entry added above.
             If Pname = "" Then
                 PrintReportCB.Text = "Default"

@@ -84,7 +84,6 @@ Partial Public Class OptionSys
             SharedState.LocalIni.WriteString(StringTable.GetString(58362), StringTable.GetString(122932), attchTx.Text)
 
             SharedState.LocalIni.WriteInteger(StringTable.GetString(58362), StringTable.GetString(120978), CurCbox.SelectedIndex)
-            SaveCurrencySetting()
             SharedState.SmsSenderName = attchTx.Text
             ' This must come after AccessDbPath is set, so the connection points at the path just
             ' built.

@@ -82,16 +82,16 @@ Public Class PagSetup
             papSet.PrinterSettings.PrinterName = PrntNam_setup
 
             'الهوامش
-            TopND.Value = SharedState.LocalIni.GetString(PrintrTyp, "topPRINT", "5")
+            TopND.Value = SharedState.LocalIni.GetString(PrintrTyp, "TopND", "5")
             ' Each stored string converts to Decimal; non-numeric text or a value outside the
             ' control's Minimum and Maximum throws, and the Catch then skips all remaining
             ' loading.
-            LeftND.Value = SharedState.LocalIni.GetString(PrintrTyp, "leftPRINT", "10")
-            ReghtND.Value = SharedState.LocalIni.GetString(PrintrTyp, "rightPRINT", "5")
-            ButonND.Value = SharedState.LocalIni.GetString(PrintrTyp, "bottomPRINT", "5")
+            LeftND.Value = SharedState.LocalIni.GetString(PrintrTyp, "LeftND", "10")
+            ReghtND.Value = SharedState.LocalIni.GetString(PrintrTyp, "ReghtND", "5")
+            ButonND.Value = SharedState.LocalIni.GetString(PrintrTyp, "ButonND", "5")
 
             'اتجاه الصفحة
-            If SharedState.LocalIni.GetInteger(PrintrTyp, "LandscapePrint", 0) = 0 Then
+            If SharedState.LocalIni.GetInteger(PrintrTyp, "HrozintlPag", 0) = 0 Then
                 ' A stored 0 or a missing key selects VirtclPag; any other value selects
                 ' HrozintlPag.
                 VirtclPag.Checked = True
@@ -100,10 +100,10 @@ Public Class PagSetup
             End If
 
             'مقاسات الورق الافتراضية
-            PaperSizDeflt.Checked = SharedState.LocalIni.GetInteger(PrintrTyp, "PaperSizDeflt", 0)
+            PaperSizDeflt.Checked = SharedState.LocalIni.GetInteger(PrintrTyp, "All_PageSetup", 0)
 
             'عدد النسخ
-            CopyAddND.Value = SharedState.LocalIni.GetInteger(PrintrTyp, "NumberOfCopies", 1)
+            CopyAddND.Value = SharedState.LocalIni.GetInteger(PrintrTyp, "CopyAddND", 1)
 
             '                           الحصول على بيانات الطابعة                                  '
             Using Wait As New WaitForm(AddressOf GettingPrinters)
@@ -118,7 +118,7 @@ Public Class PagSetup
                 PaperSizCB.DisplayMember = "PaperName"
                 PaperSizCB.ValueMember = "Value"
                 PaperSizCB.Enabled = True
-                PaperSizCB.SelectedValue = SharedState.LocalIni.GetInteger(PrintrTyp, "PaperSizeCBIND", 1)
+                PaperSizCB.SelectedValue = SharedState.LocalIni.GetInteger(PrintrTyp, "All_Papersiz_Setup", 1)
 
             Else
                 PaperSizCB.Enabled = False
@@ -131,7 +131,7 @@ Public Class PagSetup
                 PaperSourc.DisplayMember = "SourceName"
                 PaperSourc.ValueMember = "Value"
                 PaperSourc.Enabled = True
-                PaperSourc.SelectedValue = SharedState.LocalIni.GetInteger(PrintrTyp, "PaperSourceIND", 1)
+                PaperSourc.SelectedValue = SharedState.LocalIni.GetInteger(PrintrTyp, "All_Papersurc_Setup", 1)
             Else
                 PaperSourc.Enabled = False
             End If

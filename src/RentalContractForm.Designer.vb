@@ -128,8 +128,6 @@ Partial Class RentalContractForm
         Me.TableLayoutPanel1.Controls.Add(Me.MobilTx)
         Me.MobilTx.Name = "MobilTx"
         Me.MobilTx.Dock = DockStyle.Fill
-        Me.MobilTx.AutoCompleteMode = AutoCompleteMode.SuggestAppend
-        Me.MobilTx.AutoCompleteSource = AutoCompleteSource.CustomSource
         '
         'GBros
         '
@@ -150,8 +148,6 @@ Partial Class RentalContractForm
         Me.TableLayoutPanel1.Controls.Add(Me.NamTx)
         Me.NamTx.Name = "NamTx"
         Me.NamTx.Dock = DockStyle.Fill
-        Me.NamTx.AutoCompleteMode = AutoCompleteMode.SuggestAppend
-        Me.NamTx.AutoCompleteSource = AutoCompleteSource.CustomSource
         '
         'Label11
         '
@@ -171,8 +167,6 @@ Partial Class RentalContractForm
         Me.TableLayoutPanel1.Controls.Add(Me.AqarNamTx)
         Me.AqarNamTx.Name = "AqarNamTx"
         Me.AqarNamTx.Dock = DockStyle.Fill
-        Me.AqarNamTx.AutoCompleteMode = AutoCompleteMode.SuggestAppend
-        Me.AqarNamTx.AutoCompleteSource = AutoCompleteSource.CustomSource
         '
         'Label12
         '

@@ -47,11 +47,6 @@ Public Class RentalContractForm
 
     Private Sub RentalContractForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            SharedState.LoadAutoCompleteData(SharedState.BuildSelectClause("", "N"))
-            MobilTx.AutoCompleteCustomSource = SharedState.NameSuggestions
-            NamTx.AutoCompleteCustomSource = SharedState.CodeSuggestions
-            SharedState.LoadAutoCompleteData(SharedState.QuoteIdentifier(""))
-            AqarNamTx.AutoCompleteCustomSource = SharedState.CodeSuggestions
             If FilterId > 0 Then
                 LoadReceipt()
                 SetEditState(False, True)

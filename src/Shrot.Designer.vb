@@ -233,7 +233,7 @@ Partial Class Shrot
         '
         'TypBS
         '
-        Me.TypBS.DataMember = "Contents"
+        Me.TypBS.DataMember = Me.TypDS.Aqod.TableName
         Me.TypBS.DataSource = Me.TypDS
         '
         'TypDS
@@ -338,7 +338,7 @@ Partial Class Shrot
         '
         'FormBS
         '
-        Me.FormBS.DataMember = "Shrot"
+        Me.FormBS.DataMember = Me.AQRDS.Shrot.TableName
         Me.FormBS.DataSource = Me.AQRDS
         Me.FormBS.Sort = ""
         '

@@ -44,7 +44,7 @@ Public Class Shrot
         ' Shows only the lines matching the chosen TypCb text and the TypAkdCb position, with
         ' quotes doubled. The stored AcyTso value is that combo's index, so reordering its items
         ' changes which rows match.
-        FormTA.SelectCommand.CommandText = "SELECT * FROM `Shrot` WHERE TaDat = '" + Replace(TypCb.Text, "'", "''") + "' AND AcyTso = " + CStr(TypAkdCb.SelectedIndex)
+        FormTA.SelectCommand.CommandText = "SELECT * FROM `Shrot` WHERE NoN = '" + Replace(TypCb.Text, "'", "''") + "' AND AcyTso = " + CStr(TypAkdCb.SelectedIndex)
         FormTA.Fill(AQRDS.Shrot)
     End Sub
     Private Sub Shrot_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
@@ -196,7 +196,7 @@ Public Class Shrot
                         ' updated.
                         Ccau = CInt(SharedState.ToLongSafe(FromDGV.Item("ID", CRw).Value.ToString, 0))
                         If Ccau > 0 Then
-                            ArwTx = ArwTx + "Update Shrot SET NoTx ='" + Replace(NaK, "'", "''") + "', NoN ='" + Replace(RawasExA, "'", "''") + "', AcyTso =" + CStr(RawasArd) + ", Bayan = '" + Replace(Bayan, "'", "''") + "' WHERE ID =" & Ccau
+                            ArwTx = ArwTx + "Update Shrot SET NoTx ='" + Replace(NaK, "'", "''") + "', NoN ='" + Replace(RawasExA, "'", "''") + "', AcyTso =" + CStr(RawasArd) + ", Bayan = '" + Replace(Bayan, "'", "''") + "' WHERE ID =" & Ccau & vbCrLf
                         Else
                             ArwTx = ArwTx + "Insert into Shrot (NoTx, NoN, AcyTso, Bayan) Values " +
                                 "('" & Replace(NaK, "'", "''") + "','" & Replace(RawasExA, "'", "''") + "', " & CStr(RawasArd) + ", '" & Replace(Bayan, "'", "''") & "')" + vbCrLf
@@ -246,7 +246,7 @@ Public Class Shrot
             ' Ccau comes from the last right-clicked row. Rows with no saved ID are only removed
             ' from the grid.
             If Ccau > 0 Then
-                ExcA = ExcA + "Delete FROM Shrot WHERE ID =" & Ccau
+                ExcA = ExcA + "Delete FROM Shrot WHERE ID =" & Ccau & vbCrLf
 
             End If
 

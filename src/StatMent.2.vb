@@ -11,7 +11,7 @@ Partial Public Class StatMent
         SharedState.LoadAutoCompleteData(SharedState.QuoteIdentifier(filter))
         TsnifTx.AutoCompleteCustomSource = SharedState.CodeSuggestions
     End Sub
-    Private Sub HandleFormLoad(sender As Object, e As EventArgs)
+    Private Sub HandleFormLoad(sender As Object, e As EventArgs) Handles Me.Load
         Try
             ' Maximizing on load stores the form's starting position, so the first restore returns
             ' it there.
@@ -31,7 +31,7 @@ Partial Public Class StatMent
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqr.Text)
         End Try
     End Sub
-    Private Sub HandleEnterKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub HandleEnterKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter

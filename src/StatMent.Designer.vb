@@ -511,9 +511,8 @@ Partial Class StatMent
         Me.StrID.ReadOnly = True
         Me.StrID.Width = 2
         'BindingSource
-        Me.GetBindingSource().DataMember = "StatMent"
+        Me.GetBindingSource().DataMember = Me.ReportDataSet.StatMent.TableName
         Me.GetBindingSource().DataSource = Me.ReportDataSet
-        Me.GetBindingSource().Sort = "StrID"
         'ReportDataSet
         Me.ReportDataSet.DataSetName = "AQR_DS"
         Me.ReportDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
@@ -985,6 +984,7 @@ Partial Class StatMent
         CType(Me.FormDGV, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GetBindingSource(), System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ReportDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GetBindingSource().Sort = "StrID"
         Me.TableLayoutPanel5.ResumeLayout(False)
         Me.TableLayoutPanel5.PerformLayout()
         Me.barTitl.ResumeLayout(False)

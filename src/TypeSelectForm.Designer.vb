@@ -70,7 +70,7 @@ Partial Class TypeSelectForm
         '
         'Source
         '
-        Me.Source.DataMember = "Aqod"
+        Me.Source.DataMember = Me.Data.Aqod.TableName
         Me.Source.DataSource = Me.Data
         '
         'Data

@@ -150,9 +150,8 @@ Partial Class VoucherEntryForm
         '
         'FormBS
         '
-        Me.FormBS.DataMember = "SndS"
+        Me.FormBS.DataMember = Me.AQR_DS.SndS.TableName
         Me.FormBS.DataSource = Me.AQR_DS
-        Me.FormBS.Sort = "SndNo"
         '
         'AQR_DS
         '
@@ -758,6 +757,8 @@ Partial Class VoucherEntryForm
         Me.TableLayoutPanel3.PerformLayout()
         CType(Me.FormBS, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AQR_DS, System.ComponentModel.ISupportInitialize).EndInit()
+        'Set once the binding source and its dataset are initialized: Mono's BindingSource refuses a sort before.
+        Me.FormBS.Sort = "SndNo"
         Me.TableLayoutPanel4.ResumeLayout(False)
         Me.TableLayoutPanel5.ResumeLayout(False)
         Me.TableLayoutPanel5.PerformLayout()

@@ -163,7 +163,7 @@ Public Class VoucherEntryForm
                 If SharedState.ToLongSafe(IDTx.Text, 0) < 1 Then
                     SqlTx = Str9NotsTA1.InsSndS & SharedState.ToLongSafe(SndNoTx.Text, 0) & "','" & SharedState.FormatDateForSql(FltrDte12, "") & "','" & FltrDte12 & "','" & SharedState.ToDoubleSafe(MontTx.Text) & "','" & SharedState.ToLongSafe(AqarIDTx.Text, 0) & "','" & SqlEsc(Trim(AqarNamTx.Text)) & "','" & SharedState.ToLongSafe(ID_CTx.Text, 0) & "','" & SqlEsc(NotsTx.Text) & "','" & SqlEsc(PayTypCb.Text) & "','" & SqlEsc(BankTx.Text) & "')"
                 Else
-                    SqlTx = Str9NotsTA1.UpdtSndS1 & SharedState.ToLongSafe(SndNoTx.Text, 0) & "','" & SharedState.FormatDateForSql(FltrDte12, "") & "','" & FltrDte12 & "','" & SharedState.ToDoubleSafe(MontTx.Text) & "','" & SharedState.ToLongSafe(AqarIDTx.Text, 0) & "','" & SqlEsc(Trim(AqarNamTx.Text)) & "','" & SharedState.ToLongSafe(ID_CTx.Text, 0) & "','" & SqlEsc(NotsTx.Text) & "','" & SqlEsc(PayTypCb.Text) & "','" & SqlEsc(BankTx.Text) & "','" & SharedState.ToLongSafe(IDTx.Text, 0)
+                    SqlTx = Str9NotsTA1.UpdtSndS1 & SharedState.ToLongSafe(SndNoTx.Text, 0) & "','" & SharedState.FormatDateForSql(FltrDte12, "") & "','" & FltrDte12 & "','" & SharedState.ToDoubleSafe(MontTx.Text) & "','" & SharedState.ToLongSafe(AqarIDTx.Text, 0) & "','" & SqlEsc(Trim(AqarNamTx.Text)) & "','" & SharedState.ToLongSafe(ID_CTx.Text, 0) & "','" & SqlEsc(NotsTx.Text) & "','" & SqlEsc(PayTypCb.Text) & "','" & SqlEsc(BankTx.Text) & "','" & SharedState.ToLongSafe(IDTx.Text, 0) & "')"
                 End If
                 Rslt = ClssSql.RunDml(SqlTx, False)
                 ' A commission voucher takes the next number with the same date, property and

@@ -46,6 +46,8 @@ Public Class DialogWatcher
     Public ReadOnly Shown As New List(Of String)
     Private ReadOnly _timer As New Timer With {.Interval = 100}
     Private ReadOnly _answer As DialogResult
+    ''' <summary>Asked first about each modal form; a form it takes (returns True) is left open to it.</summary>
+    Public Drive As Func(Of Form, Boolean)
 
     Public Sub New(Optional answer As DialogResult = DialogResult.OK)
         _answer = answer
@@ -55,7 +57,7 @@ Public Class DialogWatcher
 
     Private Sub AnswerDialogs(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If f.Modal Then
+            If f.Modal AndAlso (Drive Is Nothing OrElse Not Drive(f)) Then
                 Shown.Add(f.Text & " | " & String.Join(" | ", AllTexts(f)))
                 f.DialogResult = _answer
             End If

@@ -430,7 +430,7 @@ Namespace Global.App.Persistence
                 My.Forms.FrmRepV.ReportV.ProcessingMode = ProcessingMode.Local
                 My.Forms.FrmRepV.ReportV.LocalReport.ReportPath = AppDirectory & StringTable.kdZO4PlS5Wc(132814) & Rpts
 
-                Printer = LocalIni.GetString("PrintSet", "PrinterPrimary", "")
+                Printer = LocalIni.GetString("PrintSet", "PrinterPrimary", GetDefaultPrinterName())
                 My.Forms.FrmRepV.ReportV.PrinterSettings.PrinterName = Printer
 
                 Dim HgtLts As Integer
