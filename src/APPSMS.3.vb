@@ -142,7 +142,7 @@ Partial Public Class APPSMS
     End Sub
 
     Private Sub LoadTemplateOne(sender As Object, e As EventArgs) Handles Button2.Click
-        ShowPanel(True, False, Gropbulksms, "OkGSM")
+        ShowPanel(True, False, Gropbulksms, conne_Url)
         CompanySmsTx.Text = "Malaysia"
         CodSendCb.Checked = True
         CodSendTx.Text = CStr(1)
@@ -155,7 +155,7 @@ Partial Public Class APPSMS
     End Sub
 
     Private Sub LoadTemplateTwo(sender As Object, e As EventArgs) Handles Button1.Click
-        ShowPanel(True, False, Gropbulksms, "OkGSM")
+        ShowPanel(True, False, Gropbulksms, conne_Url)
         CompanySmsTx.Text = "www.easysendsms.app"
         CodSendCb.Checked = True
         CodSendTx.Text = "213"
@@ -167,7 +167,7 @@ Partial Public Class APPSMS
     End Sub
 
     Private Sub LoadTemplateThree(sender As Object, e As EventArgs) Handles MopilyWs.Click
-        ShowPanel(True, False, Gropbulksms, "OkGSM")
+        ShowPanel(True, False, Gropbulksms, conne_Url)
         CompanySmsTx.Text = "Mopily Ws"
         CodSendCb.Checked = True
         CodSendTx.Text = "213"
@@ -178,7 +178,7 @@ Partial Public Class APPSMS
     End Sub
 
     Private Sub ClearTemplateFields(sender As Object, e As EventArgs) Handles Button3.Click
-        ShowPanel(True, False, Gropbulksms, "OkGSM")
+        ShowPanel(True, False, Gropbulksms, conne_Url)
         CompanySmsTx.Text = ""
         CodSendCb.Checked = True
         CodSendTx.Text = ""
@@ -247,7 +247,7 @@ Partial Public Class APPSMS
     End Sub
 
     Private Sub LoadTemplateFour(sender As Object, e As EventArgs) Handles Button4.Click
-        ShowPanel(True, False, Gropbulksms, "OkGSM")
+        ShowPanel(True, False, Gropbulksms, conne_Url)
         CompanySmsTx.Text = "Egypte"
         CodSendCb.Checked = True
         ' The code is a string, so the leading zero in "02" is kept.

@@ -7,14 +7,16 @@ Partial Public Class Home
 #Region "Add New Contrak"
     Private Sub SaveAndAddNew(e As Object, m As EventArgs) Handles BNew.Click
         Try
-            ' Read before AddNew, while the fields still hold the current record. CLng throws
-            ' on a non-numeric type, and that lands in the Catch.
-            Dim lastNo As Integer = CurrentQuery.GetInt("Select Max(AqodNoAq)  From isAqodDB where TypAq='" & Replace(BuildNamTx.Text, "'", "''") & "' and TypI=" & CLng(TypCB.Text) & "", False)
+            ' Read before AddNew, while the fields still hold the current record. A non-numeric
+            ' type counts as 0.
+            Dim lastNo As Integer = CurrentQuery.GetInt("Select Max(AqodNoAq)  From isAqodDB where TypAq='" & Replace(BuildNamTx.Text, "'", "''") & "' and TypI=" & ToLongSafe(TypCB.Text, 0) & "", False)
             ' These values are copied out because AddNew moves the bound controls to a blank
             ' row.
             Dim AgrdTyp As String = TypCB.Text, buildNam As String = BuildNamTx.Text, typIndex As String = TypeComboBox.SelectedIndex, malkMobil As String = MalkMobilTx.Text, malkNam As String = MalkNamTx.Text
             Dim adres As String = AdresTx.Text, nots As String = NotsTx.Text : LastAqarName = AqarNamTx.Text : PendingCode = ""
-            MainBindingSource.AddNew() : DetailBindingSource.AddNew() : BuildNamTx.Focus()
+            ' The new row is committed before its installments are added: Mono lists no children
+            ' of a row still being added.
+            MainBindingSource.AddNew() : MainBindingSource.EndEdit() : DetailBindingSource.AddNew() : BuildNamTx.Focus()
             ' The building, owner and address are carried over only when repeat is checked.
             ' The number is then one past the current highest.
             If CBrepet.Checked Then
@@ -80,7 +82,7 @@ Partial Public Class Home
                     vtrim = CurrentQuery.GetText("select Nam from EmpDb where MobilTx='" & Replace(vtrim, "'", "''") & "'", False)
                     ' A result of one character or less leaves the name and ID as they were.
                     If vtrim.Length > 1 Then
-                        MalkNamTx.Text = vtrim : IdMTLabel.Text = ToLongSafe(CurrentQuery.GetInt("select ID from EmpDb where MobilTx='" & Replace(vtrim, "'", "''") & "'", False), 0)
+                        MalkNamTx.Text = vtrim : IdMTLabel.Text = ToLongSafe(CurrentQuery.GetInt("select ID from EmpDb where MobilTx='" & Replace(MalkMobilTx.Text, "'", "''") & "'", False), 0)
                     End If
                     MalkNamTx.Focus()
                 End If
@@ -109,7 +111,7 @@ Partial Public Class Home
                     AmelMobilTx.Text = vtrim
                     vtrim = CurrentQuery.GetText("select Nam from EmpDb where MobilTx='" & Replace(vtrim, "'", "''") & "'", False)
                     If vtrim.Length > 1 Then
-                        AmelNamTx.Text = vtrim : IdATLabel.Text = ToLongSafe(CurrentQuery.GetInt("select ID from EmpDb where MobilTx='" & Replace(vtrim, "'", "''") & "'", False), 0)
+                        AmelNamTx.Text = vtrim : IdATLabel.Text = ToLongSafe(CurrentQuery.GetInt("select ID from EmpDb where MobilTx='" & Replace(AmelMobilTx.Text, "'", "''") & "'", False), 0)
                     End If
                     AmelNamTx.Focus()
                 End If
@@ -152,7 +154,7 @@ Partial Public Class Home
 #Region "Button Choose Aqapir Date"
 
     ''' <summary>
-    ''' Works out the share of the previous price for the chosen period. "Year" is priced as 12
+    ''' Works out the share of the previous price for the chosen period. A year ("yyyy") is priced as 12
     ''' monthly shares, so a 12000 price over Jan 1 to Dec 31 gives 1000 per month: one month
     ''' yields 1000 and two years yield 24000.
     ''' </summary>
@@ -160,7 +162,7 @@ Partial Public Class Home
         Try
             Dim DayT01 = DatePart("WW", StartEgar_Prv.Value), DayT02 = DatePart("WW", EndEgar_Prv.Value)
             Dim ToKnT As Object, ToMont As Object, Egar As Object, BInMont As Object
-            If e = "Year" Then Egar = "Month" : BInMont = 12 Else Egar = e : BInMont = 1
+            If e = "yyyy" Then Egar = "m" : BInMont = 12 Else Egar = e : BInMont = 1
             ' When the start's week of year is after the end's, the count is left as DateDiff
             ' gives it. Otherwise one is added so both end months count, as in Jan 1 to Dec 31
             ' giving 12, not 11.
@@ -220,46 +222,46 @@ Partial Public Class Home
     End Sub
 
     Private Sub ApplyOneMonth(e As Object, m As EventArgs) Handles ListMenuItemOne.Click
-        ApplyPeriod("Month", 1)
+        ApplyPeriod("m", 1)
     End Sub
 
     Private Sub ApplyTwoMonths(e As Object, m As EventArgs) Handles ListMenuItemTwo.Click
-        ApplyPeriod("Month", 2)
+        ApplyPeriod("m", 2)
     End Sub
 
     Private Sub ApplyThreeMonths(e As Object, m As EventArgs) Handles ListMenuItemThree.Click
-        ApplyPeriod("Month", 3)
+        ApplyPeriod("m", 3)
     End Sub
 
     Private Sub ApplyFourMonths(e As Object, m As EventArgs) Handles ListMenuItemFour.Click
-        ApplyPeriod("Month", 4)
+        ApplyPeriod("m", 4)
     End Sub
 
     Private Sub ApplySixMonths(e As Object, m As EventArgs) Handles ListMenuItemSix.Click
-        ApplyPeriod("Month", 6)
+        ApplyPeriod("m", 6)
     End Sub
 
     ''' <summary>
-    ''' Passes "Year", so this applies one year, as do the handlers below with 2 to 5 years.
+    ''' Passes "yyyy", so this applies one year, as do the handlers below with 2 to 5 years.
     ''' </summary>
     Private Sub ApplyOneDay(e As Object, m As EventArgs) Handles ListMenuItemFive.Click
-        ApplyPeriod("Year", 1)
+        ApplyPeriod("yyyy", 1)
     End Sub
 
     Private Sub ApplyTwoDays(e As Object, m As EventArgs) Handles ListMenuItemSeven.Click
-        ApplyPeriod("Year", 2)
+        ApplyPeriod("yyyy", 2)
     End Sub
 
     Private Sub ApplyThreeDays(e As Object, m As EventArgs) Handles ListMenuItemEight.Click
-        ApplyPeriod("Year", 3)
+        ApplyPeriod("yyyy", 3)
     End Sub
 
     Private Sub ApplyFourDays(e As Object, m As EventArgs) Handles ListMenuItemNine.Click
-        ApplyPeriod("Year", 4)
+        ApplyPeriod("yyyy", 4)
     End Sub
 
     Private Sub ApplyFiveDays(e As Object, m As EventArgs) Handles ListMenuItemTen.Click
-        ApplyPeriod("Year", 5)
+        ApplyPeriod("yyyy", 5)
     End Sub
 
     Private Sub EnableEndDatePicker(e As Object, m As EventArgs) Handles LstCustom.Click

@@ -94,8 +94,8 @@ Partial Public Class Home
                     _lastResult = CurrentQuery.RunDml(s, False)
                 End If
                 ' A piece of 9 characters or fewer is skipped but still checked here, so it keeps
-                ' the previous result. The loop stops at the first result other than "OK".
-                If _lastResult <> "OK" Then
+                ' the previous result. The loop stops at the first result other than success.
+                If _lastResult <> ClssQyery.SUCCRSLT Then
                     Exit Sub
                 End If
             Next

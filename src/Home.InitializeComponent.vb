@@ -358,9 +358,9 @@ Partial Class Home
         Me.Bill.Name = "Bill"
         Me.Bill.Text = "فاتورة"
         Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
-        Me.WSUP.Name = "WSUP"
+        Me.WSUP.Name = ResourceStrings.StringTable.GetString(1316)
         Me.WSUP.Text = "واتساب"
-        Me.BSms.Name = "BSms"
+        Me.BSms.Name = ResourceStrings.StringTable.GetString(1202)
         Me.BSms.Text = "رسالة نصية"
         Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
         Me.ToolStripMenuItem8.Name = "ToolStripMenuItem8"
@@ -1122,6 +1122,7 @@ Partial Class Home
         Me.Aqod_DofDGV.AutoGenerateColumns = False
         Me.Aqod_DofDGV.DataSource = Me.DetailBindingSource
         Me.Aqod_DofDGV.Columns.AddRange(New DataGridViewColumn() {Me.IdColumn, Me.OwnerIdColumn, Me.DofatNo, Me.FromDateColumn, Me.FromMonthColumn, Me.ToDateColumn, Me.ToDateTextColumn, Me.Monte, Me.Paid, Me.BalanceColumn, Me.ServiceFeeColumn, Me.DueDateColumn, Me.SecondDateTextColumn, Me.SecondNumberColumn, Me.Nots, Me.PayTyp, Me.Bank})
+        Me.Aqod_DofDGV.Columns.Add(New DataGridViewTextBoxColumn With {.Name = ResourceStrings.StringTable.GetString(13680), .DataPropertyName = ResourceStrings.StringTable.GetString(13680), .Visible = False})
         Me.PnlDgv1.Controls.Add(Me.TableLayoutPanel5)
         Me.TableLayoutPanel5.Name = "TableLayoutPanel5"
         Me.TableLayoutPanel5.Dock = DockStyle.Fill
@@ -1253,6 +1254,8 @@ Partial Class Home
         Me.DatTx.DataBindings.Add(New Binding("Text", Me.MainBindingSource, ResourceStrings.StringTable.GetString(13374), True))
         Me.PricEgarTx.DataBindings.Add(New Binding("Text", Me.MainBindingSource, ResourceStrings.StringTable.GetString(13388), True))
         Me.PricEgar_Prv.DataBindings.Add(New Binding("Text", Me.MainBindingSource, ResourceStrings.StringTable.GetString(13388), True))
+        Me.StartEgar_Prv.DataBindings.Add(New Binding("Value", Me.MainBindingSource, ResourceStrings.StringTable.GetString(13512), True))
+        Me.EndEgar_Prv.DataBindings.Add(New Binding("Value", Me.MainBindingSource, ResourceStrings.StringTable.GetString(13560), True))
         Me.TaminMontTx.DataBindings.Add(New Binding("Text", Me.MainBindingSource, ResourceStrings.StringTable.GetString(13426), True))
         Me.ZydaNsbaTx.DataBindings.Add(New Binding("Text", Me.MainBindingSource, ResourceStrings.StringTable.GetString(13448), True))
         Me.ZydaNsbaTx.DataBindings.Add(New Binding("Tag", Me.MainBindingSource, ResourceStrings.StringTable.GetString(13468), True))

@@ -1011,7 +1011,7 @@ Namespace Global.App.Persistence
                                 If NumberPrefix.Length > 0 Then
                                     newStr += NumberPrefix & Mid(newNum, newNum.Length - (ToLongSafe(LastDigitsCount) - 2)) & StringTable.kdZO4PlS5Wc(3696)
                                 Else
-                                    newStr += newNum
+                                    newStr += newNum & StringTable.kdZO4PlS5Wc(3696)
                                 End If
                             End If
                         Next

@@ -1,0 +1,297 @@
+' The receipts, vouchers and contract lists: AkdEgar, ContractsForm with RentalContractForm,
+' MainForm with VoucherEntryForm, PaidWay (through SharedState.SavePaymentRecord) and CustBros.
+Public Class ReceiptTests
+
+    <SetUp>
+    Public Sub NewDatabase()
+        TestSupport.FreshDatabase()
+    End Sub
+
+    ''' <summary>Runs act once on the first modal form of type T the program shows (posted to its
+    ''' message loop); other dialogs are answered by the watcher.</summary>
+    Private Shared Sub DriveModal(Of T As Form)(w As DialogWatcher, act As Action(Of T))
+        Dim taken As T = Nothing
+        w.Drive = Function(f)
+                      If Not TypeOf f Is T Then Return False
+                      If taken Is Nothing Then taken = CType(f, T) : f.BeginInvoke(Sub() act(taken))
+                      Return f Is taken
+                  End Function
+    End Sub
+
+    Private Shared Sub Raise(c As Control, handler As String, e As EventArgs)
+        c.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance,
+                              Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
+    Private Shared Function Count(sql As String) As Long
+        Return CLng(TestSupport.Sql(sql))
+    End Function
+
+    ' 1. AkdEgar
+    <Test>
+    Public Sub AkdEgarOpensOnTheReminderDateAndSearchesByACriterion()
+        TestSupport.Sql("INSERT INTO Datas (Type_Egar, DateEgar, NAToqfEgar, AkdNo) VALUES ('', '2026-01-05', 'And T2.TypeRent=عقار|And T2.NumContr=5|', '5')")
+        TestSupport.Sql("INSERT INTO Datas (Type_Egar, DateEgar, NAToqfEgar, AkdNo) VALUES ('', '2026-01-05', 'And T2.TypeRent=عقار|And T2.NumContr=6|', '6')")
+        Using w As New DialogWatcher, f As New AkdEgar
+            f.Show()
+            Assert.That(f.CodeDatePicker.Value.Date, [Is].EqualTo(Today.AddDays(SharedState.ReminderDays)))
+            f.TypeComboBox.SelectedIndex = 1
+            f.FirstActionButton.PerformClick()
+            f.EditMenuItem.PerformClick()
+            f.SearchBox.Text = "5"
+            f.BFind.PerformClick()
+            Assert.That(w.Shown, [Is].Empty)
+            Assert.That(f.AkodEgarDGV.Rows.Count, [Is].EqualTo(1))
+            Assert.That(f.AkodEgarDGV.Rows(0).Cells("AkdNo").Value, [Is].EqualTo("5"))
+            Assert.That(f.GBox.Text, Does.Contain("ايجار سنوي 5"))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub AkdEgarRefusesAValueWithoutAnOperatorAndItsPresetsSetTheEndDate()
+        Using w As New DialogWatcher, f As New AkdEgar
+            f.Show()
+            f.SearchBox.Text = "5"
+            f.BFind.PerformClick()
+            Assert.That(w.Shown.Single(), Does.Contain("الاختيار غير صحيح"))
+            f.SaveMenuItem.PerformClick()
+            Assert.That(f.DataCheckBox.Checked And f.CodeDatePicker.Value.Date = Today.AddDays(7))
+            f.SearchMenuItem.PerformClick()
+            Assert.That(f.CodeDatePicker.Value.Date, [Is].EqualTo(New Date(Today.Year, Today.Month, 1).AddMonths(1).AddDays(-1)))
+            f.HelpMenuItem.PerformClick()
+            Assert.That(f.CodeDatePicker.Value.Date, [Is].EqualTo(New Date(Today.Year, 12, 31)))
+            f.TSMAll.PerformClick()
+            Assert.That(f.DataCheckBox.Checked Or f.SearchBox.Text <> "", [Is].False)
+        End Using
+    End Sub
+
+    ' 2. ContractsForm
+    <Test>
+    Public Sub ContractsFormDeletesTheChosenReceipt()
+        TestSupport.Sql("INSERT INTO SndK (SndNo, Mont, Nam) VALUES (3, 100, 'Tenant')")
+        Using w As New DialogWatcher, f As New ContractsForm
+            f.Show()
+            ' The list's own statement is hidden: the rows are read here in its stead.
+            f.FormDataAdapter.SelectCommand.CommandText = "SELECT * FROM SndK_Rep"
+            f.FormDataAdapter.Fill(f.ReportData.SndK_Rep)
+            Raise(f.DofatDGV, "OnCellMouseUp", New DataGridViewCellMouseEventArgs(1, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)))
+            f.BDelt.PerformClick()
+            Assert.That(Count("SELECT COUNT(*) FROM SndK"), [Is].EqualTo(0))
+            Assert.That(f.DofatDGV.Rows.Count, [Is].EqualTo(0))
+        End Using
+    End Sub
+
+    ' 3. RentalContractForm
+    <Test>
+    Public Sub ANewReceiptTakesTheNextNumberAndIsSaved()
+        TestSupport.Sql("INSERT INTO SndK (SndNo, Mont) VALUES (7, 10)")
+        Using w As New DialogWatcher, f As New RentalContractForm
+            f.Show()
+            Assert.That(f.SndNoTx.Text, [Is].EqualTo("8"))
+            f.MontTx.Text = "150" : f.MobilTx.Text = "0501234567" : f.NamTx.Text = "Tenant A"
+            f.BSav.PerformClick()
+            Assert.That(w.Shown, [Is].Empty)
+            Assert.That(Count("SELECT COUNT(*) FROM SndK WHERE SndNo = 8 AND Mont = 150 AND Nam = 'Tenant A'"), [Is].EqualTo(1))
+            Assert.That(Count("SELECT COUNT(*) FROM Cust WHERE Nam = 'Tenant A'"), [Is].EqualTo(1))
+            Assert.That(f.IDTx.Text, [Is].EqualTo(CStr(TestSupport.Sql("SELECT id_sndk FROM SndK WHERE SndNo = 8"))))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub AReceiptWithATakenNumberOrNoAmountIsRefused()
+        TestSupport.Sql("INSERT INTO SndK (SndNo, Mont) VALUES (7, 10)")
+        Using w As New DialogWatcher, f As New RentalContractForm
+            f.Show()
+            f.MobilTx.Text = "0501234567" : f.NamTx.Text = "Tenant A"
+            f.BSav.PerformClick()
+            f.SndNoTx.Text = "7" : f.MontTx.Text = "150"
+            f.BSav.PerformClick()
+            Assert.That(w.Shown.Count, [Is].EqualTo(2))
+            Assert.That(w.Shown(0), Does.Contain("يرجى إدخال المبلغ"))
+            Assert.That(w.Shown(1), Does.Contain("رقم السند موجود مسبقا"))
+            Assert.That(Count("SELECT COUNT(*) FROM SndK"), [Is].EqualTo(1))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub AChosenReceiptIsEditedInPlaceUnderItsOwnNumber()
+        TestSupport.Sql("INSERT INTO SndK (SndNo, Mont, Nam, Mobil) VALUES (7, 10, 'Tenant A', '0501234567')")
+        Dim id = CInt(TestSupport.Sql("SELECT id_sndk FROM SndK"))
+        Using w As New DialogWatcher, f As New RentalContractForm With {.FilterId = id, .PublishedContractNo = 7}
+            f.Show()
+            Assert.That(f.NamTx.Text, [Is].EqualTo("Tenant A"))
+            f.MontTx.Text = "25"
+            f.BSav.PerformClick()
+            Assert.That(w.Shown, [Is].Empty)
+            Assert.That(TestSupport.Sql("SELECT group_concat(SndNo || ':' || Mont) FROM SndK"), [Is].EqualTo("7:25.0"))
+        End Using
+    End Sub
+
+    ' 4. MainForm
+    <Test>
+    Public Sub MainFormSetsItsPresetRangesAndOpensTheVoucherEntry()
+        Using w As New DialogWatcher, f As New MainForm
+            f.Show()
+            f.ViewMenuItem.PerformClick()
+            Assert.That(f.StartDatePicker.Value.Date, [Is].EqualTo(Today.AddDays(-7)))
+            f.UsersMenuItem.PerformClick()
+            Assert.That(f.StartDatePicker.Value.Date, [Is].EqualTo(New Date(Today.Year, Today.Month, 1)))
+            Dim opened As VoucherEntryForm = Nothing
+            DriveModal(Of VoucherEntryForm)(w, Sub(v)
+                                                   opened = v
+                                                   v.Close()
+                                               End Sub)
+            f.BNew.PerformClick()
+            Assert.That(opened, [Is].Not.Null)
+        End Using
+    End Sub
+
+    ' 5. VoucherEntryForm
+    <Test>
+    Public Sub ANewVoucherAddsItsPartyAndItsCommissionVoucher()
+        TestSupport.Sql("INSERT INTO SndS (SndNo, Mont) VALUES (20, 5)")
+        Using w As New DialogWatcher, f As New VoucherEntryForm With {.srfamola = 50, .srfbynAmola = "Commission"}
+            f.Show()
+            Assert.That(f.SndNoTx.Text, [Is].EqualTo("21"))
+            f.MontTx.Text = "300" : f.MobilTx.Text = "0551112222" : f.NamTx.Text = "New Party" : f.AqarNamTx.Text = "Tower"
+            f.PayTypCb.SelectedIndex = 0
+            f.BSav.PerformClick()
+            Assert.That(w.Shown, [Is].Empty)
+            Assert.That(Count("SELECT COUNT(*) FROM Cust WHERE Nam = 'New Party' AND Mobil <> ''"), [Is].EqualTo(1))
+            Assert.That(TestSupport.Sql("SELECT group_concat(SndNo || ':' || Mont || ':' || AqarNam) FROM SndS WHERE SndNo > 20"), [Is].EqualTo("21:300.0:Tower,22:50.0:Tower"))
+            Assert.That(f.BPrnt.Enabled)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub AVoucherIsEditedInPlaceAndATakenNumberIsRefused()
+        TestSupport.Sql("INSERT INTO SndS (SndNo, Mont, AqarNam, PayTyp) VALUES (20, 5, 'Tower', 'نقدا')")
+        TestSupport.Sql("INSERT INTO SndS (SndNo, Mont) VALUES (30, 5)")
+        TestSupport.Sql("INSERT INTO Cust (Mobil, Nam) VALUES ('0551112222', 'Old Party')")
+        Dim id = CInt(TestSupport.Sql("SELECT Snd_ID FROM SndS WHERE SndNo = 20"))
+        Using w As New DialogWatcher, f As New VoucherEntryForm With {.IDFltr = id, .SndNoPub = 20}
+            f.Show()
+            f.MontTx.Text = "75" : f.MobilTx.Text = "0551112222" : f.NamTx.Text = "Old Party"
+            f.SndNoTx.Text = "30"
+            f.BSav.PerformClick()
+            Assert.That(w.Shown.Single(), Does.Contain("رقم السند موجود مسبقا"))
+            f.SndNoTx.Text = "20"
+            f.BSav.PerformClick()
+            Assert.That(w.Shown.Count, [Is].EqualTo(1))
+            Assert.That(TestSupport.Sql("SELECT group_concat(Snd_ID || ':' || SndNo || ':' || Mont) FROM SndS WHERE SndNo = 20"), [Is].EqualTo(id & ":20:75.0"))
+        End Using
+    End Sub
+
+    ' 6. PaidWay, through SharedState.SavePaymentRecord
+    Private Shared Function InstallmentGrid() As DataGridView
+        Dim g As New DataGridView With {.AllowUserToAddRows = False}
+        For Each n In {22282, 14294, 14318, 14334, 13364, 13680}
+            g.Columns.Add(ResourceStrings.StringTable.GetString(n), "")
+        Next
+        g.Rows.Add("1000", "12", "", "", "", "Rent")
+        Return g
+    End Function
+
+    <Test>
+    Public Sub PayingAnInstallmentFillsPaidWayAndHandsItsValuesOn()
+        Using w As New DialogWatcher, g = InstallmentGrid()
+            Dim seen As New List(Of String)
+            DriveModal(Of PaidWay)(w, Sub(p)
+                                          seen.AddRange({p.M_Tx.Text, p.SndNoTx.Text, p.Not_Tx.Text})
+                                          p.P_Tx.Text = "400"
+                                          seen.Add(p.B_Tx.Text)
+                                          p.PayTypCb.SelectedIndex = 1
+                                          seen.Add(CStr(p.PnlSdad.Visible))
+                                          p.OK_Button.PerformClick()
+                                      End Sub)
+            SharedState.SavePaymentRecord(g, 0, 5, "", "", -1)
+            Assert.That(seen, [Is].EqualTo({FormatNumber(1000, 2), "12", "Rent", FormatNumber(600, 2), "True"}))
+            ' The statement that writes the payment is hidden: it reaches the database and fails there.
+            Assert.That(SharedState.LastErrorMessage, Does.StartWith("ERROR: "))
+        End Using
+    End Sub
+
+    Private Shared Function OpenPaidWay() As PaidWay
+        Dim p As New PaidWay With {._mtx = "1000", ._ptx = "0", ._btx = "1000", ._SndNo = 12, ._SndDat = Today, ._nots = "Rent", ._PayTyp = "", ._bank = ""}
+        p.Show()
+        Return p
+    End Function
+
+    <Test>
+    Public Sub PaidWayShowsAnOverpaymentInRedAndRefusesOkWithoutAPaymentMethod()
+        Using w As New DialogWatcher, p = OpenPaidWay()
+            p.P_Tx.Text = "1200"
+            Assert.That(p.B_Tx.Text = FormatNumber(200, 2) And p.B_Tx.ForeColor = Drawing.Color.Red)
+            p.OK_Button.PerformClick()
+            Assert.That(w.Shown.Single(), Does.Contain(clsConstants.msgPayTypCh))
+            Assert.That(p.DialogResult, [Is].EqualTo(DialogResult.None))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub PaidWayConfirmsAZeroPayment()
+        Using w As New DialogWatcher(DialogResult.Cancel), p = OpenPaidWay()
+            p.PayTypCb.SelectedIndex = 2
+            p.OK_Button.PerformClick()
+            Assert.That(p.DialogResult, [Is].EqualTo(DialogResult.None))
+        End Using
+        Using w As New DialogWatcher(DialogResult.OK), p = OpenPaidWay()
+            p.PayTypCb.SelectedIndex = 2
+            p.OK_Button.PerformClick()
+            Assert.That(w.Shown.Single(), Does.Contain(clsConstants.NoPayValMsg))
+            Assert.That(p.DialogResult = DialogResult.OK And p.SndNoTx.Text = "0" And p.Not_Tx.Text = "")
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub PaidWayRefusesAChangedReceiptNumberThatIsTaken()
+        TestSupport.Sql("INSERT INTO SndK (SndNo) VALUES (30)")
+        Using w As New DialogWatcher, p = OpenPaidWay()
+            p.PayTypCb.SelectedIndex = 2 : p.P_Tx.Text = "500"
+            p.SndNoTx.Text = "30"
+            p.OK_Button.PerformClick()
+            Assert.That(w.Shown.Single(), Does.Contain(clsConstants.SndNoInvalidMsg))
+            p.SndNoTx.Text = "31"
+            p.OK_Button.PerformClick()
+            Assert.That(p.DialogResult, [Is].EqualTo(DialogResult.OK))
+        End Using
+    End Sub
+
+    ' 7. CustBros
+    Private Const PartiesSql As String = "SELECT Mobil AS BrosNo, Nam AS BrosNam FROM Cust"
+
+    <Test>
+    Public Sub ThePickListSearchesSortsAndPicksByOk()
+        TestSupport.Sql("INSERT INTO Cust (Mobil, Nam) VALUES ('501', 'Ali'), ('502', 'Badr'), ('503', 'Bandar')")
+        Using w As New DialogWatcher
+            Dim counted As Integer
+            DriveModal(Of CustBros)(w, Sub(c)
+                                           c.Serch_Tx.Text = "Ba"
+                                           counted = c.KDZmioFOesT().Count
+                                           c.BٍSort.PerformClick()
+                                           c.OK_Button.PerformClick()
+                                       End Sub)
+            SharedState.ShowCustomerBrowser(PartiesSql, "Cust", "Parties")
+            Assert.That(counted, [Is].EqualTo(2))
+            Assert.That(Global.EjarPro.My.MyProject.Forms.CustBros.DialogResult, [Is].EqualTo(DialogResult.OK))
+            Assert.That(Global.EjarPro.My.MyProject.Forms.CustBros.BrosNam.Text & SharedState.SelectedIndex, [Is].EqualTo("Bandar503"))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub ThePickListPicksByDoubleClickOrEnterAndNotWhenNothingMatches()
+        TestSupport.Sql("INSERT INTO Cust (Mobil, Nam) VALUES ('501', 'Ali'), ('502', 'Badr')")
+        For Each pick In {"none", "double", "enter"}
+            Using w As New DialogWatcher
+                DriveModal(Of CustBros)(w, Sub(c)
+                                               If pick = "none" Then c.Serch_Tx.Text = "zz" : c.OK_Button.PerformClick() : c.Close()
+                                               If pick = "double" Then Raise(c.ResultsList, "OnDoubleClick", EventArgs.Empty)
+                                               If pick = "enter" Then Raise(c, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                                           End Sub)
+                SharedState.ShowCustomerBrowser(PartiesSql, "Cust", "Parties")
+                Assert.That(Global.EjarPro.My.MyProject.Forms.CustBros.DialogResult = DialogResult.OK, [Is].EqualTo(pick <> "none"), pick)
+                If pick = "none" Then Assert.That(w.Shown.Single(), Does.Contain("فضلاً إختر شئ ما"))
+            End Using
+        Next
+    End Sub
+End Class
