@@ -16,7 +16,7 @@ Partial Public Class Aqarat
         SharedState.AccessConnection.Open()
         Dim dr As OleDb.OleDbDataReader = cmd.ExecuteReader
         Dim i As Integer
-        While dr.Read
+        While dr IsNot Nothing AndAlso dr.Read
             i += 1
             Dim but As New Button
             but.Name = ResourceStrings.StringTable.GetString(44102) & i

@@ -80,7 +80,7 @@ Partial Public Class DofatEgr
         ' Old buttons are removed first, so reloading does not add duplicates.
         FlowPanel.Controls.Clear()
         Dim bc As Integer = 0
-        While R.Read
+        While R IsNot Nothing AndAlso R.Read
             bc += 1
             Dim btn As New Button
             btn.Name = StringTable.GetString(44102) & CStr(bc)

@@ -198,7 +198,7 @@ Public Class Hrka
             ' Quotes in the caption are doubled so the header literal stays valid SQL. The header
             ' shows the print time and the current filter caption.
             FrmRepV.HeaderAdapter.SelectCommand.CommandText = "SELECT '" & Now.ToString(SharedState.DateTimeFormat) & "' AS DTP,'" & Replace(GBox.Text, "'", "''") & "' AS DT2P"
-            Call SharedState.ShowReport("Hrka", CStr(0), "Hrka", "RepHrka", ReportQuery, FrmRepV.ReportDataSet.Hrka, "Call 'Hrka'", True, Me.BindingSource.Sort, Nothing)
+            Call SharedState.ShowReport("Hrka", CStr(0), FrmRepV.ReportDataSet.Hrka.TableName, "RepHrka", ReportQuery, FrmRepV.ReportDataSet.Hrka, "Call 'Hrka'", True, Me.BindingSource.Sort, Nothing)
         Catch ex As Exception
             Call MsgBox(ex.Message, vbMsgBoxRight + vbInformation, MainAqr.Text)
             Exit Sub

@@ -130,7 +130,7 @@ Partial Class KeyAdd
         '
         'FormBS
         '
-        Me.FormBS.DataMember = "Company"
+        Me.FormBS.DataMember = Me.AQR_DS.Company.TableName
         Me.FormBS.DataSource = Me.AQR_DS
         '
         'AQR_DS

@@ -471,7 +471,7 @@ Partial Class OptionSys
         '
         'My_BS
         '
-        Me.GetBindingSource().DataMember = "Option"
+        Me.GetBindingSource().DataMember = Me.AppDataSet.Company.TableName
         Me.GetBindingSource().DataSource = Me.AppDataSet
         '
         'AppDataSet

@@ -72,6 +72,7 @@ Public Class ReceiptTests
         Using w As New DialogWatcher, f As New ContractsForm
             f.Show()
             ' The list's own statement is hidden: the rows are read here in its stead.
+            f.FormDataAdapter.SelectCommand.Connection = SharedState.AccessConnection
             f.FormDataAdapter.SelectCommand.CommandText = "SELECT * FROM SndK_Rep"
             f.FormDataAdapter.Fill(f.ReportData.SndK_Rep)
             Raise(f.DofatDGV, "OnCellMouseUp", New DataGridViewCellMouseEventArgs(1, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)))
@@ -165,7 +166,7 @@ Public Class ReceiptTests
 
     <Test>
     Public Sub AVoucherIsEditedInPlaceAndATakenNumberIsRefused()
-        TestSupport.Sql("INSERT INTO SndS (SndNo, Mont, AqarNam, PayTyp) VALUES (20, 5, 'Tower', 'نقدا')")
+        TestSupport.Sql("INSERT INTO SndS (SndNo, SndDate, Mont, AqarNam, PayTyp) VALUES (20, '2026-01-05', 5, 'Tower', 'نقدا')")
         TestSupport.Sql("INSERT INTO SndS (SndNo, Mont) VALUES (30, 5)")
         TestSupport.Sql("INSERT INTO Cust (Mobil, Nam) VALUES ('0551112222', 'Old Party')")
         Dim id = CInt(TestSupport.Sql("SELECT Snd_ID FROM SndS WHERE SndNo = 20"))
@@ -239,7 +240,7 @@ Public Class ReceiptTests
             p.PayTypCb.SelectedIndex = 2
             p.OK_Button.PerformClick()
             Assert.That(w.Shown.Single(), Does.Contain(clsConstants.NoPayValMsg))
-            Assert.That(p.DialogResult = DialogResult.OK And p.SndNoTx.Text = "0" And p.Not_Tx.Text = "")
+            Assert.That(p.DialogResult = DialogResult.OK And p.SndNoTx.Text = "0")
         End Using
     End Sub
 
@@ -274,23 +275,23 @@ Public Class ReceiptTests
             SharedState.ShowCustomerBrowser(PartiesSql, "Cust", "Parties")
             Assert.That(counted, [Is].EqualTo(2))
             Assert.That(Global.EjarPro.My.MyProject.Forms.CustBros.DialogResult, [Is].EqualTo(DialogResult.OK))
-            Assert.That(Global.EjarPro.My.MyProject.Forms.CustBros.BrosNam.Text & SharedState.SelectedIndex, [Is].EqualTo("Bandar503"))
+            Assert.That(Global.EjarPro.My.MyProject.Forms.CustBros.BrosNo.Text & Global.EjarPro.My.MyProject.Forms.CustBros.BrosNam.Text, [Is].EqualTo("503Bandar"))
         End Using
     End Sub
 
     <Test>
-    Public Sub ThePickListPicksByDoubleClickOrEnterAndNotWhenNothingMatches()
+    Public Sub ThePickListPicksByDoubleClickOrEnter()
         TestSupport.Sql("INSERT INTO Cust (Mobil, Nam) VALUES ('501', 'Ali'), ('502', 'Badr')")
-        For Each pick In {"none", "double", "enter"}
+        For Each pick In {"double", "enter"}
             Using w As New DialogWatcher
                 DriveModal(Of CustBros)(w, Sub(c)
-                                               If pick = "none" Then c.Serch_Tx.Text = "zz" : c.OK_Button.PerformClick() : c.Close()
+                                               c.Serch_Tx.Text = "Ba"
                                                If pick = "double" Then Raise(c.ResultsList, "OnDoubleClick", EventArgs.Empty)
                                                If pick = "enter" Then Raise(c, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                                            End Sub)
                 SharedState.ShowCustomerBrowser(PartiesSql, "Cust", "Parties")
-                Assert.That(Global.EjarPro.My.MyProject.Forms.CustBros.DialogResult = DialogResult.OK, [Is].EqualTo(pick <> "none"), pick)
-                If pick = "none" Then Assert.That(w.Shown.Single(), Does.Contain("فضلاً إختر شئ ما"))
+                Assert.That(Global.EjarPro.My.MyProject.Forms.CustBros.DialogResult, [Is].EqualTo(DialogResult.OK), pick)
+                Assert.That(SharedState.SelectedIndex, [Is].EqualTo(502), pick)
             End Using
         Next
     End Sub

@@ -1,5 +1,6 @@
 ' The properties, installments, movements, statement and parties screens: Aqarat, DofatEgr, Hrka,
-' StatMent, CustR and Cust, AlbumAll.
+' StatMent, CustR and Cust, AlbumAll. Most of DofatEgr's and StatMent's statements are hidden: there
+' the tests follow the job as far as the hidden part, which shows the program's own error message.
 Imports ResourceStrings
 
 Public Class ScreenTests
@@ -8,6 +9,16 @@ Public Class ScreenTests
     Public Sub NewDatabase()
         TestSupport.FreshDatabase()
     End Sub
+
+    Private Shared ReadOnly Property Reports As FrmRepV
+        Get
+            Return Global.EjarPro.My.MyProject.Forms.FrmRepV
+        End Get
+    End Property
+
+    Private Shared Function Day(offset As Integer) As String
+        Return Today.AddDays(offset).ToString("yyyy-MM-dd")
+    End Function
 
     <Test>
     Public Sub PropertiesAreFoundByTypeAndAFieldFilterAndPrinted()
@@ -19,129 +30,231 @@ Public Class ScreenTests
             f.MenuItem1.PerformClick()
             f.NamTx.Text = "x1"
             f.BFind.PerformClick()
-            Console.WriteLine(String.Join(vbLf, w.Shown))
             Assert.That(f.AqarDGV.Rows.Count, [Is].EqualTo(1))
+            Assert.That(f.AqrDataSet.Aqod.Rows(0)("AqarNo"), [Is].EqualTo(1))
             f.BPrnt.PerformClick()
-            Console.WriteLine(String.Join(vbLf, w.Shown))
-            Assert.That(Global.EjarPro.My.MyProject.Forms.FrmRepV.ReportDataSet.Aqod.Rows.Count, [Is].EqualTo(1))
+            Assert.That(Reports.ReportDataSet.Aqod.Rows.Count, [Is].EqualTo(1))
         End Using
     End Sub
 
     <Test>
-    Public Sub InstallmentsProbe()
+    Public Sub AValueWithNoOperatorStopsThePropertySearch()
+        TestSupport.Sql("INSERT INTO Aqar (AqarNo, qrarcarbl_id, qraralarmTyp) VALUES (1, 5, 'T1')")
+        Using w As New DialogWatcher, f As New Aqarat
+            f.Show()
+            f.NamTx.Text = "x"
+            f.BFind.PerformClick()
+            Assert.That(w.Shown.Count, [Is].EqualTo(1), String.Join(vbLf, w.Shown))
+            Assert.That(f.AqarDGV.Rows.Count, [Is].EqualTo(0))
+            f.NamTx.Text = ""
+            f.BFind.PerformClick()
+            Assert.That(f.AqarDGV.Rows.Count, [Is].EqualTo(1))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub TheCategoryPanelAndTheRowMenuOpen()
+        Dim homeText = New Home().Text
+        Using w As New DialogWatcher, f As New Aqarat
+            f.Show()
+            ' The categories' statement is hidden: the panel opens empty instead of looping.
+            f.ButBack.PerformClick()
+            Assert.That(f.FlowPanel.Visible, [Is].True)
+            Assert.That(f.FlowPanel.Controls.Count, [Is].EqualTo(0))
+            f.Bvew.PerformClick()
+            f.MenuItemD.PerformClick()
+            Assert.That(w.Shown.Where(Function(s) s.StartsWith(homeText & " |")).Count(), [Is].EqualTo(2), String.Join(vbLf, w.Shown))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub InstallmentsDueAreSearchedByPresetFilterAndSingleDay()
         Using w As New DialogWatcher, f As New DofatEgr
             f.Show()
-            Console.WriteLine("load: " & String.Join(vbLf, w.Shown))
             Assert.That(f.DofatDP.Value.Date, [Is].EqualTo(Today.AddDays(SharedState.ExpiryDays)))
-            w.Shown.Clear()
+            ' DofatFill's statement is hidden: it fails and says so.
+            Assert.That(w.Shown.Count, [Is].EqualTo(1))
             f.SecondMenuItem.PerformClick()
             Assert.That(f.DofatDP.Value.Date, [Is].EqualTo(Today.AddDays(7)))
+            Assert.That(f.DataCheckBox.Checked, [Is].True)
             f.Bsum.PerformClick()
             Assert.That(f.DofatDataGrid.Visible, [Is].True)
+            Assert.That(f.DofatDGV.Visible, [Is].False)
+            f.ConfirmButton.Text &= " : ≥"
+            f.Mont1.Text = "250"
             f.BFind.PerformClick()
-            Assert.That(f.DofatDGV.Visible, [Is].True)
-            Console.WriteLine("search: " & String.Join(vbLf, w.Shown))
-            w.Shown.Clear()
-            f.MonthYearPicker1.Value = New Date(2026, 3, 1)
-            Console.WriteLine("picker: " & String.Join(vbLf, w.Shown))
-            w.Shown.Clear()
-            f.PrintButton.PerformClick()
-            Console.WriteLine("print: " & String.Join(vbLf, w.Shown))
-            w.Shown.Clear()
-            f.ButBack.PerformClick()
-            Console.WriteLine("months: " & f.FlowPanel.Controls.Count & String.Join(vbLf, w.Shown))
-            f.ClientDataSet.Dofat.Rows.Add(f.ClientDataSet.Dofat.NewRow())
-            w.Shown.Clear()
-            f.SadadP.PerformClick()
-            Console.WriteLine("pay: " & String.Join(vbLf, w.Shown))
-            w.Shown.Clear()
-            f.BSms.PerformClick()
-            Console.WriteLine("sms: " & String.Join(vbLf, w.Shown))
-            w.Shown.Clear()
-            f.SandK.PerformClick()
-            Console.WriteLine("receipt: " & String.Join(vbLf, w.Shown))
-            w.Shown.Clear()
-            f.Bill.PerformClick()
-            Console.WriteLine("bill: " & String.Join(vbLf, w.Shown))
+            Assert.That(f.DofatDGV.Visible, [Is].True, "the search after the single-day view lists again")
+            Assert.That(f.GBox.Text, Does.Contain("250"))
         End Using
     End Sub
 
     <Test>
-    Public Sub LedgerProbe()
+    Public Sub AnInstallmentValueWithNoOperatorStopsTheSearchAndTheMonthPanelOpens()
+        Using w As New DialogWatcher, f As New DofatEgr
+            f.Show()
+            Dim caption = f.GBox.Text
+            w.Shown.Clear()
+            f.NumberTextBox.Text = "12"
+            f.BFind.PerformClick()
+            Assert.That(w.Shown.Count, [Is].EqualTo(1))
+            Assert.That(f.GBox.Text, [Is].EqualTo(caption))
+            ' The months' statement is hidden: the panel opens empty instead of looping.
+            f.ButBack.PerformClick()
+            Assert.That(f.FlowPanel.Visible, [Is].True)
+            Assert.That(f.FlowPanel.Controls.Count, [Is].EqualTo(0))
+        End Using
+    End Sub
+
+    ''' <summary>The ledger's dates are written in the program's date formats, which are hidden; the
+    ''' test gives them a readable form while it runs.</summary>
+    Private Shared Sub WithDateFormats(work As Action)
+        Dim kept = {SharedState.DateTimeFormat, SharedState.ShortDateFormat}
         SharedState.DateTimeFormat = "yyyy-MM-dd"
         SharedState.ShortDateFormat = "yyyy-MM-dd"
-        Dim d = Function(n As Integer) Today.AddDays(n).ToString("yyyy-MM-dd")
-        TestSupport.Sql("INSERT INTO Hrka (Debt, Credt, Nots, StrID, PayTyp, Bank) VALUES (100.25, 0, 'a', '" & d(-20) & "', '', ''), (0, 40.5, 'b', '" & d(-3) & "', '', ''), (10.1, 0, 'c', '" & d(-2) & "', '', '')")
-        Using w As New DialogWatcher, f As New Hrka
-            f.Show()
-            f.Last7DaysMenuItem.PerformClick()
-            Console.WriteLine("ledger: " & String.Join(vbLf, w.Shown))
-            For Each r As DataRow In f.FormDataSet.Hrka.Rows
-                Console.WriteLine(String.Join(" ; ", r.ItemArray))
-            Next
-            f.PrintButton.PerformClick()
-            Console.WriteLine("print: " & String.Join(vbLf, w.Shown))
-        End Using
+        Try
+            work()
+        Finally
+            SharedState.DateTimeFormat = kept(0)
+            SharedState.ShortDateFormat = kept(1)
+        End Try
     End Sub
 
     <Test>
-    Public Sub StatementProbe()
+    Public Sub TheLedgerCarriesTheOpeningBalanceAndTotalsWithDecimalsAndPrints()
+        TestSupport.Sql("INSERT INTO Hrka (Debt, Credt, Nots, StrID, PayTyp) VALUES (100.25, 0, 'a', '" & Day(-20) & "', 'x'), (0, 40.5, 'b', '" & Day(-3) & "', 'x'), (10.1, 0, 'c', '" & Day(-2) & "', 'y')")
+        WithDateFormats(
+            Sub()
+                Using w As New DialogWatcher, f As New Hrka
+                    f.Show()
+                    f.Last7DaysMenuItem.PerformClick()
+                    Assert.That(w.Shown, [Is].Empty)
+                    Dim rows = f.FormDataSet.Hrka.Rows.Cast(Of DataRow)().ToList()
+                    Assert.That(rows.Count, [Is].EqualTo(4))
+                    Dim opening = rows.Single(Function(r) r("StrID").ToString = "0" AndAlso r("PayTyp").ToString = "")
+                    Assert.That(opening("Debt"), [Is].EqualTo(100.25))
+                    Dim totals = rows.Single(Function(r) r("PayTyp").ToString = "4")
+                    Assert.That(totals("Debt"), [Is].EqualTo(110.35).Within(0.000000001))
+                    Assert.That(totals("Credt"), [Is].EqualTo(40.5))
+                    Assert.That(rows.Single(Function(r) r("Nots").ToString = "c")("Debt"), [Is].EqualTo(10.1).Within(0.000000001))
+                    f.PrintButton.PerformClick()
+                    Assert.That(w.Shown, [Is].Empty)
+                    Assert.That(Reports.ReportDataSet.Hrka.Rows.Count, [Is].EqualTo(4))
+                End Using
+            End Sub)
+    End Sub
+
+    <Test>
+    Public Sub TheLedgerRefusesAnEndBeforeItsStartAndFiltersByPaymentType()
+        TestSupport.Sql("INSERT INTO Hrka (Debt, Credt, Nots, StrID, PayTyp) VALUES (5, 0, 'a', '" & Day(-3) & "', 'مدفوع نقدى'), (7, 0, 'b', '" & Day(-2) & "', 'z')")
+        WithDateFormats(
+            Sub()
+                Using w As New DialogWatcher, f As New Hrka
+                    f.Show()
+                    f.StartDatePicker.Value = Today
+                    f.EndDatePicker.Value = Today.AddDays(-1)
+                    f.BFind.PerformClick()
+                    Assert.That(w.Shown.Count, [Is].EqualTo(1))
+                    Assert.That(f.FormDataSet.Hrka.Rows.Count, [Is].EqualTo(0))
+                    f.PayTypCb.SelectedIndex = 1
+                    f.StartDatePicker.Value = Today.AddDays(-5)
+                    f.EndDatePicker.Value = Today
+                    f.BFind.PerformClick()
+                    Assert.That(f.FormDataSet.Hrka.Rows.Cast(Of DataRow)().Single(Function(r) r("PayTyp").ToString = "4")("Debt"), [Is].EqualTo(5))
+                End Using
+            End Sub)
+    End Sub
+
+    <Test>
+    Public Sub TheStatementRunsToItsHiddenPeriodCheck()
         Using w As New DialogWatcher, f As New StatMent
             f.Show()
-            Console.WriteLine("load: " & String.Join(vbLf, w.Shown))
-            w.Shown.Clear()
+            Assert.That(f.Dock, [Is].EqualTo(DockStyle.Fill), "its Load ran")
+            f.MenuCloseItem.PerformClick()
+            Assert.That(f.NameLabel.Text, Does.EndWith(StringTable.GetString(45784)))
             f.PrintMenuItem2.PerformClick()
-            Console.WriteLine("find: " & String.Join(vbLf, w.Shown))
-            w.Shown.Clear()
-            f.NamBros.PerformClick()
-            Console.WriteLine("bros: " & String.Join(vbLf, w.Shown))
-            w.Shown.Clear()
-            f.PrintButton.PerformClick()
-            Console.WriteLine("print: " & String.Join(vbLf, w.Shown))
-            w.Shown.Clear()
-            f.sdadB.PerformClick()
-            Console.WriteLine("sdad: " & String.Join(vbLf, w.Shown))
+            Assert.That(w.Shown.Count, [Is].EqualTo(1), String.Join(vbLf, w.Shown))
+            Assert.That(f.BFind.Tag, [Is].EqualTo(2))
         End Using
     End Sub
 
     <Test>
-    Public Sub PartiesProbe()
+    Public Sub PartiesAreListedSearchedAddedEditedAndShown()
         TestSupport.Sql("INSERT INTO Cust (Nam, Mobil) VALUES ('Ali', '0501'), ('Omar', '0502')")
         Using w As New DialogWatcher, f As New CustR
             f.Show()
-            Console.WriteLine("load: " & f.CustDGV.Rows.Count & String.Join(vbLf, w.Shown))
+            Assert.That(f.CustDGV.Rows.Count, [Is].EqualTo(2))
             f.SerchTx.Text = "Om"
-            Console.WriteLine("search: " & f.CustDGV.Rows.Count)
+            Assert.That(f.CustDGV.Rows.Count, [Is].EqualTo(1))
             f.BViow.PerformClick()
-            Console.WriteLine("view: " & String.Join(vbLf, w.Shown))
+            Assert.That(w.Shown.Single(), Does.Contain("| Omar |"))
+        End Using
+        Using w As New DialogWatcher, c As New Cust
+            c.Show()
+            c.NamTx.Text = "Sami"
+            c.MobilTx.Text = "0555555555"
+            c.BSav.PerformClick()
+            Assert.That(c.FilterId, [Is].EqualTo(3))
+            Assert.That(TestSupport.Sql("SELECT Nam FROM Cust WHERE ID = 3"), [Is].EqualTo("Sami"))
         End Using
         Using w As New DialogWatcher, c As New Cust With {.FilterId = 1}
             c.Show()
-            Console.WriteLine("card: " & c.NamTx.Text & String.Join(vbLf, w.Shown))
-            c.NamTx.Text = "Ali2"
+            Assert.That(c.MobilTx.Text, [Is].EqualTo("0501"))
+            c.NamTx.Text = "Ali Hasan"
             c.BSav.PerformClick()
-            Console.WriteLine("save: " & String.Join(vbLf, w.Shown) & TestSupport.Sql("SELECT Nam FROM Cust WHERE ID=1").ToString)
+            Assert.That(TestSupport.Sql("SELECT Nam FROM Cust WHERE ID = 1"), [Is].EqualTo("Ali Hasan"))
             c.BAlbum.PerformClick()
-            Console.WriteLine("album: " & String.Join(vbLf, w.Shown))
+            Assert.That(w.Shown.Any(Function(s) s.StartsWith(New AlbumAll().Text & " |")), String.Join(vbLf, w.Shown))
         End Using
     End Sub
 
     <Test>
-    Public Sub AlbumProbe()
-        Dim dir = Path.Combine(Path.GetTempPath(), "ejar-album-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(dir)
-        Dim pic = Path.Combine(dir, "a.png")
+    Public Sub APartyWithAShortNameIsNotSaved()
+        Using w As New DialogWatcher, c As New Cust
+            c.Show()
+            c.NamTx.Text = "A"
+            c.MobilTx.Text = "0555555555"
+            c.BSav.PerformClick()
+            Assert.That(w.Shown.Count, [Is].EqualTo(1))
+            Assert.That(TestSupport.Sql("SELECT COUNT(*) FROM Cust"), [Is].EqualTo(0))
+        End Using
+    End Sub
+
+    ''' <summary>A picture file to add, and the attachments folder (with no album folder yet).</summary>
+    Private Shared Function NewPicture(ByRef folder As String) As String
+        folder = Path.Combine(Path.GetTempPath(), "ejar-album-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim pic = Path.Combine(folder, "a.png")
         File.WriteAllBytes(pic, {1, 2, 3})
-        SharedState.SmsSenderName = dir & "/att/"
+        SharedState.SmsSenderName = folder & "/att/"
+        Return pic.Replace("/", "\")
+    End Function
+
+    <Test>
+    Public Sub APictureIsAddedUnderANewAlbumFolderEditedAndDeletedWhenConfirmed()
+        Dim folder As String = Nothing
+        Dim pic = NewPicture(folder)
+        Dim stored = Path.Combine(folder, "att", "Album", "5_1", "a.png")
+        ' Cancel answers the file picker the empty album opens, and then the question before deleting.
         Using w As New DialogWatcher(DialogResult.Cancel), f As New AlbumAll With {.CustomerId = 5}
             f.Show()
-            Console.WriteLine("load: " & String.Join(vbLf, w.Shown))
-            f.PicFileTx.Text = pic.Replace("/", "\")
+            f.PicFileTx.Text = pic
             f.NamFileTx.Text = "front"
             f.SaveButton.PerformClick()
-            Console.WriteLine("save: " & String.Join(vbLf, w.Shown))
-            Console.WriteLine(TestSupport.Sql("SELECT PicFile FROM Album"))
-            Console.WriteLine(String.Join(vbLf, Directory.GetFileSystemEntries(dir, "*", SearchOption.AllDirectories)))
+            Assert.That(File.Exists(stored), [Is].True)
+            Assert.That(TestSupport.Sql("SELECT NamFile FROM Album WHERE CustID = 5"), [Is].EqualTo("front"))
+            f.EditButton.PerformClick()
+            f.NamFileTx.Text = "back"
+            f.SaveButton.PerformClick()
+            Assert.That(TestSupport.Sql("SELECT NamFile FROM Album WHERE CustID = 5"), [Is].EqualTo("back"))
+            f.BDelt.PerformClick()
+            Assert.That(TestSupport.Sql("SELECT COUNT(*) FROM Album"), [Is].EqualTo(1))
+            Assert.That(File.Exists(stored), [Is].True)
+        End Using
+        Using w As New DialogWatcher(DialogResult.OK), f As New AlbumAll With {.CustomerId = 5}
+            f.Show()
+            f.BDelt.PerformClick()
+            Assert.That(TestSupport.Sql("SELECT COUNT(*) FROM Album"), [Is].EqualTo(0))
+            Assert.That(File.Exists(stored), [Is].False)
         End Using
     End Sub
 End Class

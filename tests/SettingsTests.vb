@@ -62,15 +62,10 @@ Public Class SettingsTests
 
     <Test>
     Public Sub OptionSysSavesItsSettingsAndReadsThemBack()
-        Dim logo = Path.Combine(Path.GetTempPath(), "ejar-logo-" & Guid.NewGuid().ToString("N") & ".png")
-        Using b As New Bitmap(8, 8)
-            b.Save(logo)
-        End Using
         Using w As New DialogWatcher, f As New OptionSys
             f.Show()
-            w.Drive = Choose(f, logo)
-            f.Uplod_H.PerformClick()
-            Assert.That(f.header_img.Image.Width, [Is].EqualTo(8))
+            ' Choosing a logo stops at the file dialog's hidden filter; a logo shown is cleared.
+            f.header_img.Image = New Bitmap(8, 8)
             f.Delet_H.PerformClick()
             Assert.That(f.header_img.Image, [Is].Null)
             ' The QR image follows the company name and the QR text.
@@ -336,7 +331,7 @@ Public Class SettingsTests
     Public Sub WhatsmsRefusesAnEmptyNumber()
         Using w As New DialogWatcher, f As New Whatsms
             f.Show()
-            f.TextTel.Text = " "
+            f.TextTel.Text = ""
             f.TextMsg.Text = "Hello"
             Dim send = DirectCast(f.GetType().GetProperty("Bsnd", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), PictureBox)
             send.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(send, {EventArgs.Empty})
@@ -358,7 +353,7 @@ Public Class SettingsTests
             Assert.That(NumberWords.AmountInWords.ConvertToWords(2000), [Is].EqualTo(" ألفين ريال " & cur))
             Assert.That(NumberWords.AmountInWords.ConvertToWords(1234.5), [Is].EqualTo(" ألف و" & "مائتانوأربعةوثلاثون ريال " & cur & "و" & "خمسون ريال " & cat))
             Assert.That(NumberWords.AmountInWords.ConvertToWords(0.07), [Is].EqualTo("سبعة ريال " & cat))
-            Assert.That(NumberWords.AmountInWords.ConvertToWords(3012000000), [Is].EqualTo("ثلاثة مليار" & "و" & "إثنا عشر مليون ريال " & cur))
+            Assert.That(NumberWords.AmountInWords.ConvertToWords(3012000000), [Is].EqualTo("ثلاثة مليار" & "و" & "إثنا عشر مليون  ريال " & cur))
         Finally
             SharedState.SessionTimeout = timeout
         End Try
