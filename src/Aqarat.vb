@@ -195,7 +195,7 @@ Partial Public Class Aqarat
             AppendMenuItemText(MenuItemC)
             Dim a As String() = _activeControl.Text.Split(vbCr)
             _activeControl.Text = a(0)
-            Select Case _activeControl.Name
+            Select Case _activeTextBox.Name
                 Case NamTx.Name : NamTx.Text = ""
                 Case TsnifTx.Name : TsnifTx.Text = ""
                 Case AdresTx.Name : AdresTx.Text = ""

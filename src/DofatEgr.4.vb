@@ -179,9 +179,9 @@ Partial Public Class DofatEgr
             TargetControl.Text = lines(0) + " : " + menuItem.Text
             ' The second amount box is shown only for the between choice, since only that choice
             ' reads it.
-            If TargetControl.Name = "Mont1" And menuItem.Text = "ب" Then
+            If TargetTextBox.Name = "Mont1" And menuItem.Text = "ب" Then
                 Mont2.Visible = True
-            ElseIf TargetControl.Name = "Mont1" And menuItem.Text <> "ب" Then
+            ElseIf TargetTextBox.Name = "Mont1" And menuItem.Text <> "ب" Then
                 Mont2.Visible = False
             End If
             TargetTextBox.Focus()
@@ -219,9 +219,9 @@ Partial Public Class DofatEgr
             ApplyMenuChoice(CloseMenuItem)
             Dim lines() As String = TargetControl.Text.Split(vbCrLf)
             TargetControl.Text = lines(0)
-            ' Matched by control name, so renaming No1, NamTx, TsnifTx or Mont1 stops the matching
-            ' value box from being cleared.
-            Select Case TargetControl.Name
+            ' Matched by the value box's name, so renaming No1, NamTx, TsnifTx or Mont1 stops it
+            ' from being cleared.
+            Select Case TargetTextBox.Name
                 Case "No1"
                     NumberTextBox.Text = ""
                 Case "NamTx"

@@ -16,7 +16,7 @@ Partial Public Class Home
             Dim adres As String = AdresTx.Text, nots As String = NotsTx.Text : LastAqarName = AqarNamTx.Text : PendingCode = ""
             ' The new row is committed before its installments are added: Mono lists no children
             ' of a row still being added.
-            MainBindingSource.AddNew() : MainBindingSource.EndEdit() : DetailBindingSource.AddNew() : BuildNamTx.Focus()
+            MainBindingSource.AddNew() : MainBindingSource.EndEdit() : Dim newRow = MainBindingSource.Position : DetailBindingSource.AddNew() : MainBindingSource.Position = newRow : BuildNamTx.Focus()
             ' The building, owner and address are carried over only when repeat is checked.
             ' The number is then one past the current highest.
             If CBrepet.Checked Then

@@ -55,6 +55,17 @@ Public Class HomeTests
     End Function
 
     <Test>
+    Public Sub ProbeRows()
+        Using w As New DialogWatcher, f = OpenHome()
+            Console.WriteLine("PR pos " & f.MainBindingSource.Position & " cnt " & f.MainBindingSource.Count & " det " & f.DetailBindingSource.Count & " grid " & f.Aqod_DofDGV.Rows.Count & " id " & f.IdLabel.Text & " paid " & f.PaidDG.Text)
+            PressKey(f, Keys.F7)
+            Console.WriteLine("PR f7 " & String.Join("|", w.Shown))
+            f.findTx.Text = "Tow"
+            Console.WriteLine("PR find " & String.Join("|", w.Shown))
+        End Using
+    End Sub
+
+    <Test>
     Public Sub TheSideMenuOpensHomeWithItsIniModesAndANewUnitOnAnEmptyDatabase()
         SharedState.LocalIni.WriteString(StringTable.GetString(58362), StringTable.GetString(70272), "0")
         SharedState.LocalIni.WriteString(StringTable.GetString(58362), StringTable.GetString(13388), "mode-x")
@@ -120,7 +131,7 @@ Public Class HomeTests
             f.TabqCB.Text = "2" : f.MalkMobilTx.Text = "0551234567" : f.MalkNamTx.Text = "Owner A"
             PressKey(f, Keys.F5)
             Assert.That(TestSupport.Sql("SELECT AqarNam || '|' || BuildNam || '|' || AqarNo FROM Ejar WHERE ID = 5"), [Is].EqualTo("Tower Flat 3 2|Tower|3"), String.Join(vbLf, w.Shown))
-            Assert.That(f.SaveButton.Enabled, [Is].False)
+            Assert.That(f.SaveButton.Enabled, [Is].False, String.Join(vbLf, w.Shown))
         End Using
     End Sub
 

@@ -71,10 +71,12 @@ Public Class ReceiptTests
         TestSupport.Sql("INSERT INTO SndK (SndNo, Mont, Nam) VALUES (3, 100, 'Tenant')")
         Using w As New DialogWatcher, f As New ContractsForm
             f.Show()
-            ' The list's own statement is hidden: the rows are read here in its stead.
+            ' The list's own statement is hidden: the rows are read here in its stead (and the grid
+            ' bound again, as Mono's grid does not take up the columns the fill adds).
             f.FormDataAdapter.SelectCommand.Connection = SharedState.AccessConnection
             f.FormDataAdapter.SelectCommand.CommandText = "SELECT * FROM SndK_Rep"
             f.FormDataAdapter.Fill(f.ReportData.SndK_Rep)
+            f.DofatDGV.DataSource = Nothing : f.DofatDGV.DataSource = f.FormBindingSource
             Raise(f.DofatDGV, "OnCellMouseUp", New DataGridViewCellMouseEventArgs(1, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)))
             f.BDelt.PerformClick()
             Assert.That(Count("SELECT COUNT(*) FROM SndK"), [Is].EqualTo(0))
@@ -138,10 +140,10 @@ Public Class ReceiptTests
             f.UsersMenuItem.PerformClick()
             Assert.That(f.StartDatePicker.Value.Date, [Is].EqualTo(New Date(Today.Year, Today.Month, 1)))
             Dim opened As VoucherEntryForm = Nothing
-            DriveModal(Of VoucherEntryForm)(w, Sub(v)
-                                                   opened = v
-                                                   v.Close()
-                                               End Sub)
+            w.Drive = Function(v)
+                          If TypeOf v Is VoucherEntryForm Then opened = v
+                          Return False
+                      End Function
             f.BNew.PerformClick()
             Assert.That(opened, [Is].Not.Null)
         End Using

@@ -46,7 +46,9 @@ Public Class ScreenTests
             f.BFind.PerformClick()
             Assert.That(w.Shown.Count, [Is].EqualTo(1), String.Join(vbLf, w.Shown))
             Assert.That(f.AqarDGV.Rows.Count, [Is].EqualTo(0))
-            f.NamTx.Text = ""
+            ' The search reopened the field's menu: its clear item empties the field.
+            f.MenuItemC.PerformClick()
+            Assert.That(f.NamTx.Text, [Is].Empty)
             f.BFind.PerformClick()
             Assert.That(f.AqarDGV.Rows.Count, [Is].EqualTo(1))
         End Using
@@ -80,7 +82,8 @@ Public Class ScreenTests
             f.Bsum.PerformClick()
             Assert.That(f.DofatDataGrid.Visible, [Is].True)
             Assert.That(f.DofatDGV.Visible, [Is].False)
-            f.ConfirmButton.Text &= " : ≥"
+            f.ConfirmButton.PerformClick()
+            f.HelpMenuItem.PerformClick()
             f.Mont1.Text = "250"
             f.BFind.PerformClick()
             Assert.That(f.DofatDGV.Visible, [Is].True, "the search after the single-day view lists again")
@@ -98,6 +101,14 @@ Public Class ScreenTests
             f.BFind.PerformClick()
             Assert.That(w.Shown.Count, [Is].EqualTo(1))
             Assert.That(f.GBox.Text, [Is].EqualTo(caption))
+            ' The between choice shows the second amount; the clear item empties both.
+            f.ConfirmButton.PerformClick()
+            f.AboutMenuItem.PerformClick()
+            Assert.That(f.Mont2.Visible, [Is].True)
+            f.Mont1.Text = "5"
+            f.Mont2.Text = "9"
+            f.CloseMenuItem.PerformClick()
+            Assert.That(f.Mont1.Text & f.Mont2.Text, [Is].Empty)
             ' The months' statement is hidden: the panel opens empty instead of looping.
             f.ButBack.PerformClick()
             Assert.That(f.FlowPanel.Visible, [Is].True)

@@ -99,13 +99,19 @@ Public Class SettingsTests
         End Using
     End Sub
 
-    ''' <summary>Leaves the wait form alone and answers the form's file dialog with the file.</summary>
+    ''' <summary>Leaves the wait form alone and answers the form's file dialog (Mono's) once with the file.</summary>
     Private Shared Function Choose(f As Form, file As String) As Func(Of Form, Boolean)
-        Dim dialog = DirectCast(f.GetType().GetField("_openFileDialog", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), FileDialog)
+        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim dialog = f.GetType().GetField("_openFileDialog", flags).GetValue(f)
+        Dim part = Function(name As String) DirectCast(GetType(FileDialog).GetField(name, flags).GetValue(dialog), Control)
+        Dim answered = False
         Return Function(d)
                    If TypeOf d Is WaitForm Then Return True
-                   dialog.FileName = file
-                   Return False
+                   If answered OrElse d IsNot part("openSaveButton").FindForm() Then Return False
+                   answered = True
+                   part("fileNameComboBox").Text = file
+                   d.BeginInvoke(Sub() DirectCast(part("openSaveButton"), Button).PerformClick())
+                   Return True
                End Function
     End Function
 
@@ -167,22 +173,28 @@ Public Class SettingsTests
             ' No terms yet: the form offers to copy them, TypeSelectForm picks the type, none is found.
             f.BEdt.PerformClick()
             Assert.That(w.Shown, Has.Some.StartsWith("نوع العقد"))
+            f.BExt.PerformClick()
             For Each term In {"1|Rent is paid monthly", "2|No subletting"}
-                Dim row = DirectCast(f.FormBS.AddNew(), DataRowView)
+                Dim row = f.AQRDS.Shrot.NewRow()
                 row("NoTx") = term.Split("|"c)(0)
                 row("Bayan") = term.Split("|"c)(1)
-                f.FormBS.EndEdit()
+                f.AQRDS.Shrot.Rows.Add(row)
             Next
+            f.BEdt.PerformClick()
             f.BSav.PerformClick()
-            Assert.That(f.FormBS.Count, [Is].EqualTo(2))
+            Assert.That(f.AQRDS.Shrot.Rows.Count, [Is].EqualTo(2), "listed back")
             f.BEdt.PerformClick()
             f.FromDGV.Item("Bayan", 0).Value = "Rent is paid yearly"
+            f.BSav.PerformClick()
+            Assert.That(TestSupport.Sql("SELECT group_concat(NoTx || ':' || Bayan) FROM Shrot"), [Is].EqualTo("1:Rent is paid yearly,2:No subletting"))
+            ' A right click on the first term, then delete.
+            f.BEdt.PerformClick()
             f.GetType().GetMethod("FromDGV_CellMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f,
-                {f.FromDGV, New DataGridViewCellMouseEventArgs(1, 1, 0, 0, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))})
+                {f.FromDGV, New DataGridViewCellMouseEventArgs(1, 0, 0, 0, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))})
             f.BDelt.PerformClick()
             f.BSav.PerformClick()
-            Assert.That(TestSupport.Sql("SELECT group_concat(NoTx || ':' || Bayan) FROM Shrot"), [Is].EqualTo("1:Rent is paid yearly"))
-            Assert.That(f.FormBS.Count, [Is].EqualTo(1))
+            Assert.That(TestSupport.Sql("SELECT group_concat(NoTx || ':' || Bayan) FROM Shrot"), [Is].EqualTo("2:No subletting"))
+            Assert.That(f.AQRDS.Shrot.Rows.Count, [Is].EqualTo(1))
         End Using
     End Sub
 
@@ -240,11 +252,16 @@ Public Class SettingsTests
         End Using
     End Sub
 
-    Private Shared Function StartGateway(success As String, log As String) As Process
-        Dim gateway = StartStub("mono", """" & Stub("SmsGateway") & """ 8125 " & success, "SMSGW_LOG", log)
+    Private Shared Function StartGateway(success As String, log As String, ByRef port As Integer) As Process
+        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        free.Start()
+        port = DirectCast(free.LocalEndpoint, Net.IPEndPoint).Port
+        free.Stop()
+        Dim at = port
+        Dim gateway = StartStub("mono", """" & Stub("SmsGateway") & """ " & port & " " & success, "SMSGW_LOG", log)
         Pump(Function()
                  Try
-                     Using c As New Net.Sockets.TcpClient("127.0.0.1", 8125)
+                     Using c As New Net.Sockets.TcpClient("127.0.0.1", at)
                      End Using
                      Return True
                  Catch ex As Net.Sockets.SocketException
@@ -262,13 +279,13 @@ Public Class SettingsTests
 
     <Test>
     Public Sub TheWebGatewayIsSavedTestedAndSendsToSeveralNumbers()
-        Dim log = Path.GetTempFileName()
-        Using gateway = StartGateway("1", log), w As New DialogWatcher With {.Drive = Function(d) TypeOf d Is WaitForm}
+        Dim log = Path.GetTempFileName(), port = 0
+        Using gateway = StartGateway("1", log, port), w As New DialogWatcher With {.Drive = Function(d) TypeOf d Is WaitForm}
             Try
                 Using f As New APPSMS
                     f.Show()
                     f.Button2.PerformClick()
-                    f.UrlSendSmsTx.Text = "http://127.0.0.1:8125/send"
+                    f.UrlSendSmsTx.Text = "http://127.0.0.1:" & port & "/send"
                     ' The check for the number and text markers looks for their hidden names.
                     f.StrContintTx.Text &= "&check=" & StringTable.GetString(5680) & StringTable.GetString(5622)
                     f.UserSmsTx.Text = "user1"
@@ -294,7 +311,7 @@ Public Class SettingsTests
                 Using again As New APPSMS
                     again.Show()
                     Assert.That({again.SmsContinTx.Text, again.SmsContinAkdTx.Text}, [Is].EqualTo({"Your rent is due", "Your contract ends"}))
-                    Assert.That(again.UrlSendSmsTx.Text, [Is].EqualTo("http://127.0.0.1:8125/send"))
+                    Assert.That(again.UrlSendSmsTx.Text, [Is].EqualTo("http://127.0.0.1:" & port & "/send"))
                 End Using
             Finally
                 gateway.Kill()
@@ -304,21 +321,23 @@ Public Class SettingsTests
 
     <Test>
     Public Sub AGatewayAnswerIsASuccessOnlyWithTheSuccessText()
-        Using gateway = StartGateway("0", Path.GetTempFileName())
+        Dim port = 0
+        Using gateway = StartGateway("0", Path.GetTempFileName(), port)
             Try
                 SharedState.SmsProvider = StringTable.GetString(11000)
-                SharedState.SmsTemplate = "http://127.0.0.1:8125/send?mobile={PhoneNumber}&message={Msg}"
+                SharedState.SmsTemplate = "http://127.0.0.1:" & port & "/send?mobile={PhoneNumber}&message={Msg}"
                 SharedState.SmsMaxLength = 0
                 SharedState.SmsCheckMode = 1
                 SharedState.SmsSuccessText = "1"
                 Assert.That(SharedState.SendSmsToNumbers("0501234567", "Hi"), Does.StartWith("فشل بالخطأ رقم ( 0"))
                 ' Without the exact check, an answer that holds the success text is enough.
                 SharedState.SmsCheckMode = 0
-                SharedState.SmsSuccessText = ""
+                SharedState.SmsSuccessText = "0"
                 Assert.That(SharedState.SendSmsToNumbers("0501234567", "Hi"), [Is].EqualTo(StringTable.GetString(220)))
                 ' A request the gateway refuses (no number) is a failure with its answer.
-                SharedState.SmsTemplate = "http://127.0.0.1:8125/send?message={Msg}"
-                Assert.That(SharedState.SendSmsToNumbers("0501234567", "Hi"), Does.Contain("missing field"))
+                SharedState.SmsCheckMode = 1
+                SharedState.SmsTemplate = "http://127.0.0.1:" & port & "/send?message={Msg}"
+                Assert.That(SharedState.SendSmsToNumbers("0501234567", "Hi"), Does.StartWith("فشل").And.Contain("missing field"))
                 SharedState.SmsProvider = ""
                 Assert.That(SharedState.SendSmsToNumbers("0501234567", "Hi"), [Is].EqualTo("No Process"))
             Finally
