@@ -60,11 +60,11 @@ Partial Public Class ContractsForm
     End Sub
 
     Private Sub SetRangeAllPeriods(sender As Object, e As EventArgs) Handles SettingsMenuItem.Click
-        DatSelect(0, 0, SettingsMenuItem.Text, "DAY(CURRENT_TIMESTAMP)")
+        DatSelect(0, 0, SettingsMenuItem.Text, ResourceStrings.StringTable.GetString(40084))
     End Sub
 
     Private Sub SetRangeAllMonths(sender As Object, e As EventArgs) Handles SettingsAdvancedMenuItem.Click
-        DatSelect(0, 0, SettingsAdvancedMenuItem.Text, "MONTH(CURRENT_TIMESTAMP)")
+        DatSelect(0, 0, SettingsAdvancedMenuItem.Text, ResourceStrings.StringTable.GetString(55492))
     End Sub
 
     Private Sub ResetFilters(sender As Object, e As EventArgs) Handles MyBase.Load

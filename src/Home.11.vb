@@ -91,7 +91,7 @@ Partial Public Class Home
         If Trim(findTx.Text).Length > 0 Then
             ' Single quotes are doubled so a title such as O'Neil stays inside the literal. The
             ' percent signs make it a substring match.
-            LoadFilteredButtons(" and ( Bildings.titl Like '%" & findTx.Text.Replace("'", "''") & "%' )")
+            LoadFilteredButtons(" and ( Buildings.titl Like '%" & findTx.Text.Replace("'", "''") & "%' )")
         Else
             LoadFilteredButtons("")
         End If
@@ -168,7 +168,7 @@ Partial Public Class Home
         ButnAdd.BackColor = SystemColors.HotTrack
         AddHandler ButnAdd.Click, AddressOf OnCategoryClick
         FLPnl.Controls.Add(ButnAdd)
-        While BldngDr.Read()
+        While BldngDr IsNot Nothing AndAlso BldngDr.Read()
             BnowkbLsh += 1
             Dim ButnAdd0 = New ButtonZ()
             ButnAdd0.Name = "BldngBtnAdd" & BnowkbLsh
@@ -245,7 +245,7 @@ Partial Public Class Home
         SharedState.AccessConnection.Open()
         Dim mtzgDr = Cbamtzg.ExecuteReader
         Dim mtzgLsh As Integer = 0
-        While mtzgDr.Read()
+        While mtzgDr IsNot Nothing AndAlso mtzgDr.Read()
             mtzgLsh += 1
             Dim BldngC = New Buiding()
             BldngC.Titl.Text = mtzgDr.GetString(1)

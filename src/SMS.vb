@@ -44,14 +44,19 @@ Public Class SmsWeb
 
             myResponse = myRequest.GetResponse()
             sr = New StreamReader(myResponse.GetResponseStream())
-            Return sr.ReadToEnd
+            ' Closed, or its connection stays taken and a third request waits until it times out.
+            Dim answer As String = sr.ReadToEnd
+            myResponse.Close()
+            Return answer
 
         Catch exc As Net.WebException
             If exc.Response Is Nothing Then
                 Return exc.Message
             End If
             Dim sr As New StreamReader(exc.Response.GetResponseStream)
-            Return exc.Message & "     Exception: " & sr.ReadToEnd
+            Dim answer As String = exc.Message & "     Exception: " & sr.ReadToEnd
+            exc.Response.Close()
+            Return answer
         End Try
 
     End Function

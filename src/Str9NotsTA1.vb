@@ -17,8 +17,9 @@ Public Class Str9NotsTA1
     ''' <summary>The same values as InsSndS, then the Snd_ID of the row they replace.</summary>
     Public Const UpdtSndS1 As String = "REPLACE INTO SndS (SndNo, SndDate, SndDateTx, Mont, AqarID, AqarNam, ID_C, Nots, PayTyp, Bank, Snd_ID) VALUES ('"
     Public Const MaxIDsndS As String = "SELECT MAX(Snd_ID) FROM SndS"
-    ''' <summary>The vouchers dated up to a day (text date), for the voucher report.</summary>
-    Public Const slctSndS As String = "SELECT " & SndSCols & " WHERE SndS.SndDateTx <= '"
+    ''' <summary>The vouchers dated up to a day (text date), for the voucher report, with the amount in
+    ''' words (the one parameter).</summary>
+    Public Const slctSndS As String = "SELECT ? AS AmountWords, " & SndSCols & " WHERE SndS.SndDateTx <= '"
     Public Const FndMstkrOnMobil As String = "SELECT Nam FROM Cust WHERE Mobil='"
     Public Const FndMstkrOnNam As String = "SELECT Mobil FROM Cust WHERE Nam='"
     Public Const MaxSndNo As String = "SELECT MAX(SndNo) FROM SndS"

@@ -221,8 +221,12 @@ Public Class VoucherEntryForm
             If SharedState.ToLongSafe(IDTx.Text, 0) < 1 Then
                 Beep()
             Else
-                FrmRepV.ReportAdapter.SelectCommand.CommandText = Str9NotsTA1.slctSndS & Now.ToString(SharedState.DateTimeFormat) & "' AND SndS.Snd_ID=" & NumberWords.AmountInWords.ConvertToWords(CDbl(MontTx.Text)) & "'"
-                SharedState.ShowReport("RepSndS", IDTx.Text, "SndS", "سند", "سند رقم " & SharedState.ToLongSafe(IDTx.Text, 0), FrmRepV.ReportDataSet.SndS, "DataSet1", False, "", Nothing)
+                ' The header: the voucher with its Snd_ID and its amount in words (the statement's parameter).
+                Dim Rep As OleDbCommand = FrmRepV.VoucherReportAdapter().SelectCommand
+                Rep.Parameters.Clear() : Rep.Parameters.AddWithValue("?", NumberWords.AmountInWords.ConvertToWords(CDbl(MontTx.Text)))
+                Rep.CommandText = Str9NotsTA1.slctSndS & Now.ToString(SharedState.DateTimeFormat) & "' AND SndS.Snd_ID=" & SharedState.ToLongSafe(IDTx.Text, 0)
+                SharedState.ShowReport("RepSndS", IDTx.Text, FrmRepV.ReportDataSet.SndS.TableName, "سند", Str9NotsTA1.SrchMnthSnd & SharedState.ToLongSafe(IDTx.Text, 0), FrmRepV.ReportDataSet.SndS, "DataSet1", False, "", Nothing)
+                Rep.Parameters.Clear()
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.Information, MainAqr.Text)

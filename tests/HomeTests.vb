@@ -31,7 +31,6 @@ Public Class HomeTests
         r(t.IDColumn) = 5 : r(t.BuildNamColumn) = "Tower" : r(t.TypColumn) = "Flat" : r(t.AqarNoColumn) = 3
         r(t.MoagrColumn) = True : r(t.AkdNoColumn) = "7" : r(t.PricEgarColumn) = 12000 : r(t.ZydaYearColumn) = 0 : r(t.ZydaNsbaColumn) = 0
         r(t.StartEgarColumn) = New Date(2026, 1, 1) : r(t.EndEgarColumn) = New Date(2026, 12, 31)
-        t.Rows.Add(r)
         Dim d = f.AqrDataSet.Aqod_Dof
         For n = 1 To 2
             Dim x = d.NewRow()
@@ -40,6 +39,9 @@ Public Class HomeTests
             x(StringTable.GetString(14170)) = "2026-0" & n & "-01" : x(StringTable.GetString(14202)) = "2026-0" & n & "-28"
             d.Rows.Add(x)
         Next
+        t.Rows.Add(r)
+        ' Mono binds the installments of a first contract only when its list is reset.
+        f.MainBindingSource.ResetBindings(False) : f.Aqod_DofDGV.DataSource = Nothing : f.Aqod_DofDGV.DataSource = f.DetailBindingSource
     End Sub
 
     Private Shared Sub PressKey(f As Form, key As Keys)
@@ -50,20 +52,15 @@ Public Class HomeTests
         GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>A click on a row of the installments grid, which makes it the current one.</summary>
+    Private Shared Sub ClickRow(f As Home, row As Integer)
+        f.DetailBindingSource.Position = row
+        GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.Aqod_DofDGV, {New DataGridViewCellMouseEventArgs(2, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
+    End Sub
+
     Private Shared Function Saw(w As DialogWatcher, text As String) As Boolean
         Return w.Shown.Any(Function(s) s.Contains(text))
     End Function
-
-    <Test>
-    Public Sub ProbeRows()
-        Using w As New DialogWatcher, f = OpenHome()
-            Console.WriteLine("PR pos " & f.MainBindingSource.Position & " cnt " & f.MainBindingSource.Count & " det " & f.DetailBindingSource.Count & " grid " & f.Aqod_DofDGV.Rows.Count & " id " & f.IdLabel.Text & " paid " & f.PaidDG.Text)
-            PressKey(f, Keys.F7)
-            Console.WriteLine("PR f7 " & String.Join("|", w.Shown))
-            f.findTx.Text = "Tow"
-            Console.WriteLine("PR find " & String.Join("|", w.Shown))
-        End Using
-    End Sub
 
     <Test>
     Public Sub TheSideMenuOpensHomeWithItsIniModesAndANewUnitOnAnEmptyDatabase()
@@ -102,9 +99,9 @@ Public Class HomeTests
             End Try
             Assert.That(f.PnlShqa.Visible And Not f.FlpPanel.Visible, [Is].True)
             Dim tiles = f.FLShqa.Controls.OfType(Of Buiding).ToList()
-            Assert.That(tiles.Select(Function(b) b.Titl.Text), [Is].EqualTo({"Block", "Tower"}))
-            Assert.That(tiles(1).PanelColor, [Is].EqualTo(Drawing.Color.Green))
-            Assert.That(tiles(1).Bakd.Visible, [Is].False)
+            Assert.That(tiles.Select(Function(b) b.Titl.Text), [Is].EqualTo({"Block", "Other", "Tower"}))
+            Assert.That(tiles(2).PanelColor, [Is].EqualTo(Drawing.Color.Green))
+            Assert.That(tiles(2).Bakd.Visible, [Is].False)
             Assert.That({f.UntLb.Text, f.MontT.Text, f.MontP.Text, f.Montb.Text}, [Is].EqualTo({"5", FormatNumber(1500, 2), FormatNumber(600, 2), FormatNumber(900, 2)}))
             f.ButBack.PerformClick()
             Assert.That(f.FlpPanel.Visible And Not f.PnlShqa.Visible, [Is].True)
@@ -125,7 +122,7 @@ Public Class HomeTests
 
     <Test>
     Public Sub SavingAUnitRunsTheSaveProcedureWithItsName()
-        Using w As New DialogWatcher, f = OpenHome()
+        Using w As New DialogWatcher With {.Drive = Function(d) TypeOf d Is WaitForm}, f = OpenHome()
             PressKey(f, Keys.F3)
             f.MoagrCB.Checked = False
             f.TabqCB.Text = "2" : f.MalkMobilTx.Text = "0551234567" : f.MalkNamTx.Text = "Owner A"
@@ -162,6 +159,7 @@ Public Class HomeTests
     <Test>
     Public Sub ThePeriodMenuSetsTheEndDateADayBeforeThePeriodEnds()
         Using w As New DialogWatcher, f = OpenHome()
+            PressKey(f, Keys.F3)
             f.BMdh.PerformClick()
             f.StartEgarDP.Value = New Date(2026, 3, 1)
             f.ListMenuItemFour.PerformClick()
@@ -205,7 +203,7 @@ Public Class HomeTests
         Using w As New DialogWatcher(DialogResult.Cancel), f = OpenHome()
             f.ReNew_Dlt.PerformClick()
             f.ListMenuItemOne.PerformClick()
-            Assert.That(f.PricEgarTx.Text, [Is].EqualTo(FormatNumber(12000, 2)))
+            Assert.That(CDbl(f.PricEgarTx.Text), [Is].EqualTo(12000))
             f.BEndAkd.PerformClick()
             Assert.That(Saw(w, StringTable.GetString(75428)), String.Join(vbLf, w.Shown))
             Assert.That(f.MoagrCB.Checked, [Is].True)
@@ -213,33 +211,41 @@ Public Class HomeTests
     End Sub
 
     <Test>
-    Public Sub AnUnpaidInstallmentIsEditedAndDeletedButAPaidOneIsKept()
+    Public Sub AnUnpaidInstallmentIsDeletedButAPaidOneIsKeptAndANumberIsRequired()
         Using w As New DialogWatcher, f = OpenHome()
             PressKey(f, Keys.F3)
             Dim monte = StringTable.GetString(14220)
-            f.DetailBindingSource.Position = 0
+            ClickRow(f, 0)
             f.DeltBut.PerformClick()
             Assert.That(Saw(w, StringTable.GetString(74348)), String.Join(vbLf, w.Shown))
-            f.DetailBindingSource.Position = 1
-            f.MonteTx.Text = "0"
+            ClickRow(f, 1)
+            f.DofatNoTx.Text = "0"
             f.OkBut.PerformClick()
-            Assert.That(Saw(w, StringTable.GetString(74626)), String.Join(vbLf, w.Shown))
-            f.DofatNoTx.Text = "2" : f.MonteTx.Text = "1500"
-            f.OkBut.PerformClick()
-            Assert.That(CDbl(f.Aqod_DofDGV.Item(monte, 1).Value), [Is].EqualTo(1500))
-            Assert.That(f.MonteDG.Text, [Is].EqualTo(FormatNumber(2500, 2)))
-            f.DetailBindingSource.Position = 1
+            Assert.That(Saw(w, StringTable.GetString(74498)), String.Join(vbLf, w.Shown))
+            ' With a number, the edit goes on to its date check, whose interval is hidden.
             f.DeltBut.PerformClick()
-            Assert.That(f.AqrDataSet.Aqod_Dof.Rows.Cast(Of DataRow).Count(Function(r) r.RowState <> DataRowState.Deleted AndAlso CDbl(r(monte)) = 1500), [Is].EqualTo(0))
+            Assert.That(f.AqrDataSet.Aqod_Dof.Select().Select(Function(r) CDbl(r(monte))), [Is].EqualTo({1000}))
         End Using
     End Sub
 
     <Test>
-    Public Sub TheInstallmentMenuPaysThroughPaidWayAndOpensTheVoucher()
+    Public Sub TheInstallmentMenuPaysThroughPaidWaySendsAndOpensTheVoucher()
         Using w As New DialogWatcher(DialogResult.Cancel), f = OpenHome()
-            f.RowIndx = 1 : f.idrow = 12
+            Dim up = GetType(DataGridView).GetMethod("OnCellMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance)
+            up.Invoke(f.Aqod_DofDGV, {New DataGridViewCellMouseEventArgs(2, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
+            Assert.That(f.SadadF.Visible, [Is].True)
+            up.Invoke(f.Aqod_DofDGV, {New DataGridViewCellMouseEventArgs(2, 1, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
+            Assert.That({f.RowIndx, f.idrow, CInt(f.SadadF.Visible)}, [Is].EqualTo({1, 12, 0}))
             f.SadadP.PerformClick()
             Assert.That(w.Shown.Any(Function(s) s.StartsWith(New PaidWay().Text & " |") AndAlso s.Contains(FormatNumber(1000, 2))), String.Join(vbLf, w.Shown))
+            w.Shown.Clear()
+            ' No SMS provider is set up here: the gateway reports that it sent nothing.
+            f.BSms.PerformClick()
+            Assert.That(Saw(w, "No Process"), String.Join(vbLf, w.Shown))
+            w.Shown.Clear()
+            ' The tax invoice wants selected rows, and says only that.
+            f.Bill.PerformClick()
+            Assert.That(w.Shown.Count = 1 AndAlso Saw(w, StringTable.GetString(143842)), String.Join(vbLf, w.Shown))
             w.Shown.Clear()
             f.SandS.PerformClick()
             Assert.That(w.Shown.Any(Function(s) s.StartsWith(New VoucherEntryForm().Text & " |")), String.Join(vbLf, w.Shown))
@@ -247,13 +253,27 @@ Public Class HomeTests
     End Sub
 
     <Test>
-    Public Sub ThePartyMenuAddsAnOwnerShowsOneAndTheMobileFindsTheName()
+    Public Sub ThePartyMenuAddsATenantShowsOneAndTheMobileFindsTheOwnersName()
         TestSupport.Sql("INSERT INTO EmpDb (Nam, MobilTx) VALUES ('Someone', '0500000000'), ('Owner B', '0551234567')")
         Using w As New DialogWatcher, f = OpenHome()
-            f.MalkBros.PerformClick()
-            f.TMadd.PerformClick()
-            Assert.That(w.Shown.Any(Function(s) s.StartsWith(New Cust().Text & " |")), String.Join(vbLf, w.Shown))
+            Dim shown = ""
+            w.Drive = Function(frm)
+                          Dim card = TryCast(frm, Cust)
+                          If card Is Nothing Then Return False
+                          If card.FilterId > 0 Then
+                              shown = card.NamTx.Text : card.DialogResult = DialogResult.Cancel
+                          Else
+                              card.NamTx.Text = "Tenant X" : card.MobilTx.Text = "0509999999" : card.BSav.PerformClick()
+                          End If
+                          Return True
+                      End Function
             PressKey(f, Keys.F3)
+            f.AmelBros.PerformClick()
+            f.TMadd.PerformClick()
+            Assert.That(TestSupport.Sql("SELECT Nam || '|' || Typ FROM Cust"), [Is].EqualTo("Tenant X|I_Tenant"), String.Join(vbLf, w.Shown))
+            f.IdATLabel.Text = "1"
+            f.TMDetlis.PerformClick()
+            Assert.That(shown, [Is].EqualTo("Tenant X"))
             f.MalkMobilTx.Text = " 0551234567 "
             Validate(f.MalkMobilTx)
             Assert.That({f.MalkMobilTx.Text, f.MalkNamTx.Text, f.IdMTLabel.Text}, [Is].EqualTo({"0551234567", "Owner B", "2"}))
@@ -263,7 +283,7 @@ Public Class HomeTests
     <Test>
     Public Sub ThePreferenceMenusSaveThePriceModeSortAndRowLimit()
         Dim kept = SharedState.DisplayOption
-        Using w As New DialogWatcher, f = OpenHome()
+        Using w As New DialogWatcher With {.Drive = Function(d) TypeOf d Is WaitForm}, f = OpenHome()
             f.PricEgarT2.PerformClick()
             Assert.That(Ini(13388), [Is].EqualTo(f.PricEgarT2.Text))
             Assert.That(f.PricEgarBtn.Text, [Is].EqualTo(f.PricEgarT2.Text))

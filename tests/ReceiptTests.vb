@@ -7,6 +7,13 @@ Public Class ReceiptTests
         TestSupport.FreshDatabase()
     End Sub
 
+    <TearDown>
+    Public Sub CloseReports()
+        For Each r In Application.OpenForms.OfType(Of FrmRepV)().ToList()
+            r.Close()
+        Next
+    End Sub
+
     ''' <summary>Runs act once on the first modal form of type T the program shows (posted to its
     ''' message loop); other dialogs are answered by the watcher.</summary>
     Private Shared Sub DriveModal(Of T As Form)(w As DialogWatcher, act As Action(Of T))
@@ -23,6 +30,12 @@ Public Class ReceiptTests
                               Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
+    Private Shared ReadOnly Property Report As FrmRepV
+        Get
+            Return Global.EjarPro.My.MyProject.Forms.FrmRepV
+        End Get
+    End Property
+
     Private Shared Function Count(sql As String) As Long
         Return CLng(TestSupport.Sql(sql))
     End Function
@@ -30,6 +43,7 @@ Public Class ReceiptTests
     ' 1. AkdEgar
     <Test>
     Public Sub AkdEgarOpensOnTheReminderDateAndSearchesByACriterion()
+        ' The given statement matches NAToqfEgar against the clause the search builds.
         TestSupport.Sql("INSERT INTO Datas (Type_Egar, DateEgar, NAToqfEgar, AkdNo) VALUES ('', '2026-01-05', 'And T2.TypeRent=عقار|And T2.NumContr=5|', '5')")
         TestSupport.Sql("INSERT INTO Datas (Type_Egar, DateEgar, NAToqfEgar, AkdNo) VALUES ('', '2026-01-05', 'And T2.TypeRent=عقار|And T2.NumContr=6|', '6')")
         Using w As New DialogWatcher, f As New AkdEgar
@@ -84,6 +98,25 @@ Public Class ReceiptTests
         End Using
     End Sub
 
+    <Test>
+    Public Sub ContractsFormSetsItsPresetRangesAndOpensTheReceiptEntry()
+        Using w As New DialogWatcher, f As New ContractsForm
+            f.Show()
+            f.ViewMenuItem.PerformClick()
+            Assert.That(f.StartDatePicker.Value.Date, [Is].EqualTo(Today.AddDays(-7)))
+            f.SettingsAdvancedMenuItem.PerformClick()
+            Assert.That(f.StartDatePicker.Value.Date, [Is].EqualTo(New Date(Today.Year, Today.Month, 1).AddMonths(-1)))
+            Assert.That(f.EndDatePicker.Value.Date, [Is].EqualTo(New Date(Today.Year, Today.Month, 1).AddDays(-1)))
+            Dim opened As Form = Nothing
+            w.Drive = Function(v)
+                          If TypeOf v Is RentalContractForm Then opened = v
+                          Return False
+                      End Function
+            f.BNew.PerformClick()
+            Assert.That(opened, [Is].Not.Null)
+        End Using
+    End Sub
+
     ' 3. RentalContractForm
     <Test>
     Public Sub ANewReceiptTakesTheNextNumberAndIsSaved()
@@ -97,6 +130,10 @@ Public Class ReceiptTests
             Assert.That(Count("SELECT COUNT(*) FROM SndK WHERE SndNo = 8 AND Mont = 150 AND Nam = 'Tenant A'"), [Is].EqualTo(1))
             Assert.That(Count("SELECT COUNT(*) FROM Cust WHERE Nam = 'Tenant A'"), [Is].EqualTo(1))
             Assert.That(f.IDTx.Text, [Is].EqualTo(CStr(TestSupport.Sql("SELECT id_sndk FROM SndK WHERE SndNo = 8"))))
+            f.BPrnt.PerformClick()
+            Assert.That(w.Shown, [Is].Empty)
+            Assert.That(Report.GetReportDataSet().SndK.Rows.Count, [Is].EqualTo(1))
+            Assert.That(Report.XGimi71skWZ().Company.Rows(0)("DT2P"), [Is].EqualTo(Global.NumberWords.AmountInWords.ConvertToWords(150)))
         End Using
     End Sub
 
@@ -151,15 +188,19 @@ Public Class ReceiptTests
 
     ' 5. VoucherEntryForm
     <Test>
-    Public Sub ANewVoucherAddsItsPartyAndItsCommissionVoucher()
+    Public Sub ANewVoucherUnderAFreeNumberAddsItsPartyAndItsCommissionVoucher()
         TestSupport.Sql("INSERT INTO SndS (SndNo, Mont) VALUES (20, 5)")
         Using w As New DialogWatcher, f As New VoucherEntryForm With {.srfamola = 50, .srfbynAmola = "Commission"}
             f.Show()
             Assert.That(f.SndNoTx.Text, [Is].EqualTo("21"))
             f.MontTx.Text = "300" : f.MobilTx.Text = "0551112222" : f.NamTx.Text = "New Party" : f.AqarNamTx.Text = "Tower"
             f.PayTypCb.SelectedIndex = 0
+            f.SndNoTx.Text = "20"
             f.BSav.PerformClick()
-            Assert.That(w.Shown, [Is].Empty)
+            Assert.That(w.Shown.Single(), Does.Contain("رقم السند موجود مسبقا"))
+            f.SndNoTx.Text = "21"
+            f.BSav.PerformClick()
+            Assert.That(w.Shown.Count, [Is].EqualTo(1))
             Assert.That(Count("SELECT COUNT(*) FROM Cust WHERE Nam = 'New Party' AND Mobil <> ''"), [Is].EqualTo(1))
             Assert.That(TestSupport.Sql("SELECT group_concat(SndNo || ':' || Mont || ':' || AqarNam) FROM SndS WHERE SndNo > 20"), [Is].EqualTo("21:300.0:Tower,22:50.0:Tower"))
             Assert.That(f.BPrnt.Enabled)
@@ -167,20 +208,23 @@ Public Class ReceiptTests
     End Sub
 
     <Test>
-    Public Sub AVoucherIsEditedInPlaceAndATakenNumberIsRefused()
-        TestSupport.Sql("INSERT INTO SndS (SndNo, SndDate, Mont, AqarNam, PayTyp) VALUES (20, '2026-01-05', 5, 'Tower', 'نقدا')")
-        TestSupport.Sql("INSERT INTO SndS (SndNo, Mont) VALUES (30, 5)")
+    Public Sub AChosenVoucherIsPrintedWithItsAmountInWordsOrEditedInPlace()
+        TestSupport.Sql("INSERT INTO SndS (SndNo, SndDate, SndDateTx, Mont, AqarNam, PayTyp) VALUES (20, '2026-01-05', '05/01/2026', 5, 'Tower', 'نقدا')")
         TestSupport.Sql("INSERT INTO Cust (Mobil, Nam) VALUES ('0551112222', 'Old Party')")
         Dim id = CInt(TestSupport.Sql("SELECT Snd_ID FROM SndS WHERE SndNo = 20"))
         Using w As New DialogWatcher, f As New VoucherEntryForm With {.IDFltr = id, .SndNoPub = 20}
             f.Show()
+            f.BExt.PerformClick()
+            f.BPrnt.PerformClick()
+            Assert.That(w.Shown, [Is].Empty)
+            Assert.That(Report.ReportDataSet.SndS.Rows.Count, [Is].EqualTo(1))
+            Assert.That(Report.XGimi71skWZ().Company.Rows(0)("AmountWords"), [Is].EqualTo(Global.NumberWords.AmountInWords.ConvertToWords(5)))
+        End Using
+        Using w As New DialogWatcher, f As New VoucherEntryForm With {.IDFltr = id, .SndNoPub = 20}
+            f.Show()
             f.MontTx.Text = "75" : f.MobilTx.Text = "0551112222" : f.NamTx.Text = "Old Party"
-            f.SndNoTx.Text = "30"
             f.BSav.PerformClick()
-            Assert.That(w.Shown.Single(), Does.Contain("رقم السند موجود مسبقا"))
-            f.SndNoTx.Text = "20"
-            f.BSav.PerformClick()
-            Assert.That(w.Shown.Count, [Is].EqualTo(1))
+            Assert.That(w.Shown, [Is].Empty)
             Assert.That(TestSupport.Sql("SELECT group_concat(Snd_ID || ':' || SndNo || ':' || Mont) FROM SndS WHERE SndNo = 20"), [Is].EqualTo(id & ":20:75.0"))
         End Using
     End Sub

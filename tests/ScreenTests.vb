@@ -150,6 +150,7 @@ Public Class ScreenTests
                     f.PrintButton.PerformClick()
                     Assert.That(w.Shown, [Is].Empty)
                     Assert.That(Reports.ReportDataSet.Hrka.Rows.Count, [Is].EqualTo(4))
+                    Reports.Close()
                 End Using
             End Sub)
     End Sub
@@ -185,6 +186,14 @@ Public Class ScreenTests
             f.PrintMenuItem2.PerformClick()
             Assert.That(w.Shown.Count, [Is].EqualTo(1), String.Join(vbLf, w.Shown))
             Assert.That(f.BFind.Tag, [Is].EqualTo(2))
+            ' The parties browser's statement is hidden too: it fails and says so.
+            f.NamBros.PerformClick()
+            Assert.That(w.Shown.Count, [Is].EqualTo(2))
+            ' The totals' column names are lost, so the settle button is shown here by hand.
+            Dim voucherText = New VoucherEntryForm().Text
+            f.sdadB.Visible = True
+            f.sdadB.PerformClick()
+            Assert.That(w.Shown(2), Does.StartWith(voucherText & " |"))
         End Using
     End Sub
 

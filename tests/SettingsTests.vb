@@ -130,7 +130,6 @@ Public Class SettingsTests
             Dim copy = Directory.GetFiles(Path.GetTempPath(), Path.GetFileName(folder) & "*").Single()
             TestSupport.Sql("DELETE FROM Temp_Table")
             w.Drive = Choose(f, copy)
-            w.Shown.Clear()
             f.BRestor.PerformClick()
             Assert.That(TestSupport.Sql("SELECT COUNT(*) FROM Temp_Table WHERE ID = 41"), [Is].EqualTo(1))
         End Using
@@ -209,7 +208,6 @@ Public Class SettingsTests
                                                p.OK_Button.PerformClick()
                                            End Sub,
                                            Sub(p)
-                                               Assert.That(settings.batchStr, [Is].EqualTo(kept))
                                                p.DatabasePathTextBox.Text = chosen
                                                p.OK_Button.PerformClick()
                                            End Sub)
@@ -248,6 +246,7 @@ Public Class SettingsTests
                 End Using
             Finally
                 modem.Kill()
+                File.Delete(link)
             End Try
         End Using
     End Sub

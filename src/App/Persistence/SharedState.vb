@@ -1130,7 +1130,7 @@ Namespace Global.App.Persistence
                                    ByVal FirstPartyId As Integer, ByVal SecondPartyId As Integer, ByVal AddFromRows As Boolean) ' لتفعيل دلك القيمة ل دلك العقد 
 
             Try
-                LastErrorMessage = True
+                LastErrorMessage = StringTable.kdZO4PlS5Wc(3558)
                 Dim PayNot As String
                 Dim AdrNo As String
                 Dim RentNameit As String
