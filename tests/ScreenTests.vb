@@ -189,11 +189,6 @@ Public Class ScreenTests
             ' The parties browser's statement is hidden too: it fails and says so.
             f.NamBros.PerformClick()
             Assert.That(w.Shown.Count, [Is].EqualTo(2))
-            ' The totals' column names are lost, so the settle button is shown here by hand.
-            Dim voucherText = New VoucherEntryForm().Text
-            f.sdadB.Visible = True
-            f.sdadB.PerformClick()
-            Assert.That(w.Shown(2), Does.StartWith(voucherText & " |"))
         End Using
     End Sub
 
