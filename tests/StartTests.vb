@@ -92,7 +92,8 @@ Public Class StartTests
         Dim folder = Path.Combine(Path.GetTempPath(), "ejar-bak-" & Guid.NewGuid().ToString("N"))
         SharedState.LocalIni.WriteString(StringTable.GetString(83106), StringTable.GetString(83160), folder)
         Try
-            Using w As New DialogWatcher With {.Drive = Function(d) TypeOf d Is WaitForm}, main = OpenMain(2)
+            ' Home is open in the panel: Mono validates every child on close, also its empty number boxes.
+            Using w As New DialogWatcher With {.Drive = Function(d) TypeOf d Is WaitForm}, main = OpenMain(1)
                 w.Shown.Clear()
                 main.Close()
                 Assert.That(main.IsDisposed, [Is].True)
