@@ -47,4 +47,23 @@ Public Class FoundationTests
         Assert.That(second.GetString("Settings", "Name", ""), [Is].EqualTo("x"))
         Assert.That(second.GetString("Settings", "Missing", "default"), [Is].EqualTo("default"))
     End Sub
+
+    <Test>
+    Public Sub EveryFormOpensWithItsControls()
+        Dim failed As New List(Of String)
+        For Each t In GetType(MainAqr).Assembly.GetTypes().Where(Function(x) GetType(Form).IsAssignableFrom(x) AndAlso Not x.IsAbstract AndAlso x.GetConstructor(Type.EmptyTypes) IsNot Nothing)
+            Using w As New DialogWatcher With {.Drive = Function(d) TypeOf d Is WaitForm}
+                Try
+                    Using f = DirectCast(Activator.CreateInstance(t), Form)
+                        f.Show()
+                        If f.Controls.Count = 0 Then failed.Add(t.Name & ": no controls")
+                        f.Close()
+                    End Using
+                Catch ex As Exception
+                    failed.Add(t.Name & ": " & ex.GetBaseException().Message)
+                End Try
+            End Using
+        Next
+        Assert.That(failed, [Is].Empty)
+    End Sub
 End Class
