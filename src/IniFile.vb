@@ -1,5 +1,3 @@
-Imports System.IO
-Imports System.Text
 
 ''' <summary>
 ''' A Windows-style INI file ([section] lines, key=value lines). Every call reads or rewrites the

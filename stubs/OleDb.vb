@@ -2,9 +2,6 @@
 ' these classes hand the program's statements to SQLite (Mono.Data.Sqlite). Only the members the
 ' program calls are here. The Access and SQL Server forms the program's statements use are
 ' translated to SQLite, and EXEC runs a procedure body kept in the database's Procs table.
-Imports System.Data.Common
-Imports System.Globalization
-Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb

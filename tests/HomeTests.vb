@@ -1,6 +1,4 @@
 ' The jobs of Home: units, lease contracts and their installments, from MainAqr's side menu.
-Imports System.Reflection
-Imports App.Persistence
 Imports ResourceStrings
 
 Public Class HomeTests

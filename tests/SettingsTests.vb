@@ -1,9 +1,6 @@
 ' The settings and the messages: OptionSys (settings, logo, QR, backup and restore, printer page,
 ' contract terms), PagSetup, Shrot with TypeSelectForm, Ptchsiting, APPSMS through the GSM modem and
 ' the web SMS gateway stand-ins, Whatsms, the amount in words and the e-invoice QR.
-Imports System.Drawing
-Imports System.Reflection
-Imports App.Persistence
 Imports ResourceStrings
 
 Public Class SettingsTests

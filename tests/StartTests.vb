@@ -1,7 +1,5 @@
 ' The start, the main window and its menus, the alert panel's reminders, backup on close and
 ' compact, the password forms, activation, the query tool and the dashboard.
-Imports System.Reflection
-Imports App.Persistence
 Imports ResourceStrings
 
 Public Class StartTests

@@ -9,8 +9,6 @@
 ' that lacks the number or the text is answered "400 missing field" and nothing is logged.
 '   mono SmsGateway.exe [port] [success text] [log file]
 '   (or SMSGW_PORT, default 8025; SMSGW_SUCCESS, default empty; SMSGW_LOG, default /tmp/sms-gateway.log)
-Imports System.Net
-Imports System.Text
 
 Module SmsGateway
     Sub Main(args As String())
