@@ -105,8 +105,8 @@ Partial Public Class DofatEgr
             whereClause += part
 
             GBox.Text = filterDescription
-            ' A Tag of "True" discards the built clause and filters only on DofatDP's day into the
-            ' single-day grid. A Tag other than "True" or "False" only updates the caption.
+            ' The Tag that Bsum sets discards the built clause and filters only on DofatDP's day into
+            ' the single-day grid; the starting Tag runs the search; any other Tag only updates the caption.
             If BFind.Tag = ResourceStrings.StringTable.GetString(516) Then
                 DofatFill(whereClause, False)
                 DofatDGV.Visible = True

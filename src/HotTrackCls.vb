@@ -4,24 +4,29 @@
 Public Class HotTrackCls
     Inherits ProfessionalColorTable
 
-    Public Overrides ReadOnly Property MenuItemSelected As Color
+    Protected Overridable ReadOnly Property Shade As Color
         Get
             Return SystemColors.HotTrack
+        End Get
+    End Property
+    Public Overrides ReadOnly Property MenuItemSelected As Color
+        Get
+            Return Shade
         End Get
     End Property
     Public Overrides ReadOnly Property MenuItemBorder As Color
         Get
-            Return SystemColors.HotTrack
+            Return Shade
         End Get
     End Property
     Public Overrides ReadOnly Property MenuItemSelectedGradientBegin As Color
         Get
-            Return SystemColors.HotTrack
+            Return Shade
         End Get
     End Property
     Public Overrides ReadOnly Property MenuItemSelectedGradientEnd As Color
         Get
-            Return SystemColors.HotTrack
+            Return Shade
         End Get
     End Property
 End Class

@@ -106,7 +106,7 @@ Partial Public Class OptionSys
             Return Nothing
         End Try
     End Function
-    Private Sub HandleFormKeyDown(ByVal e As Object, ByVal m As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleFormKeyDown(ByVal e As Object, ByVal m As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         ' Errors are skipped, for example when no control is active.
         On Error Resume Next

@@ -10,13 +10,11 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
     End Enum
 
     Public Enum SeriesChartType
-        Column
         Line
         Pie
     End Enum
 
     Public Enum ChartValueType
-        Auto
         [Double]
         [String]
         [Date]

@@ -6,18 +6,14 @@ Namespace Global.Microsoft.Reporting.WinForms
 
     Public Enum ProcessingMode
         Local
-        Remote
     End Enum
 
     Public Enum DisplayMode
-        Normal
         PrintLayout
     End Enum
 
     Public Enum ZoomMode
         FullPage
-        PageWidth
-        Percent
     End Enum
 
     Public Class ReportDataSource
@@ -51,15 +47,13 @@ Namespace Global.Microsoft.Reporting.WinForms
         Public Property ProcessingMode As ProcessingMode
         Public Property ZoomMode As ZoomMode
         Public Property DocumentMapWidth As Integer
-        Private _pageSettings As Printing.PageSettings
-        Private _displayMode As DisplayMode
 
+        ''' <summary>The page settings and the display mode shape a rendered page, which this
+        ''' stand-in does not draw.</summary>
         Public Sub SetPageSettings(pageSettings As Printing.PageSettings)
-            _pageSettings = pageSettings
         End Sub
 
         Public Sub SetDisplayMode(mode As DisplayMode)
-            _displayMode = mode
         End Sub
 
         ''' <summary>

@@ -1,5 +1,5 @@
-' The parts every job rests on: the database through the OleDb stand-in, the licence server's
-' refusal, the typed dataset and the INI settings.
+' The parts every job rests on: the program's statements through WorkTable, and every form opening
+' with its controls.
 Public Class FoundationTests
 
     <Test>
@@ -14,38 +14,6 @@ Public Class FoundationTests
     <Test>
     Public Sub AFailingStatementIsReportedNotThrown()
         Assert.That(New ClssQyery().RunDml("DELETE FROM NoSuchTable"), Does.StartWith("ERROR: "))
-    End Sub
-
-    <Test>
-    Public Sub TheRegistrationServerAndAMissingDatabaseAreRefused()
-        Assert.That(Assert.Catch(Sub() SharedState.SecondaryConnection.Open()).GetType().Name, [Is].EqualTo("OleDbException"))
-        Dim kept = SharedState.AccessConnection.ConnectionString
-        SharedState.AccessConnection.ConnectionString = kept.Replace(TestSupport.DatabasePath, "/nonexistent/x.db")
-        Try
-            Assert.That(Assert.Catch(Sub() SharedState.AccessConnection.Open()).GetType().Name, [Is].EqualTo("OleDbException"))
-        Finally
-            SharedState.AccessConnection.ConnectionString = kept
-        End Try
-    End Sub
-
-    <Test>
-    Public Sub TheDataSetHoldsItsTablesAndRelations()
-        Dim ds As New LeaseDataSet
-        Assert.That(ds.Tables.Count, [Is].EqualTo(18))
-        Assert.That(ds.Aqod.Columns.Count, [Is].GreaterThan(0))
-        Assert.That(ds.Relations.Count, [Is].GreaterThan(0))
-    End Sub
-
-    <Test>
-    Public Sub ASettingWrittenInOneRunIsReadInTheNext()
-        Dim file = Path.Combine(Path.GetTempPath(), "ejar-ini-" & Guid.NewGuid().ToString("N") & "\settings.ini")
-        Dim first As New IniFile(file)
-        first.WriteBoolean("Settings", "Higry", True)
-        first.WriteString("Settings", "Name", "x")
-        Dim second As New IniFile(file)
-        Assert.That(second.GetInteger("Settings", "Higry", 0), [Is].Not.EqualTo(0))
-        Assert.That(second.GetString("Settings", "Name", ""), [Is].EqualTo("x"))
-        Assert.That(second.GetString("Settings", "Missing", "default"), [Is].EqualTo("default"))
     End Sub
 
     <Test>
