@@ -43,17 +43,17 @@ Public Class HomeTests
     End Sub
 
     Private Shared Sub PressKey(f As Form, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(key)})
+        Raise(f, "OnKeyDown", New KeyEventArgs(key))
     End Sub
 
     Private Shared Sub Validate(c As Control)
-        GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Raise(c, "OnValidated", EventArgs.Empty)
     End Sub
 
     ''' <summary>A click on a row of the installments grid, which makes it the current one.</summary>
     Private Shared Sub ClickRow(f As Home, row As Integer)
         f.DetailBindingSource.Position = row
-        GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.Aqod_DofDGV, {New DataGridViewCellMouseEventArgs(2, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
+        Raise(f.Aqod_DofDGV, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(2, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)))
     End Sub
 
     Private Shared Function Saw(w As DialogWatcher, text As String) As Boolean

@@ -25,17 +25,6 @@ Public Class ReceiptTests
                   End Function
     End Sub
 
-    Private Shared Sub Raise(c As Control, handler As String, e As EventArgs)
-        c.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance,
-                              Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-    End Sub
-
-    Private Shared ReadOnly Property Report As FrmRepV
-        Get
-            Return Global.EjarPro.My.MyProject.Forms.FrmRepV
-        End Get
-    End Property
-
     Private Shared Function Count(sql As String) As Long
         Return CLng(TestSupport.Sql(sql))
     End Function
@@ -132,8 +121,8 @@ Public Class ReceiptTests
             Assert.That(f.IDTx.Text, [Is].EqualTo(CStr(TestSupport.Sql("SELECT id_sndk FROM SndK WHERE SndNo = 8"))))
             f.BPrnt.PerformClick()
             Assert.That(w.Shown, [Is].Empty)
-            Assert.That(Report.GetReportDataSet().SndK.Rows.Count, [Is].EqualTo(1))
-            Assert.That(Report.XGimi71skWZ().Company.Rows(0)("DT2P"), [Is].EqualTo(Global.NumberWords.AmountInWords.ConvertToWords(150)))
+            Assert.That(ReportForm.GetReportDataSet().SndK.Rows.Count, [Is].EqualTo(1))
+            Assert.That(ReportForm.XGimi71skWZ().Company.Rows(0)("DT2P"), [Is].EqualTo(Global.NumberWords.AmountInWords.ConvertToWords(150)))
         End Using
     End Sub
 
@@ -217,8 +206,8 @@ Public Class ReceiptTests
             f.BExt.PerformClick()
             f.BPrnt.PerformClick()
             Assert.That(w.Shown, [Is].Empty)
-            Assert.That(Report.ReportDataSet.SndS.Rows.Count, [Is].EqualTo(1))
-            Assert.That(Report.XGimi71skWZ().Company.Rows(0)("AmountWords"), [Is].EqualTo(Global.NumberWords.AmountInWords.ConvertToWords(5)))
+            Assert.That(ReportForm.ReportDataSet.SndS.Rows.Count, [Is].EqualTo(1))
+            Assert.That(ReportForm.XGimi71skWZ().Company.Rows(0)("AmountWords"), [Is].EqualTo(Global.NumberWords.AmountInWords.ConvertToWords(5)))
         End Using
         Using w As New DialogWatcher, f As New VoucherEntryForm With {.IDFltr = id, .SndNoPub = 20}
             f.Show()

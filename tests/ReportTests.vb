@@ -5,7 +5,7 @@ Public Class ReportTests
     <Test>
     Public Sub AReportShowsTheRowsOfItsStatement()
         TestSupport.Sql("INSERT INTO SndK (id_sndk, SndNo, Mont, Nam) VALUES (901, 77, 250, 'Tenant')")
-        Dim f = Global.EjarPro.My.MyProject.Forms.FrmRepV
+        Dim f = ReportForm
         Dim data = f.GetReportDataSet()
         f.GetHeaderAdapter().SelectCommand.CommandText = "SELECT * FROM Company"
         Using w As New DialogWatcher
@@ -24,7 +24,7 @@ Public Class ReportTests
 
     <Test>
     Public Sub AFailingStatementShowsTheMessageAndNoReport()
-        Dim f = Global.EjarPro.My.MyProject.Forms.FrmRepV
+        Dim f = ReportForm
         Using w As New DialogWatcher
             SharedState.ShowReport("Voucher", "0", f.GetReportDataSet().SndK.TableName, "", "SELECT * FROM NoSuchTable", f.GetReportDataSet().SndK, "", False, "", Nothing)
             Assert.That(w.Shown.Count, [Is].EqualTo(1))

@@ -10,12 +10,6 @@ Public Class ScreenTests
         TestSupport.FreshDatabase()
     End Sub
 
-    Private Shared ReadOnly Property Reports As FrmRepV
-        Get
-            Return Global.EjarPro.My.MyProject.Forms.FrmRepV
-        End Get
-    End Property
-
     Private Shared Function Day(offset As Integer) As String
         Return Today.AddDays(offset).ToString("yyyy-MM-dd")
     End Function
@@ -33,7 +27,7 @@ Public Class ScreenTests
             Assert.That(f.AqarDGV.Rows.Count, [Is].EqualTo(1))
             Assert.That(f.AqrDataSet.Aqod.Rows(0)("AqarNo"), [Is].EqualTo(1))
             f.BPrnt.PerformClick()
-            Assert.That(Reports.ReportDataSet.Aqod.Rows.Count, [Is].EqualTo(1))
+            Assert.That(ReportForm.ReportDataSet.Aqod.Rows.Count, [Is].EqualTo(1))
         End Using
     End Sub
 
@@ -149,8 +143,8 @@ Public Class ScreenTests
                     Assert.That(rows.Single(Function(r) r("Nots").ToString = "c")("Debt"), [Is].EqualTo(10.1).Within(0.000000001))
                     f.PrintButton.PerformClick()
                     Assert.That(w.Shown, [Is].Empty)
-                    Assert.That(Reports.ReportDataSet.Hrka.Rows.Count, [Is].EqualTo(4))
-                    Reports.Close()
+                    Assert.That(ReportForm.ReportDataSet.Hrka.Rows.Count, [Is].EqualTo(4))
+                    ReportForm.Close()
                 End Using
             End Sub)
     End Sub

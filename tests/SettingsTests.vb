@@ -209,7 +209,7 @@ Public Class SettingsTests
                                                p.OK_Button.PerformClick()
                                            End Sub)
             f.Show()
-            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.F2 Or Keys.Alt)})
+            Raise(f, "OnKeyDown", New KeyEventArgs(Keys.F2 Or Keys.Alt))
             Assert.That(settings.batchStr, [Is].EqualTo(chosen))
             Assert.That(w.Shown.Count, [Is].EqualTo(2), "the refusal and the success message")
         End Using
@@ -349,7 +349,7 @@ Public Class SettingsTests
             f.TextTel.Text = ""
             f.TextMsg.Text = "Hello"
             Dim send = DirectCast(f.GetType().GetProperty("Bsnd", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), PictureBox)
-            send.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(send, {EventArgs.Empty})
+            Raise(send, "OnClick", EventArgs.Empty)
             Assert.That(w.Shown.Single(), Does.Contain("Please enter a phone number."))
         End Using
     End Sub

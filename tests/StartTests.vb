@@ -9,11 +9,6 @@ Public Class StartTests
         Return o.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
     End Function
 
-    ''' <summary>Raises a control's protected On... event method, as the user's click or key does.</summary>
-    Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
-
     Private Shared Function OpenMain(firstScreen As Integer) As MainAqr
         SharedState.LocalIni.WriteString(StringTable.GetString(58362), StringTable.GetString(70272), CStr(firstScreen))
         Dim main As New MainAqr

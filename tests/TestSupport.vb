@@ -80,3 +80,18 @@ Public Class DialogWatcher
         _timer.Dispose()
     End Sub
 End Class
+
+''' <summary>What the tests do as a user would, on the program's own forms.</summary>
+Public Module UserActions
+    ''' <summary>Raises a control's protected On... event method, as the user's click or key does.</summary>
+    Public Sub Raise(c As Control, method As String, e As EventArgs)
+        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
+    ''' <summary>The report form as the program reaches it (My.Forms.FrmRepV).</summary>
+    Public ReadOnly Property ReportForm As FrmRepV
+        Get
+            Return Global.EjarPro.My.MyProject.Forms.FrmRepV
+        End Get
+    End Property
+End Module
