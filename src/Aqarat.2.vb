@@ -123,6 +123,32 @@ Partial Public Class Aqarat
         End Try
     End Sub
 
+    Private Sub FormatCellStyle(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles AqarDGV.CellFormatting
+        Try
+            If AqarDGV.Columns(e.ColumnIndex).Name = ResourceStrings.StringTable.GetString(1856) AndAlso e.Value IsNot Nothing Then
+                If e.Value = -2 Then AqarDGV.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.DarkCyan : AqarDGV.Rows(e.RowIndex).DefaultCellStyle.ForeColor = Color.White
+                If e.Value < -1 Then AqarDGV.Rows(e.RowIndex).DefaultCellStyle.Font = New Font(e.CellStyle.Font, FontStyle.Bold)
+            End If
+        Catch ex As Exception
+            Beep()
+        End Try
+    End Sub
+
+    Private Sub ToggleSortOrder(ByVal sender As Object, ByVal e As EventArgs) Handles AqarDGV.Sorted
+        ' Mono's BindingSource takes no brackets around the column name.
+        Dim col As String = AqarDGV.SortedColumn.DataPropertyName & " "
+        If ItemBindings.Sort = col & "desc" Then ItemBindings.Sort = col & "asc" Else ItemBindings.Sort = col & "desc"
+    End Sub
+
+    Private Sub LoadNameSuggestions(ByVal sender As Object, ByVal e As EventArgs) Handles NamTx.Validated
+        Try
+            SharedState.LoadAutoCompleteData(SharedState.QuoteIdentifier(Trim(NamTx.Text)))
+            TsnifTx.AutoCompleteCustomSource = SharedState.CodeSuggestions
+        Catch ex As Exception
+            Beep()
+        End Try
+    End Sub
+
     Private Sub OpenHomeForm(ByVal sender As Object, ByVal e As EventArgs) Handles Bvew.Click
         Dim v As New Home With {
             .SqlFilter = ResourceStrings.StringTable.GetString(45740) & _clickCount

@@ -7,6 +7,7 @@ Partial Public Class Aqarat
         InitializeComponent()
         AddHandler KeyPress, AddressOf FilterKeyPress
         AddHandler ViewContextMenu.Opening, AddressOf UpdateContextMenuVisibility
+        AddHandler Load, AddressOf MaximizeForm
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()>

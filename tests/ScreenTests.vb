@@ -64,6 +64,24 @@ Public Class ScreenTests
     End Sub
 
     <Test>
+    Public Sub ThePropertiesSortPassesToTheirPrintAndANameLoadsTheClassSuggestions()
+        TestSupport.Sql("INSERT INTO Aqar (AqarNo, qrarcarbl_id) VALUES (1, 5)")
+        Using w As New DialogWatcher, main As New MainAqr
+            main.Show()
+            main.ButReport.PerformClick()
+            Dim f = main.PnlContenr.Controls.OfType(Of Aqarat).Single()
+            f.BFind.PerformClick()
+            Dim column = f.AqarDGV.Columns(0)
+            f.AqarDGV.Sort(column, ComponentModel.ListSortDirection.Ascending)
+            f.BPrnt.PerformClick()
+            Assert.That(ReportForm.KD5mI86YUv8().Sort, [Is].EqualTo(column.DataPropertyName & " desc"))
+            ' The suggestions' statement is hidden: they load empty, and the class box takes them.
+            Raise(f.NamTx, "OnValidated", EventArgs.Empty)
+            Assert.That(f.TsnifTx.AutoCompleteCustomSource, [Is].SameAs(SharedState.CodeSuggestions))
+        End Using
+    End Sub
+
+    <Test>
     Public Sub InstallmentsDueAreSearchedByPresetFilterAndSingleDay()
         Using w As New DialogWatcher, f As New DofatEgr
             f.Show()
