@@ -104,5 +104,5 @@ Partial Public Class APPSMS
     Private _pendingValue As Object
     Private _lastValue As Object
     Private _lastApiResult As String
-    Private ReadOnly ContentGroup As System.Windows.Forms.GroupBox
+    Private ReadOnly ContentGroup As New System.Windows.Forms.GroupBox
 End Class

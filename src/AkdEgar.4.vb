@@ -63,7 +63,7 @@ Partial Public Class AkdEgar
     Private Sub OnSearchClick(ByVal sender As Object, ByVal e As EventArgs) Handles PrintButton.Click
 
         Try
-            My.Forms.FrmRepV.GetDataAdapter().SelectCommand.CommandText = "SELECT [UserFinalView].* FROM [UserFinalView] " & GBox.Text & ""
+            My.Forms.FrmRepV.GetHeaderAdapter().SelectCommand.CommandText = "SELECT [UserFinalView].* FROM [UserFinalView] " & GBox.Text & ""
             SharedState.ShowReport(My.Resources.AYFXAYAEQRAYFAYFAYFAYFJXX, 0, My.Forms.FrmRepV.GetReportDataSet().AkodEgar.TableName, "Egar", _savedFilter, My.Forms.FrmRepV.GetReportDataSet().AkodEgar, My.Resources.SGMGNGMTFGMNTFFNAZMBGSNJ, True, GetContractBindingSource().Sort, Nothing)
         Catch p As Exception
             MsgBox(p.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqr.Text)

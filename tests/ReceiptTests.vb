@@ -68,6 +68,17 @@ Public Class ReceiptTests
         End Using
     End Sub
 
+    <Test>
+    Public Sub AkdEgarsPrintRunsTheHeaderStatementItSets()
+        Using w As New DialogWatcher, f As New AkdEgar
+            f.Show()
+            f.PrintButton.PerformClick()
+            ' ScVmiVFg79h is the adapter ShowReport fills the header from.
+            Assert.That(ReportForm.ScVmiVFg79h().SelectCommand.CommandText, Does.StartWith("SELECT [UserFinalView]"))
+            Assert.That(w.Shown, Has.None.Contains("Value cannot be null"))
+        End Using
+    End Sub
+
     ' 2. ContractsForm
     <Test>
     Public Sub ContractsFormDeletesTheChosenReceipt()

@@ -161,6 +161,21 @@ Public Class SettingsTests
     End Sub
 
     <Test>
+    Public Sub TheReportsPrintTheCopiesOfThePageSetup()
+        Using w As New DialogWatcher With {.Drive = Steps(Of PagSetup)(Sub(p)
+                                                                          p.CopyAddND.Value = 2
+                                                                          p.OK_Button.PerformClick()
+                                                                      End Sub)}, f As New OptionSys, a As New AkdEgar
+            f.Show()
+            f.ButPrinterReports.PerformClick()
+            a.Show()
+            a.PrintButton.PerformClick()
+            Assert.That(ReportForm.ReportV.PrinterSettings.Copies, [Is].EqualTo(2))
+            ReportForm.Close()
+        End Using
+    End Sub
+
+    <Test>
     Public Sub ContractTermsAreAddedEditedAndDeleted()
         TestSupport.Sql("DELETE FROM Shrot")
         TestSupport.Sql("INSERT INTO Aqod (Typ) VALUES ('T')")

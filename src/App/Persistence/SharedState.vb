@@ -437,10 +437,10 @@ Namespace Global.App.Persistence
                 Dim WdtLts As Integer
                 Dim xPageSettings As System.Drawing.Printing.PageSettings = New System.Drawing.Printing.PageSettings()
                 xPageSettings.PrinterSettings.PrinterName = Printer
-                xPageSettings.Margins.Top = CInt(LocalIni.GetInteger("PrintSet", "mTop", 5) * 3.937)
-                xPageSettings.Margins.Left = CInt(LocalIni.GetInteger("PrintSet", "mLef", 10) * 3.937)
-                xPageSettings.Margins.Right = CInt(LocalIni.GetInteger("PrintSet", "mRigh", 5) * 3.937)
-                xPageSettings.Margins.Bottom = CInt(LocalIni.GetInteger("PrintSet", "mButm", 5) * 3.937)
+                xPageSettings.Margins.Top = CInt(LocalIni.GetInteger("Report", "TopND", 5) * 3.937)
+                xPageSettings.Margins.Left = CInt(LocalIni.GetInteger("Report", "LeftND", 10) * 3.937)
+                xPageSettings.Margins.Right = CInt(LocalIni.GetInteger("Report", "ReghtND", 5) * 3.937)
+                xPageSettings.Margins.Bottom = CInt(LocalIni.GetInteger("Report", "ButonND", 5) * 3.937)
 
                 HgtLts = LocalIni.GetInteger("PrintSet", "hgtlist", 0)
                 WdtLts = LocalIni.GetInteger("PrintSet", "widlist", 0)
@@ -458,7 +458,7 @@ Namespace Global.App.Persistence
                 xPageSettings.PaperSource = Papersource
                 xPageSettings.Landscape = Orintaion
 
-                My.Forms.FrmRepV.ReportV.PrinterSettings.Copies = LocalIni.GetInteger("PrintSet", "Copies", 1)
+                My.Forms.FrmRepV.ReportV.PrinterSettings.Copies = LocalIni.GetInteger("Report", "CopyAddND", 1)
                 My.Forms.FrmRepV.ReportV.SetPageSettings(xPageSettings)
                 My.Forms.FrmRepV.ReportV.SetDisplayMode(DisplayMode.PrintLayout)
                 My.Forms.FrmRepV.ReportV.ZoomMode = ZoomMode.FullPage
