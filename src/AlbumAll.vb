@@ -133,11 +133,9 @@ Public Class AlbumAll
         Try
             Dim pic As String
 
-            ' Worked example: with CustomerId 5, aqarid 3 and a chosen file C:\img\a.jpg,
-            ' LastIndexOf gives 6, so Mid(s, 7) keeps the backslash and the target ends in
-            ' Album\5_3\a.jpg. A path with no backslash makes Mid fail, and the Catch below
-            ' reports that through msg.
-            pic = SharedState.SmsSenderName & "Album\" & CustomerId & "_" & SharedState.ToLongSafe(AqarIdLabel.Text, 0) & Mid(PicFileTx.Text, PicFileTx.Text.LastIndexOf("\") + 1)
+            ' Worked example: with CustomerId 5, aqarid 3 and a chosen file C:\img\a.jpg (or
+            ' /img/a.jpg), the target ends in Album\5_3\a.jpg.
+            pic = SharedState.SmsSenderName & "Album\" & CustomerId & "_" & SharedState.ToLongSafe(AqarIdLabel.Text, 0) & "\" & Path.GetFileName(PicFileTx.Text)
             ' Add_New.Text is the mode flag. Edit_Click sets "AddNEdi", which means update; any
             ' other value means insert.
             If Add_New.Text = "AddNEdi" Then

@@ -10,7 +10,7 @@ Public Class QueryForm
         Dim rz As Object
         Try
             Dim qq As String = QueryText.Text, suc As Object = 0, flr As Object = 0
-            For Each ff As String In qq.Split(vbCr)
+            For Each ff As String In qq.Split({vbCrLf, vbLf}, StringSplitOptions.None)
                 ' Lines of nine or fewer characters after trimming are skipped and not counted.
                 If Trim(ff).Length > 9 Then
                     rz = mQry.RunDml(ff, False)

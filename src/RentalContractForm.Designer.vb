@@ -74,6 +74,7 @@ Partial Class RentalContractForm
         'SndNoTx
         '
         Me.TableLayoutPanel1.Controls.Add(Me.SndNoTx)
+        Me.TableLayoutPanel1.SetColumnSpan(Me.SndNoTx, 2)
         Me.SndNoTx.Name = "SndNoTx"
         Me.SndNoTx.Dock = DockStyle.Fill
         '

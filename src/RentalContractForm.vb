@@ -136,7 +136,7 @@ Public Class RentalContractForm
             Dim main As OleDb.OleDbCommand = FrmRepV.MSImIn6lXlw().SelectCommand
             main.Parameters.Clear()
             main.Parameters.AddWithValue("?", FilterId)
-            SharedState.ShowReport("", CStr(FilterId), FrmRepV.GetReportDataSet().SndK.TableName, "", "SELECT * FROM SndK WHERE id_sndk=?", FrmRepV.GetReportDataSet().SndK, "RPT/SndKRep.rdlc", False, "", Nothing)
+            SharedState.ShowReport("", CStr(FilterId), FrmRepV.GetReportDataSet().SndK.TableName, "RPT/SndKRep.rdlc", "SELECT * FROM SndK WHERE id_sndk=?", FrmRepV.GetReportDataSet().SndK, "", False, "", Nothing)
             main.Parameters.Clear()
             header.Parameters.Clear()
         Catch ex As Exception

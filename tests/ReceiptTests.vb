@@ -156,6 +156,19 @@ Public Class ReceiptTests
         End Using
     End Sub
 
+    <Test>
+    Public Sub AChosenReceiptPrintsOnItsReportFile()
+        TestSupport.Sql("INSERT INTO SndK (SndNo, Mont, Nam) VALUES (7, 10, 'Tenant A')")
+        Dim id = CInt(TestSupport.Sql("SELECT id_sndk FROM SndK"))
+        Using w As New DialogWatcher, f As New RentalContractForm With {.FilterId = id, .PublishedContractNo = 7}
+            f.Show()
+            f.BExt.PerformClick()
+            f.BPrnt.PerformClick()
+            Assert.That(w.Shown, [Is].Empty)
+            Assert.That(ReportForm.ReportV.LocalReport.ReportPath, Does.EndWith("SndKRep.rdlc"))
+        End Using
+    End Sub
+
     ' 4. MainForm
     <Test>
     Public Sub MainFormSetsItsPresetRangesAndOpensTheVoucherEntry()
@@ -215,6 +228,18 @@ Public Class ReceiptTests
             f.BSav.PerformClick()
             Assert.That(w.Shown, [Is].Empty)
             Assert.That(TestSupport.Sql("SELECT group_concat(Snd_ID || ':' || SndNo || ':' || Mont) FROM SndS WHERE SndNo = 20"), [Is].EqualTo(id & ":20:75.0"))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub APrintedVoucherSpellsItsAmountInSeparateWords()
+        TestSupport.Sql("INSERT INTO SndS (SndNo, SndDate, SndDateTx, Mont, AqarNam, PayTyp) VALUES (20, '2026-01-05', '05/01/2026', 234, 'Tower', 'نقدا')")
+        Dim id = CInt(TestSupport.Sql("SELECT Snd_ID FROM SndS"))
+        Using w As New DialogWatcher, f As New VoucherEntryForm With {.IDFltr = id, .SndNoPub = 20}
+            f.Show()
+            f.BExt.PerformClick()
+            f.BPrnt.PerformClick()
+            Assert.That(ReportForm.XGimi71skWZ().Company.Rows(0)("AmountWords"), [Is].EqualTo("مائتان و أربعة و ثلاثون ريال " & SharedState.CurrencySymbol))
         End Using
     End Sub
 

@@ -364,11 +364,11 @@ Public Class SettingsTests
             Assert.That(NumberWords.AmountInWords.ConvertToWords(1000000000000.0), [Is].EqualTo(""))
             Assert.That(NumberWords.AmountInWords.ConvertToWords(1), [Is].EqualTo("واحد ريال " & cur))
             Assert.That(NumberWords.AmountInWords.ConvertToWords(11), [Is].EqualTo("أحد عشر ريال " & cur))
-            Assert.That(NumberWords.AmountInWords.ConvertToWords(125), [Is].EqualTo("مائةوخمسةوعشرون ريال " & cur))
+            Assert.That(NumberWords.AmountInWords.ConvertToWords(125), [Is].EqualTo("مائة و خمسة و عشرون ريال " & cur))
             Assert.That(NumberWords.AmountInWords.ConvertToWords(2000), [Is].EqualTo(" ألفين ريال " & cur))
-            Assert.That(NumberWords.AmountInWords.ConvertToWords(1234.5), [Is].EqualTo(" ألف و" & "مائتانوأربعةوثلاثون ريال " & cur & "و" & "خمسون ريال " & cat))
+            Assert.That(NumberWords.AmountInWords.ConvertToWords(1234.5), [Is].EqualTo(" ألف  و مائتان و أربعة و ثلاثون ريال " & cur & " و خمسون ريال " & cat))
             Assert.That(NumberWords.AmountInWords.ConvertToWords(0.07), [Is].EqualTo("سبعة ريال " & cat))
-            Assert.That(NumberWords.AmountInWords.ConvertToWords(3012000000), [Is].EqualTo("ثلاثة مليار" & "و" & "إثنا عشر مليون  ريال " & cur))
+            Assert.That(NumberWords.AmountInWords.ConvertToWords(3012000000), [Is].EqualTo("ثلاثة مليار و إثنا عشر مليون  ريال " & cur))
         Finally
             SharedState.SessionTimeout = timeout
         End Try

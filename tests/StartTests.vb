@@ -217,6 +217,18 @@ Public Class StartTests
     End Sub
 
     <Test>
+    Public Sub TheQueryToolRunsLinesEndedByLineFeedsEachOnItsOwn()
+        TestSupport.Sql("DELETE FROM Temp_Table")
+        Using w As New DialogWatcher, q As New QueryForm
+            q.Show()
+            ' Mono's text box ends the lines typed in it with a line feed only.
+            q.QueryText.Text = "INSERT INTO Temp_Table VALUES (1)" & vbLf & "INSERT INTO Temp_Table VALUES (2)"
+            q.OkButton.PerformClick()
+            Assert.That(w.Shown.Single(), Does.Contain("Execute successful 2 Statments"))
+        End Using
+    End Sub
+
+    <Test>
     Public Sub TheDashboardSetsEachPeriodsRange()
         Using w As New DialogWatcher, f As New Dshbord
             f.Show()

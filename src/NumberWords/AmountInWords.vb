@@ -23,7 +23,7 @@ Module AmountInWords
             Return "زيرو"
         End If
 
-        conjunction = "و"
+        conjunction = " و "
 
         hundreds(0) = ""
         hundreds(1) = "مائة"
@@ -102,8 +102,7 @@ Module AmountInWords
                 If Mid(groupDigits, 3, 1) > 0 And Mid(groupDigits, 2, 1) > 1 Then
                     unitsWord = unitsWord + conjunction  'القاعدة-7
                 End If
-                ' Units come before tens, as spoken in Arabic: 125 gives "مائةوخمسةوعشرون" with no
-                ' spaces.
+                ' Units come before tens, as spoken in Arabic: 125 gives "مائة و خمسة و عشرون".
                 groupWords = hundredsWord + unitsWord + tensWord    '---القاعدة-9
                 If Mid(groupDigits, 3, 1) = 1 And Mid(groupDigits, 2, 1) = 1 Then
                     groupWords = hundredsWord + elevenWord
@@ -175,18 +174,18 @@ Module AmountInWords
         ' part ends in a dangling conjunction.
         If billionsPart <> "" Then
             If millionsPart <> "" Or thousandsPart <> "" Or unitsPart <> "" Then
-                billionsPart += conjunction ' " و "
+                billionsPart += conjunction
             End If
 
         End If
         If millionsPart <> "" Then
             If thousandsPart <> "" Or unitsPart <> "" Then
-                millionsPart += conjunction ' " و "
+                millionsPart += conjunction
             End If
         End If
         If thousandsPart <> "" Then
             If unitsPart <> "" Then
-                thousandsPart += conjunction ' " و "
+                thousandsPart += conjunction
             End If
         End If
 
