@@ -15,8 +15,10 @@ Partial Public Class Home
             Dim AgrdTyp As String = TypCB.Text, buildNam As String = BuildNamTx.Text, typIndex As String = TypeComboBox.SelectedIndex, malkMobil As String = MalkMobilTx.Text, malkNam As String = MalkNamTx.Text
             Dim adres As String = AdresTx.Text, nots As String = NotsTx.Text : LastAqarName = AqarNamTx.Text : PendingCode = ""
             ' The new row is committed before its installments are added: Mono lists no children
-            ' of a row still being added.
-            MainBindingSource.AddNew() : MainBindingSource.EndEdit() : Dim newRow = MainBindingSource.Position : DetailBindingSource.AddNew() : MainBindingSource.Position = newRow : BuildNamTx.Focus()
+            ' of a row still being added. Its first installment is committed too (a click on the
+            ' grid ends the program while it is pending), then the grid lists its rows anew: Mono's
+            ' grid lists a committed row a second time.
+            MainBindingSource.AddNew() : MainBindingSource.EndEdit() : Dim newRow = MainBindingSource.Position : DetailBindingSource.AddNew() : DetailBindingSource.EndEdit() : DetailBindingSource.ResetBindings(False) : MainBindingSource.Position = newRow : BuildNamTx.Focus()
             ' The building, owner and address are carried over only when repeat is checked.
             ' The number is then one past the current highest.
             If CBrepet.Checked Then

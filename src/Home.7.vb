@@ -150,6 +150,9 @@ Partial Public Class Home
     End Sub
     Private Sub DeleteCurrentRow(sender As Object, e As EventArgs) Handles DeltBut.Click
         Try
+            ' The row is the grid's current one: when Mono's grid removes a row it leaves the
+            ' binding on the row after the one it then shows as current.
+            DetailBindingSource.Position = Aqod_DofDGV.CurrentRow.Index
             Dim rowId As Integer = SharedState.ToLongSafe(DetailBindingSource.Current(StringTable.GetString(1856)).ToString, 0)
             ' A row holding more than 0.01 in this column cannot be deleted. The 0.01 margin
             ' absorbs rounding left in stored doubles.

@@ -94,7 +94,7 @@ Partial Public Class Home
         End Try
     End Sub
     '****************************************************************************************************
-    Private Sub FilterKeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub FilterKeyPress(sender As Object, e As KeyPressEventArgs)
         On Error Resume Next
         ' Only the amount fields use mode "I". The name fields and every other control fall
         ' through to the "" call after End Select.

@@ -1080,6 +1080,10 @@ Partial Class Home
         Me.TableLayoutPanel9.Dock = DockStyle.Fill
         Me.TableLayoutPanel9.ColumnCount = 7
         Me.TableLayoutPanel9.AutoSize = True
+        ' Columns that fit the panel's 700 pixels, so that OK and Delete lie inside it.
+        For Each w In {50.0!, 150.0!, 150.0!, 80.0!, 100.0!, 0.0!, 170.0!}
+            Me.TableLayoutPanel9.ColumnStyles.Add(New ColumnStyle(SizeType.Absolute, w))
+        Next
         Me.TableLayoutPanel9.Controls.Add(Me.DofatNoTx)
         Me.DofatNoTx.Name = "DofatNoTx"
         Me.DofatNoTx.Dock = DockStyle.Fill
@@ -1121,7 +1125,13 @@ Partial Class Home
         Me.Aqod_DofDGV.Dock = DockStyle.Fill
         Me.Aqod_DofDGV.AutoGenerateColumns = False
         Me.Aqod_DofDGV.DataSource = Me.DetailBindingSource
-        Me.Aqod_DofDGV.Columns.AddRange(New DataGridViewColumn() {Me.IdColumn, Me.OwnerIdColumn, Me.DofatNo, Me.FromDateColumn, Me.FromMonthColumn, Me.ToDateColumn, Me.ToDateTextColumn, Me.Monte, Me.Paid, Me.BalanceColumn, Me.ServiceFeeColumn, Me.DueDateColumn, Me.SecondDateTextColumn, Me.SecondNumberColumn, Me.Nots, Me.PayTyp, Me.Bank})
+        Me.Aqod_DofDGV.Columns.AddRange(New DataGridViewColumn() {Me.IdColumn, Me.OwnerIdColumn, Me.DofatNo, Me.FromDateColumn, Me.FromMonthColumn, Me.ToDateColumn, Me.ToDateTextColumn, Me.Monte, Me.Paid, Me.BalanceColumn, Me.ServiceFeeColumn, Me.DueDateColumn, Me.SecondDateTextColumn, Me.SecondNumberColumn})
+        ' Columns 14 to 21: the tenant's values SaveRecord reads by index and writes to Aqod.
+        For Each c In {"TenentAqr", "TenentBrthDate", "IDEXDate", "Monthly", "AqodMonthVal", "EgarMont", "MstndMadad", "TaznNsba"}
+            Me.AqrDataSet.Aqod_Dof.Columns.Add(c)
+            Me.Aqod_DofDGV.Columns.Add(New DataGridViewTextBoxColumn With {.Name = c, .DataPropertyName = c, .Visible = False})
+        Next
+        Me.Aqod_DofDGV.Columns.AddRange(New DataGridViewColumn() {Me.Nots, Me.PayTyp, Me.Bank})
         Me.Aqod_DofDGV.Columns.Add(New DataGridViewTextBoxColumn With {.Name = ResourceStrings.StringTable.GetString(13680), .DataPropertyName = ResourceStrings.StringTable.GetString(13680), .Visible = False})
         Me.PnlDgv1.Controls.Add(Me.TableLayoutPanel5)
         Me.TableLayoutPanel5.Name = "TableLayoutPanel5"
@@ -1282,6 +1292,15 @@ Partial Class Home
         Me.Name = "Home"
         Me.RightToLeft = RightToLeft.Yes
         Me.Text = "شاشة العرض"
+        AddHandler Me.AqarNoTx.KeyPress, AddressOf Me.FilterKeyPress
+        AddHandler Me.AkdNoTx.KeyPress, AddressOf Me.FilterKeyPress
+        AddHandler Me.PricEgarTx.KeyPress, AddressOf Me.FilterKeyPress
+        AddHandler Me.TaminMontTx.KeyPress, AddressOf Me.FilterKeyPress
+        AddHandler Me.ZydaNsbaTx.KeyPress, AddressOf Me.FilterKeyPress
+        AddHandler Me.MalkMobilTx.KeyPress, AddressOf Me.FilterKeyPress
+        AddHandler Me.AmelMobilTx.KeyPress, AddressOf Me.FilterKeyPress
+        AddHandler Me.DofatNoTx.KeyPress, AddressOf Me.FilterKeyPress
+        AddHandler Me.MonteTx.KeyPress, AddressOf Me.FilterKeyPress
         CType(Me.AqrDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MainBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DetailBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

@@ -14,23 +14,23 @@ Public Class HomeTests
 
     ''' <summary>Opens Home on its own with the open mode that starts no new unit, so that the
     ''' test's contract is the current row.</summary>
-    Private Shared Function OpenHome(Optional withContract As Boolean = True) As Home
+    Private Shared Function OpenHome(Optional withContract As Boolean = True, Optional installments As Integer = 2) As Home
         SharedState.LocalIni.WriteString(StringTable.GetString(58362), StringTable.GetString(70272), "2")
         Dim f As New Home
         f.Show()
-        If withContract Then AddContract(f)
+        If withContract Then AddContract(f, installments)
         Return f
     End Function
 
-    ''' <summary>A contract (id 5) of 12000 for 2026 with two installments, the first one paid.</summary>
-    Private Shared Sub AddContract(f As Home)
+    ''' <summary>A contract (id 5) of 12000 for 2026 with its installments (ids 11, 12..., two by default), the first one paid.</summary>
+    Private Shared Sub AddContract(f As Home, installments As Integer)
         Dim t = f.AqrDataSet.Aqod
         Dim r = t.NewRow()
         r(t.IDColumn) = 5 : r(t.BuildNamColumn) = "Tower" : r(t.TypColumn) = "Flat" : r(t.AqarNoColumn) = 3
         r(t.MoagrColumn) = True : r(t.AkdNoColumn) = "7" : r(t.PricEgarColumn) = 12000 : r(t.ZydaYearColumn) = 0 : r(t.ZydaNsbaColumn) = 0
         r(t.StartEgarColumn) = New Date(2026, 1, 1) : r(t.EndEgarColumn) = New Date(2026, 12, 31)
         Dim d = f.AqrDataSet.Aqod_Dof
-        For n = 1 To 2
+        For n = 1 To installments
             Dim x = d.NewRow()
             x(StringTable.GetString(1856)) = 10 + n : x(d.AqodIDColumn) = 5 : x(StringTable.GetString(14138)) = n : x(StringTable.GetString(14220)) = 1000
             x(StringTable.GetString(14234)) = If(n = 1, 1000, 0) : x(StringTable.GetString(14346)) = If(n = 1, 0, 1000)
@@ -50,10 +50,18 @@ Public Class HomeTests
         Raise(c, "OnValidated", EventArgs.Empty)
     End Sub
 
-    ''' <summary>A click on a row of the installments grid, which makes it the current one.</summary>
+    ''' <summary>A click on a row of the installments grid, which makes its cell the grid's current one.</summary>
     Private Shared Sub ClickRow(f As Home, row As Integer)
-        f.DetailBindingSource.Position = row
+        f.Aqod_DofDGV.CurrentCell = f.Aqod_DofDGV(2, row)
         Raise(f.Aqod_DofDGV, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(2, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)))
+    End Sub
+
+    ''' <summary>Types each character into the box, as the keyboard sends it.</summary>
+    Private Shared Sub TypeText(box As TextBox, text As String)
+        For Each c In text
+            Dim args As Object() = {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)}
+            GetType(TextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, args)
+        Next
     End Sub
 
     Private Shared Function Saw(w As DialogWatcher, text As String) As Boolean
@@ -223,6 +231,51 @@ Public Class HomeTests
             ' With a number, the edit goes on to its date check, whose interval is hidden.
             f.DeltBut.PerformClick()
             Assert.That(f.AqrDataSet.Aqod_Dof.Select().Select(Function(r) CDbl(r(monte))), [Is].EqualTo({1000}))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub AfterADeletionTheNextChosenInstallmentIsTheOneDeleted()
+        Using w As New DialogWatcher, f = OpenHome(installments:=4)
+            PressKey(f, Keys.F3)
+            For i = 1 To 2
+                ClickRow(f, 1)
+                f.DeltBut.PerformClick()
+            Next
+            Assert.That(f.AqrDataSet.Aqod_Dof.Select().Select(Function(r) CInt(r(StringTable.GetString(1856)))), [Is].EqualTo({11, 14}), String.Join(vbLf, w.Shown))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub LettersAreTypedInTheNameBoxesAndOnlyDigitsInTheNumberBoxes()
+        Using w As New DialogWatcher, f = OpenHome()
+            PressKey(f, Keys.F3)
+            For Each box In {f.BuildNamTx, f.AkdNoTx}
+                f.ActiveControl = box : box.Text = ""
+                TypeText(box, "a1")
+            Next
+            Assert.That({f.BuildNamTx.Text, f.AkdNoTx.Text}, [Is].EqualTo({"a1", "1"}))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub ANewContractTakesTheNumberAfterTheHighestSerial()
+        TestSupport.Sql("INSERT INTO isAqodDB (Serial) VALUES (7), (8), (9), (10)")
+        Using w As New DialogWatcher, f = OpenHome()
+            PressKey(f, Keys.F3)
+            f.MoagrCB.Checked = False : f.MoagrCB.Checked = True
+            Assert.That(f.AkdNoTx.Text, [Is].EqualTo("11"))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub AClickOnTheInstallmentsNewRowOfANewUnitKeepsTheProgramRunning()
+        Using w As New DialogWatcher, f = OpenHome(False)
+            PressKey(f, Keys.F2)
+            Dim grid = f.Aqod_DofDGV, cell = grid.GetCellDisplayRectangle(2, grid.NewRowIndex, False)
+            ' The unit's first installment, committed, is listed once, above the grid's new row.
+            Assert.That({grid.Rows.Count, f.AqrDataSet.Aqod_Dof.Rows.Count}, [Is].EqualTo({2, 1}))
+            Raise(grid, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0))
         End Using
     End Sub
 
