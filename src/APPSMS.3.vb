@@ -18,9 +18,9 @@ Partial Public Class APPSMS
 
             Select Case SharedState.SmsProvider
                 Case Is = conne_bd
-                    ' This block runs whenever the port object exists, even if it is closed; the
-                    ' next check then strips the send tabs in that case.
-                    If SharedState.GsmModemPort IsNot Nothing Then
+                    ' This block runs only when the port object exists and is open; the next check
+                    ' strips the send tabs otherwise.
+                    If SharedState.GsmModemPort IsNot Nothing AndAlso SharedState.GsmModemPort.IsOpen Then
 
                         ShowPanel(True, False, ConnectGroup, conne_bd)
                         ConnectGroup.Enabled = False
@@ -199,11 +199,11 @@ Partial Public Class APPSMS
             ' A selection covering the whole field is refused so that one click cannot wipe the
             ' template. An empty field also matches and is left alone.
             If StrContintTx.SelectedText = StrContintTx.Text Then Exit Sub
-            StrContintTx.Text = Replace(StrContintTx.Text, StrContintTx.SelectedText, source.Text, 1)
+            StrContintTx.Text = Replace(StrContintTx.Text, StrContintTx.SelectedText, source.Text, 1, 1)
             StrContintTx.Focus()
         Else
             If UrlSendSmsTx.SelectedText = UrlSendSmsTx.Text Then Exit Sub
-            UrlSendSmsTx.Text = Replace(UrlSendSmsTx.Text, UrlSendSmsTx.SelectedText, source.Text, 1)
+            UrlSendSmsTx.Text = Replace(UrlSendSmsTx.Text, UrlSendSmsTx.SelectedText, source.Text, 1, 1)
             UrlSendSmsTx.Focus()
         End If
     End Sub
