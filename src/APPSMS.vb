@@ -225,9 +225,9 @@ Partial Public Class APPSMS
     End Sub
     Private Sub UpdateCharCount(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMessage.TextChanged
 
-        ' Part count is length \ 70 + 1, so 0 or 69 chars show 1 part, 70 shows 2 and 140 shows 3;
+        ' Part count is (length - 1) \ 70 + 1, so 0 or 70 chars show 1 part, 71 shows 2 and 141 shows 3;
         ' the 2048 is fixed display text.
-        Label11.Text = StringTable.GetString(10322) + ((Len(txtMessage.Text) \ 70) + 1).ToString + StringTable.GetString(10328) + Len(txtMessage.Text).ToString + StringTable.GetString(10336) + Convert.ToString(2048)
+        Label11.Text = StringTable.GetString(10322) + (((Len(txtMessage.Text) - 1) \ 70) + 1).ToString + StringTable.GetString(10328) + Len(txtMessage.Text).ToString + StringTable.GetString(10336) + Convert.ToString(2048)
     End Sub
 #End Region
 
