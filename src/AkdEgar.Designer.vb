@@ -664,6 +664,7 @@ Partial Class AkdEgar
         Me.EndEgar.Name = "EndEgar"
         Me.EndEgar.ReadOnly = True
         Me.EndEgar.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.EndEgar.Visible = False
         Me.EndEgar.Width = 2
         '
         'MalkNam
@@ -1011,6 +1012,7 @@ Partial Class AkdEgar
         Me.StrIDDataGridViewTextBoxColumn.HeaderText = "StrID"
         Me.StrIDDataGridViewTextBoxColumn.Name = "StrIDDataGridViewTextBoxColumn"
         Me.StrIDDataGridViewTextBoxColumn.ReadOnly = True
+        Me.StrIDDataGridViewTextBoxColumn.Visible = False
         '
         'MalkNamDataGridViewTextBoxColumn
         '
@@ -1018,6 +1020,7 @@ Partial Class AkdEgar
         Me.MalkNamDataGridViewTextBoxColumn.HeaderText = "MalkNam"
         Me.MalkNamDataGridViewTextBoxColumn.Name = "MalkNamDataGridViewTextBoxColumn"
         Me.MalkNamDataGridViewTextBoxColumn.ReadOnly = True
+        Me.MalkNamDataGridViewTextBoxColumn.Visible = False
         '
         'MalkMobilDataGridViewTextBoxColumn
         '
@@ -1025,6 +1028,7 @@ Partial Class AkdEgar
         Me.MalkMobilDataGridViewTextBoxColumn.HeaderText = "MalkMobil"
         Me.MalkMobilDataGridViewTextBoxColumn.Name = "MalkMobilDataGridViewTextBoxColumn"
         Me.MalkMobilDataGridViewTextBoxColumn.ReadOnly = True
+        Me.MalkMobilDataGridViewTextBoxColumn.Visible = False
         '
         'AmelNamDataGridViewTextBoxColumn
         '
@@ -1032,6 +1036,7 @@ Partial Class AkdEgar
         Me.AmelNamDataGridViewTextBoxColumn.HeaderText = "AmelNam"
         Me.AmelNamDataGridViewTextBoxColumn.Name = "AmelNamDataGridViewTextBoxColumn"
         Me.AmelNamDataGridViewTextBoxColumn.ReadOnly = True
+        Me.AmelNamDataGridViewTextBoxColumn.Visible = False
         '
         'AmelMobilDataGridViewTextBoxColumn
         '
@@ -1039,6 +1044,7 @@ Partial Class AkdEgar
         Me.AmelMobilDataGridViewTextBoxColumn.HeaderText = "AmelMobil"
         Me.AmelMobilDataGridViewTextBoxColumn.Name = "AmelMobilDataGridViewTextBoxColumn"
         Me.AmelMobilDataGridViewTextBoxColumn.ReadOnly = True
+        Me.AmelMobilDataGridViewTextBoxColumn.Visible = False
         '
         'DRqmDataGridViewTextBoxColumn
         '
@@ -1046,6 +1052,7 @@ Partial Class AkdEgar
         Me.DRqmDataGridViewTextBoxColumn.HeaderText = "DRqm"
         Me.DRqmDataGridViewTextBoxColumn.Name = "DRqmDataGridViewTextBoxColumn"
         Me.DRqmDataGridViewTextBoxColumn.ReadOnly = True
+        Me.DRqmDataGridViewTextBoxColumn.Visible = False
         '
         'EndEgarTxDataGridViewTextBoxColumn
         '
@@ -1053,6 +1060,7 @@ Partial Class AkdEgar
         Me.EndEgarTxDataGridViewTextBoxColumn.HeaderText = "EndEgarTx"
         Me.EndEgarTxDataGridViewTextBoxColumn.Name = "EndEgarTxDataGridViewTextBoxColumn"
         Me.EndEgarTxDataGridViewTextBoxColumn.ReadOnly = True
+        Me.EndEgarTxDataGridViewTextBoxColumn.Visible = False
         '
         'EndEgarDataGridViewTextBoxColumn
         '
@@ -1060,6 +1068,7 @@ Partial Class AkdEgar
         Me.EndEgarDataGridViewTextBoxColumn.HeaderText = "EndEgar"
         Me.EndEgarDataGridViewTextBoxColumn.Name = "EndEgarDataGridViewTextBoxColumn"
         Me.EndEgarDataGridViewTextBoxColumn.ReadOnly = True
+        Me.EndEgarDataGridViewTextBoxColumn.Visible = False
         '
         'StartEgarTxDataGridViewTextBoxColumn
         '
@@ -1067,6 +1076,7 @@ Partial Class AkdEgar
         Me.StartEgarTxDataGridViewTextBoxColumn.HeaderText = "StartEgarTx"
         Me.StartEgarTxDataGridViewTextBoxColumn.Name = "StartEgarTxDataGridViewTextBoxColumn"
         Me.StartEgarTxDataGridViewTextBoxColumn.ReadOnly = True
+        Me.StartEgarTxDataGridViewTextBoxColumn.Visible = False
         '
         'StartEgarDataGridViewTextBoxColumn
         '
@@ -1074,6 +1084,7 @@ Partial Class AkdEgar
         Me.StartEgarDataGridViewTextBoxColumn.HeaderText = "StartEgar"
         Me.StartEgarDataGridViewTextBoxColumn.Name = "StartEgarDataGridViewTextBoxColumn"
         Me.StartEgarDataGridViewTextBoxColumn.ReadOnly = True
+        Me.StartEgarDataGridViewTextBoxColumn.Visible = False
         '
         'BlncDataGridViewTextBoxColumn
         '
@@ -1081,6 +1092,7 @@ Partial Class AkdEgar
         Me.BlncDataGridViewTextBoxColumn.HeaderText = "Blnc"
         Me.BlncDataGridViewTextBoxColumn.Name = "BlncDataGridViewTextBoxColumn"
         Me.BlncDataGridViewTextBoxColumn.ReadOnly = True
+        Me.BlncDataGridViewTextBoxColumn.Visible = False
         '
         'PidDataGridViewTextBoxColumn
         '
@@ -1088,6 +1100,7 @@ Partial Class AkdEgar
         Me.PidDataGridViewTextBoxColumn.HeaderText = "Pid"
         Me.PidDataGridViewTextBoxColumn.Name = "PidDataGridViewTextBoxColumn"
         Me.PidDataGridViewTextBoxColumn.ReadOnly = True
+        Me.PidDataGridViewTextBoxColumn.Visible = False
         '
         'PricEgarDataGridViewTextBoxColumn
         '
@@ -1095,6 +1108,7 @@ Partial Class AkdEgar
         Me.PricEgarDataGridViewTextBoxColumn.HeaderText = "PricEgar"
         Me.PricEgarDataGridViewTextBoxColumn.Name = "PricEgarDataGridViewTextBoxColumn"
         Me.PricEgarDataGridViewTextBoxColumn.ReadOnly = True
+        Me.PricEgarDataGridViewTextBoxColumn.Visible = False
         '
         'AkdNoDataGridViewTextBoxColumn
         '
@@ -1102,6 +1116,7 @@ Partial Class AkdEgar
         Me.AkdNoDataGridViewTextBoxColumn.HeaderText = "AkdNo"
         Me.AkdNoDataGridViewTextBoxColumn.Name = "AkdNoDataGridViewTextBoxColumn"
         Me.AkdNoDataGridViewTextBoxColumn.ReadOnly = True
+        Me.AkdNoDataGridViewTextBoxColumn.Visible = False
         '
         'AqarNamDataGridViewTextBoxColumn
         '
@@ -1109,6 +1124,7 @@ Partial Class AkdEgar
         Me.AqarNamDataGridViewTextBoxColumn.HeaderText = "AqarNam"
         Me.AqarNamDataGridViewTextBoxColumn.Name = "AqarNamDataGridViewTextBoxColumn"
         Me.AqarNamDataGridViewTextBoxColumn.ReadOnly = True
+        Me.AqarNamDataGridViewTextBoxColumn.Visible = False
         '
         'TypDataGridViewTextBoxColumn
         '
@@ -1116,6 +1132,7 @@ Partial Class AkdEgar
         Me.TypDataGridViewTextBoxColumn.HeaderText = "typ"
         Me.TypDataGridViewTextBoxColumn.Name = "TypDataGridViewTextBoxColumn"
         Me.TypDataGridViewTextBoxColumn.ReadOnly = True
+        Me.TypDataGridViewTextBoxColumn.Visible = False
         '
         'IDDataGridViewTextBoxColumn
         '
@@ -1123,6 +1140,7 @@ Partial Class AkdEgar
         Me.IDDataGridViewTextBoxColumn.HeaderText = "ID"
         Me.IDDataGridViewTextBoxColumn.Name = "IDDataGridViewTextBoxColumn"
         Me.IDDataGridViewTextBoxColumn.ReadOnly = True
+        Me.IDDataGridViewTextBoxColumn.Visible = False
         '
         'AkdEgar
         '
