@@ -24,9 +24,22 @@ Public Class CustBros
     Private Sub Serch_Tx_TextChanged(sender As Object, e As EventArgs) Handles Serch_Tx.TextChanged
         ' Doubling single quotes keeps the filter expression valid for names such as O'Neil. The
         ' count shows the filtered rows.
-        BrosDataBS.Filter = "BrosNam Like '%" & Serch_Tx.Text.Replace("'", "''") & "%'"
+        BrosDataBS.Filter = "BrosNam Like '%" & EscapeLikeChars(Serch_Tx.Text).Replace("'", "''") & "%'"
         LstBx_Cont.Text = "عدد المكاتب " & BrosDataBS.Count
     End Sub
+
+    ' Wraps wildcard and bracket characters in brackets so they match literally.
+    Private Function EscapeLikeChars(value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
+                sb.Append("["c).Append(c).Append("]"c)
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 
 
     Private Sub CustBros_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
