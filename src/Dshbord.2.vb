@@ -68,7 +68,7 @@ Partial Public Class Dshbord
             ' Both halves of the UNION use the same expressions so their columns line up. UNION
             ' drops identical rows, so two movements with the same label and date plot once.
             SQlTxt = "SELECT " & groupExpr & " As Expr1," & labelExpr & "+' ' AS Expr2 , Tam_Hrkatb AS TrgmDate FROM achq" & whereClause _
-                & "  UNION SELECT  " & groupExpr & " As Expr1," & labelExpr & "+' ' AS Expr2,  Tam_Hrkatb AS TrgmDate FROM amsak_aqr  ORDER BY " & groupExpr & ""
+                & "  UNION SELECT  " & groupExpr & " As Expr1," & labelExpr & "+' ' AS Expr2,  Tam_Hrkatb AS TrgmDate FROM amsak_aqr" & whereClause & "  ORDER BY " & groupExpr & ""
             ' Fill adds to the rows already in the table, so clearing first keeps the previous
             ' range out of the chart.
             Me.AqrData.ChrtAqr.Rows.Clear()
@@ -84,7 +84,7 @@ Partial Public Class Dshbord
             groupExpr = "[LoWxmdt]+' '+[LoSmeMdd]"
             labelExpr = "[LoWxmdt]+' '+[LoSmeMdd]+' '+StatE2 & TypeNum1"
             ' The rent chart always groups by place and name, whatever chartMode was chosen.
-            SQlTxt = "SELECT " & groupExpr & " As Expr1," & labelExpr & "+' ' AS Expr2 FROM Schk_aqr" & whereClause _
+            SQlTxt = "SELECT " & groupExpr & " As Expr1," & labelExpr & "+' ' AS Expr2, TrgmDate FROM Schk_aqr" & whereClause _
             & "  UNION SELECT  " & groupExpr & " As Expr1," & labelExpr & "+' ' AS Expr2,  Tam_Hrkatb AS TrgmDate FROM amsak_aqr  ORDER BY " & groupExpr
 
             Me.AqrData.DofChrt.Rows.Clear()
