@@ -214,7 +214,7 @@ Partial Public Class Home
         ' count of 2 and rent of 3000.
         For Each r As DataGridViewRow In Aqod_DofDGV.Rows
             If r.IsNewRow Then Exit For
-            If SharedState.ToLongSafe(Aqod_DofDGV.Item("AmelNo", T0).Value.ToString, 0) > 0 Then
+            If SharedState.ToLongSafe(Convert.ToString(Aqod_DofDGV.Item("AmelNo", T0).Value), 0) > 0 Then
                 u += 1
                 m += SharedState.ToDoubleSafe(Aqod_DofDGV.Item("MonteIjar", T0).Value.ToString)
                 s += SharedState.ToDoubleSafe(Aqod_DofDGV.Item("MonteDfa3", T0).Value.ToString)
