@@ -34,6 +34,7 @@ Partial Public Class Home
                 & ",'" & QuoteSql(_draftNumber) & "',N'" & QuoteSql(Elec3dadTx.Text) & "',N'" & QuoteSql(Watr3dadTx.Text) _
                 & "',N'" & QuoteSql(NotsTx.Text) & "',N'" & QuoteSql(NotSelTx.Text) & "'," & SharedState.ToLongSafe(IdLabel.Text, 0)
             _lastResult = CurrentQuery.RunDml(_sqlText, False)
+            If _lastResult <> ClssQyery.SUCCRSLT Then Exit Sub
 
             _sqlText = ""
 
