@@ -31,7 +31,7 @@ Partial Public Class Home
             End If
             AqarNamTx.Text = BuildDisplayName()
             If Trim(AqarNamTx.Text) <> LastAqarName Then
-                If CurrentQuery.GetInt(StringTable.GetString(72588) & Trim(AqarNamTx.Text) & StringTable.GetString(39678), False) >= 1 Then
+                If CurrentQuery.GetInt(StringTable.GetString(72588) & QuoteSql(Trim(AqarNamTx.Text)) & StringTable.GetString(39678), False) >= 1 Then
                     SharedState.ShowMessageDialog(StringTable.GetString(72680), False, False, ImageResources.BitmapResource39(), Color.Blue) : Exit Sub
                 End If
             End If
@@ -47,7 +47,7 @@ Partial Public Class Home
             _operatorName = TypCB.Text
             _renewCount = TypeComboBox.SelectedIndex
             If PendingCode <> AqarNamTx.Text And PendingCode.Length > 2 Then
-                _sqlText = StringTable.GetString(72852) & AqarNamTx.Text & StringTable.GetString(72912) & PendingCode & StringTable.GetString(72950) & AqarNamTx.Text & StringTable.GetString(72912) & PendingCode & StringTable.GetString(73018) & AqarNamTx.Text & StringTable.GetString(72912) & PendingCode & StringTable.GetString(73090)
+                _sqlText = StringTable.GetString(72852) & QuoteSql(AqarNamTx.Text) & StringTable.GetString(72912) & QuoteSql(PendingCode) & StringTable.GetString(72950) & QuoteSql(AqarNamTx.Text) & StringTable.GetString(72912) & QuoteSql(PendingCode) & StringTable.GetString(73018) & QuoteSql(AqarNamTx.Text) & StringTable.GetString(72912) & QuoteSql(PendingCode) & StringTable.GetString(73090)
                 Dim nestedArray As String() = _sqlText.Split(Chr(13))
                 For Each newkLine As String In nestedArray
                     If Trim(newkLine).Length > 9 Then
@@ -61,7 +61,7 @@ Partial Public Class Home
                     SharedState.ShowMessageDialog(StringTable.GetString(73098), False, False, ImageResources.BitmapResource39(), Color.Blue) : AkdNoTx.Focus() : Exit Sub
                 End If
                 If AkdNoTx.Text <> SavedNumber Then
-                    _sqlText = StringTable.GetString(73142) & Trim(AkdNoTx.Text) & StringTable.GetString(73260) & Trim(AkdNoTx.Text) & StringTable.GetString(3720)
+                    _sqlText = StringTable.GetString(73142) & QuoteSql(Trim(AkdNoTx.Text)) & StringTable.GetString(73260) & QuoteSql(Trim(AkdNoTx.Text)) & StringTable.GetString(3720)
                     If CurrentQuery.GetInt(_sqlText, False) >= 1 Then
                         SharedState.ShowMessageDialog(StringTable.GetString(73358), False, False, ImageResources.BitmapResource39(), Color.Blue) : Exit Sub
                     End If
@@ -110,22 +110,22 @@ Partial Public Class Home
                 _draftNumber = "" : AkdNoTx.Text = "" : PricEgarTx.Text = 0 : AmelMobilTx.Text = "" : AmelNamTx.Text = "" : DatTx.Text = "" : StartEgarTx.Text = "" : EndEgarTx.Text = ""
             End If
             If SharedState.ToLongSafe(IdLabel.Text, 0) < 1 Then
-                _lastResult = CurrentQuery.RunDml(StringTable.GetString(73606) & Trim(AqarNamTx.Text) & StringTable.GetString(3720), False)
+                _lastResult = CurrentQuery.RunDml(StringTable.GetString(73606) & QuoteSql(Trim(AqarNamTx.Text)) & StringTable.GetString(3720), False)
                 If _lastResult = StringTable.GetString(3558) Then
-                    IdLabel.Text = CurrentQuery.GetInt(StringTable.GetString(73684) & Trim(AqarNamTx.Text) & StringTable.GetString(39678), False)
+                    IdLabel.Text = CurrentQuery.GetInt(StringTable.GetString(73684) & QuoteSql(Trim(AqarNamTx.Text)) & StringTable.GetString(39678), False)
                 Else
                     Exit Sub
                 End If
             End If
             IdMTLabel.Text = SharedState.RunCountQuery(MalkNamTx.Text)
             If SharedState.ToLongSafe(IdMTLabel.Text, 0) < 1 Then
-                CurrentQuery.RunDml(StringTable.GetString(73770) & _malkMobileKey & StringTable.GetString(48042) & Trim(MalkNamTx.Text) & StringTable.GetString(73862), False)
+                CurrentQuery.RunDml(StringTable.GetString(73770) & _malkMobileKey & StringTable.GetString(48042) & QuoteSql(Trim(MalkNamTx.Text)) & StringTable.GetString(73862), False)
                 IdMTLabel.Text = SharedState.RunCountQuery(MalkNamTx.Text)
             End If
             If MoagrCB.Checked = True Then
                 IdATLabel.Text = SharedState.RunCountQuery(AmelNamTx.Text)
                 If SharedState.ToLongSafe(IdATLabel.Text, 0) < 1 Then
-                    CurrentQuery.RunDml(StringTable.GetString(73770) & _amelMobileKey & StringTable.GetString(48042) & Trim(AmelNamTx.Text) & StringTable.GetString(73886), False)
+                    CurrentQuery.RunDml(StringTable.GetString(73770) & _amelMobileKey & StringTable.GetString(48042) & QuoteSql(Trim(AmelNamTx.Text)) & StringTable.GetString(73886), False)
                     IdATLabel.Text = SharedState.RunCountQuery(AmelNamTx.Text)
                 End If
             End If
@@ -168,7 +168,7 @@ Partial Public Class Home
                     MsgBox(_lastResult, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqr.Text)
                 End If
             End If
-        Catch ex As Exception : MsgBox(_lastResult, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqr.Text)
+        Catch ex As Exception : MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqr.Text)
         End Try
     End Sub
     Private Sub ApplyPeriod(typeIndex As Integer, count As Integer)
