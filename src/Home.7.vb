@@ -47,10 +47,10 @@ Partial Public Class Home
     Private Sub OnGridMouseMove(sender As Object, e As MouseEventArgs) Handles Aqod_DofDGV.MouseClick
         On Error Resume Next
         If e.Y < 28 Then Exit Sub
-        ' Rows are taken as 28 pixels high. VB "/" divides as floating point and assigning to an
-        ' Integer rounds half to even, so e.Y = 70 gives 2.5 → 2 and e.Y = 98 gives 3.5 → 4.
+        ' Rows are taken as 28 pixels high. VB "\" divides as whole numbers and drops the
+        ' remainder, so any click within a row gives that row's number.
         ' Clicks in the top 28 pixels leave the previous value in place.
-        _columnCount = e.Y / 28
+        _columnCount = e.Y \ 28
     End Sub
     Private Sub OnKeyDownHidePanel(sender As Object, e As KeyEventArgs) Handles Aqod_DofDGV.KeyDown
         Select Case e.KeyCode
@@ -106,10 +106,12 @@ Partial Public Class Home
         Try
             If Aqod_DofDGV.Columns(e.ColumnIndex).Name = StringTable.GetString(14346) Then
                 If e.Value IsNot Nothing Then
-                    ' Rows whose value in this column converts to 0 are highlighted. Nothing here
-                    ' clears the colour again.
+                    ' Rows whose value in this column converts to 0 are highlighted. Other rows
+                    ' go back to the default colour.
                     If SharedState.ToLongSafe(CStr(e.Value), 0) = 0 Then
                         Aqod_DofDGV.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.Honeydew
+                    Else
+                        Aqod_DofDGV.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.Empty
                     End If
                 End If
             End If
@@ -196,7 +198,7 @@ Partial Public Class Home
                 SharedState.ShowMessageDialog(StringTable.GetString(74542), False, False, ImageResources.BitmapResource39(), Color.Blue)
                 Exit Sub
             End If
-            If SharedState.ToLongSafe(MonteTx.Text, 0) = 0 Then
+            If SharedState.ToDoubleSafe(MonteTx.Text) = 0 Then
                 SharedState.ShowMessageDialog(StringTable.GetString(74626), False, False, ImageResources.BitmapResource39(), Color.Blue)
                 MonteTx.Focus()
                 Exit Sub
