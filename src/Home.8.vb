@@ -14,7 +14,7 @@ Partial Public Class Home
             msgout = ""
             If SharedState.ToDoubleSafe(PaidDG.Text) > 0 Then
                 msgout = ResourceStrings.StringTable.GetString(74884) & SharedState.ToLongSafe(IdLabel.Text, 0)
-                msgout += ResourceStrings.StringTable.GetString(74996) & AkdNoTx.Text & ResourceStrings.StringTable.GetString(71498) & SharedState.ToLongSafe(IdLabel.Text, 0)
+                msgout += ResourceStrings.StringTable.GetString(74996) & QuoteSql(AkdNoTx.Text) & ResourceStrings.StringTable.GetString(71498) & SharedState.ToLongSafe(IdLabel.Text, 0)
             End If
             msgout += ResourceStrings.StringTable.GetString(75064) & SharedState.ToLongSafe(IdLabel.Text, 0)
             msgout += ResourceStrings.StringTable.GetString(71606) & SharedState.ToLongSafe(IdLabel.Text, 0)
