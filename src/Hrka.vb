@@ -23,7 +23,7 @@ Public Class Hrka
         ' Rows tagged as opening balances are left out of every sum. They appear only through the
         ' opening rows built below.
         Dim PrevFilter As String = " AND StrID < #" & SharedState.FormatDateForReport(CStr(StartDatePicker.Value)) & "# "
-        Dim FLTR_QQUERY As String = " AND StrID >= #" & SharedState.FormatDateForReport(CStr(StartDatePicker.Value)) & "# And StrID < #" & SharedState.FormatDateForReport(CStr(EndDatePicker.Value)) & "#"
+        Dim FLTR_QQUERY As String = " AND StrID >= #" & SharedState.FormatDateForReport(CStr(StartDatePicker.Value)) & "# And StrID < #" & SharedState.FormatDateForReport(CStr(EndDatePicker.Value.AddDays(1))) & "#"
         SumDebt_F = SharedState.ToDoubleSafe(CStr(QueryHelper.GetText("SELECT SUM(Debt) FROM Hrka WHERE 1=1 And  Nots<>'رصيد افتتاحى'" & PrevFilter & ApndSIQ, False)))
         SumCredt_F = SharedState.ToDoubleSafe(CStr(QueryHelper.GetText("SELECT SUM(Credt) FROM Hrka WHERE 1=1 And  Nots<>'رصيد افتتاحى' " & PrevFilter & ApndSIQ, False)))
         ' The sums before the period are netted so only one side carries the carried-forward
@@ -38,14 +38,13 @@ Public Class Hrka
         End If
 
         Dim Hash As String = "#"
-        Dim OpeningQuery As String, PrevDayLiteral As String, PrevDayText As String
+        Dim OpeningQuery As String, PrevDayLiteral As String
         PrevDayLiteral = Hash & SharedState.FormatDateForReport(CStr(StartDatePicker.Value.AddDays(-1))) & "#"
-        PrevDayText = StartDatePicker.Value.AddDays(-1).ToString(SharedState.ShortDateFormat)
         ' The synthetic carried-forward row gets StrID 0, so under the grid's StrID sort it comes
         ' before any dated row. The query ends in UNION so the main SELECT can be appended
         ' directly.
         OpeningQuery = "SELECT Debt, Credt, Nots, CAST(StrID as DATE) As Dat,PayTyp,Bank,StrID,ID FROM Hrka WHERE StrID >= " & PrevDayLiteral &
-            " AND StrID < #" & PrevDayText & "#  And Nots='رصيد افتتاحى' UNION Select " & SumDebt_F &
+            " AND StrID < #" & SharedState.FormatDateForReport(CStr(StartDatePicker.Value)) & "#  And Nots='رصيد افتتاحى' UNION Select " & SumDebt_F &
             " As Debt, " & SumCredt_F & " As Credt,'رصيد افتتاحى' As Nots, Null As Dat,'' As PayTyp ,'' As Bank,0 As StrID  ,'' As ID UNION "
         ' With nothing carried forward, the whole opening part is dropped. This includes the
         ' tagged opening rows from the day before the start date.
@@ -266,17 +265,17 @@ Public Class Hrka
             Dim V1 As String = ""
             Dim SafeText As String = Replace(filterTextBox.Text, "'", "''")
             If filterButton.Text.Contains(FilterMenuItem1.Text) Then
-                If Trim(filterTextBox.Text) <> "" Then V1 = " Or " & columnName & " Like '%" & SafeText & "%' "
+                If Trim(filterTextBox.Text) <> "" Then V1 = " And " & columnName & " Like '%" & SafeText & "%' "
             ElseIf filterButton.Text.Contains(FilterMenuItem2.Text) Then
-                If Trim(filterTextBox.Text) <> "" Then V1 = " Or " & columnName & " Like '%" & SafeText & "%' "
+                If Trim(filterTextBox.Text) <> "" Then V1 = " And " & columnName & " Like '%" & SafeText & "%' "
             ElseIf filterButton.Text.Contains(FilterMenuItem3.Text) Then
                 ' This item matches only values that end with the text.
-                If Trim(filterTextBox.Text) <> "" Then V1 = " Or " & columnName & " Like '%" & SafeText & "' "
+                If Trim(filterTextBox.Text) <> "" Then V1 = " And " & columnName & " Like '%" & SafeText & "' "
             ElseIf filterButton.Text.Contains(FilterMenuItem4.Text) Then
                 ' Numeric items use an exact match and apply only to values above zero.
-                If SharedState.ToLongSafe(filterTextBox.Text, 0) > 0 Then V1 = " Or " & columnName & " = " & SharedState.ToLongSafe(filterTextBox.Text, 0)
+                If SharedState.ToLongSafe(filterTextBox.Text, 0) > 0 Then V1 = " And " & columnName & " = " & SharedState.ToLongSafe(filterTextBox.Text, 0)
             ElseIf filterButton.Text.Contains(FilterMenuItem5.Text) Then
-                If SharedState.ToLongSafe(filterTextBox.Text, 0) > 0 Then V1 = " Or " & columnName & " = " & SharedState.ToLongSafe(filterTextBox.Text, 0)
+                If SharedState.ToLongSafe(filterTextBox.Text, 0) > 0 Then V1 = " And " & columnName & " = " & SharedState.ToLongSafe(filterTextBox.Text, 0)
             ElseIf Trim(filterTextBox.Text) <> "" Then
                 Call SharedState.ShowMessageDialog("نوع غير مصنف هام جدا اخبر المطور", False, False, Global.App.ImageAssets.ImageResources.BitmapResource39, Color.Blue)
                 ' This sentinel is checked literally in BFind_Click.
@@ -382,7 +381,7 @@ Public Class Hrka
     Private Sub SelectFilterItem(Tsm As ToolStripMenuItem)
         Try
             Dim S() As String = ActiveFilterButton.Text.Split(CChar(vbNewLine))
-            ActiveFilterButton.Text = S(0) & " " & Tsm.Text
+            ActiveFilterButton.Text = S(0) & vbNewLine & Tsm.Text
             ActiveFilterTextBox.Focus()
 
         Catch ex As Exception
