@@ -9,15 +9,19 @@ Public Class InvSaQR
         Try
             ''invoice string
             Dim tohash = GetBase64(sellername, vatregistration, timestamp, invoiceamount, vatamoun)
-            Dim qrGenerator As New QRCodeGenerator()
-            ' The QR payload is the Base64 TLV text. Level Q error correction and 20 pixels per
-            ' module set the image size.
-            Dim qrCodeData = qrGenerator.CreateQrCode(tohash, QRCodeGenerator.ECCLevel.Q)
-            Dim qrCode As New QRCode(qrCodeData)
-            Dim qrCodeImage As Bitmap = qrCode.GetGraphic(20)
-            Dim conv As New ImageConverter()
-            Dim data = CType(conv.ConvertTo(qrCodeImage, GetType(Byte())), Byte())
-            Return data
+            Using qrGenerator As New QRCodeGenerator()
+                ' The QR payload is the Base64 TLV text. Level Q error correction and 20 pixels per
+                ' module set the image size.
+                Using qrCodeData = qrGenerator.CreateQrCode(tohash, QRCodeGenerator.ECCLevel.Q)
+                    Using qrCode As New QRCode(qrCodeData)
+                        Using qrCodeImage As Bitmap = qrCode.GetGraphic(20)
+                            Dim conv As New ImageConverter()
+                            Dim data = CType(conv.ConvertTo(qrCodeImage, GetType(Byte())), Byte())
+                            Return data
+                        End Using
+                    End Using
+                End Using
+            End Using
         Catch ex As Exception
             Return Nothing
         End Try
