@@ -131,6 +131,8 @@ Partial Public Class MainAqr
             Dim PhonBook As String = ""
             Dim PahW As String = ""
             For Each TamDr As DataRow In TamCod.Rows
+                ' Lets the refresh timer show the counters while the rows are sent.
+                Application.DoEvents()
                 _totalRows += 1
                 ' Start each row from the template again, otherwise the first tenant's values
                 ' would stay in every later message.

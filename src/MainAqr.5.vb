@@ -39,6 +39,8 @@ Partial Public Class MainAqr
             Dim sendResult As String = ""
             Dim lastStatus As String = ""
             For Each row As DataRow In table.Rows
+                ' Lets the refresh timer show the counters while the rows are sent.
+                Application.DoEvents()
                 _totalRows += 1
                 Dim message = template
                 _akdText = "السيد/				" & row("Cnamee").ToString & vbCrLf & "طرفكم رقم الاشتراك		    " & row("Cidbox").ToString
