@@ -97,15 +97,21 @@ Partial Public Class MainAqr
             Dim tempPath As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Temp_Aqar.DB_"
             ' Collapses doubled backslashes so the existence check sees a normal path.
             Dim dbFile As New FileInfo(SharedState.AccessDbPath.Replace("\\", "\"))
-            If dbFile.Exists Then Call SharedState.ShowMessageDialog(My.Resources.Err_Exist_DB, False, False, ImageResources.BitmapResource39(), Color.Red)
+            If Not dbFile.Exists Then Throw New FileNotFoundException(My.Resources.Err_Exist_DB)
             ' Rename throws when the target already exists, so any leftover temp copy is removed
             ' first.
             If (System.IO.File.Exists(tempPath)) Then System.IO.File.Delete(tempPath)
             ' The live file is moved aside so CompactDatabase can write a new file at the original
-            ' path. If compaction throws, the data remains only at tempPath.
+            ' path. If compaction throws, the copy at tempPath is moved back to the original path.
             Rename(SharedState.AccessDbPath, tempPath)
-            Dim engine As New JRO.JetEngine()
-            engine.CompactDatabase("Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source= " & tempPath & "", "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source = " & SharedState.AccessDbPath & ";")
+            Try
+                Dim engine As New JRO.JetEngine()
+                engine.CompactDatabase("Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source= " & tempPath & "", "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source = " & SharedState.AccessDbPath & ";")
+            Catch
+                If System.IO.File.Exists(SharedState.AccessDbPath) Then System.IO.File.Delete(SharedState.AccessDbPath)
+                Rename(tempPath, SharedState.AccessDbPath)
+                Throw
+            End Try
             _lastDmlResult = My.Resources.Scc_Comp_DB
         Catch ex As Exception
             _lastDmlResult = ex.Message
