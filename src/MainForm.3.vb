@@ -35,17 +35,17 @@ Partial Public Class MainForm
             If e.Text.Contains(StringTable.GetText(36964)) Then
 
                 If Trim(m.Text) <> "" Then MyStrCommand = StringTable.GetText(39606) & o & StringTable.GetText(39620) _
-                        & m.Text & StringTable.GetText(39638)
+                        & Replace(m.Text, "'", "''") & StringTable.GetText(39638)
 
             ElseIf e.Text.Contains(StringTable.GetText(11520)) Then
 
                 If Trim(m.Text) <> "" Then MyStrCommand = StringTable.GetText(39606) & o & StringTable.GetText(39646) _
-                     & m.Text & StringTable.GetText(39638)
+                     & Replace(m.Text, "'", "''") & StringTable.GetText(39638)
 
             ElseIf e.Text.Contains(StringTable.GetText(37006)) Then
 
                 If Trim(m.Text) <> "" Then MyStrCommand = StringTable.GetText(39606) & o & StringTable.GetText(39666) _
-                     & m.Text & StringTable.GetText(39678)
+                     & Replace(m.Text, "'", "''") & StringTable.GetText(39678)
 
             ElseIf e.Text.Contains(StringTable.GetText(37032)) Then
 
