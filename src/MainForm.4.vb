@@ -15,6 +15,8 @@ Partial Public Class MainForm
 
     End Sub
 
+    Private _boldRowFont As Font
+
     Private Sub HighlightRowsOnFormat(sender As Object, m As DataGridViewCellFormattingEventArgs) Handles DofatDGV.CellFormatting
         Try
             If DofatDGV.Columns(m.ColumnIndex).Name = ResourceStrings.StringTable.GetString(1856) Then
@@ -26,7 +28,8 @@ Partial Public Class MainForm
                     ' A non-numeric value throws here and only beeps. A value of -2 ends up both
                     ' blue and bold.
                     If m.Value < -1 Then
-                        DofatDGV.Rows(m.RowIndex).DefaultCellStyle.Font = New Font(m.CellStyle.Font, FontStyle.Bold)
+                        If _boldRowFont Is Nothing Then _boldRowFont = New Font(m.CellStyle.Font, FontStyle.Bold)
+                        DofatDGV.Rows(m.RowIndex).DefaultCellStyle.Font = _boldRowFont
                     End If
                 End If
             End If
