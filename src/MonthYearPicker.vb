@@ -130,7 +130,7 @@ Partial Public Class MonthYearPicker
         End Set
     End Property
     Private UpDownButtonRectangle As RectangleF
-    Private IsDropedDown As Boolean = True
+    Private IsDropedDown As Boolean = False
     Private DownImage As Image = ImageResources.BitmapResource13()
     Public Sub New()
         MyBase.New()
@@ -150,6 +150,8 @@ Partial Public Class MonthYearPicker
     End Sub
     Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
         MyBase.OnMouseMove(e)
+        Dim ButtonWidth As Integer = Me.ButtonWidth()
+        Me.UpDownButtonRectangle = New RectangleF(Me.Width - ButtonWidth, 0, ButtonWidth, Me.Height)
         If UpDownButtonRectangle.Contains(e.Location) = True Then
             Me.Cursor = Cursors.Hand
         Else
