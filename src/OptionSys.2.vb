@@ -87,13 +87,10 @@ Partial Public Class OptionSys
             AddHandler CurCbox.SelectedIndexChanged, AddressOf OnCurrencyChanged
             ' Any failure from here on jumps to the Catch, which skips the printer list, the
             ' Company fill and the saved printer choice, and clears both images.
-            Dim objOpenOffice As Object = GetObject("com.sun.star.ServiceManager")
-            Dim moDesktop As Object = objOpenOffice.createInstance("com.sun.star.frame.Desktop", 1)
-
             PrintReportCB.Items.Clear()
             PrintReportCB.Items.Add("Default")
-            For Each objPrinter As Object In moDesktop
-                PrintReportCB.Items.Add(objPrinter.Name)
+            For Each objPrinter As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
+                PrintReportCB.Items.Add(objPrinter)
             Next
 
             Me.AppDataSet.Company.Rows.Clear()
@@ -101,9 +98,6 @@ Partial Public Class OptionSys
             GetDataAdapter().SelectCommand.CommandText = "Select * From Company"
             _openFileDialog.FileName = ""
             GetDataAdapter().Fill(Me.AppDataSet.Company)
-
-            moDesktop = Nothing
-            objOpenOffice = Nothing
 
             Dim Pname = SharedState.LocalIni.GetString(StringTable.GetString(40222), StringTable.GetString(122604), "")
             ' An empty stored name selects the "Default" entry added above.
@@ -115,6 +109,7 @@ Partial Public Class OptionSys
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqr.Text)
             Me.header_img.Image = Nothing
             Me.QR_Img.Image = Nothing
         End Try
