@@ -91,7 +91,9 @@ Partial Public Class OptionSys
             ' Nothing.
             Dim ImagArry() As Byte = CType(e, Byte())
             Using ms As New MemoryStream(ImagArry)
-                Return Image.FromStream(ms)
+                Using img As Image = Image.FromStream(ms)
+                    Return New Bitmap(img)
+                End Using
             End Using
         Catch ex As Exception
             Return Nothing
@@ -157,15 +159,22 @@ ByVal m As System.EventArgs
             End If
             ' Empty content clears the picture instead of encoding an empty string.
             If Trim(qrtxtlbl).Length > 0 Then
-                Dim qrGenerator As QRCodeGenerator = New QRCodeGenerator()
-                Dim qrCodeData As QRCodeData = qrGenerator.CreateQrCode(qrtxtlbl, QRCodeGenerator.ECCLevel.Q)
-                Dim qrCode As QRCode = New QRCode(qrCodeData)
-                ' 20 pixels per module. A 21-module code with a 4-module quiet zone on each side
-                ' gives (21 + 8) × 20 = 580 × 580 pixels.
-                Dim qrCodeImage As Bitmap = qrCode.GetGraphic(20)
-                QR_Img.Image = qrCodeImage
+                Using qrGenerator As QRCodeGenerator = New QRCodeGenerator()
+                    Using qrCodeData As QRCodeData = qrGenerator.CreateQrCode(qrtxtlbl, QRCodeGenerator.ECCLevel.Q)
+                        Using qrCode As QRCode = New QRCode(qrCodeData)
+                            ' 20 pixels per module. A 21-module code with a 4-module quiet zone on each side
+                            ' gives (21 + 8) × 20 = 580 × 580 pixels.
+                            Dim qrCodeImage As Bitmap = qrCode.GetGraphic(20)
+                            Dim oldImage As Image = QR_Img.Image
+                            QR_Img.Image = qrCodeImage
+                            If oldImage IsNot Nothing Then oldImage.Dispose()
+                        End Using
+                    End Using
+                End Using
             Else
+                Dim oldImage As Image = QR_Img.Image
                 QR_Img.Image = Nothing
+                If oldImage IsNot Nothing Then oldImage.Dispose()
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqr.Text)
