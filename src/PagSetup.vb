@@ -116,7 +116,7 @@ Public Class PagSetup
 
                 PaperSizCB.DataSource = PaperSize
                 PaperSizCB.DisplayMember = "PaperName"
-                PaperSizCB.ValueMember = "Value"
+                PaperSizCB.ValueMember = "RawKind"
                 PaperSizCB.Enabled = True
                 PaperSizCB.SelectedValue = SharedState.LocalIni.GetInteger(PrintrTyp, "All_Papersiz_Setup", 1)
 
@@ -129,7 +129,7 @@ Public Class PagSetup
 
                 PaperSourc.DataSource = PaperSour
                 PaperSourc.DisplayMember = "SourceName"
-                PaperSourc.ValueMember = "Value"
+                PaperSourc.ValueMember = "RawKind"
                 PaperSourc.Enabled = True
                 PaperSourc.SelectedValue = SharedState.LocalIni.GetInteger(PrintrTyp, "All_Papersurc_Setup", 1)
             Else
