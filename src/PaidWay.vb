@@ -59,7 +59,7 @@ Public Class PaidWay
 
         Select Case Me.ActiveControl.Name
 
-            Case "Not_Tx"
+            Case "P_Tx"
                 SharedState.FilterNumericKey(e, PntVar)
 
             Case Else
