@@ -33,7 +33,7 @@ Partial Class QueryForm
         Me.InputLayout.ColumnCount = 2
         Me.InputLayout.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.InputLayout.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 60.0!))
-        Me.InputLayout.Controls.Add(Me.OkButton, 0, 0)
+        Me.InputLayout.Controls.Add(Me.OkButton, 1, 0)
         Me.InputLayout.Controls.Add(Me.QueryText, 0, 0)
         Me.InputLayout.Dock = System.Windows.Forms.DockStyle.Fill
         Me.InputLayout.Location = New System.Drawing.Point(0, 0)
