@@ -62,15 +62,15 @@ Partial Public Class StatMent
             Dim StStr As String = ""
             If Cbx.Text.Contains(StringTable.GetString(36964)) Then
                 If Trim(txtb.Text) <> "" Then
-                    StStr = StringTable.GetString(39606) & Fld & StringTable.GetString(39620) & txtb.Text & StringTable.GetString(39638)
+                    StStr = StringTable.GetString(39606) & Fld & StringTable.GetString(39620) & Replace(txtb.Text, "'", "''") & StringTable.GetString(39638)
                 End If
             ElseIf Cbx.Text.Contains(StringTable.GetString(11520)) Then
                 If Trim(txtb.Text) <> "" Then
-                    StStr = StringTable.GetString(39606) & Fld & StringTable.GetString(39646) & txtb.Text & StringTable.GetString(39638)
+                    StStr = StringTable.GetString(39606) & Fld & StringTable.GetString(39646) & Replace(txtb.Text, "'", "''") & StringTable.GetString(39638)
                 End If
             ElseIf Cbx.Text.Contains(StringTable.GetString(37006)) Then
                 If Trim(txtb.Text) <> "" Then
-                    StStr = StringTable.GetString(39606) & Fld & StringTable.GetString(39666) & txtb.Text & StringTable.GetString(39678)
+                    StStr = StringTable.GetString(39606) & Fld & StringTable.GetString(39666) & Replace(txtb.Text, "'", "''") & StringTable.GetString(39678)
                 End If
             ElseIf Cbx.Text.Contains(StringTable.GetString(37032)) Then
                 If SharedState.ToDoubleSafe(txtb.Text) > 0 Then
@@ -113,10 +113,10 @@ Partial Public Class StatMent
             _filterText = _filterText & StringTable.GetString(83690) & DatePicker1.Value.ToString(SharedState.ShortDateFormat) & StringTable.GetString(52946) & DatePicker2.Value.ToString(SharedState.ShortDateFormat)
 
             If NameLabel.Text.Contains(StringTable.GetString(45784)) Then
-                srchtxtt = StringTable.GetString(95870) & Trim(NameTextBox.Text) & StringTable.GetString(39678)
+                srchtxtt = StringTable.GetString(95870) & Replace(Trim(NameTextBox.Text), "'", "''") & StringTable.GetString(39678)
                 _filterText = _filterText & StringTable.GetString(95906) & Trim(NameTextBox.Text)
             ElseIf NameLabel.Text.Contains(StringTable.GetString(46330)) Then
-                srchtxtt = StringTable.GetString(95944) & Trim(NameTextBox.Text) & StringTable.GetString(39678)
+                srchtxtt = StringTable.GetString(95944) & Replace(Trim(NameTextBox.Text), "'", "''") & StringTable.GetString(39678)
                 _filterText = _filterText & StringTable.GetString(95980) & Trim(NameTextBox.Text)
                 srchtxttt = StringTable.GetString(90546)
             End If
