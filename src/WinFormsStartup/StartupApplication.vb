@@ -45,9 +45,10 @@ Partial Friend Class MyApplication
     End Sub
     Private Sub RemoveEmbeddedSettings()
         Try
-            Dim fKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Internet Explorer\Main\FeatureControl\FEATURE_BROWSER_EMULATION", True)
-            ' False means a missing value does not throw.
-            fKey.DeleteValue(Process.GetCurrentProcess.ProcessName & ".exe", False)
+            Using fKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Internet Explorer\Main\FeatureControl\FEATURE_BROWSER_EMULATION", True)
+                ' False means a missing value does not throw.
+                fKey.DeleteValue(Process.GetCurrentProcess.ProcessName & ".exe", False)
+            End Using
         Catch ex As Exception
         End Try
     End Sub
