@@ -58,7 +58,7 @@ Public Class WorkTable_Net
             SharedState.SecondaryConnection.Open()
             ' On success the same DataTable instance is refilled. On an OleDb error a new empty
             ' table replaces it.
-            Table.Rows.Clear()
+            Table.Reset()
             Table.Load(Cmd.ExecuteReader)
         Catch ex As OleDb.OleDbException
             Table = New DataTable
