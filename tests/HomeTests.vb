@@ -56,14 +56,6 @@ Public Class HomeTests
         Raise(f.Aqod_DofDGV, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(2, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)))
     End Sub
 
-    ''' <summary>Types each character into the box, as the keyboard sends it.</summary>
-    Private Shared Sub TypeText(box As TextBox, text As String)
-        For Each c In text
-            Dim args As Object() = {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)}
-            GetType(TextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, args)
-        Next
-    End Sub
-
     Private Shared Function Saw(w As DialogWatcher, text As String) As Boolean
         Return w.Shown.Any(Function(s) s.Contains(text))
     End Function

@@ -301,6 +301,17 @@ Public Class ReceiptTests
     End Sub
 
     <Test>
+    Public Sub PaidWaysNotesTakeLettersAndItsPaymentOnlyDigits()
+        Using w As New DialogWatcher, p = OpenPaidWay()
+            For Each box In {p.Not_Tx, p.P_Tx}
+                p.ActiveControl = box : box.Text = ""
+                TypeText(box, "a1")
+            Next
+            Assert.That({p.Not_Tx.Text, p.P_Tx.Text}, [Is].EqualTo({"a1", "1"}))
+        End Using
+    End Sub
+
+    <Test>
     Public Sub PaidWayConfirmsAZeroPayment()
         Using w As New DialogWatcher(DialogResult.Cancel), p = OpenPaidWay()
             p.PayTypCb.SelectedIndex = 2
@@ -336,15 +347,17 @@ Public Class ReceiptTests
     Public Sub ThePickListSearchesSortsAndPicksByOk()
         TestSupport.Sql("INSERT INTO Cust (Mobil, Nam) VALUES ('501', 'Ali'), ('502', 'Badr'), ('503', 'Bandar')")
         Using w As New DialogWatcher
-            Dim counted As Integer
+            Dim counted, starred As Integer
             DriveModal(Of CustBros)(w, Sub(c)
+                                           c.Serch_Tx.Text = "B*"
+                                           starred = c.KDZmioFOesT().Count
                                            c.Serch_Tx.Text = "Ba"
                                            counted = c.KDZmioFOesT().Count
                                            c.BٍSort.PerformClick()
                                            c.OK_Button.PerformClick()
                                        End Sub)
             SharedState.ShowCustomerBrowser(PartiesSql, "Cust", "Parties")
-            Assert.That(counted, [Is].EqualTo(2))
+            Assert.That({starred, counted}, [Is].EqualTo({0, 2}))
             Assert.That(Global.EjarPro.My.MyProject.Forms.CustBros.DialogResult, [Is].EqualTo(DialogResult.OK))
             Assert.That(Global.EjarPro.My.MyProject.Forms.CustBros.BrosNo.Text & Global.EjarPro.My.MyProject.Forms.CustBros.BrosNam.Text, [Is].EqualTo("503Bandar"))
         End Using

@@ -189,6 +189,47 @@ Public Class ScreenTests
     End Sub
 
     <Test>
+    Public Sub TheLedgersDayHoldsItsRowsAndATextFilterKeepsToThePeriodAndItsLastChoice()
+        TestSupport.Sql("INSERT INTO Hrka (Debt, Credt, Nots, StrID, PayTyp) VALUES (5, 0, 'rent', '" & Day(0) & "', 'x'), (7, 0, 'rent old', '" & Day(-10) & "', 'x')")
+        WithDateFormats(
+            Sub()
+                Using w As New DialogWatcher, f As New Hrka
+                    f.Show()
+                    Dim notes = Function() f.FormDataSet.Hrka.Rows.Cast(Of DataRow)().Select(Function(r) r("Nots").ToString).ToList()
+                    f.TodayMenuItem.PerformClick()
+                    Assert.That(notes(), Has.Member("rent"))
+                    f.NotesFilterButton.PerformClick()
+                    f.FilterMenuItem1.PerformClick()
+                    f.NotTx.Text = "old"
+                    f.BFind.PerformClick()
+                    Assert.That(notes(), Has.No.Member("rent old"))
+                    ' The third choice matches the end of the notes only.
+                    f.NotesFilterButton.PerformClick()
+                    f.FilterMenuItem3.PerformClick()
+                    f.NotTx.Text = "ren"
+                    f.BFind.PerformClick()
+                    Assert.That(notes(), Has.No.Member("rent"))
+                    Assert.That(w.Shown, [Is].Empty)
+                End Using
+            End Sub)
+    End Sub
+
+    <Test>
+    Public Sub TheDashboardsMovementsKeepBothTablesToThePeriod()
+        TestSupport.Sql("INSERT INTO achq (StatH, StatE, Tam_Hrkatb) VALUES ('x', 'a', '" & Day(-1) & "')")
+        TestSupport.Sql("INSERT INTO amsak_aqr (StatH, StatE, Tam_Hrkatb) VALUES ('x', 'b', '" & Day(-1) & "'), ('x', 'c', '" & Day(-400) & "')")
+        WithDateFormats(
+            Sub()
+                Using w As New DialogWatcher, f As New Dshbord
+                    f.Show()
+                    f.DatTpMn.Value = Today.AddDays(-10)
+                    f.MenuItemDate1.PerformClick()
+                    Assert.That(f.AqrData.ChrtAqr.Select(Function(r) r("Expr1").ToString), [Is].EquivalentTo({"a", "b"}))
+                End Using
+            End Sub)
+    End Sub
+
+    <Test>
     Public Sub TheStatementRunsToItsHiddenPeriodCheck()
         Using w As New DialogWatcher, f As New StatMent
             f.Show()

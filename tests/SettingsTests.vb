@@ -61,6 +61,8 @@ Public Class SettingsTests
     Public Sub OptionSysSavesItsSettingsAndReadsThemBack()
         Using w As New DialogWatcher, f As New OptionSys
             f.Show()
+            ' The report printers are the installed ones.
+            Assert.That(f.PrintReportCB.Items, Has.Member("PDF"))
             ' Choosing a logo stops at the file dialog's hidden filter; a logo shown is cleared.
             f.header_img.Image = New Bitmap(8, 8)
             f.Delet_H.PerformClick()

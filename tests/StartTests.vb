@@ -109,6 +109,7 @@ Public Class StartTests
             w.Shown.Clear()
             main.Compact.PerformClick()
             Assert.That(w.Shown.Last(), Does.Contain(Global.EjarPro.My.Resources.Scc_Comp_DB))
+            Assert.That(w.Shown, Has.None.Contains(Global.EjarPro.My.Resources.Err_Exist_DB))
         End Using
         Assert.That(TestSupport.Sql("SELECT Nam FROM Cust"), [Is].EqualTo("kept"))
         Assert.That(TestSupport.Sql("SELECT COUNT(*) FROM Temp_Table"), [Is].EqualTo(0))

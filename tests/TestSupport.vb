@@ -88,6 +88,14 @@ Public Module UserActions
         c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
+    ''' <summary>Types each character into the box, as the keyboard sends it.</summary>
+    Public Sub TypeText(box As TextBox, text As String)
+        For Each c In text
+            Dim args As Object() = {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)}
+            GetType(TextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, args)
+        Next
+    End Sub
+
     ''' <summary>The report form as the program reaches it (My.Forms.FrmRepV).</summary>
     Public ReadOnly Property ReportForm As FrmRepV
         Get
