@@ -116,7 +116,7 @@ Partial Class CustBros
         'BrosDataBS
         '
         Me.BrosDataBS.AllowNew = False
-        Me.BrosDataBS.DataMember = Localization.StringLookup.GetString(308)
+        Me.BrosDataBS.DataMember = ResourceStrings.StringTable.GetString(308)
         Me.BrosDataBS.DataSource = Me.BrosData_DS
         '
         'TableLayoutPanel2

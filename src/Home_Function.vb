@@ -14,15 +14,15 @@ Partial Public Class Home
             ' IsCompleted becomes True only after the whole schedule has been built; an early exit
             ' or an exception leaves it False.
             IsCompleted = False
-            If SharedState.ToDoubleSafe(PricEgarTx.Text) = 0 Then SharedState.ShowMessageDialog(StringTable.GetText(69846) & PricEgarBtn.Text, False, False, ImageResources.BitmapResource39(), Color.Blue) : PricEgarTx.Focus() : Exit Sub
-            If DateDiff(StringTable.GetText(39290), StartEgarDP.Value, EndEgarDP.Value) < 1 Then SharedState.ShowMessageDialog(StringTable.GetText(69882), False, False, ImageResources.BitmapResource39(), Color.Blue) : BMdh.PerformClick() : Exit Sub
-            If SharedState.ToLongSafe(CStr(PirodRqmTx.Value), 0) < 1 Or PirodTypCB.Text = "" Then SharedState.ShowMessageDialog(StringTable.GetText(70048), False, False, ImageResources.BitmapResource39(), Color.Blue) : BPirod.PerformClick() : Exit Sub
+            If SharedState.ToDoubleSafe(PricEgarTx.Text) = 0 Then SharedState.ShowMessageDialog(StringTable.GetString(69846) & PricEgarBtn.Text, False, False, ImageResources.BitmapResource39(), Color.Blue) : PricEgarTx.Focus() : Exit Sub
+            If DateDiff(StringTable.GetString(39290), StartEgarDP.Value, EndEgarDP.Value) < 1 Then SharedState.ShowMessageDialog(StringTable.GetString(69882), False, False, ImageResources.BitmapResource39(), Color.Blue) : BMdh.PerformClick() : Exit Sub
+            If SharedState.ToLongSafe(CStr(PirodRqmTx.Value), 0) < 1 Or PirodTypCB.Text = "" Then SharedState.ShowMessageDialog(StringTable.GetString(70048), False, False, ImageResources.BitmapResource39(), Color.Blue) : BPirod.PerformClick() : Exit Sub
             Dim FesDaysN As Integer = CInt(SharedState.ToLongSafe(PeriodCount, 0))
             Select Case PirodTypCB.Text
-                Case StringTable.GetText(55448) : IntervalName = StringTable.GetText(39290)
-                Case StringTable.GetText(65138) : IntervalName = StringTable.GetText(70096)
-                Case StringTable.GetText(55472) : IntervalName = StringTable.GetText(61486)
-                Case StringTable.GetText(55482) : IntervalName = StringTable.GetText(4700)
+                Case StringTable.GetString(55448) : IntervalName = StringTable.GetString(39290)
+                Case StringTable.GetString(65138) : IntervalName = StringTable.GetString(70096)
+                Case StringTable.GetString(55472) : IntervalName = StringTable.GetString(61486)
+                Case StringTable.GetString(55482) : IntervalName = StringTable.GetString(4700)
             End Select
             Dim FindRow = 0
             If CurrentAction = ReNew_Add.Name Then
@@ -37,9 +37,9 @@ Partial Public Class Home
             FindRow = 0
             Dim IntrvlTyp As Object
             Dim FesMus As Object
-            If IntervalName = StringTable.GetText(4700) Then IntrvlTyp = StringTable.GetText(61486) : FesMus = 12 Else IntrvlTyp = IntervalName : FesMus = 1
-            StartPart = DatePart(StringTable.GetText(39290), StartTwoDayDp.Value)
-            EndPart = DatePart(StringTable.GetText(39290), EndEgarDP.Value)
+            If IntervalName = StringTable.GetString(4700) Then IntrvlTyp = StringTable.GetString(61486) : FesMus = 12 Else IntrvlTyp = IntervalName : FesMus = 1
+            StartPart = DatePart(StringTable.GetString(39290), StartTwoDayDp.Value)
+            EndPart = DatePart(StringTable.GetString(39290), EndEgarDP.Value)
             ' When the start date's part is past the end date's part, the final stretch is short
             ' of a full period and is not counted; otherwise one is added so the period holding
             ' the end date counts.
@@ -54,10 +54,10 @@ Partial Public Class Home
 
             '_________________________End Of Calendar____________________________
             If SharedState.ToLongSafe(CStr(PeriodsCount), 0) < 1 Then
-                SharedState.ShowMessageDialog(StringTable.GetText(70124), False, False, ImageResources.BitmapResource39(), Color.Blue)
+                SharedState.ShowMessageDialog(StringTable.GetString(70124), False, False, ImageResources.BitmapResource39(), Color.Blue)
                 PricEgarTx.Text = PricEgar_Prv.Text : EndEgarDP.Value = EndEgar_Prv.Value : Exit Sub
             End If
-            If PricEgarBtn.Text.Contains(StringTable.GetText(70190)) Then
+            If PricEgarBtn.Text.Contains(StringTable.GetString(70190)) Then
                 ' The total is spread evenly over the periods, and its fractional part is kept
                 ' apart. For example, 1000 over 3 gives 333.33, so each row gets 333 and Remainder
                 ' is 0.33.
@@ -65,7 +65,7 @@ Partial Public Class Home
             Else
                 UnitAmount = SharedState.ToDoubleSafe(CStr(TotalAmount)) : Remainder = 0
             End If
-            Dim AssemtInt As Integer = CInt(DateDiff(StringTable.GetText(4700), StartTwoDayDp.Value, EndEgarDP.Value))
+            Dim AssemtInt As Integer = CInt(DateDiff(StringTable.GetString(4700), StartTwoDayDp.Value, EndEgarDP.Value))
             If Remainder > 0 Then
                 RowAmount = Fix(UnitAmount)
             Else
@@ -75,8 +75,8 @@ Partial Public Class Home
             ' appended to SelectedIds, which is never reset here.
             For Each GridRow As DataGridViewRow In Aqod_DofDGV.Rows
                 If Not GridRow.IsNewRow Then
-                    Dim RowId As Integer = CInt(SharedState.ToLongSafe(Aqod_DofDGV.Item(StringTable.GetText(1856), FindRow).Value.ToString, 0))
-                    If RowId > 0 And CurrentAction <> ReNew_Add.Name Then SelectedIds &= StringTable.GetText(70204) & RowId
+                    Dim RowId As Integer = CInt(SharedState.ToLongSafe(Aqod_DofDGV.Item(StringTable.GetString(1856), FindRow).Value.ToString, 0))
+                    If RowId > 0 And CurrentAction <> ReNew_Add.Name Then SelectedIds &= StringTable.GetString(70204) & RowId
                     FindRow = FindRow + 1
                 End If
             Next
@@ -89,31 +89,31 @@ Partial Public Class Home
             Dim AqodMonCp As Integer = CInt(SharedState.ToLongSafe(ZydaNsbaTx.Tag.ToString, 0))
             For Newer As Object = FindRow To PeriodsCount + FindRow - 1
                 DetailBindingSource.AddNew()
-                Aqod_DofDGV.Item(StringTable.GetText(14138), Newer).Value = Newer + 1
-                Aqod_DofDGV.Item(StringTable.GetText(14170), Newer).Value = DateAdd(IntervalName, FesDaysN * DltCtr, StartTwoDayDp.Value).ToString(SharedState.ShortDateFormat)
+                Aqod_DofDGV.Item(StringTable.GetString(14138), Newer).Value = Newer + 1
+                Aqod_DofDGV.Item(StringTable.GetString(14170), Newer).Value = DateAdd(IntervalName, FesDaysN * DltCtr, StartTwoDayDp.Value).ToString(SharedState.ShortDateFormat)
                 ' Each row ends one day before the next row starts, so the rows leave no gaps and
                 ' never overlap.
-                Aqod_DofDGV.Item(StringTable.GetText(14202), Newer).Value = DateAdd(IntervalName, FesDaysN * (DltCtr + 1), StartTwoDayDp.Value).AddDays(-1).ToString(SharedState.ShortDateFormat)
+                Aqod_DofDGV.Item(StringTable.GetString(14202), Newer).Value = DateAdd(IntervalName, FesDaysN * (DltCtr + 1), StartTwoDayDp.Value).AddDays(-1).ToString(SharedState.ShortDateFormat)
                 ' Once a row's end passes the current threshold, the rent goes up by the
                 ' percentage, and the threshold moves on by the Tag step. Increases compound, so
                 ' 1000 at 10% becomes 1100 and then 1210.
-                If DateAdd(IntervalName, FesDaysN * (DltCtr + 1), StartTwoDayDp.Value) > DateAdd(StringTable.GetText(4700), AqodMonCp, StartTwoDayDp.Value) Then
+                If DateAdd(IntervalName, FesDaysN * (DltCtr + 1), StartTwoDayDp.Value) > DateAdd(StringTable.GetString(4700), AqodMonCp, StartTwoDayDp.Value) Then
                     RowAmount = SharedState.ToDoubleSafe(CStr(RowAmount)) * (1 + SharedState.ToDoubleSafe(ZydaNsbaTx.Text) / 100)
                     AqodMonCp += SharedState.ToLongSafe(ZydaNsbaTx.Tag.ToString, 0)
                 End If
-                Aqod_DofDGV.Item(StringTable.GetText(14220), Newer).Value = SharedState.ToDoubleSafe(CStr(RowAmount))
-                Aqod_DofDGV.Item(StringTable.GetText(14234), Newer).Value = 0
-                Aqod_DofDGV.Item(StringTable.GetText(14346), Newer).Value = SharedState.ToDoubleSafe(CStr(RowAmount))
+                Aqod_DofDGV.Item(StringTable.GetString(14220), Newer).Value = SharedState.ToDoubleSafe(CStr(RowAmount))
+                Aqod_DofDGV.Item(StringTable.GetString(14234), Newer).Value = 0
+                Aqod_DofDGV.Item(StringTable.GetString(14346), Newer).Value = SharedState.ToDoubleSafe(CStr(RowAmount))
                 DltCtr = DltCtr + 1
             Next
             If Remainder > 0 Then
                 ' The last row always ends on the contract end date, even when the period
                 ' arithmetic would stop earlier.
-                Aqod_DofDGV.Item(StringTable.GetText(14202), PeriodsCount + FindRow - 1).Value = EndEgarDP.Value.ToString(SharedState.ShortDateFormat)
+                Aqod_DofDGV.Item(StringTable.GetString(14202), PeriodsCount + FindRow - 1).Value = EndEgarDP.Value.ToString(SharedState.ShortDateFormat)
                 ' The last row takes back the fractions the other rows dropped. For example, 0.33
                 ' × 3 + 333 gives 334, so with no increase the rows add up to 1000.
-                Aqod_DofDGV.Item(StringTable.GetText(14220), PeriodsCount + FindRow - 1).Value = Remainder * PeriodsCount + RowAmount
-                Aqod_DofDGV.Item(StringTable.GetText(14346), PeriodsCount + FindRow - 1).Value = Remainder * PeriodsCount + RowAmount
+                Aqod_DofDGV.Item(StringTable.GetString(14220), PeriodsCount + FindRow - 1).Value = Remainder * PeriodsCount + RowAmount
+                Aqod_DofDGV.Item(StringTable.GetString(14346), PeriodsCount + FindRow - 1).Value = Remainder * PeriodsCount + RowAmount
             End If
             DetailBindingSource.MoveFirst()
             UpdateTotals()
@@ -131,12 +131,12 @@ Partial Public Class Home
     Private Sub OnFormLoad(e As Object, m As EventArgs) Handles MyBase.Load
         Try
             TrayMenu.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls) : GetContextMenu().Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls) : GetMainMenu().Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls)
-            PricEgarBtn.Text = SharedState.LocalIni.GetString(StringTable.GetText(58362), StringTable.GetText(13388), PricEgarT1.Text)
-            ViowRowLbl.Text = SharedState.GetIniIntegerText(StringTable.GetText(69356))
-            Dim OpenMode As Integer = SharedState.LocalIni.GetInteger(StringTable.GetText(58362), StringTable.GetText(70272), 1)
+            PricEgarBtn.Text = SharedState.LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(13388), PricEgarT1.Text)
+            ViowRowLbl.Text = SharedState.GetIniIntegerText(StringTable.GetString(69356))
+            Dim OpenMode As Integer = SharedState.LocalIni.GetInteger(StringTable.GetString(58362), StringTable.GetString(70272), 1)
             ' Mode 2 with a positive query id opens through Find; any other case loads the data
             ' directly.
-            If OpenMode = 2 And SharedState.ToLongSafe(CStr(CurrentQuery.GetInt(StringTable.GetText(41416), False)), 0) > 0 Then
+            If OpenMode = 2 And SharedState.ToLongSafe(CStr(CurrentQuery.GetInt(StringTable.GetString(41416), False)), 0) > 0 Then
                 BFind.PerformClick()
             Else
                 LoadAqodData() : LoadAqodDofData()
@@ -152,7 +152,7 @@ Partial Public Class Home
         Try
             ' When its text matches, this button cancels the edit instead of closing, and it
             ' closes only if no records remain.
-            If ExitButton.Text = StringTable.GetText(2704) Then
+            If ExitButton.Text = StringTable.GetString(2704) Then
                 MainBindingSource.CancelEdit() : LoadAqodDofData() : SetEditState(True, False)
                 If MainBindingSource.Count = 0 Then Close()
             Else
@@ -167,7 +167,7 @@ Partial Public Class Home
             Case Keys.Return
                 ' These two controls keep their normal Return behaviour; anywhere else the key is
                 ' swallowed and a replacement keystroke is sent.
-                If ActiveControl.Name = StringTable.GetText(65426) Or ActiveControl.Name = StringTable.GetText(40430) Then Exit Sub Else m.SuppressKeyPress = True : SendKeys.Send(StringTable.GetText(2846))
+                If ActiveControl.Name = StringTable.GetString(65426) Or ActiveControl.Name = StringTable.GetString(40430) Then Exit Sub Else m.SuppressKeyPress = True : SendKeys.Send(StringTable.GetString(2846))
             Case Keys.Insert : OkBut.PerformClick()
             Case Keys.F2 : BNew.PerformClick()
             Case Keys.F5 : SaveButton.PerformClick()

@@ -35,7 +35,7 @@ Partial Public Class LeaseDataSet
         
         Public Sub New()
             MyBase.New
-            Me.TableName = Localization.StringLookup.GetString(13018)
+            Me.TableName = ResourceStrings.StringTable.GetString(13018)
             Me.BeginInit
             Me.CreateColumns
             Me.EndInit
@@ -320,7 +320,7 @@ Partial Public Class LeaseDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = Localization.StringLookup.GetString(13030)
+            Me.TableName = ResourceStrings.StringTable.GetString(13030)
             Me.BeginInit
             Me.InitializeSchema
             Me.EndInit

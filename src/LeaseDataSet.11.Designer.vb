@@ -9,7 +9,7 @@ Partial Public Class LeaseDataSet
         
         Public Sub New()
             MyBase.New
-            Me.TableName = Localization.StringLookup.GetString(13048)
+            Me.TableName = ResourceStrings.StringTable.GetString(13048)
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -117,7 +117,7 @@ Partial Public Class LeaseDataSet
         
         Public Sub New()
             MyBase.New
-            Me.TableName = Localization.StringLookup.GetString(308)
+            Me.TableName = ResourceStrings.StringTable.GetString(308)
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -159,7 +159,7 @@ Partial Public Class LeaseDataSet
         
         Public Sub New()
             MyBase.New
-            Me.TableName = Localization.StringLookup.GetString(12876)
+            Me.TableName = ResourceStrings.StringTable.GetString(12876)
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -200,7 +200,7 @@ Partial Public Class LeaseDataSet
         
         Public Sub New()
             MyBase.New
-            Me.TableName = Localization.StringLookup.GetString(12908)
+            Me.TableName = ResourceStrings.StringTable.GetString(12908)
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -263,7 +263,7 @@ Partial Public Class LeaseDataSet
         
         Public Sub New()
             MyBase.New
-            Me.TableName = Localization.StringLookup.GetString(12940)
+            Me.TableName = ResourceStrings.StringTable.GetString(12940)
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -314,7 +314,7 @@ Partial Public Class LeaseDataSet
         
         Public Sub New()
             MyBase.New
-            Me.TableName = Localization.StringLookup.GetString(1526)
+            Me.TableName = ResourceStrings.StringTable.GetString(1526)
             Me.BeginInit
             Me.InitClass
             Me.EndInit

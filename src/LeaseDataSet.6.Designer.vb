@@ -73,7 +73,7 @@ Partial Public Class LeaseDataSet
         
         Public Sub New()
             MyBase.New
-            Me.TableName = Localization.StringLookup.GetString(12894)
+            Me.TableName = ResourceStrings.StringTable.GetString(12894)
             Me.BeginInit
             Me.InitClass
             Me.EndInit

@@ -37,7 +37,7 @@ Partial Public Class LeaseDataSet
         
         Public Sub New()
             MyBase.New
-            Me.TableName = ResourceStrings.StringTable.kdZO4PlS5Wc(12952)
+            Me.TableName = ResourceStrings.StringTable.GetString(12952)
             Me.BeginInit
             Me.CreateColumns
             Me.EndInit
@@ -117,52 +117,52 @@ Partial Public Class LeaseDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitColumns()
-            Me._idColumn = MyBase.Columns(ResourceStrings.StringTable.kdZO4PlS5Wc(1856))
-            Me._sndNoColumn = MyBase.Columns(ResourceStrings.StringTable.kdZO4PlS5Wc(14294))
-            Me._datColumn = MyBase.Columns(ResourceStrings.StringTable.kdZO4PlS5Wc(13364))
-            Me._datTxColumn = MyBase.Columns(ResourceStrings.StringTable.kdZO4PlS5Wc(13374))
-            Me._montColumn = MyBase.Columns(ResourceStrings.StringTable.kdZO4PlS5Wc(22282))
-            Me._aqarIdColumn = MyBase.Columns(ResourceStrings.StringTable.kdZO4PlS5Wc(1660))
-            Me._aqarNamColumn = MyBase.Columns(ResourceStrings.StringTable.kdZO4PlS5Wc(13230))
-            Me._mobilColumn = MyBase.Columns(ResourceStrings.StringTable.kdZO4PlS5Wc(18802))
-            Me._namColumn = MyBase.Columns(ResourceStrings.StringTable.kdZO4PlS5Wc(11440))
-            Me._notsColumn = MyBase.Columns(ResourceStrings.StringTable.kdZO4PlS5Wc(13680))
-            Me._payTypColumn = MyBase.Columns(ResourceStrings.StringTable.kdZO4PlS5Wc(14318))
-            Me._bankColumn = MyBase.Columns(ResourceStrings.StringTable.kdZO4PlS5Wc(14334))
-            Me._strIdColumn = MyBase.Columns(ResourceStrings.StringTable.kdZO4PlS5Wc(13788))
-            Me._typColumn = MyBase.Columns(ResourceStrings.StringTable.kdZO4PlS5Wc(13268))
+            Me._idColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(1856))
+            Me._sndNoColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14294))
+            Me._datColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(13364))
+            Me._datTxColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(13374))
+            Me._montColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(22282))
+            Me._aqarIdColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(1660))
+            Me._aqarNamColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(13230))
+            Me._mobilColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(18802))
+            Me._namColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(11440))
+            Me._notsColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(13680))
+            Me._payTypColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14318))
+            Me._bankColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(14334))
+            Me._strIdColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(13788))
+            Me._typColumn = MyBase.Columns(ResourceStrings.StringTable.GetString(13268))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub CreateColumns()
-            Me._idColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.kdZO4PlS5Wc(1856), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me._idColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.GetString(1856), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._idColumn)
-            Me._sndNoColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.kdZO4PlS5Wc(14294), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me._sndNoColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.GetString(14294), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._sndNoColumn)
-            Me._datColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.kdZO4PlS5Wc(13364), GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me._datColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.GetString(13364), GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._datColumn)
-            Me._datTxColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.kdZO4PlS5Wc(13374), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._datTxColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.GetString(13374), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._datTxColumn)
-            Me._montColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.kdZO4PlS5Wc(22282), GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me._montColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.GetString(22282), GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._montColumn)
-            Me._aqarIdColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.kdZO4PlS5Wc(1660), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me._aqarIdColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.GetString(1660), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._aqarIdColumn)
-            Me._aqarNamColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.kdZO4PlS5Wc(13230), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._aqarNamColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.GetString(13230), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._aqarNamColumn)
-            Me._mobilColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.kdZO4PlS5Wc(18802), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._mobilColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.GetString(18802), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._mobilColumn)
-            Me._namColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.kdZO4PlS5Wc(11440), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._namColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.GetString(11440), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._namColumn)
-            Me._notsColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.kdZO4PlS5Wc(13680), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._notsColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.GetString(13680), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._notsColumn)
-            Me._payTypColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.kdZO4PlS5Wc(14318), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._payTypColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.GetString(14318), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._payTypColumn)
-            Me._bankColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.kdZO4PlS5Wc(14334), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._bankColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.GetString(14334), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._bankColumn)
-            Me._strIdColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.kdZO4PlS5Wc(13788), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._strIdColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.GetString(13788), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._strIdColumn)
-            Me._typColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.kdZO4PlS5Wc(13268), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._typColumn = New Global.System.Data.DataColumn(ResourceStrings.StringTable.GetString(13268), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._typColumn)
             Me._idColumn.AutoIncrementSeed = -1
             Me._idColumn.AutoIncrementStep = -1
@@ -238,23 +238,23 @@ Partial Public Class LeaseDataSet
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As LeaseDataSet = New LeaseDataSet()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any1.Namespace = ResourceStrings.StringTable.kdZO4PlS5Wc(146920)
+            any1.Namespace = ResourceStrings.StringTable.GetString(146920)
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
             sequence.Items.Add(any1)
             Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any2.Namespace = ResourceStrings.StringTable.kdZO4PlS5Wc(146988)
+            any2.Namespace = ResourceStrings.StringTable.GetString(146988)
             any2.MinOccurs = New Decimal(1)
             any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
             sequence.Items.Add(any2)
             Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute1.Name = ResourceStrings.StringTable.kdZO4PlS5Wc(147074)
+            attribute1.Name = ResourceStrings.StringTable.GetString(147074)
             attribute1.FixedValue = ds.Namespace
             type.Attributes.Add(attribute1)
             Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute2.Name = ResourceStrings.StringTable.kdZO4PlS5Wc(147096)
-            attribute2.FixedValue = ResourceStrings.StringTable.kdZO4PlS5Wc(147492)
+            attribute2.Name = ResourceStrings.StringTable.GetString(147096)
+            attribute2.FixedValue = ResourceStrings.StringTable.GetString(147492)
             type.Attributes.Add(attribute2)
             type.Particle = sequence
             Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
@@ -332,7 +332,7 @@ Partial Public Class LeaseDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = ResourceStrings.StringTable.kdZO4PlS5Wc(12972)
+            Me.TableName = ResourceStrings.StringTable.GetString(12972)
             Me.BeginInit
             Me.CreateColumns
             Me.EndInit

@@ -167,59 +167,59 @@ Partial Public Class LeaseDataSet
             Me.Reset
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXml(reader)
-            If (Not (ds.Tables(Localization.StringLookup.GetString(4186))) Is Nothing) Then
-                MyBase.Tables.Add(New AqodDataTable(ds.Tables(Localization.StringLookup.GetString(4186))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(4186))) Is Nothing) Then
+                MyBase.Tables.Add(New AqodDataTable(ds.Tables(ResourceStrings.StringTable.GetString(4186))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(12808))) Is Nothing) Then
-                MyBase.Tables.Add(New Aqod_DofDataTable(ds.Tables(Localization.StringLookup.GetString(12808))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(12808))) Is Nothing) Then
+                MyBase.Tables.Add(New Aqod_DofDataTable(ds.Tables(ResourceStrings.StringTable.GetString(12808))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(12828))) Is Nothing) Then
-                MyBase.Tables.Add(New dbo_DofatFalsDataTable(ds.Tables(Localization.StringLookup.GetString(12828))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(12828))) Is Nothing) Then
+                MyBase.Tables.Add(New dbo_DofatFalsDataTable(ds.Tables(ResourceStrings.StringTable.GetString(12828))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(308))) Is Nothing) Then
-                MyBase.Tables.Add(New BrosDataTable(ds.Tables(Localization.StringLookup.GetString(308))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(308))) Is Nothing) Then
+                MyBase.Tables.Add(New BrosDataTable(ds.Tables(ResourceStrings.StringTable.GetString(308))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(12858))) Is Nothing) Then
-                MyBase.Tables.Add(New CompanyDataTable(ds.Tables(Localization.StringLookup.GetString(12858))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(12858))) Is Nothing) Then
+                MyBase.Tables.Add(New CompanyDataTable(ds.Tables(ResourceStrings.StringTable.GetString(12858))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(12876))) Is Nothing) Then
-                MyBase.Tables.Add(New BrosNumDataTable(ds.Tables(Localization.StringLookup.GetString(12876))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(12876))) Is Nothing) Then
+                MyBase.Tables.Add(New BrosNumDataTable(ds.Tables(ResourceStrings.StringTable.GetString(12876))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(12894))) Is Nothing) Then
-                MyBase.Tables.Add(New DofatDataTable(ds.Tables(Localization.StringLookup.GetString(12894))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(12894))) Is Nothing) Then
+                MyBase.Tables.Add(New DofatDataTable(ds.Tables(ResourceStrings.StringTable.GetString(12894))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(12908))) Is Nothing) Then
-                MyBase.Tables.Add(New AkodEgarDataTable(ds.Tables(Localization.StringLookup.GetString(12908))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(12908))) Is Nothing) Then
+                MyBase.Tables.Add(New AkodEgarDataTable(ds.Tables(ResourceStrings.StringTable.GetString(12908))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(12928))) Is Nothing) Then
-                MyBase.Tables.Add(New SndKDataTable(ds.Tables(Localization.StringLookup.GetString(12928))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(12928))) Is Nothing) Then
+                MyBase.Tables.Add(New SndKDataTable(ds.Tables(ResourceStrings.StringTable.GetString(12928))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(12940))) Is Nothing) Then
-                MyBase.Tables.Add(New SndSDataTable(ds.Tables(Localization.StringLookup.GetString(12940))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(12940))) Is Nothing) Then
+                MyBase.Tables.Add(New SndSDataTable(ds.Tables(ResourceStrings.StringTable.GetString(12940))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(12952))) Is Nothing) Then
-                MyBase.Tables.Add(New SndK_RepDataTable(ds.Tables(Localization.StringLookup.GetString(12952))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(12952))) Is Nothing) Then
+                MyBase.Tables.Add(New SndK_RepDataTable(ds.Tables(ResourceStrings.StringTable.GetString(12952))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(12972))) Is Nothing) Then
-                MyBase.Tables.Add(New StatMentDataTable(ds.Tables(Localization.StringLookup.GetString(12972))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(12972))) Is Nothing) Then
+                MyBase.Tables.Add(New StatMentDataTable(ds.Tables(ResourceStrings.StringTable.GetString(12972))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(12992))) Is Nothing) Then
-                MyBase.Tables.Add(New CustDataTable(ds.Tables(Localization.StringLookup.GetString(12992))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(12992))) Is Nothing) Then
+                MyBase.Tables.Add(New CustDataTable(ds.Tables(ResourceStrings.StringTable.GetString(12992))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(13004))) Is Nothing) Then
-                MyBase.Tables.Add(New ShrotDataTable(ds.Tables(Localization.StringLookup.GetString(13004))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(13004))) Is Nothing) Then
+                MyBase.Tables.Add(New ShrotDataTable(ds.Tables(ResourceStrings.StringTable.GetString(13004))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(1526))) Is Nothing) Then
-                MyBase.Tables.Add(New AlbumDataTable(ds.Tables(Localization.StringLookup.GetString(1526))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(1526))) Is Nothing) Then
+                MyBase.Tables.Add(New AlbumDataTable(ds.Tables(ResourceStrings.StringTable.GetString(1526))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(13018))) Is Nothing) Then
-                MyBase.Tables.Add(New HrkaDataTable(ds.Tables(Localization.StringLookup.GetString(13018))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(13018))) Is Nothing) Then
+                MyBase.Tables.Add(New HrkaDataTable(ds.Tables(ResourceStrings.StringTable.GetString(13018))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(13030))) Is Nothing) Then
-                MyBase.Tables.Add(New ChrtAqrDataTable(ds.Tables(Localization.StringLookup.GetString(13030))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(13030))) Is Nothing) Then
+                MyBase.Tables.Add(New ChrtAqrDataTable(ds.Tables(ResourceStrings.StringTable.GetString(13030))))
             End If
-            If (Not (ds.Tables(Localization.StringLookup.GetString(13048))) Is Nothing) Then
-                MyBase.Tables.Add(New DofChrtDataTable(ds.Tables(Localization.StringLookup.GetString(13048))))
+            If (Not (ds.Tables(ResourceStrings.StringTable.GetString(13048))) Is Nothing) Then
+                MyBase.Tables.Add(New DofChrtDataTable(ds.Tables(ResourceStrings.StringTable.GetString(13048))))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -253,125 +253,125 @@ Partial Public Class LeaseDataSet
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Friend Sub BindTables(ByVal initTable As Boolean)
-        Me.AqodTable = CType(MyBase.Tables(Localization.StringLookup.GetString(4186)),AqodDataTable)
+        Me.AqodTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(4186)),AqodDataTable)
         If (initTable = true) Then
             If (Not (Me.AqodTable) Is Nothing) Then
                 Me.AqodTable.InitColumns
             End If
         End If
-        Me.AqodDofTable = CType(MyBase.Tables(Localization.StringLookup.GetString(12808)),Aqod_DofDataTable)
+        Me.AqodDofTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(12808)),Aqod_DofDataTable)
         If (initTable = true) Then
             If (Not (Me.AqodDofTable) Is Nothing) Then
                 Me.AqodDofTable.InitColumns
             End If
         End If
-        Me.Dbany_DofatFalsTable = CType(MyBase.Tables(Localization.StringLookup.GetString(12828)),dbo_DofatFalsDataTable)
+        Me.Dbany_DofatFalsTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(12828)),dbo_DofatFalsDataTable)
         If (initTable = true) Then
             If (Not (Me.Dbany_DofatFalsTable) Is Nothing) Then
                 Me.Dbany_DofatFalsTable.InitVars
             End If
         End If
-        Me.BrosTable = CType(MyBase.Tables(Localization.StringLookup.GetString(308)),BrosDataTable)
+        Me.BrosTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(308)),BrosDataTable)
         If (initTable = true) Then
             If (Not (Me.BrosTable) Is Nothing) Then
                 Me.BrosTable.InitVars
             End If
         End If
-        Me.CompanyTable = CType(MyBase.Tables(Localization.StringLookup.GetString(12858)),CompanyDataTable)
+        Me.CompanyTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(12858)),CompanyDataTable)
         If (initTable = true) Then
             If (Not (Me.CompanyTable) Is Nothing) Then
                 Me.CompanyTable.InitVars
             End If
         End If
-        Me.BrosNumTable = CType(MyBase.Tables(Localization.StringLookup.GetString(12876)),BrosNumDataTable)
+        Me.BrosNumTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(12876)),BrosNumDataTable)
         If (initTable = true) Then
             If (Not (Me.BrosNumTable) Is Nothing) Then
                 Me.BrosNumTable.BindColumns
             End If
         End If
-        Me.DofatTable = CType(MyBase.Tables(Localization.StringLookup.GetString(12894)),DofatDataTable)
+        Me.DofatTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(12894)),DofatDataTable)
         If (initTable = true) Then
             If (Not (Me.DofatTable) Is Nothing) Then
                 Me.DofatTable.InitVars
             End If
         End If
-        Me.AkodEgarTable = CType(MyBase.Tables(Localization.StringLookup.GetString(12908)),AkodEgarDataTable)
+        Me.AkodEgarTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(12908)),AkodEgarDataTable)
         If (initTable = true) Then
             If (Not (Me.AkodEgarTable) Is Nothing) Then
                 Me.AkodEgarTable.InitVars
             End If
         End If
-        Me.SndKTable = CType(MyBase.Tables(Localization.StringLookup.GetString(12928)),SndKDataTable)
+        Me.SndKTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(12928)),SndKDataTable)
         If (initTable = true) Then
             If (Not (Me.SndKTable) Is Nothing) Then
                 Me.SndKTable.InitColumns
             End If
         End If
-        Me.SndSTable = CType(MyBase.Tables(Localization.StringLookup.GetString(12940)),SndSDataTable)
+        Me.SndSTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(12940)),SndSDataTable)
         If (initTable = true) Then
             If (Not (Me.SndSTable) Is Nothing) Then
                 Me.SndSTable.InitColumns
             End If
         End If
-        Me.SndKRepTable = CType(MyBase.Tables(Localization.StringLookup.GetString(12952)),SndK_RepDataTable)
+        Me.SndKRepTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(12952)),SndK_RepDataTable)
         If (initTable = true) Then
             If (Not (Me.SndKRepTable) Is Nothing) Then
                 Me.SndKRepTable.InitColumns
             End If
         End If
-        Me.StatMentTable = CType(MyBase.Tables(Localization.StringLookup.GetString(12972)),StatMentDataTable)
+        Me.StatMentTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(12972)),StatMentDataTable)
         If (initTable = true) Then
             If (Not (Me.StatMentTable) Is Nothing) Then
                 Me.StatMentTable.BindColumns
             End If
         End If
-        Me.CustTable = CType(MyBase.Tables(Localization.StringLookup.GetString(12992)),CustDataTable)
+        Me.CustTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(12992)),CustDataTable)
         If (initTable = true) Then
             If (Not (Me.CustTable) Is Nothing) Then
                 Me.CustTable.InitColumns
             End If
         End If
-        Me.ShrotTable = CType(MyBase.Tables(Localization.StringLookup.GetString(13004)),ShrotDataTable)
+        Me.ShrotTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(13004)),ShrotDataTable)
         If (initTable = true) Then
             If (Not (Me.ShrotTable) Is Nothing) Then
                 Me.ShrotTable.InitializeColumns
             End If
         End If
-        Me.AlbumTable = CType(MyBase.Tables(Localization.StringLookup.GetString(1526)),AlbumDataTable)
+        Me.AlbumTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(1526)),AlbumDataTable)
         If (initTable = true) Then
             If (Not (Me.AlbumTable) Is Nothing) Then
                 Me.AlbumTable.BindColumns
             End If
         End If
-        Me.HrkaTable = CType(MyBase.Tables(Localization.StringLookup.GetString(13018)),HrkaDataTable)
+        Me.HrkaTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(13018)),HrkaDataTable)
         If (initTable = true) Then
             If (Not (Me.HrkaTable) Is Nothing) Then
                 Me.HrkaTable.InitColumns
             End If
         End If
-        Me.ChrtAqrTable = CType(MyBase.Tables(Localization.StringLookup.GetString(13030)),ChrtAqrDataTable)
+        Me.ChrtAqrTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(13030)),ChrtAqrDataTable)
         If (initTable = true) Then
             If (Not (Me.ChrtAqrTable) Is Nothing) Then
                 Me.ChrtAqrTable.InitializeColumns
             End If
         End If
-        Me.DofChrtTable = CType(MyBase.Tables(Localization.StringLookup.GetString(13048)),DofChrtDataTable)
+        Me.DofChrtTable = CType(MyBase.Tables(ResourceStrings.StringTable.GetString(13048)),DofChrtDataTable)
         If (initTable = true) Then
             If (Not (Me.DofChrtTable) Is Nothing) Then
                 Me.DofChrtTable.InitVars
             End If
         End If
-        Me.FirstTableRelation = Me.Relations(Localization.StringLookup.GetString(13066))
-        Me.SecondTableRelation = Me.Relations(Localization.StringLookup.GetString(13096))
-        Me.ThirdTableRelation = Me.Relations(Localization.StringLookup.GetString(13124))
+        Me.FirstTableRelation = Me.Relations(ResourceStrings.StringTable.GetString(13066))
+        Me.SecondTableRelation = Me.Relations(ResourceStrings.StringTable.GetString(13096))
+        Me.ThirdTableRelation = Me.Relations(ResourceStrings.StringTable.GetString(13124))
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Private Sub InitClass()
-        Me.DataSetName = Localization.StringLookup.GetString(1564)
+        Me.DataSetName = ResourceStrings.StringTable.GetString(1564)
         Me.Prefix = ""
-        Me.Namespace = Localization.StringLookup.GetString(13154)
+        Me.Namespace = ResourceStrings.StringTable.GetString(13154)
         Me.EnforceConstraints = true
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.AqodTable = New AqodDataTable()
@@ -410,11 +410,11 @@ Partial Public Class LeaseDataSet
         MyBase.Tables.Add(Me.ChrtAqrTable)
         Me.DofChrtTable = New DofChrtDataTable()
         MyBase.Tables.Add(Me.DofChrtTable)
-        Me.FirstTableRelation = New Global.System.Data.DataRelation(Localization.StringLookup.GetString(13066), New Global.System.Data.DataColumn() {Me.AkodEgarTable.IDColumn}, New Global.System.Data.DataColumn() {Me.DofatTable.AqodIDColumn}, false)
+        Me.FirstTableRelation = New Global.System.Data.DataRelation(ResourceStrings.StringTable.GetString(13066), New Global.System.Data.DataColumn() {Me.AkodEgarTable.IDColumn}, New Global.System.Data.DataColumn() {Me.DofatTable.AqodIDColumn}, false)
         Me.Relations.Add(Me.FirstTableRelation)
-        Me.SecondTableRelation = New Global.System.Data.DataRelation(Localization.StringLookup.GetString(13096), New Global.System.Data.DataColumn() {Me.AqodTable.IDColumn}, New Global.System.Data.DataColumn() {Me.AqodDofTable.AqodIDColumn}, false)
+        Me.SecondTableRelation = New Global.System.Data.DataRelation(ResourceStrings.StringTable.GetString(13096), New Global.System.Data.DataColumn() {Me.AqodTable.IDColumn}, New Global.System.Data.DataColumn() {Me.AqodDofTable.AqodIDColumn}, false)
         Me.Relations.Add(Me.SecondTableRelation)
-        Me.ThirdTableRelation = New Global.System.Data.DataRelation(Localization.StringLookup.GetString(13124), New Global.System.Data.DataColumn() {Me.AkodEgarTable.IDColumn}, New Global.System.Data.DataColumn() {Me.AqodDofTable.AqodIDColumn}, false)
+        Me.ThirdTableRelation = New Global.System.Data.DataRelation(ResourceStrings.StringTable.GetString(13124), New Global.System.Data.DataColumn() {Me.AkodEgarTable.IDColumn}, New Global.System.Data.DataColumn() {Me.AqodDofTable.AqodIDColumn}, false)
         Me.Relations.Add(Me.ThirdTableRelation)
     End Sub
     

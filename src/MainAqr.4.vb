@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Imports App.Persistence
 Imports App.ImageAssets
-Imports Transl = ResourceStrings.StringTable
+Imports ResourceStrings
 
 Partial Public Class MainAqr
     Inherits System.Windows.Forms.Form
@@ -46,7 +46,7 @@ Partial Public Class MainAqr
     ''' </summary>
     Private Function BuildOffsetQuery(GContit As String) As String
         Try
-            Return Transl.kdZO4PlS5Wc(83314) & SharedState.FormatDateForReport(Now.AddDays(SharedState.ExpiryDays)) & Transl.kdZO4PlS5Wc(41536) & GContit & Transl.kdZO4PlS5Wc(77038)
+            Return StringTable.GetString(83314) & SharedState.FormatDateForReport(Now.AddDays(SharedState.ExpiryDays)) & StringTable.GetString(41536) & GContit & StringTable.GetString(77038)
         Catch ex As Exception
             Return ""
         End Try
@@ -58,7 +58,7 @@ Partial Public Class MainAqr
     ''' </summary>
     Private Function BuildRecentQuery(GContit As String) As String
         Try
-            Return Transl.kdZO4PlS5Wc(83428) & SharedState.FormatDateForReport(Now.AddDays(SharedState.ReminderDays)) & Transl.kdZO4PlS5Wc(41536) & GContit & Transl.kdZO4PlS5Wc(39252)
+            Return StringTable.GetString(83428) & SharedState.FormatDateForReport(Now.AddDays(SharedState.ReminderDays)) & StringTable.GetString(41536) & GContit & StringTable.GetString(39252)
         Catch ex As Exception
             Return ""
         End Try
@@ -66,14 +66,14 @@ Partial Public Class MainAqr
 
     Private Sub RefreshSendStatus(sender As Object, e As EventArgs)
         Try
-            If _commandText.Contains(Transl.kdZO4PlS5Wc(83548)) Then
-                SendReslt.Text = Transl.kdZO4PlS5Wc(83584) & _totalRows & Transl.kdZO4PlS5Wc(83690) & GetDofatCount("") & Transl.kdZO4PlS5Wc(76070)
-            ElseIf _commandText.Contains(Transl.kdZO4PlS5Wc(83702)) Then
-                SendReslt.Text = Transl.kdZO4PlS5Wc(83742) & _totalRows & Transl.kdZO4PlS5Wc(83690) & GetDofatCount("") & Transl.kdZO4PlS5Wc(76070)
-            ElseIf _commandText.Contains(Transl.kdZO4PlS5Wc(83844)) Then
-                SendReslt.Text = Transl.kdZO4PlS5Wc(83880) & _totalRows & Transl.kdZO4PlS5Wc(83690) & GetAkdCount("") & Transl.kdZO4PlS5Wc(76070)
-            ElseIf _commandText.Contains(Transl.kdZO4PlS5Wc(83972)) Then
-                SendReslt.Text = Transl.kdZO4PlS5Wc(84012) & _totalRows & Transl.kdZO4PlS5Wc(83690) & GetAkdCount("") & Transl.kdZO4PlS5Wc(76070)
+            If _commandText.Contains(StringTable.GetString(83548)) Then
+                SendReslt.Text = StringTable.GetString(83584) & _totalRows & StringTable.GetString(83690) & GetDofatCount("") & StringTable.GetString(76070)
+            ElseIf _commandText.Contains(StringTable.GetString(83702)) Then
+                SendReslt.Text = StringTable.GetString(83742) & _totalRows & StringTable.GetString(83690) & GetDofatCount("") & StringTable.GetString(76070)
+            ElseIf _commandText.Contains(StringTable.GetString(83844)) Then
+                SendReslt.Text = StringTable.GetString(83880) & _totalRows & StringTable.GetString(83690) & GetAkdCount("") & StringTable.GetString(76070)
+            ElseIf _commandText.Contains(StringTable.GetString(83972)) Then
+                SendReslt.Text = StringTable.GetString(84012) & _totalRows & StringTable.GetString(83690) & GetAkdCount("") & StringTable.GetString(76070)
             End If
             SendSucesTx.Text = _expandedWidth
             SendErrTx.Text = _errorCount
@@ -81,18 +81,18 @@ Partial Public Class MainAqr
             ' Once sending is done, the success figure is recounted from the database instead of
             ' using the in-memory counter, and the timer is stopped.
             If _isMenuHidden Then
-                If _commandText.Contains(Transl.kdZO4PlS5Wc(83548)) Then
-                    SendSucesTx.Text = GetDofatCount(Transl.kdZO4PlS5Wc(84100))
-                    SendReslt.Text = Transl.kdZO4PlS5Wc(84126) + SendSucesTx.Text & Transl.kdZO4PlS5Wc(83690) & GetDofatCount("") & Transl.kdZO4PlS5Wc(76070)
-                ElseIf _commandText.Contains(Transl.kdZO4PlS5Wc(83702)) Then
-                    SendSucesTx.Text = GetDofatCount(Transl.kdZO4PlS5Wc(84228))
-                    SendReslt.Text = Transl.kdZO4PlS5Wc(84258) + SendSucesTx.Text & Transl.kdZO4PlS5Wc(83690) & GetDofatCount("") & Transl.kdZO4PlS5Wc(76070)
-                ElseIf _commandText.Contains(Transl.kdZO4PlS5Wc(83844)) Then
-                    SendSucesTx.Text = GetAkdCount(Transl.kdZO4PlS5Wc(84100))
-                    SendReslt.Text = Transl.kdZO4PlS5Wc(84356) + SendSucesTx.Text & Transl.kdZO4PlS5Wc(83690) & GetAkdCount("") & Transl.kdZO4PlS5Wc(76070)
-                ElseIf _commandText.Contains(Transl.kdZO4PlS5Wc(83972)) Then
-                    SendSucesTx.Text = GetAkdCount(Transl.kdZO4PlS5Wc(84228))
-                    SendReslt.Text = Transl.kdZO4PlS5Wc(84444) + SendSucesTx.Text & Transl.kdZO4PlS5Wc(83690) & GetAkdCount("") & Transl.kdZO4PlS5Wc(76070)
+                If _commandText.Contains(StringTable.GetString(83548)) Then
+                    SendSucesTx.Text = GetDofatCount(StringTable.GetString(84100))
+                    SendReslt.Text = StringTable.GetString(84126) + SendSucesTx.Text & StringTable.GetString(83690) & GetDofatCount("") & StringTable.GetString(76070)
+                ElseIf _commandText.Contains(StringTable.GetString(83702)) Then
+                    SendSucesTx.Text = GetDofatCount(StringTable.GetString(84228))
+                    SendReslt.Text = StringTable.GetString(84258) + SendSucesTx.Text & StringTable.GetString(83690) & GetDofatCount("") & StringTable.GetString(76070)
+                ElseIf _commandText.Contains(StringTable.GetString(83844)) Then
+                    SendSucesTx.Text = GetAkdCount(StringTable.GetString(84100))
+                    SendReslt.Text = StringTable.GetString(84356) + SendSucesTx.Text & StringTable.GetString(83690) & GetAkdCount("") & StringTable.GetString(76070)
+                ElseIf _commandText.Contains(StringTable.GetString(83972)) Then
+                    SendSucesTx.Text = GetAkdCount(StringTable.GetString(84228))
+                    SendReslt.Text = StringTable.GetString(84444) + SendSucesTx.Text & StringTable.GetString(83690) & GetAkdCount("") & StringTable.GetString(76070)
                 End If
                 If _errorMessage2.Length > 2 Then
                     MessageLabel.Text = _errorMessage2
@@ -125,7 +125,7 @@ Partial Public Class MainAqr
             _expandedWidth = 0
             _errorCount = 0
             _totalRows = 0
-            Dim Mesgs As String = SharedState.LocalIni.GetString(Transl.kdZO4PlS5Wc(9360), Transl.kdZO4PlS5Wc(9622), Transl.kdZO4PlS5Wc(9652))
+            Dim Mesgs As String = SharedState.LocalIni.GetString(StringTable.GetString(9360), StringTable.GetString(9622), StringTable.GetString(9652))
             Admap.SelectCommand = New OleDbCommand(_commandText, SharedState.AccessConnection)
             Admap.Fill(TamCod)
             Dim PhonBook As String = ""
@@ -137,25 +137,25 @@ Partial Public Class MainAqr
                 ' Start each row from the template again, otherwise the first tenant's values
                 ' would stay in every later message.
                 MesgCondi = Mesgs
-                _akdText = Transl.kdZO4PlS5Wc(84528) & TamDr(Transl.kdZO4PlS5Wc(13730)).ToString & Transl.kdZO4PlS5Wc(84546) & TamDr(Transl.kdZO4PlS5Wc(13708)).ToString
+                _akdText = StringTable.GetString(84528) & TamDr(StringTable.GetString(13730)).ToString & StringTable.GetString(84546) & TamDr(StringTable.GetString(13708)).ToString
                 ' Numbers of four characters or fewer are counted as failures without trying to
                 ' send.
-                If TamDr(Transl.kdZO4PlS5Wc(13708)).ToString.Length > 4 Then
+                If TamDr(StringTable.GetString(13708)).ToString.Length > 4 Then
 
-                    MesgCondi = Replace(MesgCondi, Transl.kdZO4PlS5Wc(7850), TamDr(Transl.kdZO4PlS5Wc(13350)).ToString)
-                    MesgCondi = Replace(MesgCondi, Transl.kdZO4PlS5Wc(8230), TamDr(Transl.kdZO4PlS5Wc(13578)).ToString)
-                    If _messageText = Transl.kdZO4PlS5Wc(1202) Then
-                        PhonBook = SharedState.SendSmsToNumbers(TamDr(Transl.kdZO4PlS5Wc(13708)).ToString, MesgCondi)
-                    ElseIf _messageText = Transl.kdZO4PlS5Wc(1316) Then
-                        PhonBook = SharedState.SendSmsViaBrowser(TamDr(Transl.kdZO4PlS5Wc(13708)).ToString, MesgCondi)
+                    MesgCondi = Replace(MesgCondi, StringTable.GetString(7850), TamDr(StringTable.GetString(13350)).ToString)
+                    MesgCondi = Replace(MesgCondi, StringTable.GetString(8230), TamDr(StringTable.GetString(13578)).ToString)
+                    If _messageText = StringTable.GetString(1202) Then
+                        PhonBook = SharedState.SendSmsToNumbers(TamDr(StringTable.GetString(13708)).ToString, MesgCondi)
+                    ElseIf _messageText = StringTable.GetString(1316) Then
+                        PhonBook = SharedState.SendSmsViaBrowser(TamDr(StringTable.GetString(13708)).ToString, MesgCondi)
                     End If
 
                     ' Only this exact result counts as sent; any other reply is a failure.
-                    If PhonBook = Transl.kdZO4PlS5Wc(220) Then
+                    If PhonBook = StringTable.GetString(220) Then
                         _expandedWidth += 1
                         ' Writes back the row's current count in the mode column plus one, so each
                         ' contract keeps a running total of reminders.
-                        _lastDmlResult = _queryRunner.RunDml(Transl.kdZO4PlS5Wc(84570) & _messageText & Transl.kdZO4PlS5Wc(84606) & SharedState.ToLongSafe(TamDr(_messageText).ToString, 0) + 1 & Transl.kdZO4PlS5Wc(84616) & TamDr(Transl.kdZO4PlS5Wc(1856)).ToString, False)
+                        _lastDmlResult = _queryRunner.RunDml(StringTable.GetString(84570) & _messageText & StringTable.GetString(84606) & SharedState.ToLongSafe(TamDr(_messageText).ToString, 0) + 1 & StringTable.GetString(84616) & TamDr(StringTable.GetString(1856)).ToString, False)
                     Else
                         _errorCount += 1
                     End If
@@ -177,20 +177,20 @@ Partial Public Class MainAqr
     ''' </summary>
     Private Sub HandleSendClick(sender As Object, e As EventArgs) Handles AkdSms.Click, AkdEmil.Click
         Try
-            _messageText = CallByName(sender, Transl.kdZO4PlS5Wc(59882), CallType.Get)
-            If _messageText = Transl.kdZO4PlS5Wc(1202) Then
+            _messageText = CallByName(sender, StringTable.GetString(59882), CallType.Get)
+            If _messageText = StringTable.GetString(1202) Then
                 ' In SMS mode the send is abandoned when the setup screen had to be shown.
                 If SharedState.ShowSmsSetupIfNeeded() Then Exit Sub
             End If
-            SharedState.ShowMessageDialog(Transl.kdZO4PlS5Wc(84644), True, True, ImageResources.BitmapResource39(), Color.Blue)
+            SharedState.ShowMessageDialog(StringTable.GetString(84644), True, True, ImageResources.BitmapResource39(), Color.Blue)
 
             ' OK and No build different row conditions; Cancel leaves before any panel is
             ' switched.
             Select Case My.Forms.DialogMsg.DialogResult
                 Case DialogResult.OK
-                    _confirmMessage = Transl.kdZO4PlS5Wc(84774) & _messageText & Transl.kdZO4PlS5Wc(84800) & _messageText & Transl.kdZO4PlS5Wc(84828)
+                    _confirmMessage = StringTable.GetString(84774) & _messageText & StringTable.GetString(84800) & _messageText & StringTable.GetString(84828)
                 Case DialogResult.No
-                    _confirmMessage = Transl.kdZO4PlS5Wc(84840) & _messageText & Transl.kdZO4PlS5Wc(84864)
+                    _confirmMessage = StringTable.GetString(84840) & _messageText & StringTable.GetString(84864)
                 Case DialogResult.Cancel
                     Exit Sub
             End Select

@@ -131,11 +131,11 @@ Partial Public Class MainForm
             End If
             StartDatePicker.Value = Today.AddDays(STh)
             EndDatePicker.Value = Today.AddDays(EDy)
-            If Actn = ResourceStrings.StringTable.GetText(40084) Then
+            If Actn = ResourceStrings.StringTable.GetString(40084) Then
                 Dim C1 As New DateTime(Today.Year, Today.Month, 1)
                 StartDatePicker.Value = C1
                 EndDatePicker.Value = Today.AddDays(EDy)
-            ElseIf Actn = ResourceStrings.StringTable.GetText(55492) Then
+            ElseIf Actn = ResourceStrings.StringTable.GetString(55492) Then
                 Dim C1 As New DateTime(Today.Year, Today.Month, 1)
                 StartDatePicker.Value = C1.AddMonths(-1)
                 EndDatePicker.Value = C1.AddDays(-1)

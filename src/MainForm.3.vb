@@ -7,11 +7,11 @@ Partial Public Class MainForm
 
 #Region "Tools Calling Sub"
     Private Sub PrintSecondSection(e As Object, m As EventArgs) Handles AboutMenuItem.Click
-        SetDateRange(0, 0, AboutMenuItem.Text, StringTable.GetText(55492))
+        SetDateRange(0, 0, AboutMenuItem.Text, StringTable.GetString(55492))
     End Sub
 
     Private Sub PrintFirstSection(e As Object, m As EventArgs) Handles UsersMenuItem.Click
-        SetDateRange(0, 0, UsersMenuItem.Text, StringTable.GetText(40084))
+        SetDateRange(0, 0, UsersMenuItem.Text, StringTable.GetString(40084))
     End Sub
 
     Private Sub ResetFormState(e As Object, m As EventArgs)
@@ -32,41 +32,41 @@ Partial Public Class MainForm
     Private Function BuildFilterClause(e As Control, m As TextBox, o As String, s As TextBox) As String
         Try
             Dim MyStrCommand As String = ""
-            If e.Text.Contains(StringTable.GetText(36964)) Then
+            If e.Text.Contains(StringTable.GetString(36964)) Then
 
-                If Trim(m.Text) <> "" Then MyStrCommand = StringTable.GetText(39606) & o & StringTable.GetText(39620) _
-                        & Replace(m.Text, "'", "''") & StringTable.GetText(39638)
+                If Trim(m.Text) <> "" Then MyStrCommand = StringTable.GetString(39606) & o & StringTable.GetString(39620) _
+                        & Replace(m.Text, "'", "''") & StringTable.GetString(39638)
 
-            ElseIf e.Text.Contains(StringTable.GetText(11520)) Then
+            ElseIf e.Text.Contains(StringTable.GetString(11520)) Then
 
-                If Trim(m.Text) <> "" Then MyStrCommand = StringTable.GetText(39606) & o & StringTable.GetText(39646) _
-                     & Replace(m.Text, "'", "''") & StringTable.GetText(39638)
+                If Trim(m.Text) <> "" Then MyStrCommand = StringTable.GetString(39606) & o & StringTable.GetString(39646) _
+                     & Replace(m.Text, "'", "''") & StringTable.GetString(39638)
 
-            ElseIf e.Text.Contains(StringTable.GetText(37006)) Then
+            ElseIf e.Text.Contains(StringTable.GetString(37006)) Then
 
-                If Trim(m.Text) <> "" Then MyStrCommand = StringTable.GetText(39606) & o & StringTable.GetText(39666) _
-                     & Replace(m.Text, "'", "''") & StringTable.GetText(39678)
+                If Trim(m.Text) <> "" Then MyStrCommand = StringTable.GetString(39606) & o & StringTable.GetString(39666) _
+                     & Replace(m.Text, "'", "''") & StringTable.GetString(39678)
 
-            ElseIf e.Text.Contains(StringTable.GetText(37032)) Then
+            ElseIf e.Text.Contains(StringTable.GetString(37032)) Then
 
-                If SharedState.ToDoubleSafe(m.Text) > 0 Then MyStrCommand = StringTable.GetText(39606) & o & StringTable.GetText(39684) & CStr(SharedState.ToDoubleSafe(m.Text))
+                If SharedState.ToDoubleSafe(m.Text) > 0 Then MyStrCommand = StringTable.GetString(39606) & o & StringTable.GetString(39684) & CStr(SharedState.ToDoubleSafe(m.Text))
 
-            ElseIf e.Text.Contains(StringTable.GetText(37062)) Then
+            ElseIf e.Text.Contains(StringTable.GetString(37062)) Then
 
-                If SharedState.ToDoubleSafe(m.Text) > 0 Then MyStrCommand = StringTable.GetText(39606) & o & StringTable.GetText(39694) & CStr(SharedState.ToDoubleSafe(m.Text))
+                If SharedState.ToDoubleSafe(m.Text) > 0 Then MyStrCommand = StringTable.GetString(39606) & o & StringTable.GetString(39694) & CStr(SharedState.ToDoubleSafe(m.Text))
 
-            ElseIf e.Text.Contains(StringTable.GetText(37092)) Then
+            ElseIf e.Text.Contains(StringTable.GetString(37092)) Then
 
-                If SharedState.ToDoubleSafe(m.Text) < SharedState.ToDoubleSafe(s.Text) Then MyStrCommand = StringTable.GetText(39606) & o & StringTable.GetText(39704) _
-                    & CStr(SharedState.ToDoubleSafe(m.Text)) & StringTable.GetText(39726) & CStr(SharedState.ToDoubleSafe(s.Text))
+                If SharedState.ToDoubleSafe(m.Text) < SharedState.ToDoubleSafe(s.Text) Then MyStrCommand = StringTable.GetString(39606) & o & StringTable.GetString(39704) _
+                    & CStr(SharedState.ToDoubleSafe(m.Text)) & StringTable.GetString(39726) & CStr(SharedState.ToDoubleSafe(s.Text))
 
             Else
 
-                If Trim(m.Text) <> "" Then SharedState.ShowMessageDialog(StringTable.GetText(39740), False, False, ImageResources.BitmapResource39(), Color.Blue) : MyStrCommand = StringTable.GetText(39784)
+                If Trim(m.Text) <> "" Then SharedState.ShowMessageDialog(StringTable.GetString(39740), False, False, ImageResources.BitmapResource39(), Color.Blue) : MyStrCommand = StringTable.GetString(39784)
 
             End If
 
-            If Trim(m.Text) <> "" Then _currentFilter += StringTable.GetText(39798) & Replace(e.Text, StringTable.GetText(35008), StringTable.GetText(5170)) & StringTable.GetText(39808) & m.Text
+            If Trim(m.Text) <> "" Then _currentFilter += StringTable.GetString(39798) & Replace(e.Text, StringTable.GetString(35008), StringTable.GetString(5170)) & StringTable.GetString(39808) & m.Text
 
             Return MyStrCommand
         Catch ex As Exception
@@ -78,22 +78,22 @@ Partial Public Class MainForm
         Try
             _collectedFilterText = ""
             Dim MyStrCommand As String = ""
-            _currentFilter = StringTable.GetText(88906)
+            _currentFilter = StringTable.GetString(88906)
 
-            MyStrCommand = BuildFilterClause(FirstButton, NumberTextBoxOne, StringTable.GetText(14294), NumberTextBoxTwo)
-            If MyStrCommand = StringTable.GetText(39784) Then FirstButton.PerformClick() : Exit Sub Else _collectedFilterText += MyStrCommand
+            MyStrCommand = BuildFilterClause(FirstButton, NumberTextBoxOne, StringTable.GetString(14294), NumberTextBoxTwo)
+            If MyStrCommand = StringTable.GetString(39784) Then FirstButton.PerformClick() : Exit Sub Else _collectedFilterText += MyStrCommand
 
-            MyStrCommand = BuildFilterClause(SecondButton, NameTextBox, StringTable.GetText(11440), NumberTextBoxTwo)
-            If MyStrCommand = StringTable.GetText(39784) Then SecondButton.PerformClick() : Exit Sub Else _collectedFilterText += MyStrCommand
+            MyStrCommand = BuildFilterClause(SecondButton, NameTextBox, StringTable.GetString(11440), NumberTextBoxTwo)
+            If MyStrCommand = StringTable.GetString(39784) Then SecondButton.PerformClick() : Exit Sub Else _collectedFilterText += MyStrCommand
 
-            MyStrCommand = BuildFilterClause(ThirdButton, TsnifTx, StringTable.GetText(13230), NumberTextBoxTwo)
-            If MyStrCommand = StringTable.GetText(39784) Then ThirdButton.PerformClick() : Exit Sub Else _collectedFilterText += MyStrCommand
+            MyStrCommand = BuildFilterClause(ThirdButton, TsnifTx, StringTable.GetString(13230), NumberTextBoxTwo)
+            If MyStrCommand = StringTable.GetString(39784) Then ThirdButton.PerformClick() : Exit Sub Else _collectedFilterText += MyStrCommand
 
-            MyStrCommand = BuildFilterClause(FourthButton, Mont1, StringTable.GetText(22282), Mont2)
-            If MyStrCommand = StringTable.GetText(39784) Then FourthButton.PerformClick() : Exit Sub Else _collectedFilterText += MyStrCommand
+            MyStrCommand = BuildFilterClause(FourthButton, Mont1, StringTable.GetString(22282), Mont2)
+            If MyStrCommand = StringTable.GetString(39784) Then FourthButton.PerformClick() : Exit Sub Else _collectedFilterText += MyStrCommand
 
-            MyStrCommand = BuildFilterClause(FifthButton, NotTx, StringTable.GetText(13680), NumberTextBoxTwo)
-            If MyStrCommand = StringTable.GetText(39784) Then FifthButton.PerformClick() : Exit Sub Else _collectedFilterText += MyStrCommand
+            MyStrCommand = BuildFilterClause(FifthButton, NotTx, StringTable.GetString(13680), NumberTextBoxTwo)
+            If MyStrCommand = StringTable.GetString(39784) Then FifthButton.PerformClick() : Exit Sub Else _collectedFilterText += MyStrCommand
 
             SearchByDateRange()
             GBox.Text = _currentFilter
@@ -145,15 +145,15 @@ Partial Public Class MainForm
     Private Sub SetSelectedMenuText(e As ToolStripMenuItem)
         Try
             Dim n As String() = _activeMenuTarget.Text.Split(vbCrLf)
-            _activeMenuTarget.Text = n(0) & StringTable.GetText(35008) & e.Text
+            _activeMenuTarget.Text = n(0) & StringTable.GetString(35008) & e.Text
 
-            If _activeMenuTarget.Name = StringTable.GetText(35756) And e.Text = StringTable.GetText(37092) Then
+            If _activeMenuTarget.Name = StringTable.GetString(35756) And e.Text = StringTable.GetString(37092) Then
                 NumberTextBoxTwo.Visible = True
-            ElseIf _activeMenuTarget.Name = StringTable.GetText(35756) And e.Text <> StringTable.GetText(37092) Then
+            ElseIf _activeMenuTarget.Name = StringTable.GetString(35756) And e.Text <> StringTable.GetString(37092) Then
                 NumberTextBoxTwo.Visible = False
-            ElseIf _activeMenuTarget.Name = StringTable.GetText(35880) And e.Text = StringTable.GetText(37092) Then
+            ElseIf _activeMenuTarget.Name = StringTable.GetString(35880) And e.Text = StringTable.GetString(37092) Then
                 Mont2.Visible = True
-            ElseIf _activeMenuTarget.Name = StringTable.GetText(35880) And e.Text <> StringTable.GetText(37092) Then
+            ElseIf _activeMenuTarget.Name = StringTable.GetString(35880) And e.Text <> StringTable.GetString(37092) Then
                 Mont2.Visible = False
 
             End If
@@ -196,11 +196,11 @@ Partial Public Class MainForm
             _activeMenuTarget.Text = n(0)
 
             Select Case _activeMenuTarget.Name
-                Case StringTable.GetText(35756) : NumberTextBoxOne.Text = "" : NumberTextBoxTwo.Text = ""
-                Case StringTable.GetText(35962) : NameTextBox.Text = ""
-                Case StringTable.GetText(35912) : TsnifTx.Text = ""
-                Case StringTable.GetText(35880) : Mont1.Text = "" : Mont2.Text = ""
-                Case StringTable.GetText(40402) : NotTx.Text = ""
+                Case StringTable.GetString(35756) : NumberTextBoxOne.Text = "" : NumberTextBoxTwo.Text = ""
+                Case StringTable.GetString(35962) : NameTextBox.Text = ""
+                Case StringTable.GetString(35912) : TsnifTx.Text = ""
+                Case StringTable.GetString(35880) : Mont1.Text = "" : Mont2.Text = ""
+                Case StringTable.GetString(40402) : NotTx.Text = ""
             End Select
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqr.Text)
@@ -214,10 +214,10 @@ Partial Public Class MainForm
         On Error Resume Next
 
         Select Case Me.ActiveControl.Name
-            Case StringTable.GetText(35866), StringTable.GetText(35852)
-                SharedState.FilterNumericKey(m, StringTable.GetText(3366))
+            Case StringTable.GetString(35866), StringTable.GetString(35852)
+                SharedState.FilterNumericKey(m, StringTable.GetString(3366))
                 Return
-            Case StringTable.GetText(35746), StringTable.GetText(87784)
+            Case StringTable.GetString(35746), StringTable.GetString(87784)
                 SharedState.FilterNumericKey(m, "")
                 Return
             Case Else
@@ -229,7 +229,7 @@ Partial Public Class MainForm
 
     Private Sub OpenRecordDetailDialog(e As Object, m As EventArgs) Handles BEdit.Click
         Try
-            Dim Ed As New VoucherEntryForm With {.IDFltr = _rowCount, .SndNoPub = CInt(SharedState.ToLongSafe(DofatDGV(StringTable.GetText(14294), _selectedRowIndex).Value.ToString, 0))}
+            Dim Ed As New VoucherEntryForm With {.IDFltr = _rowCount, .SndNoPub = CInt(SharedState.ToLongSafe(DofatDGV(StringTable.GetString(14294), _selectedRowIndex).Value.ToString, 0))}
             Ed.ShowDialog()
 
             SearchByDateRange()
@@ -241,26 +241,26 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ToggleGridSort(e As Object, m As EventArgs) Handles DofatDGV.Sorted
-        If GetDataBindingSource().Sort = StringTable.GetText(39296) & DofatDGV.SortedColumn.DataPropertyName & StringTable.GetText(39314) Then
-            GetDataBindingSource.Sort = StringTable.GetText(39296) & DofatDGV.SortedColumn.DataPropertyName & StringTable.GetText(39326)
+        If GetDataBindingSource().Sort = StringTable.GetString(39296) & DofatDGV.SortedColumn.DataPropertyName & StringTable.GetString(39314) Then
+            GetDataBindingSource.Sort = StringTable.GetString(39296) & DofatDGV.SortedColumn.DataPropertyName & StringTable.GetString(39326)
         Else
-            GetDataBindingSource.Sort = StringTable.GetText(39296) & DofatDGV.SortedColumn.DataPropertyName & StringTable.GetText(39314)
+            GetDataBindingSource.Sort = StringTable.GetString(39296) & DofatDGV.SortedColumn.DataPropertyName & StringTable.GetString(39314)
         End If
     End Sub
 
     Private Sub DeleteSelectedRecord(e As Object, m As EventArgs) Handles BDelt.Click
         Try
-            Dim respns As String = StringTable.GetText(3558)
+            Dim respns As String = StringTable.GetString(3558)
 
-            SharedState.ShowMessageDialog(StringTable.GetText(88934) & CStr(SharedState.ToLongSafe(DofatDGV(StringTable.GetText(14294), _selectedRowIndex).Value.ToString, 0)) & StringTable.GetText(88994) _
-                & DofatDGV(StringTable.GetText(11440), _selectedRowIndex).Value.ToString, False, True, ImageResources.BitmapResource22(), Color.Red)
+            SharedState.ShowMessageDialog(StringTable.GetString(88934) & CStr(SharedState.ToLongSafe(DofatDGV(StringTable.GetString(14294), _selectedRowIndex).Value.ToString, 0)) & StringTable.GetString(88994) _
+                & DofatDGV(StringTable.GetString(11440), _selectedRowIndex).Value.ToString, False, True, ImageResources.BitmapResource22(), Color.Red)
 
             If My.Forms.DialogMsg.DialogResult = DialogResult.OK Then
 
-                _deleteSql = StringTable.GetText(89024) & CStr(SharedState.ToLongSafe(CStr(_rowCount), 0))
+                _deleteSql = StringTable.GetString(89024) & CStr(SharedState.ToLongSafe(CStr(_rowCount), 0))
                 respns = _queryRunner.RunDml(_deleteSql, False)
 
-                If respns = StringTable.GetText(3558) Then
+                If respns = StringTable.GetString(3558) Then
                     GetDataBindingSource.RemoveCurrent()
                 Else
                     MsgBox(respns, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqr.Text)

@@ -1060,7 +1060,7 @@ Partial Class MainForm
         Me.MenuItemOne.ForeColor = System.Drawing.Color.Black
         Me.MenuItemOne.Name = "Tsm1"
         Me.MenuItemOne.Size = New System.Drawing.Size(148, 24)
-        Me.MenuItemOne.Text = ResourceStrings.StringTable.GetText(36964)
+        Me.MenuItemOne.Text = ResourceStrings.StringTable.GetString(36964)
         '
         'MenuItemTwo
         '
@@ -1068,13 +1068,13 @@ Partial Class MainForm
         Me.MenuItemTwo.ForeColor = System.Drawing.Color.Black
         Me.MenuItemTwo.Name = "Tsm2"
         Me.MenuItemTwo.Size = New System.Drawing.Size(148, 24)
-        Me.MenuItemTwo.Text = ResourceStrings.StringTable.GetText(11520)
+        Me.MenuItemTwo.Text = ResourceStrings.StringTable.GetString(11520)
         '
         'MenuItemThree
         '
         Me.MenuItemThree.Name = "Tsm3"
         Me.MenuItemThree.Size = New System.Drawing.Size(148, 24)
-        Me.MenuItemThree.Text = ResourceStrings.StringTable.GetText(37006)
+        Me.MenuItemThree.Text = ResourceStrings.StringTable.GetString(37006)
         '
         'MenuItemFour
         '
@@ -1082,19 +1082,19 @@ Partial Class MainForm
         Me.MenuItemFour.ForeColor = System.Drawing.Color.Black
         Me.MenuItemFour.Name = "Tsm4"
         Me.MenuItemFour.Size = New System.Drawing.Size(148, 24)
-        Me.MenuItemFour.Text = ResourceStrings.StringTable.GetText(37032)
+        Me.MenuItemFour.Text = ResourceStrings.StringTable.GetString(37032)
         '
         'MenuItemFive
         '
         Me.MenuItemFive.Name = "Tsm5"
         Me.MenuItemFive.Size = New System.Drawing.Size(148, 24)
-        Me.MenuItemFive.Text = ResourceStrings.StringTable.GetText(37062)
+        Me.MenuItemFive.Text = ResourceStrings.StringTable.GetString(37062)
         '
         'MenuItemSix
         '
         Me.MenuItemSix.Name = "Tsm6"
         Me.MenuItemSix.Size = New System.Drawing.Size(148, 24)
-        Me.MenuItemSix.Text = ResourceStrings.StringTable.GetText(37092)
+        Me.MenuItemSix.Text = ResourceStrings.StringTable.GetString(37092)
         '
         'ToolStr
         '

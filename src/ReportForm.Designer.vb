@@ -170,17 +170,17 @@ Partial Class FrmRepV
         '
         'ComBindingSource
         '
-        Me.ComBindingSource.DataMember = Localization.StringLookup.GetString(12858)
+        Me.ComBindingSource.DataMember = ResourceStrings.StringTable.GetString(12858)
         Me.ComBindingSource.DataSource = Me.ReportData
         '
         'ShrotBindingSource
         '
-        Me.ShrotBindingSource.DataMember = Localization.StringLookup.GetString(13004)
+        Me.ShrotBindingSource.DataMember = ResourceStrings.StringTable.GetString(13004)
         Me.ShrotBindingSource.DataSource = Me.ReportData
         '
         'AqodBindingSource
         '
-        Me.AqodBindingSource.DataMember = Localization.StringLookup.GetString(4186)
+        Me.AqodBindingSource.DataMember = ResourceStrings.StringTable.GetString(4186)
         Me.AqodBindingSource.DataSource = Me.ReportData
         '
         'ReportForm

@@ -6,14 +6,6 @@ Namespace Global.ResourceStrings
             Return "{" & id & "}"
         End Function
 
-        Public Shared Function GetText(ByVal id As Integer) As String
-            Return GetString(id)
-        End Function
-
-        Public Shared Function Lookup(ByVal id As Integer) As String
-            Return GetString(id)
-        End Function
-
         Public Shared Function kdZO4PlS5Wc(ByVal id As Integer) As String
             Return GetString(id)
         End Function

@@ -23,7 +23,7 @@ Namespace Global.App.Persistence
         Public IsFirstRun As Boolean = True
         Public IsDatabaseOnline As Boolean = False
         Public LocalIni As New IniFile(GetIniPath())
-        Public RoamingIni As New IniFile(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & StringTable.kdZO4PlS5Wc(126976))
+        Public RoamingIni As New IniFile(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & StringTable.GetString(126976))
         Public RetryCount As Integer
         Public MaxRows As Integer
         Public PrecisionDigits As Integer
@@ -37,23 +37,23 @@ Namespace Global.App.Persistence
         Public MessageCounter As Integer = 0
         Public LastSmsText As String = ""
         Public SelectedIndex As Integer = 0
-        Public SmsSenderName As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(122932), My.Application.Info.DirectoryPath & StringTable.kdZO4PlS5Wc(127002))
+        Public SmsSenderName As String = LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(122932), My.Application.Info.DirectoryPath & StringTable.GetString(127002))
         Public LoginAttempts As Integer
         Public ServerName As String
         Public WorkerCount As Integer
         Public StartupForm As New StartForm
-        Public PrimaryColor As Color = Color.FromName(LocalIni.GetString(StringTable.kdZO4PlS5Wc(127018), StringTable.kdZO4PlS5Wc(127038), StringTable.kdZO4PlS5Wc(127056)))
-        Public SecondaryColor As Color = Color.FromName(LocalIni.GetString(StringTable.kdZO4PlS5Wc(127018), StringTable.kdZO4PlS5Wc(127076), StringTable.kdZO4PlS5Wc(127096)))
-        Public HighlightColor As Color = Color.FromName(LocalIni.GetString(StringTable.kdZO4PlS5Wc(127018), StringTable.kdZO4PlS5Wc(127114), StringTable.kdZO4PlS5Wc(127134)))
-        Public ShortDateFormat As String = StringTable.kdZO4PlS5Wc(127148)
-        Public DateTimeFormat As String = StringTable.kdZO4PlS5Wc(127172)
+        Public PrimaryColor As Color = Color.FromName(LocalIni.GetString(StringTable.GetString(127018), StringTable.GetString(127038), StringTable.GetString(127056)))
+        Public SecondaryColor As Color = Color.FromName(LocalIni.GetString(StringTable.GetString(127018), StringTable.GetString(127076), StringTable.GetString(127096)))
+        Public HighlightColor As Color = Color.FromName(LocalIni.GetString(StringTable.GetString(127018), StringTable.GetString(127114), StringTable.GetString(127134)))
+        Public ShortDateFormat As String = StringTable.GetString(127148)
+        Public DateTimeFormat As String = StringTable.GetString(127172)
         Public CustomerFilter As String = ""
         Public ProductFilter As String = ""
         Public StatusFilter As String = ""
-        Public AccessDbPath As String = Replace(LocalIni.GetString(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(83174), My.Application.Info.DirectoryPath & StringTable.kdZO4PlS5Wc(127196)), StringTable.kdZO4PlS5Wc(83200), StringTable.kdZO4PlS5Wc(83224) & Trim(My.Settings.NoApp) & StringTable.kdZO4PlS5Wc(83240))
-        Public AccessConnection As New OleDb.OleDbConnection(StringTable.kdZO4PlS5Wc(122956) & AccessDbPath & StringTable.kdZO4PlS5Wc(123054))
+        Public AccessDbPath As String = Replace(LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(83174), My.Application.Info.DirectoryPath & StringTable.GetString(127196)), StringTable.GetString(83200), StringTable.GetString(83224) & Trim(My.Settings.NoApp) & StringTable.GetString(83240))
+        Public AccessConnection As New OleDb.OleDbConnection(StringTable.GetString(122956) & AccessDbPath & StringTable.GetString(123054))
         Public UseLegacyDb As Boolean
-        Public SecondaryConnection As New OleDb.OleDbConnection(StringTable.kdZO4PlS5Wc(127222))
+        Public SecondaryConnection As New OleDb.OleDbConnection(StringTable.GetString(127222))
         Public ListLimit As Integer = 50
         Public ReceiptPrefix As String
         Public ActivationPartB As String
@@ -64,15 +64,15 @@ Namespace Global.App.Persistence
         Public ActivationPartC As String
         Public StartDate As Date
         Public EndDate As Date
-        Public RegisteredEmail As String = LocalIni.GetString("UpdateInf", StringTable.kdZO4PlS5Wc(125858), "")
+        Public RegisteredEmail As String = LocalIni.GetString("UpdateInf", StringTable.GetString(125858), "")
         Public CachedSerial As String = ""
-        Public TaxPercent As Double = ToDoubleSafe(LocalIni.GetString(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(77706), StringTable.kdZO4PlS5Wc(1714)))
-        Public ExpiryDays As Integer = LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(120404), 30)
-        Public ReminderDays As Integer = LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(122840), 30)
-        Public DisplayOption As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(77812), StringTable.kdZO4PlS5Wc(77766))
-        Public CurrencySymbol As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(120356), StringTable.kdZO4PlS5Wc(124216))
-        Public DefaultCategory As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(120334), StringTable.kdZO4PlS5Wc(127510))
-        Public SessionTimeout As Integer = LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(122820), 0)
+        Public TaxPercent As Double = ToDoubleSafe(LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(77706), StringTable.GetString(1714)))
+        Public ExpiryDays As Integer = LocalIni.GetInteger(StringTable.GetString(58362), StringTable.GetString(120404), 30)
+        Public ReminderDays As Integer = LocalIni.GetInteger(StringTable.GetString(58362), StringTable.GetString(122840), 30)
+        Public DisplayOption As String = LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(77812), StringTable.GetString(77766))
+        Public CurrencySymbol As String = LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(120356), StringTable.GetString(124216))
+        Public DefaultCategory As String = LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(120334), StringTable.GetString(127510))
+        Public SessionTimeout As Integer = LocalIni.GetInteger(StringTable.GetString(58362), StringTable.GetString(122820), 0)
         Public TempCode As String = ""
         Public TempName As String = ""
         Public TempNote As String = ""
@@ -91,27 +91,27 @@ Namespace Global.App.Persistence
         Public IsReturned As Boolean = False
         Public IsLocked As Boolean = False
         Public GsmModemPort As IO.Ports.SerialPort
-        Public ModemPortName As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(9216), StringTable.kdZO4PlS5Wc(9918), "")
-        Public ModemPin As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(9216), StringTable.kdZO4PlS5Wc(9940), StringTable.kdZO4PlS5Wc(6894))
-        Public BaudRate As Integer = LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(9216), StringTable.kdZO4PlS5Wc(9960), 9600)
-        Public DataBits As Integer = LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(9216), StringTable.kdZO4PlS5Wc(9980), 8)
-        Public ReadTimeout As Integer = LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(9216), StringTable.kdZO4PlS5Wc(10000), 300)
-        Public WriteTimeout As Integer = LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(9216), StringTable.kdZO4PlS5Wc(10026), 300)
+        Public ModemPortName As String = LocalIni.GetString(StringTable.GetString(9216), StringTable.GetString(9918), "")
+        Public ModemPin As String = LocalIni.GetString(StringTable.GetString(9216), StringTable.GetString(9940), StringTable.GetString(6894))
+        Public BaudRate As Integer = LocalIni.GetInteger(StringTable.GetString(9216), StringTable.GetString(9960), 9600)
+        Public DataBits As Integer = LocalIni.GetInteger(StringTable.GetString(9216), StringTable.GetString(9980), 8)
+        Public ReadTimeout As Integer = LocalIni.GetInteger(StringTable.GetString(9216), StringTable.GetString(10000), 300)
+        Public WriteTimeout As Integer = LocalIni.GetInteger(StringTable.GetString(9216), StringTable.GetString(10026), 300)
         '*************************************************************
-        Public ModemInitCommand As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(9216), StringTable.kdZO4PlS5Wc(10054), StringTable.kdZO4PlS5Wc(9336))
-        Public SmsProvider As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(9876), StringTable.kdZO4PlS5Wc(9900), "")
-        Public SmsGatewayUser As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(11000), StringTable.kdZO4PlS5Wc(11016), "")
-        Public SmsGatewayAccount As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(11000), StringTable.kdZO4PlS5Wc(11040), "")
-        Public SmsGatewaySecret As String = DecryptText(LocalIni.GetString(StringTable.kdZO4PlS5Wc(11000), StringTable.kdZO4PlS5Wc(11058), ""), "")
-        Public SmsSenderId As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(11000), StringTable.kdZO4PlS5Wc(11076), "")
-        Public SmsTemplate As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(11000), StringTable.kdZO4PlS5Wc(11098), "")
-        Public SmsReplyNumber As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(11000), StringTable.kdZO4PlS5Wc(11152), "")
-        Public SmsMessageFormat As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(11000), StringTable.kdZO4PlS5Wc(11176), StringTable.kdZO4PlS5Wc(11680))
+        Public ModemInitCommand As String = LocalIni.GetString(StringTable.GetString(9216), StringTable.GetString(10054), StringTable.GetString(9336))
+        Public SmsProvider As String = LocalIni.GetString(StringTable.GetString(9876), StringTable.GetString(9900), "")
+        Public SmsGatewayUser As String = LocalIni.GetString(StringTable.GetString(11000), StringTable.GetString(11016), "")
+        Public SmsGatewayAccount As String = LocalIni.GetString(StringTable.GetString(11000), StringTable.GetString(11040), "")
+        Public SmsGatewaySecret As String = DecryptText(LocalIni.GetString(StringTable.GetString(11000), StringTable.GetString(11058), ""), "")
+        Public SmsSenderId As String = LocalIni.GetString(StringTable.GetString(11000), StringTable.GetString(11076), "")
+        Public SmsTemplate As String = LocalIni.GetString(StringTable.GetString(11000), StringTable.GetString(11098), "")
+        Public SmsReplyNumber As String = LocalIni.GetString(StringTable.GetString(11000), StringTable.GetString(11152), "")
+        Public SmsMessageFormat As String = LocalIni.GetString(StringTable.GetString(11000), StringTable.GetString(11176), StringTable.GetString(11680))
         '*************************************************************
-        Public SmsMaxLength As Integer = LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(11000), StringTable.kdZO4PlS5Wc(11122), 0)
-        Public SmsCheckMode As Integer = LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(11000), StringTable.kdZO4PlS5Wc(5726), 0)
-        Public SmsSuccessText As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(11000), StringTable.kdZO4PlS5Wc(11134), "")
-        Public DelaySeconds As Integer = LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(122898), StringTable.kdZO4PlS5Wc(122918), 1)
+        Public SmsMaxLength As Integer = LocalIni.GetInteger(StringTable.GetString(11000), StringTable.GetString(11122), 0)
+        Public SmsCheckMode As Integer = LocalIni.GetInteger(StringTable.GetString(11000), StringTable.GetString(5726), 0)
+        Public SmsSuccessText As String = LocalIni.GetString(StringTable.GetString(11000), StringTable.GetString(11134), "")
+        Public DelaySeconds As Integer = LocalIni.GetInteger(StringTable.GetString(122898), StringTable.GetString(122918), 1)
         '**************************************************************
         Public LastErrorMessage As String
         Public TotalAmount As Double
@@ -127,11 +127,11 @@ Namespace Global.App.Persistence
         Public NameSuggestions As AutoCompleteStringCollection
         Public CodeSuggestions As AutoCompleteStringCollection
         Public RepNumberPrefix As String = "--------BreakLine--------##"
-        Public NumberPrefix As String = LocalIni.GetString(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(122858), StringTable.kdZO4PlS5Wc(123288))
-        Public LastDigitsCount As Integer = LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(122880), 10)
+        Public NumberPrefix As String = LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(122858), StringTable.GetString(123288))
+        Public LastDigitsCount As Integer = LocalIni.GetInteger(StringTable.GetString(58362), StringTable.GetString(122880), 10)
 
         Private Function GetIniPath() As String
-            Dim iniPath As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & StringTable.kdZO4PlS5Wc(4572)
+            Dim iniPath As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & StringTable.GetString(4572)
             If Trim(My.Settings.batchStr).Length > 3 Then iniPath = My.Settings.batchStr
             Return iniPath
         End Function
@@ -157,7 +157,7 @@ Namespace Global.App.Persistence
 
             Select Case SmsProvider
 
-                Case StringTable.kdZO4PlS5Wc(9216)
+                Case StringTable.GetString(9216)
 
                     Dim NumRe() As String
                     NumRe = Numbers.Split(","c)
@@ -179,7 +179,7 @@ Namespace Global.App.Persistence
                         sResult = "فشل ارسال [" & iFault & "] من إجمالي [" & iFault + iSucc & "] عدد الرسائل "
                     End If
 
-                Case StringTable.kdZO4PlS5Wc(11000)
+                Case StringTable.GetString(11000)
                     Dim xSMSa1 As New SmsWeb_N
                     sResult = xSMSa1.SendSMS(FormatPhoneNumbers(Numbers, True), Msg)
                     If SmsCheckMode Then
@@ -199,23 +199,23 @@ Namespace Global.App.Persistence
 
             End Select
 
-            Return If(sResult = "OK", StringTable.kdZO4PlS5Wc(220), sResult)
+            Return If(sResult = "OK", StringTable.GetString(220), sResult)
         End Function
 
         Public Function SendSmsViaBrowser(ByVal Numbers As String, ByVal Msg As String) As String
             Try
-                Dim sResult As String = StringTable.kdZO4PlS5Wc(39546)
+                Dim sResult As String = StringTable.GetString(39546)
                 Dim webToWhatsApp As New System.Windows.Forms.WebBrowser
                 If Trim(Numbers).Length > 4 Then
 
                     If DelaySeconds > 0 Then
-                        webToWhatsApp.Navigate(StringTable.kdZO4PlS5Wc(131710) & FormatPhoneNumbers(Numbers) & StringTable.kdZO4PlS5Wc(131758) & Msg.Replace(StringTable.kdZO4PlS5Wc(5170), StringTable.kdZO4PlS5Wc(131774)))
+                        webToWhatsApp.Navigate(StringTable.GetString(131710) & FormatPhoneNumbers(Numbers) & StringTable.GetString(131758) & Msg.Replace(StringTable.GetString(5170), StringTable.GetString(131774)))
                     Else
-                        Process.Start(StringTable.kdZO4PlS5Wc(131780) & FormatPhoneNumbers(Numbers) & StringTable.kdZO4PlS5Wc(131812) & Msg.Replace(StringTable.kdZO4PlS5Wc(5170), StringTable.kdZO4PlS5Wc(131830)))
+                        Process.Start(StringTable.GetString(131780) & FormatPhoneNumbers(Numbers) & StringTable.GetString(131812) & Msg.Replace(StringTable.GetString(5170), StringTable.GetString(131830)))
                     End If
                     Threading.Thread.Sleep(1000 * DelaySeconds)
                     SendKeys.Send("{ENTER}")
-                    sResult = StringTable.kdZO4PlS5Wc(220)
+                    sResult = StringTable.GetString(220)
                 End If
                 Return sResult
             Catch ex As Exception
@@ -286,15 +286,15 @@ Namespace Global.App.Persistence
                 If My.Forms.DialogMsg.DialogResult = DialogResult.OK Then
 
                     Dim InsertCounter As String
-                    Dim SndNo As String = grid.Item(StringTable.kdZO4PlS5Wc(14138), rowIndex).Value.ToString
-                    Dim TotVal As String = grid.Item(StringTable.kdZO4PlS5Wc(14170), rowIndex).Value.ToString
-                    Dim PayTyp As String = grid.Item(StringTable.kdZO4PlS5Wc(14202), rowIndex).Value.ToString
-                    Dim PaidCh As String = grid.Item(StringTable.kdZO4PlS5Wc(14308), rowIndex).Value.ToString
+                    Dim SndNo As String = grid.Item(StringTable.GetString(14138), rowIndex).Value.ToString
+                    Dim TotVal As String = grid.Item(StringTable.GetString(14170), rowIndex).Value.ToString
+                    Dim PayTyp As String = grid.Item(StringTable.GetString(14202), rowIndex).Value.ToString
+                    Dim PaidCh As String = grid.Item(StringTable.GetString(14308), rowIndex).Value.ToString
                     Dim nwt As String = Now()
-                    InsertCounter = ToLongSafe(My.Forms.Home.CurrentQuery.GetText(StringTable.kdZO4PlS5Wc(93222), False)) + 1
-                    If TranType = 0 Then StrSqlLast = StringTable.kdZO4PlS5Wc(131908) & SndNo & StringTable.kdZO4PlS5Wc(131944) & RenNumb & StringTable.kdZO4PlS5Wc(131968) & TotVal & StringTable.kdZO4PlS5Wc(52946) & PayTyp & StringTable.kdZO4PlS5Wc(131994) & RefNum
-                    If TranType = 1 Then StrSqlLast = PaidCh & StringTable.kdZO4PlS5Wc(132016) & RenNumb & StringTable.kdZO4PlS5Wc(131994) & RefNum
-                    LastErrorMessage = My.Forms.Home.CurrentQuery.RunDml(StringTable.kdZO4PlS5Wc(132042) & ToLongSafe(InsertCounter) & StringTable.kdZO4PlS5Wc(132122) & ToDoubleSafe(grid.Item(StringTable.kdZO4PlS5Wc(14220), rowIndex).Value.ToString) & StringTable.kdZO4PlS5Wc(71930) & FormatDateForSql(Today.ToString(ShortDateFormat), StringTable.kdZO4PlS5Wc(61758)) & StringTable.kdZO4PlS5Wc(71954) & Today.ToString(ShortDateFormat) & StringTable.kdZO4PlS5Wc(71986) & StrSqlLast & StringTable.kdZO4PlS5Wc(132144) & ExecutePaidAgro, False)
+                    InsertCounter = ToLongSafe(My.Forms.Home.CurrentQuery.GetText(StringTable.GetString(93222), False)) + 1
+                    If TranType = 0 Then StrSqlLast = StringTable.GetString(131908) & SndNo & StringTable.GetString(131944) & RenNumb & StringTable.GetString(131968) & TotVal & StringTable.GetString(52946) & PayTyp & StringTable.GetString(131994) & RefNum
+                    If TranType = 1 Then StrSqlLast = PaidCh & StringTable.GetString(132016) & RenNumb & StringTable.GetString(131994) & RefNum
+                    LastErrorMessage = My.Forms.Home.CurrentQuery.RunDml(StringTable.GetString(132042) & ToLongSafe(InsertCounter) & StringTable.GetString(132122) & ToDoubleSafe(grid.Item(StringTable.GetString(14220), rowIndex).Value.ToString) & StringTable.GetString(71930) & FormatDateForSql(Today.ToString(ShortDateFormat), StringTable.GetString(61758)) & StringTable.GetString(71954) & Today.ToString(ShortDateFormat) & StringTable.GetString(71986) & StrSqlLast & StringTable.GetString(132144) & ExecutePaidAgro, False)
 
                 End If
             Catch ex As Exception
@@ -304,15 +304,15 @@ Namespace Global.App.Persistence
 
         Public Function BuildReceiptText(ByVal grid As DataGridView, ByVal rowIndex As Integer, ByVal Renter As String, ByVal Msg1 As String, ByVal Msg2 As String) As String
             Try
-                Dim PayNnt As String = LocalIni.GetString("MsgsSum", "PaysNot", StringTable.kdZO4PlS5Wc(9414))
-                If grid.Item(StringTable.kdZO4PlS5Wc(14202), rowIndex).Value.ToString = StringTable.kdZO4PlS5Wc(59870) Then PayNnt = StringTable.kdZO4PlS5Wc(132204)
+                Dim PayNnt As String = LocalIni.GetString("MsgsSum", "PaysNot", StringTable.GetString(9414))
+                If grid.Item(StringTable.GetString(14202), rowIndex).Value.ToString = StringTable.GetString(59870) Then PayNnt = StringTable.GetString(132204)
 
-                PayNnt = Replace(PayNnt, StringTable.kdZO4PlS5Wc(7794), Renter)
-                PayNnt = Replace(PayNnt, StringTable.kdZO4PlS5Wc(7822), Msg2)
-                PayNnt = Replace(PayNnt, StringTable.kdZO4PlS5Wc(7850), Msg1)
-                PayNnt = Replace(PayNnt, StringTable.kdZO4PlS5Wc(7876), FormatNumber(grid.Item(StringTable.kdZO4PlS5Wc(14220), rowIndex).Value.ToString, 0) & StringTable.kdZO4PlS5Wc(5170) & CurrencySymbol)
-                PayNnt = Replace(PayNnt, StringTable.kdZO4PlS5Wc(7906), grid.Item(StringTable.kdZO4PlS5Wc(14170), rowIndex).Value.ToString)
-                PayNnt = Replace(PayNnt, StringTable.kdZO4PlS5Wc(7938), grid.Item(StringTable.kdZO4PlS5Wc(14202), rowIndex).Value.ToString)
+                PayNnt = Replace(PayNnt, StringTable.GetString(7794), Renter)
+                PayNnt = Replace(PayNnt, StringTable.GetString(7822), Msg2)
+                PayNnt = Replace(PayNnt, StringTable.GetString(7850), Msg1)
+                PayNnt = Replace(PayNnt, StringTable.GetString(7876), FormatNumber(grid.Item(StringTable.GetString(14220), rowIndex).Value.ToString, 0) & StringTable.GetString(5170) & CurrencySymbol)
+                PayNnt = Replace(PayNnt, StringTable.GetString(7906), grid.Item(StringTable.GetString(14170), rowIndex).Value.ToString)
+                PayNnt = Replace(PayNnt, StringTable.GetString(7938), grid.Item(StringTable.GetString(14202), rowIndex).Value.ToString)
                 Return PayNnt
             Catch
                 Return ""
@@ -331,21 +331,21 @@ Namespace Global.App.Persistence
                 Dim PayKind As String, PayBank As String, TotVal As String, DateColumn As String
 
                 If TranType < 0 Then
-                    DateColumn = StringTable.kdZO4PlS5Wc(13364)
-                    TotVal = ToDoubleSafe(grid.Item(StringTable.kdZO4PlS5Wc(22282), rowIndex).Value.ToString)
+                    DateColumn = StringTable.GetString(13364)
+                    TotVal = ToDoubleSafe(grid.Item(StringTable.GetString(22282), rowIndex).Value.ToString)
                 Else
-                    Renter = grid.Item(StringTable.kdZO4PlS5Wc(14138), rowIndex).Value.ToString
-                    TotVal = ToDoubleSafe(grid.Item(StringTable.kdZO4PlS5Wc(14220), rowIndex).Value.ToString)
-                    Untname = grid.Item(StringTable.kdZO4PlS5Wc(14170), rowIndex).Value.ToString
-                    PayTyp = grid.Item(StringTable.kdZO4PlS5Wc(14202), rowIndex).Value.ToString
-                    PayNotes = grid.Item(StringTable.kdZO4PlS5Wc(14308), rowIndex).Value.ToString
-                    DateColumn = StringTable.kdZO4PlS5Wc(14258)
+                    Renter = grid.Item(StringTable.GetString(14138), rowIndex).Value.ToString
+                    TotVal = ToDoubleSafe(grid.Item(StringTable.GetString(14220), rowIndex).Value.ToString)
+                    Untname = grid.Item(StringTable.GetString(14170), rowIndex).Value.ToString
+                    PayTyp = grid.Item(StringTable.GetString(14202), rowIndex).Value.ToString
+                    PayNotes = grid.Item(StringTable.GetString(14308), rowIndex).Value.ToString
+                    DateColumn = StringTable.GetString(14258)
                 End If
 
-                Dim InsertCounter As Integer = ToLongSafe(grid.Item(StringTable.kdZO4PlS5Wc(14294), rowIndex).Value.ToString)
-                PayKind = grid.Item(StringTable.kdZO4PlS5Wc(14318), rowIndex).Value.ToString
-                If Trim(PayKind) = "" Then PayKind = StringTable.kdZO4PlS5Wc(52080)
-                PayBank = grid.Item(StringTable.kdZO4PlS5Wc(14334), rowIndex).Value.ToString
+                Dim InsertCounter As Integer = ToLongSafe(grid.Item(StringTable.GetString(14294), rowIndex).Value.ToString)
+                PayKind = grid.Item(StringTable.GetString(14318), rowIndex).Value.ToString
+                If Trim(PayKind) = "" Then PayKind = StringTable.GetString(52080)
+                PayBank = grid.Item(StringTable.GetString(14334), rowIndex).Value.ToString
                 Dim DatePay As Date
 
                 If grid.Item(DateColumn, rowIndex).Value.ToString = "" Or InsertCounter = 0 Then
@@ -354,18 +354,18 @@ Namespace Global.App.Persistence
                     DatePay = grid.Item(DateColumn, rowIndex).Value
                 End If
 
-                If InsertCounter < 1 Then InsertCounter = ToLongSafe(My.Forms.Home.CurrentQuery.GetText(StringTable.kdZO4PlS5Wc(93222), False)) + 1
+                If InsertCounter < 1 Then InsertCounter = ToLongSafe(My.Forms.Home.CurrentQuery.GetText(StringTable.GetString(93222), False)) + 1
 
-                ReazForPay = grid.Item(StringTable.kdZO4PlS5Wc(13680), rowIndex).Value.ToString
+                ReazForPay = grid.Item(StringTable.GetString(13680), rowIndex).Value.ToString
 
                 If ReazForPay.Length < 3 Then
 
                     If TranType = 0 Then
-                        ReazForPay = StringTable.kdZO4PlS5Wc(131908) & Renter & StringTable.kdZO4PlS5Wc(131944) & RenNumb & StringTable.kdZO4PlS5Wc(131968) & Untname & StringTable.kdZO4PlS5Wc(52946) & PayTyp & StringTable.kdZO4PlS5Wc(131994) & RefNum
+                        ReazForPay = StringTable.GetString(131908) & Renter & StringTable.GetString(131944) & RenNumb & StringTable.GetString(131968) & Untname & StringTable.GetString(52946) & PayTyp & StringTable.GetString(131994) & RefNum
                     End If
 
                     If TranType = 1 Then
-                        ReazForPay = PayNotes & StringTable.kdZO4PlS5Wc(132016) & RenNumb & StringTable.kdZO4PlS5Wc(131994) & RefNum
+                        ReazForPay = PayNotes & StringTable.GetString(132016) & RenNumb & StringTable.GetString(131994) & RefNum
                     End If
                 End If
 
@@ -381,10 +381,10 @@ Namespace Global.App.Persistence
                 payForm.ShowDialog()
 
                 If payForm.DialogResult = DialogResult.OK Then
-                    LastErrorMessage = My.Forms.Home.CurrentQuery.RunDml(StringTable.kdZO4PlS5Wc(132042) & ToLongSafe(payForm.SndNoTx.Text) & StringTable.kdZO4PlS5Wc(71910) & ToDoubleSafe(payForm.P_Tx.Text) & StringTable.kdZO4PlS5Wc(132388) & ToDoubleSafe(payForm.P_Tx.Text) & StringTable.kdZO4PlS5Wc(71930) & FormatDateForSql(payForm.DatDP.Value.ToString(ShortDateFormat), StringTable.kdZO4PlS5Wc(61758)) & StringTable.kdZO4PlS5Wc(71954) & payForm.DatDP.Value.ToString(ShortDateFormat) & StringTable.kdZO4PlS5Wc(71986) & payForm.Not_Tx.Text & StringTable.kdZO4PlS5Wc(132410) & payForm.PayTypCb.Text & StringTable.kdZO4PlS5Wc(132438) & payForm.BankTx.Text & StringTable.kdZO4PlS5Wc(3530) & ExecutePaidAgro, False)
+                    LastErrorMessage = My.Forms.Home.CurrentQuery.RunDml(StringTable.GetString(132042) & ToLongSafe(payForm.SndNoTx.Text) & StringTable.GetString(71910) & ToDoubleSafe(payForm.P_Tx.Text) & StringTable.GetString(132388) & ToDoubleSafe(payForm.P_Tx.Text) & StringTable.GetString(71930) & FormatDateForSql(payForm.DatDP.Value.ToString(ShortDateFormat), StringTable.GetString(61758)) & StringTable.GetString(71954) & payForm.DatDP.Value.ToString(ShortDateFormat) & StringTable.GetString(71986) & payForm.Not_Tx.Text & StringTable.GetString(132410) & payForm.PayTypCb.Text & StringTable.GetString(132438) & payForm.BankTx.Text & StringTable.GetString(3530) & ExecutePaidAgro, False)
 
                     If ToDoubleSafe(payForm.P_Tx.Text) < ToDoubleSafe(payForm.M_Tx.Text) Then
-                        LastErrorMessage = My.Forms.Home.CurrentQuery.RunDml(StringTable.kdZO4PlS5Wc(132462) & ToDoubleSafe(payForm.B_Tx.Text) & StringTable.kdZO4PlS5Wc(132742) & ExecutePaidAgro, False)
+                        LastErrorMessage = My.Forms.Home.CurrentQuery.RunDml(StringTable.GetString(132462) & ToDoubleSafe(payForm.B_Tx.Text) & StringTable.GetString(132742) & ExecutePaidAgro, False)
                     End If
                 End If
 
@@ -402,7 +402,7 @@ Namespace Global.App.Persistence
                 My.Forms.CustBros.Br2miIIwQ68().Fill(My.Forms.CustBros.xpbmitEfctY().Bros)
                 My.Forms.CustBros.TblNam.Text = tblNam
                 My.Forms.CustBros.Text = TextForm
-                My.Forms.CustBros.LstBx_Cont.Text = StringTable.kdZO4PlS5Wc(132802) & My.Forms.CustBros.KDZmioFOesT().Count
+                My.Forms.CustBros.LstBx_Cont.Text = StringTable.GetString(132802) & My.Forms.CustBros.KDZmioFOesT().Count
                 My.Forms.CustBros.ShowDialog()
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, My.Forms.MainAqr.Text)
@@ -421,14 +421,14 @@ Namespace Global.App.Persistence
                 My.Forms.FrmRepV.MSImIn6lXlw().SelectCommand.Connection = AccessConnection
 
                 My.Forms.FrmRepV.MSImIn6lXlw().SelectCommand.CommandText = Dst
-                If AddMode = StringTable.kdZO4PlS5Wc(58240) Then
+                If AddMode = StringTable.GetString(58240) Then
                     My.Forms.FrmRepV.XGimi71skWZ().Tables(TextBins).Merge(xJdst)
                 Else
                     My.Forms.FrmRepV.MSImIn6lXlw().Fill(tablsdRw)
                 End If
 
                 My.Forms.FrmRepV.ReportV.ProcessingMode = ProcessingMode.Local
-                My.Forms.FrmRepV.ReportV.LocalReport.ReportPath = AppDirectory & StringTable.kdZO4PlS5Wc(132814) & Rpts
+                My.Forms.FrmRepV.ReportV.LocalReport.ReportPath = AppDirectory & StringTable.GetString(132814) & Rpts
 
                 Printer = LocalIni.GetString("PrintSet", "PrinterPrimary", GetDefaultPrinterName())
                 My.Forms.FrmRepV.ReportV.PrinterSettings.PrinterName = Printer
@@ -463,7 +463,7 @@ Namespace Global.App.Persistence
                 My.Forms.FrmRepV.ReportV.SetDisplayMode(DisplayMode.PrintLayout)
                 My.Forms.FrmRepV.ReportV.ZoomMode = ZoomMode.FullPage
 
-                If AddMode = StringTable.kdZO4PlS5Wc(254) Then
+                If AddMode = StringTable.GetString(254) Then
                     My.Forms.FrmRepV.XGimi71skWZ().Aqod.Rows.Clear()
                     My.Forms.FrmRepV.m07mTK5SoNM().SelectCommand.Connection = AccessConnection
                     My.Forms.FrmRepV.m07mTK5SoNM().Fill(My.Forms.FrmRepV.XGimi71skWZ().Aqod)
@@ -476,11 +476,11 @@ Namespace Global.App.Persistence
                 My.Forms.FrmRepV.ScVmiVFg79h().SelectCommand.Connection = AccessConnection
                 My.Forms.FrmRepV.ScVmiVFg79h().Fill(My.Forms.FrmRepV.XGimi71skWZ().Company)
 
-                If AddMode = StringTable.kdZO4PlS5Wc(58240) Then
+                If AddMode = StringTable.GetString(58240) Then
                     Dim groupPartQr = New InvSaQR
-                    My.Forms.FrmRepV.GpymIHRVbyY().Current(StringTable.kdZO4PlS5Wc(18854)) = groupPartQr.GetQRbyt(StartDateText, EndDateText, SaleDateText,
-                                                                TotalAmount.ToString(StringTable.kdZO4PlS5Wc(132836)),
-                                                                TotalPaid.ToString(StringTable.kdZO4PlS5Wc(132836)))
+                    My.Forms.FrmRepV.GpymIHRVbyY().Current(StringTable.GetString(18854)) = groupPartQr.GetQRbyt(StartDateText, EndDateText, SaleDateText,
+                                                                TotalAmount.ToString(StringTable.GetString(132836)),
+                                                                TotalPaid.ToString(StringTable.GetString(132836)))
                     My.Forms.FrmRepV.GpymIHRVbyY().EndEdit()
                 End If
 
@@ -541,9 +541,9 @@ Namespace Global.App.Persistence
             Try
                 Dim SqlLastStr As String
                 If IncludNow = False Then
-                    SqlLastStr = String.Format(StringTable.kdZO4PlS5Wc(132848) & FDates & StringTable.kdZO4PlS5Wc(132858), FormatDateForSql(Davfr.Value, StringTable.kdZO4PlS5Wc(61758)), FormatDateForSql(DvTil.Value, StringTable.kdZO4PlS5Wc(61758)))
+                    SqlLastStr = String.Format(StringTable.GetString(132848) & FDates & StringTable.GetString(132858), FormatDateForSql(Davfr.Value, StringTable.GetString(61758)), FormatDateForSql(DvTil.Value, StringTable.GetString(61758)))
                 Else
-                    SqlLastStr = String.Format(StringTable.kdZO4PlS5Wc(132848) & FDates & StringTable.kdZO4PlS5Wc(132858), FormatDateForSql(Davfr.MinDate.AddYears(200), StringTable.kdZO4PlS5Wc(61758)), FormatDateForSql(Davfr.Value.AddDays(-1), StringTable.kdZO4PlS5Wc(61758)))
+                    SqlLastStr = String.Format(StringTable.GetString(132848) & FDates & StringTable.GetString(132858), FormatDateForSql(Davfr.MinDate.AddYears(200), StringTable.GetString(61758)), FormatDateForSql(Davfr.Value.AddDays(-1), StringTable.GetString(61758)))
                 End If
 
                 Return SqlLastStr
@@ -554,7 +554,7 @@ Namespace Global.App.Persistence
         '*****************************************************************************************************************
         Public Function BuildDateFromFilter(ByVal Dstr As String, ByVal DvFr As DateTimePicker, ByVal DvTl As DateTimePicker) As String
             Try
-                Dim sMa As String = String.Format(StringTable.kdZO4PlS5Wc(132848) & Dstr & StringTable.kdZO4PlS5Wc(132858), FormatDateForSql(DvFr.MinDate.AddYears(200), StringTable.kdZO4PlS5Wc(61758)), FormatDateForSql(DvTl.Value, StringTable.kdZO4PlS5Wc(61758)))
+                Dim sMa As String = String.Format(StringTable.GetString(132848) & Dstr & StringTable.GetString(132858), FormatDateForSql(DvFr.MinDate.AddYears(200), StringTable.GetString(61758)), FormatDateForSql(DvTl.Value, StringTable.GetString(61758)))
                 Return sMa
             Catch
                 Return ""
@@ -573,7 +573,7 @@ Namespace Global.App.Persistence
                     Return " " & xSdate.ToString(fmt) & " "
                 End If
             Catch ex As Exception
-                Return StringTable.kdZO4PlS5Wc(132960)
+                Return StringTable.GetString(132960)
             End Try
         End Function
         '***********************************************************************************************************
@@ -589,7 +589,7 @@ Namespace Global.App.Persistence
                     Return xSdate.ToString(DateTimeFormat)
                 End If
             Catch ex As Exception
-                Return StringTable.kdZO4PlS5Wc(132960)
+                Return StringTable.GetString(132960)
             End Try
         End Function
         '*******************************************************************************************************
@@ -597,7 +597,7 @@ Namespace Global.App.Persistence
             Dim culture As New CultureInfo("en-US")
             Try
                 If Year(xdate) > 1900 Then
-                    culture = New CultureInfo(StringTable.kdZO4PlS5Wc(132972))
+                    culture = New CultureInfo(StringTable.GetString(132972))
                     culture.DateTimeFormat.Calendar = New HijriCalendar()
                 Else
                     culture = New CultureInfo("en-US")
@@ -613,7 +613,7 @@ Namespace Global.App.Persistence
         '***************************************************************************************************
         Public Function ParseDateLoose(ByVal CdateToDate As String) As Date
             Try
-                Dim Splt As String = StringTable.kdZO4PlS5Wc(47538)
+                Dim Splt As String = StringTable.GetString(47538)
                 Dim CountValDat As Integer = 0
                 Dim xday As Integer = 0
                 Dim xmonth As Integer = 0
@@ -692,10 +692,10 @@ Namespace Global.App.Persistence
             Try
                 SqlConn.Open()
                 SqlCmd.ExecuteNonQuery()
-                Return StringTable.kdZO4PlS5Wc(3558)
+                Return StringTable.GetString(3558)
 
             Catch ex As SqlClient.SqlException
-                Return StringTable.kdZO4PlS5Wc(34926) & ex.Message
+                Return StringTable.GetString(34926) & ex.Message
             Finally
                 SqlConn.Close()
                 SqlConn.Dispose()
@@ -771,23 +771,23 @@ Namespace Global.App.Persistence
                 Dim RbBnkTxt As String = ""
 
                 Dim PrID As New StringBuilder
-                PrID.Append(StringTable.kdZO4PlS5Wc(132992))
+                PrID.Append(StringTable.GetString(132992))
 
                 If Not uEdt.Text = "" Then
-                    EdtTxt = uEdt.Text.Replace(StringTable.kdZO4PlS5Wc(5170), StringTable.kdZO4PlS5Wc(131774))
-                    PrID.Append(EdtTxt & StringTable.kdZO4PlS5Wc(133054))
+                    EdtTxt = uEdt.Text.Replace(StringTable.GetString(5170), StringTable.GetString(131774))
+                    PrID.Append(EdtTxt & StringTable.GetString(133054))
                 End If
-                If CuRbBn.Text = ("") Or CuRbBn.Text = StringTable.kdZO4PlS5Wc(133062) Then
+                If CuRbBn.Text = ("") Or CuRbBn.Text = StringTable.GetString(133062) Then
                 Else
-                    RbTxt = CuRbBn.Text.Replace(StringTable.kdZO4PlS5Wc(5170), StringTable.kdZO4PlS5Wc(131774))
-                    PrID.Append(RbTxt & StringTable.kdZO4PlS5Wc(133054))
+                    RbTxt = CuRbBn.Text.Replace(StringTable.GetString(5170), StringTable.GetString(131774))
+                    PrID.Append(RbTxt & StringTable.GetString(133054))
                 End If
 
-                If BnK.Text = ("") Or BnK.Text = StringTable.kdZO4PlS5Wc(133062) Then
+                If BnK.Text = ("") Or BnK.Text = StringTable.GetString(133062) Then
 
                 Else
-                    BnKTxt = BnK.Text.Replace(StringTable.kdZO4PlS5Wc(5170), StringTable.kdZO4PlS5Wc(131774))
-                    PrID.Append(BnKTxt & StringTable.kdZO4PlS5Wc(133054))
+                    BnKTxt = BnK.Text.Replace(StringTable.GetString(5170), StringTable.GetString(131774))
+                    PrID.Append(BnKTxt & StringTable.GetString(133054))
 
                 End If
 
@@ -802,7 +802,7 @@ Namespace Global.App.Persistence
 
             Try
 
-                Dim keyText As String = StringTable.kdZO4PlS5Wc(133086) & Val
+                Dim keyText As String = StringTable.GetString(133086) & Val
 
                 Dim cipher As New Simple3Des(keyText)
                 Dim encrypted As String = cipher.EncryptData(InputValue)
@@ -815,7 +815,7 @@ Namespace Global.App.Persistence
 
         Public Function DecryptText(ByVal InputValue As String, Optional ByVal Val As String = "") As String ' لفك التشفير
 
-            Dim keyText As String = StringTable.kdZO4PlS5Wc(133086) & Val
+            Dim keyText As String = StringTable.GetString(133086) & Val
             Dim cipher As New Simple3Des(keyText)
 
             Try
@@ -832,14 +832,14 @@ Namespace Global.App.Persistence
 
         Public Sub SaveSmtpSettings(ByVal subjectValue As String, ByVal userValue As String)
             On Error Resume Next
-            subjectValue = Replace(FormatDateForSql(subjectValue, StringTable.kdZO4PlS5Wc(61758)), " ", "")
-            userValue = Replace(FormatDateForSql(userValue, StringTable.kdZO4PlS5Wc(61758)), " ", "")
+            subjectValue = Replace(FormatDateForSql(subjectValue, StringTable.GetString(61758)), " ", "")
+            userValue = Replace(FormatDateForSql(userValue, StringTable.GetString(61758)), " ", "")
 
-            LocalIni.WriteString("IT_Pak", "SubjTo", EncryptText(subjectValue, StringTable.kdZO4PlS5Wc(516)))
-            LocalIni.WriteString("IT_Pak", "UserTo", EncryptText(userValue, StringTable.kdZO4PlS5Wc(516)))
+            LocalIni.WriteString("IT_Pak", "SubjTo", EncryptText(subjectValue, StringTable.GetString(516)))
+            LocalIni.WriteString("IT_Pak", "UserTo", EncryptText(userValue, StringTable.GetString(516)))
 
-            RoamingIni.WriteString("IT_Pak", "SubjTo", EncryptText(subjectValue, StringTable.kdZO4PlS5Wc(516)))
-            RoamingIni.WriteString("IT_Pak", "UserTo", EncryptText(userValue, StringTable.kdZO4PlS5Wc(516)))
+            RoamingIni.WriteString("IT_Pak", "SubjTo", EncryptText(subjectValue, StringTable.GetString(516)))
+            RoamingIni.WriteString("IT_Pak", "UserTo", EncryptText(userValue, StringTable.GetString(516)))
         End Sub
         '***************************************************************************************
 
@@ -848,42 +848,42 @@ Namespace Global.App.Persistence
                                          , ByVal signatr As String, ByVal fotrBn As String, ByVal LngK As String _
                                          ) As Boolean                                 '  رسائل الاي ميل 
             Try
-                Dim headerPart = StringTable.kdZO4PlS5Wc(133128)
-                Dim messagePart = StringTable.kdZO4PlS5Wc(133158)
-                Dim signaturePart = StringTable.kdZO4PlS5Wc(133198)
-                Dim footerPart = StringTable.kdZO4PlS5Wc(133214)
-                Dim stylePart = StringTable.kdZO4PlS5Wc(133226)
+                Dim headerPart = StringTable.GetString(133128)
+                Dim messagePart = StringTable.GetString(133158)
+                Dim signaturePart = StringTable.GetString(133198)
+                Dim footerPart = StringTable.GetString(133214)
+                Dim stylePart = StringTable.GetString(133226)
 
-                If LngK = StringTable.kdZO4PlS5Wc(133264) Then
-                    headerPart = StringTable.kdZO4PlS5Wc(133272)
-                    messagePart = StringTable.kdZO4PlS5Wc(133282)
-                    signaturePart = StringTable.kdZO4PlS5Wc(133316)
-                    footerPart = StringTable.kdZO4PlS5Wc(133330)
-                    stylePart = StringTable.kdZO4PlS5Wc(133342)
+                If LngK = StringTable.GetString(133264) Then
+                    headerPart = StringTable.GetString(133272)
+                    messagePart = StringTable.GetString(133282)
+                    signaturePart = StringTable.GetString(133316)
+                    footerPart = StringTable.GetString(133330)
+                    stylePart = StringTable.GetString(133342)
                 End If
                 If signatr = "" Then
                     signaturePart = ""
                 End If
 
-                Dim mailBody As String = StringTable.kdZO4PlS5Wc(133378) & stylePart & StringTable.kdZO4PlS5Wc(133426) & stylePart & StringTable.kdZO4PlS5Wc(134132) & stylePart & StringTable.kdZO4PlS5Wc(135382) & headerPart & StringTable.kdZO4PlS5Wc(135594) & stylePart & StringTable.kdZO4PlS5Wc(135780) & stylePart & StringTable.kdZO4PlS5Wc(136092) & messagePart & StringTable.kdZO4PlS5Wc(136354) & stylePart & StringTable.kdZO4PlS5Wc(138520) & signaturePart & StringTable.kdZO4PlS5Wc(140540) & footerPart & StringTable.kdZO4PlS5Wc(142198)
+                Dim mailBody As String = StringTable.GetString(133378) & stylePart & StringTable.GetString(133426) & stylePart & StringTable.GetString(134132) & stylePart & StringTable.GetString(135382) & headerPart & StringTable.GetString(135594) & stylePart & StringTable.GetString(135780) & stylePart & StringTable.GetString(136092) & messagePart & StringTable.GetString(136354) & stylePart & StringTable.GetString(138520) & signaturePart & StringTable.GetString(140540) & footerPart & StringTable.GetString(142198)
 
-                mailBody = Replace(mailBody, StringTable.kdZO4PlS5Wc(13730), RetVal)
-                mailBody = Replace(mailBody, StringTable.kdZO4PlS5Wc(142474), subText)
-                mailBody = Replace(mailBody, StringTable.kdZO4PlS5Wc(13770), signatr)
-                mailBody = Replace(mailBody, StringTable.kdZO4PlS5Wc(142500), fotrBn)
-                mailBody = Replace(mailBody, StringTable.kdZO4PlS5Wc(142518), body)
+                mailBody = Replace(mailBody, StringTable.GetString(13730), RetVal)
+                mailBody = Replace(mailBody, StringTable.GetString(142474), subText)
+                mailBody = Replace(mailBody, StringTable.GetString(13770), signatr)
+                mailBody = Replace(mailBody, StringTable.GetString(142500), fotrBn)
+                mailBody = Replace(mailBody, StringTable.GetString(142518), body)
 
-                Dim xSmtp As New Net.Mail.SmtpClient(Trim(LocalIni.GetString(StringTable.kdZO4PlS5Wc(142540), StringTable.kdZO4PlS5Wc(142570), StringTable.kdZO4PlS5Wc(142598))), CInt(Trim(LocalIni.GetString(StringTable.kdZO4PlS5Wc(142540), StringTable.kdZO4PlS5Wc(142630), StringTable.kdZO4PlS5Wc(109354)))))
-                xSmtp.Credentials = New System.Net.NetworkCredential(Trim(LocalIni.GetString(StringTable.kdZO4PlS5Wc(142540), StringTable.kdZO4PlS5Wc(142654), "")), DecryptText(Trim(LocalIni.GetString(StringTable.kdZO4PlS5Wc(142540), StringTable.kdZO4PlS5Wc(142676), "")), ""))
+                Dim xSmtp As New Net.Mail.SmtpClient(Trim(LocalIni.GetString(StringTable.GetString(142540), StringTable.GetString(142570), StringTable.GetString(142598))), CInt(Trim(LocalIni.GetString(StringTable.GetString(142540), StringTable.GetString(142630), StringTable.GetString(109354)))))
+                xSmtp.Credentials = New System.Net.NetworkCredential(Trim(LocalIni.GetString(StringTable.GetString(142540), StringTable.GetString(142654), "")), DecryptText(Trim(LocalIni.GetString(StringTable.GetString(142540), StringTable.GetString(142676), "")), ""))
 
                 Dim NMail As New Net.Mail.MailMessage() With {
-                    .From = New System.Net.Mail.MailAddress(Trim(LocalIni.GetString(StringTable.kdZO4PlS5Wc(142540), StringTable.kdZO4PlS5Wc(142654), "")), LocalIni.GetString(StringTable.kdZO4PlS5Wc(142540), StringTable.kdZO4PlS5Wc(142698), ""))
+                    .From = New System.Net.Mail.MailAddress(Trim(LocalIni.GetString(StringTable.GetString(142540), StringTable.GetString(142654), "")), LocalIni.GetString(StringTable.GetString(142540), StringTable.GetString(142698), ""))
                 }
                 NMail.To.Add(toAddress)
                 NMail.Subject = Trim(subject)
                 NMail.Body = Trim(mailBody)
-                NMail.BodyEncoding = Encoding.GetEncoding(LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(142540), StringTable.kdZO4PlS5Wc(142720), 65001))
-                NMail.SubjectEncoding = Encoding.GetEncoding(LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(142540), StringTable.kdZO4PlS5Wc(142720), 65001))
+                NMail.BodyEncoding = Encoding.GetEncoding(LocalIni.GetInteger(StringTable.GetString(142540), StringTable.GetString(142720), 65001))
+                NMail.SubjectEncoding = Encoding.GetEncoding(LocalIni.GetInteger(StringTable.GetString(142540), StringTable.GetString(142720), 65001))
                 NMail.Priority = Net.Mail.MailPriority.Normal
                 NMail.IsBodyHtml = True
                 xSmtp.EnableSsl = True
@@ -1002,16 +1002,16 @@ Namespace Global.App.Persistence
         '******************************************************************************************
         Public Function FormatPhoneNumbers(ByVal FPhon As String, Optional ByVal SpPyh As Boolean = False) As String
             Try
-                FPhon = Replace(FPhon, StringTable.kdZO4PlS5Wc(5170), "")
+                FPhon = Replace(FPhon, StringTable.GetString(5170), "")
                 If FPhon.Length > 4 Then
                     If SpPyh Then
                         Dim newStr As String = ""
                         For Each newNum In FPhon.Split(","c)
                             If newNum.Length > 4 Then
                                 If NumberPrefix.Length > 0 Then
-                                    newStr += NumberPrefix & Mid(newNum, newNum.Length - (ToLongSafe(LastDigitsCount) - 2)) & StringTable.kdZO4PlS5Wc(3696)
+                                    newStr += NumberPrefix & Mid(newNum, newNum.Length - (ToLongSafe(LastDigitsCount) - 2)) & StringTable.GetString(3696)
                                 Else
-                                    newStr += newNum & StringTable.kdZO4PlS5Wc(3696)
+                                    newStr += newNum & StringTable.GetString(3696)
                                 End If
                             End If
                         Next
@@ -1049,9 +1049,9 @@ Namespace Global.App.Persistence
         Public Function RunCountQuery(ByVal AddrID As String) As Integer
             Try
                 If Trim(AddrID).Length > 1 Then
-                    AddrID = StringTable.kdZO4PlS5Wc(142848) & Trim(AddrID) & " "
+                    AddrID = StringTable.GetString(142848) & Trim(AddrID) & " "
                 End If
-                Return ToLongSafe(My.Forms.Home.CurrentQuery.GetInt(StringTable.kdZO4PlS5Wc(48506) & AddrID, False))
+                Return ToLongSafe(My.Forms.Home.CurrentQuery.GetInt(StringTable.GetString(48506) & AddrID, False))
 
             Catch Ex As Exception
                 Return 0
@@ -1063,9 +1063,9 @@ Namespace Global.App.Persistence
         Public Function BuildSelectClause(ByVal sqlPhrCond As String, Optional ByVal Distnct As String = "DISTINCT") As String
 
             Try
-                If Trim(sqlPhrCond).Length > 0 Then sqlPhrCond = StringTable.kdZO4PlS5Wc(142880) & Trim(sqlPhrCond) & " "
-                If Trim(Distnct) = StringTable.kdZO4PlS5Wc(77832) Then Distnct = StringTable.kdZO4PlS5Wc(142912)
-                Return StringTable.kdZO4PlS5Wc(142942) & Distnct & StringTable.kdZO4PlS5Wc(142960) & sqlPhrCond
+                If Trim(sqlPhrCond).Length > 0 Then sqlPhrCond = StringTable.GetString(142880) & Trim(sqlPhrCond) & " "
+                If Trim(Distnct) = StringTable.GetString(77832) Then Distnct = StringTable.GetString(142912)
+                Return StringTable.GetString(142942) & Distnct & StringTable.GetString(142960) & sqlPhrCond
 
             Catch Ex As Exception
                 Return ""
@@ -1073,23 +1073,23 @@ Namespace Global.App.Persistence
         End Function
 
         Public Function QuoteIdentifier(ByVal UpSqlStr As String) As String
-            If UpSqlStr.Length > 1 Then UpSqlStr = StringTable.kdZO4PlS5Wc(143048) & UpSqlStr & StringTable.kdZO4PlS5Wc(143088) & UpSqlStr & " "
-            UpSqlStr = StringTable.kdZO4PlS5Wc(143124)
+            If UpSqlStr.Length > 1 Then UpSqlStr = StringTable.GetString(143048) & UpSqlStr & StringTable.GetString(143088) & UpSqlStr & " "
+            UpSqlStr = StringTable.GetString(143124)
             Return UpSqlStr
         End Function
 
         Public Function FormatIniIndex(ByVal StrChck As String) As String
             Try
                 Dim StrLastLite As String = ""
-                Dim iAccDeFLT As Integer = LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(74328), StrChck, 0)
+                Dim iAccDeFLT As Integer = LocalIni.GetInteger(StringTable.GetString(74328), StrChck, 0)
                 If ToLongSafe(iAccDeFLT) > 0 Then
-                    StrLastLite = StringTable.kdZO4PlS5Wc(143248) & CStr(iAccDeFLT) & StringTable.kdZO4PlS5Wc(5170)
+                    StrLastLite = StringTable.GetString(143248) & CStr(iAccDeFLT) & StringTable.GetString(5170)
                 Else
-                    StrLastLite = StringTable.kdZO4PlS5Wc(5170)
+                    StrLastLite = StringTable.GetString(5170)
                 End If
                 Return StrLastLite
             Catch ex As Exception
-                Return StringTable.kdZO4PlS5Wc(5170)
+                Return StringTable.GetString(5170)
             End Try
         End Function
 
@@ -1100,24 +1100,24 @@ Namespace Global.App.Persistence
         Public Function GetIniIntegerText(ByVal StrChck As String) As String
             Try
                 Dim StrLastLite As String = ""
-                Dim iAccDeFLT As Integer = LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(74328), StrChck, 0)
+                Dim iAccDeFLT As Integer = LocalIni.GetInteger(StringTable.GetString(74328), StrChck, 0)
                 If ToLongSafe(iAccDeFLT) > 0 Then
                     StrLastLite = CStr(iAccDeFLT)
                 Else
-                    StrLastLite = StringTable.kdZO4PlS5Wc(86106)
+                    StrLastLite = StringTable.GetString(86106)
                 End If
                 Return StrLastLite
             Catch ex As Exception
-                Return StringTable.kdZO4PlS5Wc(5170)
+                Return StringTable.GetString(5170)
             End Try
 
         End Function
 
         Public Sub LogSmsActivity(ByVal ChekLog As String, ByVal ChekText As String)
             Try
-                My.Forms.FrmRepV.ScVmiVFg79h().SelectCommand.CommandText = StringTable.kdZO4PlS5Wc(76526) &
-                Now.ToString(ShortDateFormat) & StringTable.kdZO4PlS5Wc(45316) & FormatDateWithCalendar(Now, ShortDateFormat) & StringTable.kdZO4PlS5Wc(143262) & ChekLog & StringTable.kdZO4PlS5Wc(143326)
-                Dim sqlLastLite As String = StringTable.kdZO4PlS5Wc(143378) & ChekText & StringTable.kdZO4PlS5Wc(143668) & CStr(MessageCounter)
+                My.Forms.FrmRepV.ScVmiVFg79h().SelectCommand.CommandText = StringTable.GetString(76526) &
+                Now.ToString(ShortDateFormat) & StringTable.GetString(45316) & FormatDateWithCalendar(Now, ShortDateFormat) & StringTable.GetString(143262) & ChekLog & StringTable.GetString(143326)
+                Dim sqlLastLite As String = StringTable.GetString(143378) & ChekText & StringTable.GetString(143668) & CStr(MessageCounter)
 
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, My.Forms.MainAqr.Text)
@@ -1130,7 +1130,7 @@ Namespace Global.App.Persistence
                                    ByVal FirstPartyId As Integer, ByVal SecondPartyId As Integer, ByVal AddFromRows As Boolean) ' لتفعيل دلك القيمة ل دلك العقد 
 
             Try
-                LastErrorMessage = StringTable.kdZO4PlS5Wc(3558)
+                LastErrorMessage = StringTable.GetString(3558)
                 Dim PayNot As String
                 Dim AdrNo As String
                 Dim RentNameit As String
@@ -1153,7 +1153,7 @@ Namespace Global.App.Persistence
                 Dim Renter As String = ""
                 Dim bindSource As New BindingSource
                 bindSource.DataSource = reportData
-                bindSource.DataMember = StringTable.kdZO4PlS5Wc(13018)
+                bindSource.DataMember = StringTable.GetString(13018)
                 Dim rowCount As Integer = 0
 
                 TotalAmount = 0
@@ -1162,10 +1162,10 @@ Namespace Global.App.Persistence
                 For Each rwAq As DataGridViewRow In grid.SelectedRows
 
                     bindSource.AddNew()
-                    SndNo = rwAq.Cells(StringTable.kdZO4PlS5Wc(14220)).Value.ToString
+                    SndNo = rwAq.Cells(StringTable.GetString(14220)).Value.ToString
                     rowCount += 1
-                    bindSource.Current(StringTable.kdZO4PlS5Wc(14294)) = rowCount
-                    bindSource.Current(StringTable.kdZO4PlS5Wc(13862)) = SndNo
+                    bindSource.Current(StringTable.GetString(14294)) = rowCount
+                    bindSource.Current(StringTable.GetString(13862)) = SndNo
 
                     If TaxPercent > 0 Then
                         newTxMtlb = ToDoubleSafe(SndNo) / (100 + TaxPercent) * TaxPercent
@@ -1173,136 +1173,136 @@ Namespace Global.App.Persistence
                         newTxMtlb = 0
                     End If
 
-                    bindSource.Current(StringTable.kdZO4PlS5Wc(23344)) = ToDoubleSafe(CStr(newTxMtlb))
-                    bindSource.Current(StringTable.kdZO4PlS5Wc(31690)) = ToDoubleSafe(SndNo) - ToDoubleSafe(CStr(newTxMtlb))
+                    bindSource.Current(StringTable.GetString(23344)) = ToDoubleSafe(CStr(newTxMtlb))
+                    bindSource.Current(StringTable.GetString(31690)) = ToDoubleSafe(SndNo) - ToDoubleSafe(CStr(newTxMtlb))
                     TotalAmount += ToDoubleSafe(SndNo)
                     TotalPaid += ToDoubleSafe(CStr(newTxMtlb))
 
                     If AddFromRows Then
 
                         If Renter = "" Then
-                            Renter = rwAq.Cells(StringTable.kdZO4PlS5Wc(13730)).Value.ToString
+                            Renter = rwAq.Cells(StringTable.GetString(13730)).Value.ToString
                         Else
-                            If Renter <> rwAq.Cells(StringTable.kdZO4PlS5Wc(13730)).Value.ToString Then
-                                ShowMessageDialog(StringTable.kdZO4PlS5Wc(143718), False, False, ImageResources.BitmapResource39(), Color.Blue)
+                            If Renter <> rwAq.Cells(StringTable.GetString(13730)).Value.ToString Then
+                                ShowMessageDialog(StringTable.GetString(143718), False, False, ImageResources.BitmapResource39(), Color.Blue)
                                 Exit Sub
                             End If
                         End If
 
                         If RenNumb.Length < 3 Then
-                            RenNumb = rwAq.Cells(StringTable.kdZO4PlS5Wc(13230)).Value.ToString
-                            RefNum = rwAq.Cells(StringTable.kdZO4PlS5Wc(13350)).Value.ToString
+                            RenNumb = rwAq.Cells(StringTable.GetString(13230)).Value.ToString
+                            RefNum = rwAq.Cells(StringTable.GetString(13350)).Value.ToString
                         End If
 
                     End If
 
                     Dim rowDate As Date
-                    If ToLongSafe(rwAq.Cells(StringTable.kdZO4PlS5Wc(14294)).Value.ToString) > 0 Then
-                        ReceiptNo = rwAq.Cells(StringTable.kdZO4PlS5Wc(14294)).Value.ToString()
-                        rowDate = CDate(rwAq.Cells(StringTable.kdZO4PlS5Wc(14258)).Value)
+                    If ToLongSafe(rwAq.Cells(StringTable.GetString(14294)).Value.ToString) > 0 Then
+                        ReceiptNo = rwAq.Cells(StringTable.GetString(14294)).Value.ToString()
+                        rowDate = CDate(rwAq.Cells(StringTable.GetString(14258)).Value)
                         rowDate = rowDate.Add(Now.TimeOfDay)
-                        SaleDateText = rowDate.ToString(StringTable.kdZO4PlS5Wc(143800), CultureInfo.InvariantCulture)
-                        PayNot = rwAq.Cells(StringTable.kdZO4PlS5Wc(13680)).Value.ToString()
+                        SaleDateText = rowDate.ToString(StringTable.GetString(143800), CultureInfo.InvariantCulture)
+                        PayNot = rwAq.Cells(StringTable.GetString(13680)).Value.ToString()
 
                     Else
-                        AdrNo = rwAq.Cells(StringTable.kdZO4PlS5Wc(14122)).Value.ToString()
-                        RentNameit = rwAq.Cells(StringTable.kdZO4PlS5Wc(14138)).Value.ToString()
-                        Untname = rwAq.Cells(StringTable.kdZO4PlS5Wc(14170)).Value.ToString()
-                        PayTyp = rwAq.Cells(StringTable.kdZO4PlS5Wc(14202)).Value.ToString()
-                        PayNotes = rwAq.Cells(StringTable.kdZO4PlS5Wc(14308)).Value.ToString()
+                        AdrNo = rwAq.Cells(StringTable.GetString(14122)).Value.ToString()
+                        RentNameit = rwAq.Cells(StringTable.GetString(14138)).Value.ToString()
+                        Untname = rwAq.Cells(StringTable.GetString(14170)).Value.ToString()
+                        PayTyp = rwAq.Cells(StringTable.GetString(14202)).Value.ToString()
+                        PayNotes = rwAq.Cells(StringTable.GetString(14308)).Value.ToString()
                         If PayTyp.Length > 3 Then
-                            PayNot = StringTable.kdZO4PlS5Wc(131908) & RentNameit & StringTable.kdZO4PlS5Wc(131944) & RenNumb & StringTable.kdZO4PlS5Wc(131968) & Untname & StringTable.kdZO4PlS5Wc(52946) & PayTyp & StringTable.kdZO4PlS5Wc(131994) & RefNum
+                            PayNot = StringTable.GetString(131908) & RentNameit & StringTable.GetString(131944) & RenNumb & StringTable.GetString(131968) & Untname & StringTable.GetString(52946) & PayTyp & StringTable.GetString(131994) & RefNum
                         Else
-                            PayNot = PayNotes & StringTable.kdZO4PlS5Wc(132016) & RenNumb & StringTable.kdZO4PlS5Wc(131994) & RefNum
+                            PayNot = PayNotes & StringTable.GetString(132016) & RenNumb & StringTable.GetString(131994) & RefNum
                         End If
 
                         rowDate = Now()
-                        SaleDateText = rowDate.ToString(StringTable.kdZO4PlS5Wc(143800), CultureInfo.InvariantCulture)
+                        SaleDateText = rowDate.ToString(StringTable.GetString(143800), CultureInfo.InvariantCulture)
 
-                        ReceiptNo = LocalIni.GetString(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(122442), CStr(0))
+                        ReceiptNo = LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(122442), CStr(0))
                         ReceiptNo = Replace(ReceiptNo, ExtractDigitsSum(ReceiptNo), CStr(ToLongSafe(ExtractDigitsSum(ReceiptNo)) + 1))
-                        LocalIni.WriteString(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(122442), ReceiptNo)
+                        LocalIni.WriteString(StringTable.GetString(58362), StringTable.GetString(122442), ReceiptNo)
                     End If
 
-                    bindSource.Current(StringTable.kdZO4PlS5Wc(13680)) = PayNot
+                    bindSource.Current(StringTable.GetString(13680)) = PayNot
                 Next
                 bindSource.EndEdit()
 
                 If bindSource.Count < 1 Then
-                    ShowMessageDialog(StringTable.kdZO4PlS5Wc(143842), False, False, ImageResources.BitmapResource39(), Color.Blue)
+                    ShowMessageDialog(StringTable.GetString(143842), False, False, ImageResources.BitmapResource39(), Color.Blue)
                     Exit Sub
                 End If
                 Dim dattb4 As DataTable
                 Dim dr4 As DataRow
 
-                dattb4 = My.Forms.Home.CurrentQuery.RunQuery(StringTable.kdZO4PlS5Wc(46880) & FirstPartyId, False)
+                dattb4 = My.Forms.Home.CurrentQuery.RunQuery(StringTable.GetString(46880) & FirstPartyId, False)
                 If Not dattb4.Rows.Count < 1 Then
                     dr4 = dattb4.Rows(0)
-                    FirstPartyName = dr4(StringTable.kdZO4PlS5Wc(11440)).ToString
+                    FirstPartyName = dr4(StringTable.GetString(11440)).ToString
                     Dim phones As New List(Of String)
 
                     For colIndex As Integer = 3 To 8
-                        Dim phoneText = dr4.Item(StringTable.kdZO4PlS5Wc(143934) & CStr(colIndex)).ToString.Trim
+                        Dim phoneText = dr4.Item(StringTable.GetString(143934) & CStr(colIndex)).ToString.Trim
                         If phoneText <> "" Then
                             phones.Add(phoneText)
                         End If
                     Next
-                    FirstPartyPhones = String.Join(StringTable.kdZO4PlS5Wc(34446), phones)
-                    FirstPartyNo = dr4(StringTable.kdZO4PlS5Wc(23806)).ToString
-                    If dr4(StringTable.kdZO4PlS5Wc(23726)).ToString.Trim = StringTable.kdZO4PlS5Wc(46650) Then FirstPartyNote = dr4(StringTable.kdZO4PlS5Wc(23736)).ToString
+                    FirstPartyPhones = String.Join(StringTable.GetString(34446), phones)
+                    FirstPartyNo = dr4(StringTable.GetString(23806)).ToString
+                    If dr4(StringTable.GetString(23726)).ToString.Trim = StringTable.GetString(46650) Then FirstPartyNote = dr4(StringTable.GetString(23736)).ToString
                 End If
 
                 If SecondPartyId > 0 Then
-                    dattb4 = My.Forms.Home.CurrentQuery.RunQuery(StringTable.kdZO4PlS5Wc(46880) & SecondPartyId, False)
+                    dattb4 = My.Forms.Home.CurrentQuery.RunQuery(StringTable.GetString(46880) & SecondPartyId, False)
                     If Not dattb4.Rows.Count < 1 Then
                         dr4 = dattb4.Rows(0)
-                        SecondPartyName = dr4(StringTable.kdZO4PlS5Wc(11440)).ToString
+                        SecondPartyName = dr4(StringTable.GetString(11440)).ToString
                         Dim phones As New List(Of String)
 
                         For colIndex As Integer = 3 To 8
-                            Dim phoneText = dr4.Item(StringTable.kdZO4PlS5Wc(143934) & CStr(colIndex)).ToString.Trim
+                            Dim phoneText = dr4.Item(StringTable.GetString(143934) & CStr(colIndex)).ToString.Trim
                             If phoneText <> "" Then
                                 phones.Add(phoneText)
                             End If
                         Next
 
-                        SecondPartyPhones = String.Join(StringTable.kdZO4PlS5Wc(34446), phones)
-                        SecondPartyNo = dr4(StringTable.kdZO4PlS5Wc(23806)).ToString
-                        If dr4(StringTable.kdZO4PlS5Wc(23726)).ToString.Trim = StringTable.kdZO4PlS5Wc(46650) Then SecondPartyNote = dr4(StringTable.kdZO4PlS5Wc(23736)).ToString
+                        SecondPartyPhones = String.Join(StringTable.GetString(34446), phones)
+                        SecondPartyNo = dr4(StringTable.GetString(23806)).ToString
+                        If dr4(StringTable.GetString(23726)).ToString.Trim = StringTable.GetString(46650) Then SecondPartyNote = dr4(StringTable.GetString(23736)).ToString
                     End If
                     StartDateText = SecondPartyName
                     EndDateText = SecondPartyNo
                 End If
-                If LocalIni.GetInteger(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(121110), 1) = 0 Or SecondPartyId < 1 Then
-                    StartDateText = My.Forms.Home.CurrentQuery.GetText(StringTable.kdZO4PlS5Wc(143942), False)
-                    EndDateText = My.Forms.Home.CurrentQuery.GetText(StringTable.kdZO4PlS5Wc(144012), False)
+                If LocalIni.GetInteger(StringTable.GetString(58362), StringTable.GetString(121110), 1) = 0 Or SecondPartyId < 1 Then
+                    StartDateText = My.Forms.Home.CurrentQuery.GetText(StringTable.GetString(143942), False)
+                    EndDateText = My.Forms.Home.CurrentQuery.GetText(StringTable.GetString(144012), False)
                     SecondPartyName = StartDateText
                     SecondPartyNo = EndDateText
                     SecondPartyPhones = ""
                     SecondPartyNote = ""
                 End If
 
-                costumCont = LocalIni.GetString(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(76394), StringTable.kdZO4PlS5Wc(76412))
+                costumCont = LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(76394), StringTable.GetString(76412))
                 tx4 = TaxPercent
 
-                My.Forms.FrmRepV.ScVmiVFg79h().SelectCommand.CommandText = StringTable.kdZO4PlS5Wc(40108) &
+                My.Forms.FrmRepV.ScVmiVFg79h().SelectCommand.CommandText = StringTable.GetString(40108) &
                 SaleDateText &
-                StringTable.kdZO4PlS5Wc(45316) &
+                StringTable.GetString(45316) &
                 FormatDateWithCalendar(Now, ShortDateFormat) &
-                StringTable.kdZO4PlS5Wc(144078) &
-                ReceiptNo & StringTable.kdZO4PlS5Wc(144124) &
-                FirstPartyName & StringTable.kdZO4PlS5Wc(144156) &
-                FirstPartyPhones & StringTable.kdZO4PlS5Wc(144188) &
-                FirstPartyNo & StringTable.kdZO4PlS5Wc(45610) &
-                FirstPartyNote & StringTable.kdZO4PlS5Wc(144220) &
-                SecondPartyName & StringTable.kdZO4PlS5Wc(144254) &
-                SecondPartyPhones & StringTable.kdZO4PlS5Wc(144288) &
-                SecondPartyNo & StringTable.kdZO4PlS5Wc(144322) &
-                SecondPartyNote & StringTable.kdZO4PlS5Wc(144356) &
-                costumCont & StringTable.kdZO4PlS5Wc(144390) &
-                tx4 & StringTable.kdZO4PlS5Wc(144424)
+                StringTable.GetString(144078) &
+                ReceiptNo & StringTable.GetString(144124) &
+                FirstPartyName & StringTable.GetString(144156) &
+                FirstPartyPhones & StringTable.GetString(144188) &
+                FirstPartyNo & StringTable.GetString(45610) &
+                FirstPartyNote & StringTable.GetString(144220) &
+                SecondPartyName & StringTable.GetString(144254) &
+                SecondPartyPhones & StringTable.GetString(144288) &
+                SecondPartyNo & StringTable.GetString(144322) &
+                SecondPartyNote & StringTable.GetString(144356) &
+                costumCont & StringTable.GetString(144390) &
+                tx4 & StringTable.GetString(144424)
 
-                ShowReport(StringTable.kdZO4PlS5Wc(144478), "0", StringTable.kdZO4PlS5Wc(13018), StringTable.kdZO4PlS5Wc(144494), "", My.Forms.FrmRepV.XGimi71skWZ().Hrka, StringTable.kdZO4PlS5Wc(58240), False, StringTable.kdZO4PlS5Wc(144522), reportData.Hrka)
+                ShowReport(StringTable.GetString(144478), "0", StringTable.GetString(13018), StringTable.GetString(144494), "", My.Forms.FrmRepV.XGimi71skWZ().Hrka, StringTable.GetString(58240), False, StringTable.GetString(144522), reportData.Hrka)
 
             Catch ex As Exception
                 LastErrorMessage = ex.Message
@@ -1319,7 +1319,7 @@ Namespace Global.App.Persistence
                 Dim Renter As String = ""
                 Dim bindSource As New BindingSource
                 bindSource.DataSource = reportData
-                bindSource.DataMember = StringTable.kdZO4PlS5Wc(13018)
+                bindSource.DataMember = StringTable.GetString(13018)
                 Dim rowCount As Integer = 0
 
                 TotalAmount = 0
@@ -1327,10 +1327,10 @@ Namespace Global.App.Persistence
                 Dim newTxMtlb As Double
                 For Each rwAq As DataGridViewRow In grid.SelectedRows
                     bindSource.AddNew()
-                    Dim SndNo As String = rwAq.Cells(StringTable.kdZO4PlS5Wc(14220)).Value.ToString
+                    Dim SndNo As String = rwAq.Cells(StringTable.GetString(14220)).Value.ToString
                     rowCount += 1
-                    bindSource.Current(StringTable.kdZO4PlS5Wc(14294)) = rowCount
-                    bindSource.Current(StringTable.kdZO4PlS5Wc(13862)) = SndNo
+                    bindSource.Current(StringTable.GetString(14294)) = rowCount
+                    bindSource.Current(StringTable.GetString(13862)) = SndNo
 
                     If TaxPercent > 0 Then
                         newTxMtlb = ToDoubleSafe(SndNo) / (100 + TaxPercent) * TaxPercent
@@ -1338,47 +1338,47 @@ Namespace Global.App.Persistence
                         newTxMtlb = 0
                     End If
 
-                    bindSource.Current(StringTable.kdZO4PlS5Wc(23344)) = ToDoubleSafe(CStr(newTxMtlb))
-                    bindSource.Current(StringTable.kdZO4PlS5Wc(31690)) = ToDoubleSafe(SndNo) - ToDoubleSafe(CStr(newTxMtlb))
+                    bindSource.Current(StringTable.GetString(23344)) = ToDoubleSafe(CStr(newTxMtlb))
+                    bindSource.Current(StringTable.GetString(31690)) = ToDoubleSafe(SndNo) - ToDoubleSafe(CStr(newTxMtlb))
                     TotalAmount += ToDoubleSafe(SndNo)
                     TotalPaid += ToDoubleSafe(CStr(newTxMtlb))
 
                     If AddFromRows Then
 
                         If Renter = "" Then
-                            Renter = rwAq.Cells(StringTable.kdZO4PlS5Wc(13730)).Value.ToString
+                            Renter = rwAq.Cells(StringTable.GetString(13730)).Value.ToString
                         Else
-                            If Renter <> rwAq.Cells(StringTable.kdZO4PlS5Wc(13730)).Value.ToString Then
-                                ShowMessageDialog(StringTable.kdZO4PlS5Wc(143718), False, False, ImageResources.BitmapResource39(), Color.Blue)
+                            If Renter <> rwAq.Cells(StringTable.GetString(13730)).Value.ToString Then
+                                ShowMessageDialog(StringTable.GetString(143718), False, False, ImageResources.BitmapResource39(), Color.Blue)
                                 Exit Sub
                             End If
                         End If
 
-                        RenNumb = rwAq.Cells(StringTable.kdZO4PlS5Wc(13230)).Value.ToString
-                        RefNum = rwAq.Cells(StringTable.kdZO4PlS5Wc(13350)).Value.ToString
+                        RenNumb = rwAq.Cells(StringTable.GetString(13230)).Value.ToString
+                        RefNum = rwAq.Cells(StringTable.GetString(13350)).Value.ToString
 
                     End If
 
-                    AdrNo = rwAq.Cells(StringTable.kdZO4PlS5Wc(14122)).Value.ToString()
-                    Dim RentNameit As String = rwAq.Cells(StringTable.kdZO4PlS5Wc(14138)).Value.ToString()
-                    Dim Untname As String = rwAq.Cells(StringTable.kdZO4PlS5Wc(14170)).Value.ToString()
-                    Dim PayTyp As String = rwAq.Cells(StringTable.kdZO4PlS5Wc(14202)).Value.ToString()
-                    Dim PayNot As String = rwAq.Cells(StringTable.kdZO4PlS5Wc(14308)).Value.ToString()
+                    AdrNo = rwAq.Cells(StringTable.GetString(14122)).Value.ToString()
+                    Dim RentNameit As String = rwAq.Cells(StringTable.GetString(14138)).Value.ToString()
+                    Dim Untname As String = rwAq.Cells(StringTable.GetString(14170)).Value.ToString()
+                    Dim PayTyp As String = rwAq.Cells(StringTable.GetString(14202)).Value.ToString()
+                    Dim PayNot As String = rwAq.Cells(StringTable.GetString(14308)).Value.ToString()
                     Dim AddPyno As String
 
-                    If PayTyp = StringTable.kdZO4PlS5Wc(59870) Then
-                        AddPyno = PayNot & StringTable.kdZO4PlS5Wc(132016) & RenNumb & StringTable.kdZO4PlS5Wc(131994) & RefNum
+                    If PayTyp = StringTable.GetString(59870) Then
+                        AddPyno = PayNot & StringTable.GetString(132016) & RenNumb & StringTable.GetString(131994) & RefNum
                     Else
-                        AddPyno = StringTable.kdZO4PlS5Wc(131908) & RentNameit & StringTable.kdZO4PlS5Wc(131944) & RenNumb & StringTable.kdZO4PlS5Wc(131968) & Untname & StringTable.kdZO4PlS5Wc(52946) & PayTyp & StringTable.kdZO4PlS5Wc(131994) & RefNum
+                        AddPyno = StringTable.GetString(131908) & RentNameit & StringTable.GetString(131944) & RenNumb & StringTable.GetString(131968) & Untname & StringTable.GetString(52946) & PayTyp & StringTable.GetString(131994) & RefNum
                     End If
 
-                    bindSource.Current(StringTable.kdZO4PlS5Wc(13680)) = AddPyno
+                    bindSource.Current(StringTable.GetString(13680)) = AddPyno
                 Next
 
                 bindSource.EndEdit()
 
                 If bindSource.Count < 1 Then
-                    ShowMessageDialog(StringTable.kdZO4PlS5Wc(143842), False, False, ImageResources.BitmapResource39(), Color.Blue)
+                    ShowMessageDialog(StringTable.GetString(143842), False, False, ImageResources.BitmapResource39(), Color.Blue)
                     Exit Sub
                 End If
 
@@ -1406,59 +1406,59 @@ Namespace Global.App.Persistence
                 Dim costumCont As String = ""
                 Dim tx4 As String = ""
 
-                Dim toSndNo As Integer = My.Forms.Home.CurrentQuery.GetInt(StringTable.kdZO4PlS5Wc(61588) & CStr(ToLongSafe(AdrNo)), False)
-                ReceiptNo = LocalIni.GetString(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(122442), CStr(0))
+                Dim toSndNo As Integer = My.Forms.Home.CurrentQuery.GetInt(StringTable.GetString(61588) & CStr(ToLongSafe(AdrNo)), False)
+                ReceiptNo = LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(122442), CStr(0))
                 ReceiptNo = Replace(ReceiptNo, ExtractDigitsSum(ReceiptNo), CStr(ToLongSafe(ExtractDigitsSum(ReceiptNo)) + 1))
 
                 Dim dattb4 As DataTable
                 Dim dr4 As DataRow
-                dattb4 = My.Forms.Home.CurrentQuery.RunQuery(StringTable.kdZO4PlS5Wc(46880) & toSndNo, False)
+                dattb4 = My.Forms.Home.CurrentQuery.RunQuery(StringTable.GetString(46880) & toSndNo, False)
                 If Not dattb4.Rows.Count < 1 Then
                     dr4 = dattb4.Rows(0)
-                    FirstPartyName = dr4(StringTable.kdZO4PlS5Wc(11440)).ToString
-                    FirstPartyField1 = dr4(StringTable.kdZO4PlS5Wc(23746)).ToString
-                    FirstPartyField2 = dr4(StringTable.kdZO4PlS5Wc(23756)).ToString
-                    FirstPartyField3 = dr4(StringTable.kdZO4PlS5Wc(23766)).ToString
-                    FirstPartyField4 = dr4(StringTable.kdZO4PlS5Wc(23776)).ToString
-                    FirstPartyField5 = dr4(StringTable.kdZO4PlS5Wc(23786)).ToString
-                    FirstPartyField6 = dr4(StringTable.kdZO4PlS5Wc(23796)).ToString
-                    FirstPartyNo = dr4(StringTable.kdZO4PlS5Wc(23806)).ToString
-                    If Trim(dr4(StringTable.kdZO4PlS5Wc(23736)).ToString).Length > 0 Then FirstPartyNote = dr4(StringTable.kdZO4PlS5Wc(23726)).ToString & StringTable.kdZO4PlS5Wc(144546) & dr4(StringTable.kdZO4PlS5Wc(23736)).ToString
-                    FirstPartyCode = dr4(StringTable.kdZO4PlS5Wc(23696)).ToString
+                    FirstPartyName = dr4(StringTable.GetString(11440)).ToString
+                    FirstPartyField1 = dr4(StringTable.GetString(23746)).ToString
+                    FirstPartyField2 = dr4(StringTable.GetString(23756)).ToString
+                    FirstPartyField3 = dr4(StringTable.GetString(23766)).ToString
+                    FirstPartyField4 = dr4(StringTable.GetString(23776)).ToString
+                    FirstPartyField5 = dr4(StringTable.GetString(23786)).ToString
+                    FirstPartyField6 = dr4(StringTable.GetString(23796)).ToString
+                    FirstPartyNo = dr4(StringTable.GetString(23806)).ToString
+                    If Trim(dr4(StringTable.GetString(23736)).ToString).Length > 0 Then FirstPartyNote = dr4(StringTable.GetString(23726)).ToString & StringTable.GetString(144546) & dr4(StringTable.GetString(23736)).ToString
+                    FirstPartyCode = dr4(StringTable.GetString(23696)).ToString
 
                 End If
 
-                toSndNo = My.Forms.Home.CurrentQuery.GetInt(StringTable.kdZO4PlS5Wc(61506) & CStr(ToLongSafe(AdrNo)), False)
-                dattb4 = My.Forms.Home.CurrentQuery.RunQuery(StringTable.kdZO4PlS5Wc(46880) & toSndNo, False)
+                toSndNo = My.Forms.Home.CurrentQuery.GetInt(StringTable.GetString(61506) & CStr(ToLongSafe(AdrNo)), False)
+                dattb4 = My.Forms.Home.CurrentQuery.RunQuery(StringTable.GetString(46880) & toSndNo, False)
                 If Not dattb4.Rows.Count < 1 Then
                     dr4 = dattb4.Rows(0)
-                    SecondPartyName = dr4(StringTable.kdZO4PlS5Wc(11440)).ToString
-                    SecondPartyField1 = dr4(StringTable.kdZO4PlS5Wc(23746)).ToString
-                    SecondPartyField2 = dr4(StringTable.kdZO4PlS5Wc(23756)).ToString
-                    SecondPartyField3 = dr4(StringTable.kdZO4PlS5Wc(23766)).ToString
-                    SecondPartyField4 = dr4(StringTable.kdZO4PlS5Wc(23776)).ToString
-                    SecondPartyField5 = dr4(StringTable.kdZO4PlS5Wc(23786)).ToString
-                    SecondPartyField6 = dr4(StringTable.kdZO4PlS5Wc(23796)).ToString
-                    SecondPartyNo = dr4(StringTable.kdZO4PlS5Wc(23806)).ToString
-                    If Trim(dr4(StringTable.kdZO4PlS5Wc(23736)).ToString).Length > 0 Then SecondPartyNote = dr4(StringTable.kdZO4PlS5Wc(23726)).ToString & StringTable.kdZO4PlS5Wc(144546) & dr4(StringTable.kdZO4PlS5Wc(23736)).ToString
-                    SecondPartyCode = dr4(StringTable.kdZO4PlS5Wc(23696)).ToString
+                    SecondPartyName = dr4(StringTable.GetString(11440)).ToString
+                    SecondPartyField1 = dr4(StringTable.GetString(23746)).ToString
+                    SecondPartyField2 = dr4(StringTable.GetString(23756)).ToString
+                    SecondPartyField3 = dr4(StringTable.GetString(23766)).ToString
+                    SecondPartyField4 = dr4(StringTable.GetString(23776)).ToString
+                    SecondPartyField5 = dr4(StringTable.GetString(23786)).ToString
+                    SecondPartyField6 = dr4(StringTable.GetString(23796)).ToString
+                    SecondPartyNo = dr4(StringTable.GetString(23806)).ToString
+                    If Trim(dr4(StringTable.GetString(23736)).ToString).Length > 0 Then SecondPartyNote = dr4(StringTable.GetString(23726)).ToString & StringTable.GetString(144546) & dr4(StringTable.GetString(23736)).ToString
+                    SecondPartyCode = dr4(StringTable.GetString(23696)).ToString
 
                 End If
-                costumCont = LocalIni.GetString(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(76394), StringTable.kdZO4PlS5Wc(76412))
+                costumCont = LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(76394), StringTable.GetString(76412))
                 tx4 = TaxPercent
 
-                My.Forms.FrmRepV.ScVmiVFg79h().SelectCommand.CommandText = StringTable.kdZO4PlS5Wc(40108) & Now.ToString(ShortDateFormat) & StringTable.kdZO4PlS5Wc(45316) & FormatDateWithCalendar(Now, ShortDateFormat) & StringTable.kdZO4PlS5Wc(144078) &
-                                                                           ReceiptNo & StringTable.kdZO4PlS5Wc(144124) & FirstPartyName & StringTable.kdZO4PlS5Wc(144156) & FirstPartyField1 & StringTable.kdZO4PlS5Wc(144556) &
-                                                                           FirstPartyField2 & StringTable.kdZO4PlS5Wc(45432) & FirstPartyField3 & StringTable.kdZO4PlS5Wc(144588) & FirstPartyField4 & StringTable.kdZO4PlS5Wc(144620) &
-                                                                           FirstPartyField5 & StringTable.kdZO4PlS5Wc(144652) & FirstPartyField6 & StringTable.kdZO4PlS5Wc(144684) & FirstPartyNo & StringTable.kdZO4PlS5Wc(144188) &
-                                                                           FirstPartyNote & StringTable.kdZO4PlS5Wc(45610) & FirstPartyCode & StringTable.kdZO4PlS5Wc(144220) & SecondPartyName & StringTable.kdZO4PlS5Wc(144254) &
-                                                                           SecondPartyField1 & StringTable.kdZO4PlS5Wc(144716) & SecondPartyField2 & StringTable.kdZO4PlS5Wc(144750) & SecondPartyField3 & StringTable.kdZO4PlS5Wc(144784) &
-                                                                           SecondPartyField4 & StringTable.kdZO4PlS5Wc(144818) & SecondPartyField5 & StringTable.kdZO4PlS5Wc(144852) & SecondPartyField6 & StringTable.kdZO4PlS5Wc(144886) &
-                                                                           SecondPartyNo & StringTable.kdZO4PlS5Wc(144288) & SecondPartyNote & StringTable.kdZO4PlS5Wc(144322) & SecondPartyCode & StringTable.kdZO4PlS5Wc(144356) &
-                                                                           costumCont & StringTable.kdZO4PlS5Wc(144390) & tx4 & StringTable.kdZO4PlS5Wc(144424)
-                ShowReport(StringTable.kdZO4PlS5Wc(144478), "0", StringTable.kdZO4PlS5Wc(13018), StringTable.kdZO4PlS5Wc(144494), "", My.Forms.FrmRepV.XGimi71skWZ().Hrka, StringTable.kdZO4PlS5Wc(58240), False, StringTable.kdZO4PlS5Wc(144522), reportData.Hrka)
+                My.Forms.FrmRepV.ScVmiVFg79h().SelectCommand.CommandText = StringTable.GetString(40108) & Now.ToString(ShortDateFormat) & StringTable.GetString(45316) & FormatDateWithCalendar(Now, ShortDateFormat) & StringTable.GetString(144078) &
+                                                                           ReceiptNo & StringTable.GetString(144124) & FirstPartyName & StringTable.GetString(144156) & FirstPartyField1 & StringTable.GetString(144556) &
+                                                                           FirstPartyField2 & StringTable.GetString(45432) & FirstPartyField3 & StringTable.GetString(144588) & FirstPartyField4 & StringTable.GetString(144620) &
+                                                                           FirstPartyField5 & StringTable.GetString(144652) & FirstPartyField6 & StringTable.GetString(144684) & FirstPartyNo & StringTable.GetString(144188) &
+                                                                           FirstPartyNote & StringTable.GetString(45610) & FirstPartyCode & StringTable.GetString(144220) & SecondPartyName & StringTable.GetString(144254) &
+                                                                           SecondPartyField1 & StringTable.GetString(144716) & SecondPartyField2 & StringTable.GetString(144750) & SecondPartyField3 & StringTable.GetString(144784) &
+                                                                           SecondPartyField4 & StringTable.GetString(144818) & SecondPartyField5 & StringTable.GetString(144852) & SecondPartyField6 & StringTable.GetString(144886) &
+                                                                           SecondPartyNo & StringTable.GetString(144288) & SecondPartyNote & StringTable.GetString(144322) & SecondPartyCode & StringTable.GetString(144356) &
+                                                                           costumCont & StringTable.GetString(144390) & tx4 & StringTable.GetString(144424)
+                ShowReport(StringTable.GetString(144478), "0", StringTable.GetString(13018), StringTable.GetString(144494), "", My.Forms.FrmRepV.XGimi71skWZ().Hrka, StringTable.GetString(58240), False, StringTable.GetString(144522), reportData.Hrka)
 
-                LocalIni.WriteString(StringTable.kdZO4PlS5Wc(58362), StringTable.kdZO4PlS5Wc(122442), ReceiptNo)
+                LocalIni.WriteString(StringTable.GetString(58362), StringTable.GetString(122442), ReceiptNo)
             Catch ex As Exception
                 LastErrorMessage = ex.Message
             End Try
