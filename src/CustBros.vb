@@ -76,19 +76,7 @@ Public Class CustBros
         End If
     End Sub
 
-    ' The names SharedState.ShowCustomerBrowser reaches the browser's parts by.
-    Public Function xpbmitEfctY() As LeaseDataSet
-        Return BrosData_DS
-    End Function
-
-    Public Function Br2miIIwQ68() As System.Data.OleDb.OleDbDataAdapter
-        Return BrosDataTblA
-    End Function
-
-    Public Function KDZmioFOesT() As BindingSource
-        Return BrosDataBS
-    End Function
-
+    ' The name SharedState.ShowCustomerBrowser reaches the browser's table name by.
     Public Function TblNam() As TextBox
         Return TableNameBox
     End Function

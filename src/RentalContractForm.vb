@@ -133,7 +133,7 @@ Public Class RentalContractForm
             header.Parameters.AddWithValue("?", Now.ToString(SharedState.DateTimeFormat))
             header.Parameters.AddWithValue("?", AmountInWords.ConvertToWords(SharedState.ToDoubleSafe(MontTx.Text)))
             header.Parameters.AddWithValue("?", SharedState.ToLongSafe(SndNoTx.Text, 0))
-            Dim main As OleDb.OleDbCommand = FrmRepV.MSImIn6lXlw().SelectCommand
+            Dim main As OleDb.OleDbCommand = FrmRepV.ReportAdapter.SelectCommand
             main.Parameters.Clear()
             main.Parameters.AddWithValue("?", FilterId)
             SharedState.ShowReport("", CStr(FilterId), FrmRepV.GetReportDataSet().SndK.TableName, "RPT/SndKRep.rdlc", "SELECT * FROM SndK WHERE id_sndk=?", FrmRepV.GetReportDataSet().SndK, "", False, "", Nothing)

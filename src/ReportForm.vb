@@ -18,23 +18,10 @@ Public Class FrmRepV
         Qyr1.RunDml("INSERT INTO LogReport (LogUserId,ReportName,ReportNo) VALUES  (" & App.Persistence.SharedState.MessageCounter & ",'" & Me.Text & "'," & ReportNumberLabel.Text & ")", False)
     End Sub
 
-    ' The names the callers reach the report's parts by: RepNo is the report number, KD5mI86YUv8 and
-    ' MSImIn6lXlw the main binding source and adapter, XGimi71skWZ the dataset; the Aqod and Shrot
-    ' adapters fill those tables; every header adapter is ComAdapter, which fills Company.
+    ' The names the callers reach the report's parts by: RepNo is the report number; every header
+    ' adapter is ComAdapter, which fills Company.
     Public Function RepNo() As Label
         Return ReportNumberLabel
-    End Function
-
-    Public Function KD5mI86YUv8() As BindingSource
-        Return ReportBindingSource
-    End Function
-
-    Public Function GpymIHRVbyY() As BindingSource
-        Return ComBindingSource
-    End Function
-
-    Public Function XGimi71skWZ() As LeaseDataSet
-        Return ReportData
     End Function
 
     Public Function ReportDataSet() As LeaseDataSet
@@ -45,28 +32,12 @@ Public Class FrmRepV
         Return ReportData
     End Function
 
-    Public Function MSImIn6lXlw() As System.Data.OleDb.OleDbDataAdapter
-        Return ReportAdapter
-    End Function
-
-    Public Function m07mTK5SoNM() As System.Data.OleDb.OleDbDataAdapter
-        Return AqodAdapter
-    End Function
-
     Public Function GetDataAdapter() As System.Data.OleDb.OleDbDataAdapter
         Return AqodAdapter
     End Function
 
-    Public Function MEDmI4oYiGZ() As System.Data.OleDb.OleDbDataAdapter
-        Return ShrotAdapter
-    End Function
-
     Public Function DetailsAdapter() As System.Data.OleDb.OleDbDataAdapter
         Return ShrotAdapter
-    End Function
-
-    Public Function ScVmiVFg79h() As System.Data.OleDb.OleDbDataAdapter
-        Return ComAdapter
     End Function
 
     Public Function GetHeaderAdapter() As System.Data.OleDb.OleDbDataAdapter

@@ -178,7 +178,7 @@ Public Class HomeTests
             f.PricEgarTx.Text = "0"
             f.PirodRqmTx.Value = 1 : f.PirodTypCB.SelectedIndex = 2
             f.PirodB.PerformClick()
-            Assert.That(Saw(w, StringTable.GetText(69846)), String.Join(vbLf, w.Shown))
+            Assert.That(Saw(w, StringTable.GetString(69846)), String.Join(vbLf, w.Shown))
             Assert.That(f.Aqod_DofDGV.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), [Is].EqualTo(2))
         End Using
     End Sub

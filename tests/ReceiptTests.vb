@@ -73,8 +73,8 @@ Public Class ReceiptTests
         Using w As New DialogWatcher, f As New AkdEgar
             f.Show()
             f.PrintButton.PerformClick()
-            ' ScVmiVFg79h is the adapter ShowReport fills the header from.
-            Assert.That(ReportForm.ScVmiVFg79h().SelectCommand.CommandText, Does.StartWith("SELECT [UserFinalView]"))
+            ' ComAdapter is the adapter ShowReport fills the header from.
+            Assert.That(ReportForm.ComAdapter.SelectCommand.CommandText, Does.StartWith("SELECT [UserFinalView]"))
             Assert.That(w.Shown, Has.None.Contains("Value cannot be null"))
         End Using
     End Sub
@@ -133,7 +133,7 @@ Public Class ReceiptTests
             f.BPrnt.PerformClick()
             Assert.That(w.Shown, [Is].Empty)
             Assert.That(ReportForm.GetReportDataSet().SndK.Rows.Count, [Is].EqualTo(1))
-            Assert.That(ReportForm.XGimi71skWZ().Company.Rows(0)("DT2P"), [Is].EqualTo(Global.NumberWords.AmountInWords.ConvertToWords(150)))
+            Assert.That(ReportForm.ReportData.Company.Rows(0)("DT2P"), [Is].EqualTo(Global.NumberWords.AmountInWords.ConvertToWords(150)))
         End Using
     End Sub
 
@@ -231,7 +231,7 @@ Public Class ReceiptTests
             f.BPrnt.PerformClick()
             Assert.That(w.Shown, [Is].Empty)
             Assert.That(ReportForm.ReportDataSet.SndS.Rows.Count, [Is].EqualTo(1))
-            Assert.That(ReportForm.XGimi71skWZ().Company.Rows(0)("AmountWords"), [Is].EqualTo(Global.NumberWords.AmountInWords.ConvertToWords(5)))
+            Assert.That(ReportForm.ReportData.Company.Rows(0)("AmountWords"), [Is].EqualTo(Global.NumberWords.AmountInWords.ConvertToWords(5)))
         End Using
         Using w As New DialogWatcher, f As New VoucherEntryForm With {.IDFltr = id, .SndNoPub = 20}
             f.Show()
@@ -250,7 +250,7 @@ Public Class ReceiptTests
             f.Show()
             f.BExt.PerformClick()
             f.BPrnt.PerformClick()
-            Assert.That(ReportForm.XGimi71skWZ().Company.Rows(0)("AmountWords"), [Is].EqualTo("مائتان و أربعة و ثلاثون ريال " & SharedState.CurrencySymbol))
+            Assert.That(ReportForm.ReportData.Company.Rows(0)("AmountWords"), [Is].EqualTo("مائتان و أربعة و ثلاثون ريال " & SharedState.CurrencySymbol))
         End Using
     End Sub
 
@@ -350,9 +350,9 @@ Public Class ReceiptTests
             Dim counted, starred As Integer
             DriveModal(Of CustBros)(w, Sub(c)
                                            c.Serch_Tx.Text = "B*"
-                                           starred = c.KDZmioFOesT().Count
+                                           starred = c.BrosDataBS.Count
                                            c.Serch_Tx.Text = "Ba"
-                                           counted = c.KDZmioFOesT().Count
+                                           counted = c.BrosDataBS.Count
                                            c.BٍSort.PerformClick()
                                            c.OK_Button.PerformClick()
                                        End Sub)

@@ -74,7 +74,7 @@ Public Class ScreenTests
             Dim column = f.AqarDGV.Columns(0)
             f.AqarDGV.Sort(column, ComponentModel.ListSortDirection.Ascending)
             f.BPrnt.PerformClick()
-            Assert.That(ReportForm.KD5mI86YUv8().Sort, [Is].EqualTo(column.DataPropertyName & " desc"))
+            Assert.That(ReportForm.ReportBindingSource.Sort, [Is].EqualTo(column.DataPropertyName & " desc"))
             ' The suggestions' statement is hidden: they load empty, and the class box takes them.
             Raise(f.NamTx, "OnValidated", EventArgs.Empty)
             Assert.That(f.TsnifTx.AutoCompleteCustomSource, [Is].SameAs(SharedState.CodeSuggestions))

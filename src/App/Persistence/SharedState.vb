@@ -395,14 +395,14 @@ Namespace Global.App.Persistence
 
         Public Sub ShowCustomerBrowser(ByVal readsql As String, ByVal tblNam As String, ByVal TextForm As String)  ' لرؤيه التقرير المالي في تقرير الاستاذ 
             Try
-                My.Forms.CustBros.xpbmitEfctY().Bros.Rows.Clear()
+                My.Forms.CustBros.BrosData_DS.Bros.Rows.Clear()
                 My.Forms.CustBros.Serch_Tx.Text = ""
-                My.Forms.CustBros.Br2miIIwQ68().SelectCommand.Connection = AccessConnection
-                My.Forms.CustBros.Br2miIIwQ68().SelectCommand.CommandText = readsql
-                My.Forms.CustBros.Br2miIIwQ68().Fill(My.Forms.CustBros.xpbmitEfctY().Bros)
+                My.Forms.CustBros.BrosDataTblA.SelectCommand.Connection = AccessConnection
+                My.Forms.CustBros.BrosDataTblA.SelectCommand.CommandText = readsql
+                My.Forms.CustBros.BrosDataTblA.Fill(My.Forms.CustBros.BrosData_DS.Bros)
                 My.Forms.CustBros.TblNam.Text = tblNam
                 My.Forms.CustBros.Text = TextForm
-                My.Forms.CustBros.LstBx_Cont.Text = StringTable.GetString(132802) & My.Forms.CustBros.KDZmioFOesT().Count
+                My.Forms.CustBros.LstBx_Cont.Text = StringTable.GetString(132802) & My.Forms.CustBros.BrosDataBS.Count
                 My.Forms.CustBros.ShowDialog()
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, My.Forms.MainAqr.Text)
@@ -413,18 +413,18 @@ Namespace Global.App.Persistence
             Try
                 Dim Printer As String = ""
                 My.Forms.FrmRepV.Text = FormTxt
-                My.Forms.FrmRepV.KD5mI86YUv8().DataMember = TextBins
-                My.Forms.FrmRepV.KD5mI86YUv8().Sort = srtXdst
+                My.Forms.FrmRepV.ReportBindingSource.DataMember = TextBins
+                My.Forms.FrmRepV.ReportBindingSource.Sort = srtXdst
                 My.Forms.FrmRepV.RepNo.Text = RepNo
 
                 tablsdRw.Rows.Clear()
-                My.Forms.FrmRepV.MSImIn6lXlw().SelectCommand.Connection = AccessConnection
+                My.Forms.FrmRepV.ReportAdapter.SelectCommand.Connection = AccessConnection
 
-                My.Forms.FrmRepV.MSImIn6lXlw().SelectCommand.CommandText = Dst
+                My.Forms.FrmRepV.ReportAdapter.SelectCommand.CommandText = Dst
                 If AddMode = StringTable.GetString(58240) Then
-                    My.Forms.FrmRepV.XGimi71skWZ().Tables(TextBins).Merge(xJdst)
+                    My.Forms.FrmRepV.ReportData.Tables(TextBins).Merge(xJdst)
                 Else
-                    My.Forms.FrmRepV.MSImIn6lXlw().Fill(tablsdRw)
+                    My.Forms.FrmRepV.ReportAdapter.Fill(tablsdRw)
                 End If
 
                 My.Forms.FrmRepV.ReportV.ProcessingMode = ProcessingMode.Local
@@ -464,24 +464,24 @@ Namespace Global.App.Persistence
                 My.Forms.FrmRepV.ReportV.ZoomMode = ZoomMode.FullPage
 
                 If AddMode = StringTable.GetString(254) Then
-                    My.Forms.FrmRepV.XGimi71skWZ().Aqod.Rows.Clear()
-                    My.Forms.FrmRepV.m07mTK5SoNM().SelectCommand.Connection = AccessConnection
-                    My.Forms.FrmRepV.m07mTK5SoNM().Fill(My.Forms.FrmRepV.XGimi71skWZ().Aqod)
-                    My.Forms.FrmRepV.XGimi71skWZ().Shrot.Rows.Clear()
-                    My.Forms.FrmRepV.MEDmI4oYiGZ().SelectCommand.Connection = AccessConnection
-                    My.Forms.FrmRepV.MEDmI4oYiGZ().Fill(My.Forms.FrmRepV.XGimi71skWZ().Shrot)
+                    My.Forms.FrmRepV.ReportData.Aqod.Rows.Clear()
+                    My.Forms.FrmRepV.AqodAdapter.SelectCommand.Connection = AccessConnection
+                    My.Forms.FrmRepV.AqodAdapter.Fill(My.Forms.FrmRepV.ReportData.Aqod)
+                    My.Forms.FrmRepV.ReportData.Shrot.Rows.Clear()
+                    My.Forms.FrmRepV.ShrotAdapter.SelectCommand.Connection = AccessConnection
+                    My.Forms.FrmRepV.ShrotAdapter.Fill(My.Forms.FrmRepV.ReportData.Shrot)
                 End If
 
-                My.Forms.FrmRepV.XGimi71skWZ().Company.Rows.Clear()
-                My.Forms.FrmRepV.ScVmiVFg79h().SelectCommand.Connection = AccessConnection
-                My.Forms.FrmRepV.ScVmiVFg79h().Fill(My.Forms.FrmRepV.XGimi71skWZ().Company)
+                My.Forms.FrmRepV.ReportData.Company.Rows.Clear()
+                My.Forms.FrmRepV.ComAdapter.SelectCommand.Connection = AccessConnection
+                My.Forms.FrmRepV.ComAdapter.Fill(My.Forms.FrmRepV.ReportData.Company)
 
                 If AddMode = StringTable.GetString(58240) Then
                     Dim groupPartQr = New InvSaQR
-                    My.Forms.FrmRepV.GpymIHRVbyY().Current(StringTable.GetString(18854)) = groupPartQr.GetQRbyt(StartDateText, EndDateText, SaleDateText,
+                    My.Forms.FrmRepV.ComBindingSource.Current(StringTable.GetString(18854)) = groupPartQr.GetQRbyt(StartDateText, EndDateText, SaleDateText,
                                                                 TotalAmount.ToString(StringTable.GetString(132836)),
                                                                 TotalPaid.ToString(StringTable.GetString(132836)))
-                    My.Forms.FrmRepV.GpymIHRVbyY().EndEdit()
+                    My.Forms.FrmRepV.ComBindingSource.EndEdit()
                 End If
 
                 My.Forms.FrmRepV.ReportV.RefreshReport()
@@ -1115,7 +1115,7 @@ Namespace Global.App.Persistence
 
         Public Sub LogSmsActivity(ByVal ChekLog As String, ByVal ChekText As String)
             Try
-                My.Forms.FrmRepV.ScVmiVFg79h().SelectCommand.CommandText = StringTable.GetString(76526) &
+                My.Forms.FrmRepV.ComAdapter.SelectCommand.CommandText = StringTable.GetString(76526) &
                 Now.ToString(ShortDateFormat) & StringTable.GetString(45316) & FormatDateWithCalendar(Now, ShortDateFormat) & StringTable.GetString(143262) & ChekLog & StringTable.GetString(143326)
                 Dim sqlLastLite As String = StringTable.GetString(143378) & ChekText & StringTable.GetString(143668) & CStr(MessageCounter)
 
@@ -1285,7 +1285,7 @@ Namespace Global.App.Persistence
                 costumCont = LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(76394), StringTable.GetString(76412))
                 tx4 = TaxPercent
 
-                My.Forms.FrmRepV.ScVmiVFg79h().SelectCommand.CommandText = StringTable.GetString(40108) &
+                My.Forms.FrmRepV.ComAdapter.SelectCommand.CommandText = StringTable.GetString(40108) &
                 SaleDateText &
                 StringTable.GetString(45316) &
                 FormatDateWithCalendar(Now, ShortDateFormat) &
@@ -1302,7 +1302,7 @@ Namespace Global.App.Persistence
                 costumCont & StringTable.GetString(144390) &
                 tx4 & StringTable.GetString(144424)
 
-                ShowReport(StringTable.GetString(144478), "0", StringTable.GetString(13018), StringTable.GetString(144494), "", My.Forms.FrmRepV.XGimi71skWZ().Hrka, StringTable.GetString(58240), False, StringTable.GetString(144522), reportData.Hrka)
+                ShowReport(StringTable.GetString(144478), "0", StringTable.GetString(13018), StringTable.GetString(144494), "", My.Forms.FrmRepV.ReportData.Hrka, StringTable.GetString(58240), False, StringTable.GetString(144522), reportData.Hrka)
 
             Catch ex As Exception
                 LastErrorMessage = ex.Message
@@ -1447,7 +1447,7 @@ Namespace Global.App.Persistence
                 costumCont = LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(76394), StringTable.GetString(76412))
                 tx4 = TaxPercent
 
-                My.Forms.FrmRepV.ScVmiVFg79h().SelectCommand.CommandText = StringTable.GetString(40108) & Now.ToString(ShortDateFormat) & StringTable.GetString(45316) & FormatDateWithCalendar(Now, ShortDateFormat) & StringTable.GetString(144078) &
+                My.Forms.FrmRepV.ComAdapter.SelectCommand.CommandText = StringTable.GetString(40108) & Now.ToString(ShortDateFormat) & StringTable.GetString(45316) & FormatDateWithCalendar(Now, ShortDateFormat) & StringTable.GetString(144078) &
                                                                            ReceiptNo & StringTable.GetString(144124) & FirstPartyName & StringTable.GetString(144156) & FirstPartyField1 & StringTable.GetString(144556) &
                                                                            FirstPartyField2 & StringTable.GetString(45432) & FirstPartyField3 & StringTable.GetString(144588) & FirstPartyField4 & StringTable.GetString(144620) &
                                                                            FirstPartyField5 & StringTable.GetString(144652) & FirstPartyField6 & StringTable.GetString(144684) & FirstPartyNo & StringTable.GetString(144188) &
@@ -1456,7 +1456,7 @@ Namespace Global.App.Persistence
                                                                            SecondPartyField4 & StringTable.GetString(144818) & SecondPartyField5 & StringTable.GetString(144852) & SecondPartyField6 & StringTable.GetString(144886) &
                                                                            SecondPartyNo & StringTable.GetString(144288) & SecondPartyNote & StringTable.GetString(144322) & SecondPartyCode & StringTable.GetString(144356) &
                                                                            costumCont & StringTable.GetString(144390) & tx4 & StringTable.GetString(144424)
-                ShowReport(StringTable.GetString(144478), "0", StringTable.GetString(13018), StringTable.GetString(144494), "", My.Forms.FrmRepV.XGimi71skWZ().Hrka, StringTable.GetString(58240), False, StringTable.GetString(144522), reportData.Hrka)
+                ShowReport(StringTable.GetString(144478), "0", StringTable.GetString(13018), StringTable.GetString(144494), "", My.Forms.FrmRepV.ReportData.Hrka, StringTable.GetString(58240), False, StringTable.GetString(144522), reportData.Hrka)
 
                 LocalIni.WriteString(StringTable.GetString(58362), StringTable.GetString(122442), ReceiptNo)
             Catch ex As Exception
