@@ -10,7 +10,7 @@ Partial Public Class Home
     Public BtnEdt As Boolean = False
     Public SqlFilter As String = ""
     Private PopupMode As String = ""
-    Private _columnCount As Integer = 1
+    Private _clickedRow As Integer = 1
     Private ReadOnly _emptyIndex As Integer = -1
     Private _colorRandom As New Random()
 

@@ -25,13 +25,13 @@ Partial Public Class Home
             ' Values must follow the SpUpdtEjar parameter order. Each date is sent twice:
             ' formatted as yyyy-MM-dd and as typed. A Nothing Tag on ZydaNsbaTx throws, and the
             ' Catch ends the save.
-            _sqlText = "EXEC SpUpdtEjar_V1 '" & QuoteSql(Trim(_operatorName)) & "','" & QuoteSql(Trim(AqarNamTx.Text)) & "','" & QuoteSql(Trim(BuildNamTx.Text)) & "'," & SharedState.ToLongSafe(CStr(_renewCount), 0) _
-                & ",'" & QuoteSql(Trim(_draftNote)) & "','" & EjrN & "','" & QuoteSql(Trim(AdresTx.Text)) & "'," _
+            _sqlText = "EXEC SpUpdtEjar_V1 '" & QuoteSql(Trim(_typeText)) & "','" & QuoteSql(Trim(AqarNamTx.Text)) & "','" & QuoteSql(Trim(BuildNamTx.Text)) & "'," & SharedState.ToLongSafe(CStr(_contractTypeIndex), 0) _
+                & ",'" & QuoteSql(Trim(_tabqText)) & "','" & EjrN & "','" & QuoteSql(Trim(AdresTx.Text)) & "'," _
                 & SharedState.BoolToVbInt(MoagrCB.Checked) & ",'" & QuoteSql(Trim(AkdNoTx.Text)) & "','" & SharedState.FormatDateForSql(DatTx.Text, "yyyy-MM-dd") & "','" & QuoteSql(DatTx.Text) _
                 & "'," & jnr & "," & SharedState.ToDoubleSafe(PricEgarTx.Text) & "," & SharedState.ToDoubleSafe(TaminMontTx.Text) & "," & SharedState.ToDoubleSafe(ZydaNsbaTx.Text) & "," & SharedState.ToLongSafe(ZydaNsbaTx.Tag.ToString, 0) & "," & SharedState.ToLongSafe(IdATLabel.Text, 0) _
                 & "," & SharedState.ToLongSafe(IdMTLabel.Text, 0) & ",'" & SharedState.FormatDateForSql(StartEgarTx.Text, "yyyy-MM-dd") &
                 "','" & QuoteSql(StartEgarTx.Text) & "','" & SharedState.FormatDateForSql(EndEgarTx.Text, "yyyy-MM-dd") & "','" & QuoteSql(EndEgarTx.Text) & "'," & SharedState.ToLongSafe(CStr(PirodRqmTx.Value), 0) _
-                & ",'" & QuoteSql(_draftNumber) & "',N'" & QuoteSql(Elec3dadTx.Text) & "',N'" & QuoteSql(Watr3dadTx.Text) _
+                & ",'" & QuoteSql(_periodType) & "',N'" & QuoteSql(Elec3dadTx.Text) & "',N'" & QuoteSql(Watr3dadTx.Text) _
                 & "',N'" & QuoteSql(NotsTx.Text) & "',N'" & QuoteSql(NotSelTx.Text) & "'," & SharedState.ToLongSafe(IdLabel.Text, 0)
             _lastResult = CurrentQuery.RunDml(_sqlText, False)
             If _lastResult <> ClssQyery.SUCCRSLT Then Exit Sub
@@ -64,9 +64,9 @@ Partial Public Class Home
                             EgarMont = Aqod_DofDGV.Item(19, i).Value.ToString
                             MstndMadad = Aqod_DofDGV.Item(20, i).Value.ToString
                             TaznNsba = Aqod_DofDGV.Item(21, i).Value.ToString
-                            ' For a renewed contract, the ID expiry date is reset to "0" before it
+                            ' For any contract type but the first, the ID expiry date is reset to "0" before it
                             ' is formatted and stored.
-                            If _renewCount > 0 Then IDexDate = "0"
+                            If _contractTypeIndex > 0 Then IDexDate = "0"
                             idrow = CInt(SharedState.ToLongSafe(Aqod_DofDGV.Item(1, i).Value.ToString, 0))
                             ' A positive ID in column 1 updates that Aqod row. Otherwise the row
                             ' is inserted as new.

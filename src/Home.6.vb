@@ -43,9 +43,9 @@ Partial Public Class Home
                 SharedState.ShowMessageDialog(StringTable.GetString(72806), False, False, ImageResources.BitmapResource39(), Color.Blue) : MalkNamTx.Focus() : Exit Sub
             End If
             '------------------------------------ Aqar Store--------------------
-            _draftNote = TabqCB.Text
-            _operatorName = TypCB.Text
-            _renewCount = TypeComboBox.SelectedIndex
+            _tabqText = TabqCB.Text
+            _typeText = TypCB.Text
+            _contractTypeIndex = TypeComboBox.SelectedIndex
             If PendingCode <> AqarNamTx.Text And PendingCode.Length > 2 Then
                 _sqlText = StringTable.GetString(72852) & QuoteSql(AqarNamTx.Text) & StringTable.GetString(72912) & QuoteSql(PendingCode) & StringTable.GetString(72950) & QuoteSql(AqarNamTx.Text) & StringTable.GetString(72912) & QuoteSql(PendingCode) & StringTable.GetString(73018) & QuoteSql(AqarNamTx.Text) & StringTable.GetString(72912) & QuoteSql(PendingCode) & StringTable.GetString(73090)
                 Dim nestedArray As String() = _sqlText.Split(Chr(13))
@@ -83,7 +83,7 @@ Partial Public Class Home
                     If SharedState.ToLongSafe(PirodRqmTx.Value, 0) < 1 Or PirodTypCB.Text = "" Then
                         SharedState.ShowMessageDialog(StringTable.GetString(70048), False, False, ImageResources.BitmapResource39(), Color.Blue) : BPirod.PerformClick() : Exit Sub
                     End If
-                    _draftNumber = PirodTypCB.Text
+                    _periodType = PirodTypCB.Text
                     StartEgarTx.Text = StartEgarDP.Value.ToString(SharedState.ShortDateFormat)
                     EndEgarTx.Text = EndEgarDP.Value.ToString(SharedState.ShortDateFormat)
                 Else
@@ -107,7 +107,7 @@ Partial Public Class Home
                     End If
                 End If
             Else '                And MoagrCB.Checked = False
-                _draftNumber = "" : AkdNoTx.Text = "" : PricEgarTx.Text = 0 : AmelMobilTx.Text = "" : AmelNamTx.Text = "" : DatTx.Text = "" : StartEgarTx.Text = "" : EndEgarTx.Text = ""
+                _periodType = "" : AkdNoTx.Text = "" : PricEgarTx.Text = 0 : AmelMobilTx.Text = "" : AmelNamTx.Text = "" : DatTx.Text = "" : StartEgarTx.Text = "" : EndEgarTx.Text = ""
             End If
             If SharedState.ToLongSafe(IdLabel.Text, 0) < 1 Then
                 _lastResult = CurrentQuery.RunDml(StringTable.GetString(73606) & QuoteSql(Trim(AqarNamTx.Text)) & StringTable.GetString(3720), False)

@@ -50,7 +50,7 @@ Partial Public Class Home
         ' Rows are taken as 28 pixels high. VB "\" divides as whole numbers and drops the
         ' remainder, so any click within a row gives that row's number.
         ' Clicks in the top 28 pixels leave the previous value in place.
-        _columnCount = e.Y \ 28
+        _clickedRow = e.Y \ 28
     End Sub
     Private Sub OnKeyDownHidePanel(sender As Object, e As KeyEventArgs) Handles Aqod_DofDGV.KeyDown
         Select Case e.KeyCode
@@ -94,8 +94,8 @@ Partial Public Class Home
                 PanelEdt.Visible = True
                 ' The edit panel moves to the clicked row only if that row sits at least one row
                 ' above the grid's bottom edge. Otherwise it stays where it last was.
-                If Not (_columnCount * 28 > Aqod_DofDGV.Size.Height + Aqod_DofDGV.Location.Y - 28) Then
-                    PanelEdt.Location = New Point(PnlDgv1.Size.Width - 710, _columnCount * 28)
+                If Not (_clickedRow * 28 > Aqod_DofDGV.Size.Height + Aqod_DofDGV.Location.Y - 28) Then
+                    PanelEdt.Location = New Point(PnlDgv1.Size.Width - 710, _clickedRow * 28)
                 End If
             End If
         Catch ex As Exception

@@ -79,8 +79,8 @@ Partial Public Class Home
     ''' time. A wrong type shows up only when that line runs.
     ''' </summary>
     Private AmountValue As Object
-    Private _operatorName, _draftNote, _draftNumber, _draftCode, _amelMobileKey As String
-    Private _renewCount As Integer
+    Private _typeText, _tabqText, _periodType, _amelMobileKey As String
+    Private _contractTypeIndex As Integer
     Private _selectedRowKey As Integer
 
     ''' <summary>

@@ -75,12 +75,12 @@ Partial Public Class MainAqr
             ElseIf _commandText.Contains(StringTable.GetString(83972)) Then
                 SendReslt.Text = StringTable.GetString(84012) & _totalRows & StringTable.GetString(83690) & GetAkdCount("") & StringTable.GetString(76070)
             End If
-            SendSucesTx.Text = _expandedWidth
+            SendSucesTx.Text = _sentCount
             SendErrTx.Text = _errorCount
             MessageLabel.Text = _akdText
             ' Once sending is done, the success figure is recounted from the database instead of
             ' using the in-memory counter, and the timer is stopped.
-            If _isMenuHidden Then
+            If _sendFinished Then
                 If _commandText.Contains(StringTable.GetString(83548)) Then
                     SendSucesTx.Text = GetDofatCount(StringTable.GetString(84100))
                     SendReslt.Text = StringTable.GetString(84126) + SendSucesTx.Text & StringTable.GetString(83690) & GetDofatCount("") & StringTable.GetString(76070)
@@ -94,8 +94,8 @@ Partial Public Class MainAqr
                     SendSucesTx.Text = GetAkdCount(StringTable.GetString(84228))
                     SendReslt.Text = StringTable.GetString(84444) + SendSucesTx.Text & StringTable.GetString(83690) & GetAkdCount("") & StringTable.GetString(76070)
                 End If
-                If _errorMessage2.Length > 2 Then
-                    MessageLabel.Text = _errorMessage2
+                If _sendError.Length > 2 Then
+                    MessageLabel.Text = _sendError
                 End If
                 WaitSend.Visible = False
                 GetRefreshTimer().Enabled = False
@@ -109,27 +109,26 @@ Partial Public Class MainAqr
 
     ''' <summary>
     ''' Runs the reminder query and sends one message per row, counting successes and failures. It
-    ''' sets _isMenuHidden when finished, even after an error, because the refresh handler uses that
+    ''' sets _sendFinished when finished, even after an error, because the refresh handler uses that
     ''' flag to stop the wait indicator and its timer.
     ''' </summary>
     Private Sub SendPendingMessages()
         Try
             Dim MesgCondi As String
             ' Cleared so a previous run's error isn't shown for this one.
-            _errorMessage2 = ""
-            _isMenuHidden = False
+            _sendError = ""
+            _sendFinished = False
             Dim TamCod As New DataTable
             Dim Admap As New OleDbDataAdapter
             _commandText = BuildRecentQuery(_confirmMessage)
             ' Counters are reset before the query so the status display starts from zero.
-            _expandedWidth = 0
+            _sentCount = 0
             _errorCount = 0
             _totalRows = 0
             Dim Mesgs As String = SharedState.LocalIni.GetString(StringTable.GetString(9360), StringTable.GetString(9622), StringTable.GetString(9652))
             Admap.SelectCommand = New OleDbCommand(_commandText, SharedState.AccessConnection)
             Admap.Fill(TamCod)
-            Dim PhonBook As String = ""
-            Dim PahW As String = ""
+            Dim sendResult As String = ""
             For Each TamDr As DataRow In TamCod.Rows
                 ' Lets the refresh timer show the counters while the rows are sent.
                 Application.DoEvents()
@@ -145,14 +144,14 @@ Partial Public Class MainAqr
                     MesgCondi = Replace(MesgCondi, StringTable.GetString(7850), TamDr(StringTable.GetString(13350)).ToString)
                     MesgCondi = Replace(MesgCondi, StringTable.GetString(8230), TamDr(StringTable.GetString(13578)).ToString)
                     If _messageText = StringTable.GetString(1202) Then
-                        PhonBook = SharedState.SendSmsToNumbers(TamDr(StringTable.GetString(13708)).ToString, MesgCondi)
+                        sendResult = SharedState.SendSmsToNumbers(TamDr(StringTable.GetString(13708)).ToString, MesgCondi)
                     ElseIf _messageText = StringTable.GetString(1316) Then
-                        PhonBook = SharedState.SendSmsViaBrowser(TamDr(StringTable.GetString(13708)).ToString, MesgCondi)
+                        sendResult = SharedState.SendSmsViaBrowser(TamDr(StringTable.GetString(13708)).ToString, MesgCondi)
                     End If
 
                     ' Only this exact result counts as sent; any other reply is a failure.
-                    If PhonBook = StringTable.GetString(220) Then
-                        _expandedWidth += 1
+                    If sendResult = StringTable.GetString(220) Then
+                        _sentCount += 1
                         ' Writes back the row's current count in the mode column plus one, so each
                         ' contract keeps a running total of reminders.
                         _lastDmlResult = _queryRunner.RunDml(StringTable.GetString(84570) & _messageText & StringTable.GetString(84606) & SharedState.ToLongSafe(TamDr(_messageText).ToString, 0) + 1 & StringTable.GetString(84616) & TamDr(StringTable.GetString(1856)).ToString, False)
@@ -163,10 +162,10 @@ Partial Public Class MainAqr
                     _errorCount += 1
                 End If
             Next
-            _isMenuHidden = True
+            _sendFinished = True
         Catch ex As Exception
-            _isMenuHidden = True
-            _errorMessage2 = ex.Message
+            _sendFinished = True
+            _sendError = ex.Message
         End Try
     End Sub
 #End Region

@@ -19,25 +19,24 @@ Partial Public Class MainAqr
 
 #Region "SendSMS"
     ''' <summary>
-    ''' Sends one message per fetched row. _totalRows counts every row, _expandedWidth counts sends
-    ''' that succeeded and _errorCount counts skipped or failed rows. _isMenuHidden ends True
-    ''' whether the loop finishes or throws, and _errorMessage2 then holds any exception text.
+    ''' Sends one message per fetched row. _totalRows counts every row, _sentCount counts sends
+    ''' that succeeded and _errorCount counts skipped or failed rows. _sendFinished ends True
+    ''' whether the loop finishes or throws, and _sendError then holds any exception text.
     ''' </summary>
     Private Sub ImportRows()
         Try
-            _errorMessage2 = ""
-            _isMenuHidden = False
+            _sendError = ""
+            _sendFinished = False
             Dim table As New DataTable
             Dim adapter As New OleDbDataAdapter
             _commandText = BuildOffsetQuery(_confirmMessage)
-            _expandedWidth = 0
+            _sentCount = 0
             _errorCount = 0
             _totalRows = 0
             Dim template = SharedState.LocalIni.GetString(My.Resources.Print_Data.Length - 36, 0, My.Resources.Print_Data.Length - 91)
             adapter.SelectCommand = New OleDbCommand(_commandText, SharedState.AccessConnection)
             adapter.Fill(table)
             Dim sendResult As String = ""
-            Dim lastStatus As String = ""
             For Each row As DataRow In table.Rows
                 ' Lets the refresh timer show the counters while the rows are sent.
                 Application.DoEvents()
@@ -63,7 +62,7 @@ Partial Public Class MainAqr
                     ' Only the success value of the senders counts as success. Any other reply, including
                     ' an empty one, is an error.
                     If sendResult = ResourceStrings.StringTable.GetString(220) Then
-                        _expandedWidth += 1
+                        _sentCount += 1
                         ' Only rows that were sent get updated, matched by Cidbox as a quoted
                         ' literal.
                         _lastDmlResult = _queryRunner.RunDml("Update DirectSale   Set  DtSend =getdate(),	SendCont=" & _messageText & "," & "SendNum = " & (SharedState.ToLongSafe(row(_messageText).ToString, 0) + 1) & "  where Cidbox=" & ToSqlStringLiteral(row("Cidbox").ToString), False)
@@ -74,10 +73,10 @@ Partial Public Class MainAqr
                     _errorCount += 1
                 End If
             Next
-            _isMenuHidden = True
+            _sendFinished = True
         Catch ex As Exception
-            _isMenuHidden = True
-            _errorMessage2 = ex.Message
+            _sendFinished = True
+            _sendError = ex.Message
         End Try
     End Sub
 

@@ -82,7 +82,7 @@ Partial Public Class MainAqr
     Dim _confirmMessage As String = ""
     Dim _phoneNumber As String = ""
     Dim _messageText As String = ""
-    Dim _isMenuHidden As Boolean
+    Dim _sendFinished As Boolean
     Private ReadOnly _reportQueryService As New ClssQyery
     ''' <summary>
     ''' A ReadOnly field can be assigned only in its declaration or in a constructor of this class.
@@ -92,9 +92,9 @@ Partial Public Class MainAqr
     Dim _errorMessage As String
     Dim _commandText As String
     Dim _akdText As String = ""
-    Dim _errorMessage2 As String = ""
+    Dim _sendError As String = ""
     Dim _totalRows As Integer
-    Dim _expandedWidth As Integer
+    Dim _sentCount As Integer
     Dim _errorCount As Integer
 
     ''' <summary>
