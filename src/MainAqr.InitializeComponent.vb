@@ -1,7 +1,7 @@
 Partial Public Class MainAqr
     Inherits System.Windows.Forms.Form
 
-    'Creates every control and component that MainAqr.vb, MainAqr.2.vb and MainAqr.Designer.vb declare.
+    'Creates every control and component that MainAqr.vb, MainAqr.Timers.vb and MainAqr.Designer.vb declare.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
