@@ -86,7 +86,7 @@ Partial Public Class OptionSys
             ' loading does not fire OnCurrencyChanged.
             AddHandler CurCbox.SelectedIndexChanged, AddressOf OnCurrencyChanged
             ' Any failure from here on jumps to the Catch, which skips the printer list, the
-            ' Company fill and the saved printer choice, and clears both images.
+            ' Company fill and the saved printer choice, shows the message and clears both images.
             PrintReportCB.Items.Clear()
             PrintReportCB.Items.Add("Default")
             For Each objPrinter As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
