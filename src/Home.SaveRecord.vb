@@ -64,8 +64,8 @@ Partial Public Class Home
                             EgarMont = Aqod_DofDGV.Item(19, i).Value.ToString
                             MstndMadad = Aqod_DofDGV.Item(20, i).Value.ToString
                             TaznNsba = Aqod_DofDGV.Item(21, i).Value.ToString
-                            ' For any contract type but the first, the ID expiry date is reset to "0" before it
-                            ' is formatted and stored.
+                            ' For any contract type but the first, the ID expiry date is reset to "0"
+                            ' before it is formatted and stored.
                             If _contractTypeIndex > 0 Then IDexDate = "0"
                             idrow = CInt(SharedState.ToLongSafe(Aqod_DofDGV.Item(1, i).Value.ToString, 0))
                             ' A positive ID in column 1 updates that Aqod row. Otherwise the row
