@@ -15,8 +15,8 @@ Partial Public Class AkdEgar
                 Tstr = Replace(Tstr, "Quat1", AkodEgarDGV.Item(StringTable.GetString(13730), _selectedIndex).Value.ToString)
                 Tstr = Replace(Tstr, "Quat2", AkodEgarDGV.Item(StringTable.GetString(13350), _selectedIndex).Value.ToString)
                 Tstr = Replace(Tstr, "adfmm", FormatNumber(AkodEgarDGV.Item(StringTable.GetString(13388), _selectedIndex).Value, 0) + "" + SharedState.CurrencySymbol)
-                Tstr = Replace(Tstr, "Date", Format(AkodEgarDGV.Item(StringTable.GetString(13512), _selectedIndex).Value, SharedState.ShortDateFormat))
                 Tstr = Replace(Tstr, "Date3", Format(AkodEgarDGV.Item(StringTable.GetString(13560), _selectedIndex).Value, SharedState.ShortDateFormat))
+                Tstr = Replace(Tstr, "Date", Format(AkodEgarDGV.Item(StringTable.GetString(13512), _selectedIndex).Value, SharedState.ShortDateFormat))
                 SharedState.SendSmsViaBrowser(SharedState.GetLastDigits(AkodEgarDGV.Item(StringTable.GetString(13708), _selectedIndex).Value.ToString), Tstr)
             Else
                 MsgBox("عذرا لا يوجد بيانات تسوية بعد المغادره ", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight,
@@ -187,7 +187,7 @@ Partial Public Class AkdEgar
     Private Sub ApplyMenuChoice(ByVal item As ToolStripMenuItem)
         Try
             Dim Astr As String() = _activeControl.Text.Split(vbCr)
-            _activeControl.Text = Astr(0) + "And " + item.Text
+            _activeControl.Text = Astr(0) + vbCrLf + "And " + item.Text
             If _activeControl.Name = "B4" And item.Text = "اقل من او يساوي" Then
                 Mont2.Visible = True
             ElseIf _activeControl.Name = "B4" And item.Text <> "اقل من او يساوي" Then
@@ -228,14 +228,14 @@ Partial Public Class AkdEgar
             ApplyMenuChoice(CopyMenuItem)
             Dim Astr As String() = _activeControl.Text.Split(vbCr)
             _activeControl.Text = Astr(0)
-            Select Case _activeControl.Name
+            Select Case _activeTextBox.Name
                 Case "No1"
                     SearchBox.Text = ""
                 Case "NamTx"
                     NameTextBox.Text = ""
                 Case "TsnifTx"
                     TsnifTx.Text = ""
-                Case "B4"
+                Case "Mont1"
                     Mont1.Text = ""
                     Mont2.Text = ""
             End Select

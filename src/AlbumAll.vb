@@ -116,7 +116,7 @@ Public Class AlbumAll
             O_OldPath = ""
             ' The new aqarid is the query result plus one. ToLongSafe falls back to 0, so a customer
             ' with no rows starts at 1.
-            AqarIdLabel.Text = SharedState.ToLongSafe(CStr(_Qery.GetInt("Select aqarid from Album Where CustID=" & SharedState.ToLongSafe(CStr(CustomerId), 0), False)), 0) + 1L
+            AqarIdLabel.Text = SharedState.ToLongSafe(CStr(_Qery.GetInt("Select Max(aqarid) from Album Where CustID=" & SharedState.ToLongSafe(CStr(CustomerId), 0), False)), 0) + 1L
             FormEdite(False, True)
             Bros.PerformClick()
         Catch ex As Exception
@@ -193,7 +193,7 @@ Public Class AlbumAll
             ' start. Otherwise an unchanged edit would collide with its own row.
             If SharedState.ToLongSafe(AqarIdLabel.Text, 0) <> O_aqarid Then
                 If _Qery.GetInt("Select Count(*) from Album Where CustID=" & CustomerId & " and AqarID=" & SharedState.ToLongSafe(AqarIdLabel.Text, 0), False) >= 1 Then
-                    AqarIdLabel.Text = _Qery.GetInt("Select aqarid from Album Where CustID=" & CustomerId, False) + 1
+                    AqarIdLabel.Text = _Qery.GetInt("Select Max(aqarid) from Album Where CustID=" & CustomerId, False) + 1
                 End If
             End If
 

@@ -78,7 +78,7 @@ Partial Public Class Aqarat
                 WhrRprD = ""
             End If
 
-            FrmRepV.GetHeaderAdapter().SelectCommand.CommandText = ResourceStrings.StringTable.GetString(40108) & Now.ToString(SharedState.DateTimeFormat) & ResourceStrings.StringTable.GetString(45316) & GBox.Text & ResourceStrings.StringTable.GetString(45342) & TxtFindNm & ResourceStrings.StringTable.GetString(45372) & TxtFindAdd1 & ResourceStrings.StringTable.GetString(45402) & TxtFindAdd2 & ResourceStrings.StringTable.GetString(45432) & TxtFindWly & ResourceStrings.StringTable.GetString(45462) & TxtFindDist & ResourceStrings.StringTable.GetString(45490) & TxtFindRg & ResourceStrings.StringTable.GetString(45520) & TxtFindStr & ResourceStrings.StringTable.GetString(45550) & TxtFindCurent & ResourceStrings.StringTable.GetString(45580) & TxtFindConfir & ResourceStrings.StringTable.GetString(45610) & TxtFindConfir2 & ResourceStrings.StringTable.GetString(45642) & TxtFindSum & ResourceStrings.StringTable.GetString(45674)
+            FrmRepV.GetHeaderAdapter().SelectCommand.CommandText = ResourceStrings.StringTable.GetString(40108) & Now.ToString(SharedState.DateTimeFormat) & ResourceStrings.StringTable.GetString(45316) & Replace(GBox.Text, "'", "''") & ResourceStrings.StringTable.GetString(45342) & TxtFindNm & ResourceStrings.StringTable.GetString(45372) & TxtFindAdd1 & ResourceStrings.StringTable.GetString(45402) & TxtFindAdd2 & ResourceStrings.StringTable.GetString(45432) & TxtFindWly & ResourceStrings.StringTable.GetString(45462) & TxtFindDist & ResourceStrings.StringTable.GetString(45490) & TxtFindRg & ResourceStrings.StringTable.GetString(45520) & TxtFindStr & ResourceStrings.StringTable.GetString(45550) & TxtFindCurent & ResourceStrings.StringTable.GetString(45580) & TxtFindConfir & ResourceStrings.StringTable.GetString(45610) & TxtFindConfir2 & ResourceStrings.StringTable.GetString(45642) & TxtFindSum & ResourceStrings.StringTable.GetString(45674)
 
             SharedState.ShowReport(ResourceStrings.StringTable.GetString(36260), 0, ResourceStrings.StringTable.GetString(4186), ResourceStrings.StringTable.GetString(41400) & WhrRprD & ResourceStrings.StringTable.GetString(45726), _searchText, FrmRepV.ReportDataSet.Aqod, ResourceStrings.StringTable.GetString(40222), True, ItemBindings.Sort, Nothing)
         Catch ex As Exception
@@ -97,7 +97,7 @@ Partial Public Class Aqarat
                 WhrRprD = ResourceStrings.StringTable.GetString(220)
             End If
 
-            FrmRepV.GetHeaderAdapter().SelectCommand.CommandText = ResourceStrings.StringTable.GetString(40108) & Now.ToString(SharedState.DateTimeFormat) & ResourceStrings.StringTable.GetString(45316) & GBox.Text & ResourceStrings.StringTable.GetString(40148)
+            FrmRepV.GetHeaderAdapter().SelectCommand.CommandText = ResourceStrings.StringTable.GetString(40108) & Now.ToString(SharedState.DateTimeFormat) & ResourceStrings.StringTable.GetString(45316) & Replace(GBox.Text, "'", "''") & ResourceStrings.StringTable.GetString(40148)
 
             SharedState.ShowReport(ResourceStrings.StringTable.GetString(36260), 0, ResourceStrings.StringTable.GetString(4186), ResourceStrings.StringTable.GetString(41400) & WhrRprD & ResourceStrings.StringTable.GetString(45726), _searchText, FrmRepV.ReportDataSet.Aqod, ResourceStrings.StringTable.GetString(40222), True, ItemBindings.Sort, Nothing)
         Catch ex As Exception

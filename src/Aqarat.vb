@@ -80,15 +80,15 @@ Partial Public Class Aqarat
             ElseIf BViow.Text.Contains(ChrW(1610) & ChrW(1605) & ChrW(1578) & ChrW(1604) & ChrW(1603)) Then
                 SqlStr = " AND (qrarcarbl_id = 2 or qrarcarbl_id = 3 or qrarcarbl_id = 4 or qrarcarbl_id = 5 or qrarcarbl_id = 6 )"
                 SetColumnsVisibility(True, False)
+            ElseIf BViow.Text.Contains(ChrW(1605) & ChrW(1582) & ChrW(1604) & ChrW(1609) & ChrW(32) & ChrW(1605) & ChrW(1588) & ChrW(1578) & ChrW(1585) & ChrW(1603)) Then
+                SqlStr = " AND (qrarcarbl_id = 51 )"
+                SetColumnsVisibility(False, True)
             ElseIf BViow.Text.Contains(ChrW(1605) & ChrW(1588) & ChrW(1578) & ChrW(1585) & ChrW(1603)) Then
                 SqlStr = " AND (qrarcarbl_id = 2 or qrarcarbl_id = 3 or qrarcarbl_id = 4 or qrarcarbl_id = 5 or qrarcarbl_id = 6 )"
                 SetColumnsVisibility(False, True)
             ElseIf BViow.Text.Contains(ChrW(1605) & ChrW(1582) & ChrW(1604) & ChrW(1609)) Then
                 SqlStr = " AND (qrarcarbl_id = 50 )"
                 SetColumnsVisibility(True, False)
-            ElseIf BViow.Text.Contains(ChrW(1605) & ChrW(1582) & ChrW(1604) & ChrW(1609) & ChrW(32) & ChrW(1605) & ChrW(1588) & ChrW(1578) & ChrW(1585) & ChrW(1603)) Then
-                SqlStr = " AND (qrarcarbl_id = 51 )"
-                SetColumnsVisibility(False, True)
             End If
 
             ' The caption key is reset here, before the BuildFieldText calls, because they append

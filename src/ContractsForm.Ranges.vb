@@ -187,13 +187,13 @@ Partial Public Class ContractsForm
             _activeControl.Text = arr(0) + vbCrLf + C.Text
             ' Only No1 and Mont1 have a second box, which is shown for "أكبر من عدد" and hidden
             ' for any other choice.
-            If _activeControl.Name = "No1" And C.Text = "أكبر من عدد" Then
+            If _activeTextBox.Name = "No1" And C.Text = "أكبر من عدد" Then
                 SecondNumberTextBox.Visible = True
-            ElseIf _activeControl.Name = "No1" And C.Text <> "أكبر من عدد" Then
+            ElseIf _activeTextBox.Name = "No1" And C.Text <> "أكبر من عدد" Then
                 SecondNumberTextBox.Visible = False
-            ElseIf _activeControl.Name = "Mont1" And C.Text = "أكبر من عدد" Then
+            ElseIf _activeTextBox.Name = "Mont1" And C.Text = "أكبر من عدد" Then
                 Mont2.Visible = True
-            ElseIf _activeControl.Name = "Mont1" And C.Text <> "أكبر من عدد" Then
+            ElseIf _activeTextBox.Name = "Mont1" And C.Text <> "أكبر من عدد" Then
                 Mont2.Visible = False
             End If
             _activeTextBox.Focus()
@@ -234,7 +234,7 @@ Partial Public Class ContractsForm
             ' removed, leaving only the label.
             ApplyMenuSelection(TsmC)
             Dim arr() As String = _activeControl.Text.Split(vbCrLf) : _activeControl.Text = arr(0)
-            Select Case _activeControl.Name
+            Select Case _activeTextBox.Name
                 Case "No1" : FirstNumberTextBox.Text = "" : SecondNumberTextBox.Text = ""
                 Case "NamTx" : NameTextBox.Text = ""
                 Case "TsnifTx" : TsnifTx.Text = ""

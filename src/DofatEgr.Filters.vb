@@ -83,14 +83,14 @@ Partial Public Class DofatEgr
 
             ' The trader name is looked up by subquery, so the text operators compare the name,
             ' not Trader_Code.
-            part = BuildFilter(EditButton, NameTextBox, " select TName from Traders where [dbo].Account_Payables.Trader_Code = Traders.TCode ", NameTextBox)
+            part = BuildFilter(EditButton, NameTextBox, " (select TName from Traders where [dbo].Account_Payables.Trader_Code = Traders.TCode) ", NameTextBox)
             If part = "NO" Then
                 EditButton.PerformClick()
                 Return
             End If
             whereClause += part
 
-            part = BuildFilter(DeleteButton, TsnifTx, " select TypeN from TravelType where [dbo].Account_Payables.TravelType = TravelType.Code ", TsnifTx)
+            part = BuildFilter(DeleteButton, TsnifTx, " (select TypeN from TravelType where [dbo].Account_Payables.TravelType = TravelType.Code) ", TsnifTx)
             If part = "NO" Then
                 DeleteButton.PerformClick()
                 Return
@@ -172,10 +172,10 @@ Partial Public Class DofatEgr
 
     Private Sub ApplyMenuChoice(ByVal menuItem As ToolStripMenuItem)
         Try
-            ' Keeps only the text before the first break, so a new choice replaces the old one
+            ' Keeps only the text before the first " : ", so a new choice replaces the old one
             ' instead of stacking. The result has the form "label : choice", and BuildFilter later
             ' matches on it.
-            Dim lines() As String = TargetControl.Text.Split(vbCrLf)
+            Dim lines() As String = TargetControl.Text.Split({" : "}, StringSplitOptions.None)
             TargetControl.Text = lines(0) + " : " + menuItem.Text
             ' The second amount box is shown only for the between choice, since only that choice
             ' reads it.
@@ -217,7 +217,7 @@ Partial Public Class DofatEgr
     Private Sub OnClearClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseMenuItem.Click
         Try
             ApplyMenuChoice(CloseMenuItem)
-            Dim lines() As String = TargetControl.Text.Split(vbCrLf)
+            Dim lines() As String = TargetControl.Text.Split({" : "}, StringSplitOptions.None)
             TargetControl.Text = lines(0)
             ' Matched by the value box's name, so renaming No1, NamTx, TsnifTx or Mont1 stops it
             ' from being cleared.

@@ -82,7 +82,7 @@ Partial Public Class DofatEgr
                 filterText = ReportFilter
                 isMainFilter = False
             End If
-            My.Forms.FrmRepV.GetHeaderAdapter().SelectCommand.CommandText = GetString(40108) & Now.ToString(SharedState.DateTimeFormat) & GetString(45316) & GBox.Text & GetString(59582)
+            My.Forms.FrmRepV.GetHeaderAdapter().SelectCommand.CommandText = GetString(40108) & Now.ToString(SharedState.DateTimeFormat) & GetString(45316) & Replace(GBox.Text, "'", "''") & GetString(59582)
             SharedState.ShowReport(GetString(59632), 0, GetString(12894), reportName, filterText, My.Forms.FrmRepV.GetReportDataSet().Dofat, GetString(40222), isMainFilter, GetClientBindingSource().Sort, Nothing)
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation + vbOKOnly + vbMsgBoxRight, My.Forms.MainAqr.Text)

@@ -218,10 +218,10 @@ Partial Public Class Home
             buildingFilter = " AND dbo.Buildings.ID_B = " & buildingId
 
             UntLb.Text = CurrentQuery.GetText("SELECT SUM(Units.UnitC) AS totalUnit  FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ") and dbo.Units.ID_B = " & buildingId, False)
-            ManagerLinkFirst.Text = CurrentQuery.GetText("SELECT COUNT(*) AS expr1 from Units where (ID_Aqr = " & ID_Aqar & ")  AND Buildings.ID_B = " & buildingId & " AND (Statu = 1)", False)
+            ManagerLinkFirst.Text = CurrentQuery.GetText("SELECT COUNT(*) AS expr1 from Units where (ID_Aqr = " & ID_Aqar & ")  AND Units.ID_B = " & buildingId & " AND (Statu = 1)", False)
             ' Rows whose Statu is NULL match neither "= 1" nor "<> 1" in SQL, so they are left out
             ' of both counts.
-            ManagerLinkSecond.Text = CurrentQuery.GetText("SELECT COUNT(*) AS expr1 from Units where (ID_Aqr = " & ID_Aqar & ")  AND Buildings.ID_B = " & buildingId & " AND (Statu <> 1)", False)
+            ManagerLinkSecond.Text = CurrentQuery.GetText("SELECT COUNT(*) AS expr1 from Units where (ID_Aqr = " & ID_Aqar & ")  AND Units.ID_B = " & buildingId & " AND (Statu <> 1)", False)
             MontT.Text = FormatNumber(SharedState.ToDoubleSafe(CurrentQuery.GetText("SELECT SUM(Units.AmelMntT)   FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ") and dbo.Units.ID_B = " & buildingId, False)), 2)
             ' Paid is summed per unit as AmelMntT minus AmelMnt1, not read from a paid column.
             MontP.Text = FormatNumber(SharedState.ToDoubleSafe(CurrentQuery.GetText("SELECT SUM(Units.AmelMntT - Units.AmelMnt1)   FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ") and dbo.Units.ID_B = " & buildingId, False)), 2)

@@ -147,7 +147,7 @@ Partial Public Class MainForm
     End Sub
     Private Sub ExportReport(ByVal e As Object, ByVal m As System.EventArgs) Handles PrintButton.Click
         Try
-            FrmRepV.CompanyInfoAdapter.SelectCommand.CommandText = "Select * from     Company_Info        WHERE CurrentTimeStamp = CONVERT(DATETIME,'" & Now.ToString(SharedState.ShortDateFormat) & "',103)" & GBox.Text & ""
+            FrmRepV.CompanyInfoAdapter.SelectCommand.CommandText = "Select * from     Company_Info        WHERE CurrentTimeStamp = CONVERT(DATETIME,'" & Now.ToString(SharedState.ShortDateFormat) & "',103)" & Replace(GBox.Text, "'", "''") & ""
 
             SharedState.ShowReport("SndK_Rep.rpt", 0, "", "", _deleteSql, FrmRepV.ReportDataSet.SndK_Rep, "", True, GetDataBindingSource().Sort, Nothing)
         Catch ex As Exception

@@ -166,6 +166,9 @@ Public Class VoucherEntryForm
                     SqlTx = Str9NotsTA1.UpdtSndS1 & SharedState.ToLongSafe(SndNoTx.Text, 0) & "','" & SharedState.FormatDateForSql(FltrDte12, "") & "','" & FltrDte12 & "','" & SharedState.ToDoubleSafe(MontTx.Text) & "','" & SharedState.ToLongSafe(AqarIDTx.Text, 0) & "','" & SqlEsc(Trim(AqarNamTx.Text)) & "','" & SharedState.ToLongSafe(ID_CTx.Text, 0) & "','" & SqlEsc(NotsTx.Text) & "','" & SqlEsc(PayTypCb.Text) & "','" & SqlEsc(BankTx.Text) & "','" & SharedState.ToLongSafe(IDTx.Text, 0) & "')"
                 End If
                 Rslt = ClssSql.RunDml(SqlTx, False)
+                ' A new row gets its Snd_ID here, before a commission voucher takes a later one, so
+                ' Print is enabled and the next save updates rather than inserts.
+                If Rslt = okTostr AndAlso SharedState.ToLongSafe(IDTx.Text, 0) < 1 Then IDTx.Text = ClssSql.GetInt(Str9NotsTA1.MaxIDsndS, False)
                 ' A commission voucher takes the next number with the same date, property and
                 ' tenant. For example, 120 gives 121. Rslt then holds only this insert's result.
                 If srfamola > 0 Then
@@ -173,12 +176,7 @@ Public Class VoucherEntryForm
                     Rslt = ClssSql.RunDml(SqlTx, False)
                 End If
 
-                ' A new row gets its Snd_ID here, so Print is enabled and the next save updates
-                ' rather than inserts.
                 If Rslt = okTostr Then
-                    If SharedState.ToLongSafe(IDTx.Text, 0) < 1 Then
-                        IDTx.Text = ClssSql.GetInt(Str9NotsTA1.MaxIDsndS, False)
-                    End If
                     ' The database was already written by the SQL above. This only commits the
                     ' bound row.
                     FormBS.EndEdit()

@@ -86,9 +86,9 @@ Public Class WorkTable
         Try
             Cmd.CommandText = sel_stm
             SharedState.AccessConnection.Open()
-            ' Table is one shared instance reused across calls, so a DataTable returned earlier is
-            ' emptied and refilled here. On a database error a new empty table replaces it.
-            Table.Rows.Clear()
+            ' Each query fills a new table, so it holds only its own columns; a DataTable returned
+            ' earlier keeps its rows. On a database error a new empty table replaces it.
+            Table = New DataTable
             Table.Load(Cmd.ExecuteReader)
         Catch ex As OleDbException
             Table = New DataTable

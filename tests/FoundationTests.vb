@@ -9,6 +9,15 @@ Public Class FoundationTests
         Assert.That(q.GetInt("SELECT COUNT(*) FROM MySys WHERE Capn = 'Caption'"), [Is].EqualTo(1))
         Assert.That(q.GetText("SELECT bayn FROM MySys WHERE Capn = 'Caption'"), [Is].EqualTo("Text"))
         Assert.That(q.RunDml("DELETE FROM MySys"), [Is].EqualTo(ClssQyery.SUCCRSLT))
+        ' A second query on the same instance carries only its own columns.
+        q.RunQuery("SELECT 1 AS a")
+        Assert.That(q.RunQuery("SELECT 'x' AS b").Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName), [Is].EqualTo({"b"}))
+    End Sub
+
+    <Test>
+    Public Sub TheNameSuggestionsStatementTakesTheTypedName()
+        ' The statement's own text is hidden; the typed name stands in it, its quotes doubled.
+        Assert.That(SharedState.QuoteIdentifier("O'Neil"), Does.Contain("O''Neil"))
     End Sub
 
     <Test>

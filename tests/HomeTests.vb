@@ -103,6 +103,10 @@ Public Class HomeTests
             Assert.That({f.UntLb.Text, f.MontT.Text, f.MontP.Text, f.Montb.Text}, [Is].EqualTo({"5", FormatNumber(1500, 2), FormatNumber(600, 2), FormatNumber(900, 2)}))
             f.ButBack.PerformClick()
             Assert.That(f.FlpPanel.Visible And Not f.PnlShqa.Visible, [Is].True)
+            ' A building's tile counts its own occupied and vacant units.
+            TestSupport.Sql("INSERT INTO Units VALUES (0, 'Tower', 1, 1, 0, 0), (0, 'Tower', 1, 1, 0, 0), (0, 'Tower', 1, 0, 0, 0)")
+            f.FLPnl.Controls.OfType(Of Button).Single(Function(b) b.Text = "Tower").PerformClick()
+            Assert.That({f.UntLb.Text, f.ManagerLinkFirst.Text, f.ManagerLinkSecond.Text}, [Is].EqualTo({"3", "2", "1"}))
         End Using
     End Sub
 

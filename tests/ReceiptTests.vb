@@ -65,6 +65,12 @@ Public Class ReceiptTests
             Assert.That(f.CodeDatePicker.Value.Date, [Is].EqualTo(New Date(Today.Year, 12, 31)))
             f.TSMAll.PerformClick()
             Assert.That(f.DataCheckBox.Checked Or f.SearchBox.Text <> "", [Is].False)
+            ' A second criterion replaces the first; the clear item empties the field and its label.
+            f.FirstActionButton.PerformClick() : f.EditMenuItem.PerformClick() : f.DeleteMenuItem.PerformClick()
+            Assert.That(f.FirstActionButton.Text, Does.Contain(f.DeleteMenuItem.Text).And.Not.Contain(f.EditMenuItem.Text))
+            f.SearchBox.Text = "5"
+            f.CopyMenuItem.PerformClick()
+            Assert.That({f.FirstActionButton.Text, f.SearchBox.Text}, [Is].EqualTo({"رقم العقد", ""}))
         End Using
     End Sub
 
@@ -107,6 +113,13 @@ Public Class ReceiptTests
             f.SettingsAdvancedMenuItem.PerformClick()
             Assert.That(f.StartDatePicker.Value.Date, [Is].EqualTo(New Date(Today.Year, Today.Month, 1).AddMonths(-1)))
             Assert.That(f.EndDatePicker.Value.Date, [Is].EqualTo(New Date(Today.Year, Today.Month, 1).AddDays(-1)))
+            ' The amount's range criterion shows its second box; the clear item empties both.
+            f.FourthActionButton.PerformClick()
+            f.SixthMenuItem.PerformClick()
+            Assert.That(f.Mont2.Visible, [Is].True)
+            f.Mont1.Text = "5" : f.Mont2.Text = "9"
+            f.TsmC.PerformClick()
+            Assert.That(f.Mont1.Text & f.Mont2.Text, [Is].Empty)
             Dim opened As Form = Nothing
             w.Drive = Function(v)
                           If TypeOf v Is RentalContractForm Then opened = v
@@ -217,6 +230,8 @@ Public Class ReceiptTests
             Assert.That(Count("SELECT COUNT(*) FROM Cust WHERE Nam = 'New Party' AND Mobil <> ''"), [Is].EqualTo(1))
             Assert.That(TestSupport.Sql("SELECT group_concat(SndNo || ':' || Mont || ':' || AqarNam) FROM SndS WHERE SndNo > 20"), [Is].EqualTo("21:300.0:Tower,22:50.0:Tower"))
             Assert.That(f.BPrnt.Enabled)
+            ' The form holds the voucher it saved, not the commission voucher after it.
+            Assert.That(f.IDTx.Text, [Is].EqualTo(CStr(TestSupport.Sql("SELECT Snd_ID FROM SndS WHERE SndNo = 21"))))
         End Using
     End Sub
 

@@ -115,12 +115,15 @@ Public Class ScreenTests
             Assert.That(f.GBox.Text, [Is].EqualTo(caption))
             ' The between choice shows the second amount; the clear item empties both.
             f.ConfirmButton.PerformClick()
+            f.HelpMenuItem.PerformClick()
             f.AboutMenuItem.PerformClick()
+            Assert.That(f.ConfirmButton.Text, [Is].EqualTo("ConfirmButton : ب"), "a second choice replaces the first")
             Assert.That(f.Mont2.Visible, [Is].True)
             f.Mont1.Text = "5"
             f.Mont2.Text = "9"
             f.CloseMenuItem.PerformClick()
             Assert.That(f.Mont1.Text & f.Mont2.Text, [Is].Empty)
+            Assert.That(f.ConfirmButton.Text, [Is].EqualTo("ConfirmButton"))
             ' The months' statement is hidden: the panel opens empty instead of looping.
             f.ButBack.PerformClick()
             Assert.That(f.FlowPanel.Visible, [Is].True)
@@ -323,6 +326,19 @@ Public Class ScreenTests
             f.BDelt.PerformClick()
             Assert.That(TestSupport.Sql("SELECT COUNT(*) FROM Album"), [Is].EqualTo(0))
             Assert.That(File.Exists(stored), [Is].False)
+        End Using
+        ' A new picture takes the customer's highest aqarid plus one, and so does one saved under a
+        ' taken aqarid.
+        TestSupport.Sql("INSERT INTO Album (CustID, AqarID) VALUES (5, 1), (5, 2)")
+        Using w As New DialogWatcher(DialogResult.Cancel), f As New AlbumAll With {.CustomerId = 5}
+            f.Show()
+            f.BNew.PerformClick()
+            Assert.That(f.AqarIdLabel.Text, [Is].EqualTo("3"))
+            f.AqarIdLabel.Text = "1"
+            f.PicFileTx.Text = pic
+            f.NamFileTx.Text = "side"
+            f.SaveButton.PerformClick()
+            Assert.That(TestSupport.Sql("SELECT AqarID FROM Album WHERE NamFile = 'side'"), [Is].EqualTo(3))
         End Using
     End Sub
 End Class

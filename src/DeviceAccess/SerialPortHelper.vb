@@ -47,7 +47,7 @@ Module SerialPortHelper
         table.Columns.Add("Name")
         Try
             ' Lists only devices whose name contains "(COM".
-            Dim searcher As New Management.ManagementObjectSearcher("Select * From Win32_PnPEntity Where Name Like '%(COM%'", "Select Caption")
+            Dim searcher As New Management.ManagementObjectSearcher("Select * From Win32_PnPEntity Where Name Like '%(COM%'")
             For Each device As Management.ManagementObject In searcher.Get
                 ' Devices whose Status is not "OK" are left out.
                 If device("Status") = "OK" Then

@@ -381,7 +381,7 @@ Namespace Global.App.Persistence
                 payForm.ShowDialog()
 
                 If payForm.DialogResult = DialogResult.OK Then
-                    LastErrorMessage = My.Forms.Home.CurrentQuery.RunDml(StringTable.GetString(132042) & ToLongSafe(payForm.SndNoTx.Text) & StringTable.GetString(71910) & ToDoubleSafe(payForm.P_Tx.Text) & StringTable.GetString(132388) & ToDoubleSafe(payForm.P_Tx.Text) & StringTable.GetString(71930) & FormatDateForSql(payForm.DatDP.Value.ToString(ShortDateFormat), StringTable.GetString(61758)) & StringTable.GetString(71954) & payForm.DatDP.Value.ToString(ShortDateFormat) & StringTable.GetString(71986) & payForm.Not_Tx.Text & StringTable.GetString(132410) & payForm.PayTypCb.Text & StringTable.GetString(132438) & payForm.BankTx.Text & StringTable.GetString(3530) & ExecutePaidAgro, False)
+                    LastErrorMessage = My.Forms.Home.CurrentQuery.RunDml(StringTable.GetString(132042) & ToLongSafe(payForm.SndNoTx.Text) & StringTable.GetString(71910) & ToDoubleSafe(payForm.P_Tx.Text) & StringTable.GetString(132388) & ToDoubleSafe(payForm.P_Tx.Text) & StringTable.GetString(71930) & FormatDateForSql(payForm.DatDP.Value.ToString(ShortDateFormat), StringTable.GetString(61758)) & StringTable.GetString(71954) & payForm.DatDP.Value.ToString(ShortDateFormat) & StringTable.GetString(71986) & Replace(payForm.Not_Tx.Text, "'", "''") & StringTable.GetString(132410) & Replace(payForm.PayTypCb.Text, "'", "''") & StringTable.GetString(132438) & Replace(payForm.BankTx.Text, "'", "''") & StringTable.GetString(3530) & ExecutePaidAgro, False)
 
                     If ToDoubleSafe(payForm.P_Tx.Text) < ToDoubleSafe(payForm.M_Tx.Text) Then
                         LastErrorMessage = My.Forms.Home.CurrentQuery.RunDml(StringTable.GetString(132462) & ToDoubleSafe(payForm.B_Tx.Text) & StringTable.GetString(132742) & ExecutePaidAgro, False)
@@ -1073,8 +1073,7 @@ Namespace Global.App.Persistence
         End Function
 
         Public Function QuoteIdentifier(ByVal UpSqlStr As String) As String
-            If UpSqlStr.Length > 1 Then UpSqlStr = StringTable.GetString(143048) & UpSqlStr & StringTable.GetString(143088) & UpSqlStr & " "
-            UpSqlStr = StringTable.GetString(143124)
+            If UpSqlStr.Length > 1 Then UpSqlStr = StringTable.GetString(143048) & Replace(UpSqlStr, "'", "''") & StringTable.GetString(143088) & Replace(UpSqlStr, "'", "''") & " " Else UpSqlStr = StringTable.GetString(143124)
             Return UpSqlStr
         End Function
 
