@@ -98,7 +98,7 @@ Partial Public Class ContractsForm
 
                 SharedState.ShowReport("", CStr(_pageIndex), "SndKR", "", "" & SharedState.ToLongSafe(CStr(_pageIndex), 0), FrmRepV.GetReportDataSet().Dofat, "RPT/SndKRep.rdlc", False, "", Nothing)
             Else
-                FrmRepV.GetReportAdapter().SelectCommand.CommandText = "EXEC SP_A_qbod 0,1, '" & Now.ToString(SharedState.DateTimeFormat) & "', " & AmountInWords.ConvertToWords(SharedState.ToLongSafe(DofatDGV.Item("SndNo", _currentRow).Value.ToString, 0)) & ", '"
+                FrmRepV.GetReportAdapter().SelectCommand.CommandText = "EXEC SP_A_qbod 0,1, '" & Now.ToString(SharedState.DateTimeFormat) & "', " & AmountInWords.ConvertToWords(SharedState.ToDoubleSafe(DofatDGV.Item("Mont", _currentRow).Value.ToString)) & ", '"
 
                 SharedState.ShowReport("", CStr(_pageIndex), "SndKR", "", "" & _pageIndex, FrmRepV.GetReportDataSet().SndK, "RPT/SndKRep.rdlc", False, "", Nothing)
             End If

@@ -18,7 +18,7 @@ Partial Public Class DofatEgr
                 If Trim(valueBox.Text) <> "" Then
                     ' Doubling single quotes keeps a typed apostrophe inside the SQL string
                     ' literal.
-                    filter = " And " + fieldExpression + " <= '" + Replace(valueBox.Text, "'", "''") + "' "
+                    filter = " And " + fieldExpression + " = '" + Replace(valueBox.Text, "'", "''") + "' "
                 End If
             ElseIf operatorButton.Text.Contains(" >") Then
                 If Trim(valueBox.Text) <> "" Then
@@ -247,10 +247,10 @@ Partial Public Class DofatEgr
 
     Private Sub OnKeyPressFilter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         On Error Resume Next
-        ' Only these three boxes are passed to FilterNumericKey. Keys typed in other controls are
-        ' left alone.
+        ' Only the number box is passed to FilterNumericKey. Keys typed in other controls, the
+        ' name boxes among them, are left alone.
         Select Case ActiveControl.Name
-            Case "No1", "NamTx", "TsnifTx"
+            Case "No1"
             Case Else
                 Return
         End Select

@@ -131,7 +131,7 @@ Partial Public Class Home
             ' Tags of two characters or fewer, including the empty all-buildings tag, leave
             ' filterExpr empty and show the plain title.
             If (clickedButton.Tag.ToString.Length > 2) Then
-                filterExpr = " AND dbo.Buildings.ID_B = " & SqlLiteral(clickedButton.Tag.ToString)
+                filterExpr = " AND dbo.Buildings.ID_B = " & BuildingIdLiteral(clickedButton.Tag.ToString)
                 titlForm.Text = "شاشة العرض ( " & clickedButton.Tag & " ) "
             Else
                 titlForm.Text = "شاشة العرض"
@@ -155,6 +155,8 @@ Partial Public Class Home
     End Sub
     Private Sub LoadFilteredButtons(ByVal filter As String)
         On Error Resume Next
+        ' Clear only removes the buttons: each is disposed, with the font that ButtonZ made for it.
+        For Each oldButton As Control In FLPnl.Controls.Cast(Of Control).ToArray() : oldButton.Dispose() : oldButton.Font.Dispose() : Next
         FLPnl.Controls.Clear()
         Dim CbBldng As New OleDbCommand("SELECT Buildings.Titl FROM Buildings WHERE Buildings.typAqr like '" & PopupMode & "' " & filter & "  ORDER BY Buildings.titl", SharedState.AccessConnection)
         SharedState.AccessConnection.Open()
@@ -186,13 +188,25 @@ Partial Public Class Home
         ' Nothing becomes ''. For example, O'Neil becomes 'O''Neil'.
         Return "'" & If(value, "").Replace("'", "''") & "'"
     End Function
+    Private Function BuildingIdLiteral(ByVal title As String) As String
+        ' The building buttons carry the title, and the statements compare ID_B: this is the ID_B
+        ' of the property's building with that title.
+        Dim idCommand As New OleDbCommand("SELECT ID_B FROM Buildings WHERE ID_Aqr = ? AND Titl = ?", SharedState.AccessConnection)
+        idCommand.Parameters.AddWithValue("?", ID_Aqar)
+        idCommand.Parameters.AddWithValue("?", title)
+        SharedState.AccessConnection.Open()
+        Try
+            Return SqlLiteral(CStr(idCommand.ExecuteScalar()))
+        Finally
+            SharedState.AccessConnection.Close()
+        End Try
+    End Function
     Private Sub OnBuildingActionClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Dim clickedButton = TryCast(sender, Button)
-            ' Find returns -1 when no row has that ID_Aqd. The position and the building panel
-            ' then stay as they were, but _altPanelMode is still set. A tag that does not parse
-            ' becomes 0.
-            Dim foundIndex = MainBindingSource.Find("ID_Aqd", SharedState.ToLongSafe(clickedButton.Tag.ToString, 0))
+            ' Find returns -1 when no row is in that building. The position and the building
+            ' panel then stay as they were, but _altPanelMode is still set.
+            Dim foundIndex = MainBindingSource.Find(AqrDataSet.Aqod.BuildNamColumn.ColumnName, clickedButton.Tag.ToString)
             If foundIndex <> -1 Then
                 MainBindingSource.Position = foundIndex
                 PnlShqa.Visible = False
@@ -214,7 +228,7 @@ Partial Public Class Home
         FLShqa.Controls.Clear()
         Dim buildingFilter = ""
         If Trim(BildTitl.Text).Length > 1 Then
-            Dim buildingId = SqlLiteral(BildTitl.Text)
+            Dim buildingId = BuildingIdLiteral(BildTitl.Text)
             buildingFilter = " AND dbo.Buildings.ID_B = " & buildingId
 
             UntLb.Text = CurrentQuery.GetText("SELECT SUM(Units.UnitC) AS totalUnit  FROM                         dbo.Units WHERE        (dbo.Units.ID_Aqr = " & ID_Aqar & ") and dbo.Units.ID_B = " & buildingId, False)
@@ -250,10 +264,10 @@ Partial Public Class Home
             Dim BldngC = New Buiding()
             BldngC.Titl.Text = mtzgDr.GetString(1)
             BldngC.StatusLabel.Text = mtzgDr.GetString(2)
-            BldngC.Bview.Tag = mtzgDr.GetValue(0)
-            BldngC.Bakd.Tag = mtzgDr.GetValue(0)
+            BldngC.Bview.Tag = mtzgDr.GetString(1)
+            BldngC.Bakd.Tag = mtzgDr.GetString(1)
             ' A true typStopot shows the building green and hides Bakd. Otherwise it is red with
-            ' Bakd shown. Both buttons carry ID_B and share one handler.
+            ' Bakd shown. Both buttons carry the title and share one handler.
             If mtzgDr.GetValue(3) = True Then
                 BldngC.PanelColor = Color.Green
                 BldngC.Bakd.Visible = False

@@ -31,7 +31,7 @@ Partial Public Class MainForm
             Exit Sub
         End If
         If EndDatePicker.Enabled = True Then
-            _currentFilter &= " And I3.MDDT BETWEEN CONVERT(DATETIME,'" & StartDatePicker.Value.ToString(SharedState.ShortDateFormat) & "',103) AND CONVERT(DATETIME,'" & EndDatePicker.Value.ToString(SharedState.ShortDateFormat)
+            _currentFilter &= " And I3.MDDT BETWEEN CONVERT(DATETIME,'" & StartDatePicker.Value.ToString(SharedState.ShortDateFormat) & "',103) AND CONVERT(DATETIME,'" & EndDatePicker.Value.ToString(SharedState.ShortDateFormat) & "',103)"
             FilterStr = " AND I3.MDDT BETWEEN '" & SharedState.FormatDateForReport(StartDatePicker.Value) & "' AND '" & SharedState.FormatDateForReport(EndDatePicker.Value) & "' "
         End If
         If PayTypCb.SelectedIndex > 0 Then

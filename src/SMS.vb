@@ -65,7 +65,7 @@ Public Class SmsWeb
         Try
             Dim I As Integer
             For I = 1 To Len(str)
-                res &= "%" & Asc(Mid(str, I, 1))
+                res &= "%" & Asc(Mid(str, I, 1)).ToString("X2")
             Next
             Return res
         Catch ex As Exception

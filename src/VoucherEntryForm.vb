@@ -170,8 +170,9 @@ Public Class VoucherEntryForm
                 ' Print is enabled and the next save updates rather than inserts.
                 If Rslt = okTostr AndAlso SharedState.ToLongSafe(IDTx.Text, 0) < 1 Then IDTx.Text = ClssSql.GetInt(Str9NotsTA1.MaxIDsndS, False)
                 ' A commission voucher takes the next number with the same date, property and
-                ' tenant. For example, 120 gives 121. Rslt then holds only this insert's result.
-                If srfamola > 0 Then
+                ' tenant. For example, 120 gives 121. It is written only after the voucher itself
+                ' was saved, so Rslt keeps a failure of the voucher's own statement.
+                If srfamola > 0 AndAlso Rslt = okTostr Then
                     SqlTx = Str9NotsTA1.InsSndS & SharedState.ToLongSafe(SndNoTx.Text, 0) + 1 & "','" & SharedState.FormatDateForSql(FltrDte12, "") & "','" & FltrDte12 & "','" & SharedState.ToDoubleSafe(srfamola) & "','" & SharedState.ToLongSafe(AqarIDTx.Text, 0) & "','" & SqlEsc(Trim(AqarNamTx.Text)) & "','" & SharedState.ToLongSafe(ID_CTx.Text, 0) & "','" & SqlEsc(srfbynAmola) & "','','')"
                     Rslt = ClssSql.RunDml(SqlTx, False)
                 End If

@@ -88,7 +88,7 @@ Public Class ReceiptTests
     ' 2. ContractsForm
     <Test>
     Public Sub ContractsFormDeletesTheChosenReceipt()
-        TestSupport.Sql("INSERT INTO SndK (SndNo, Mont, Nam) VALUES (3, 100, 'Tenant')")
+        TestSupport.Sql("INSERT INTO SndK (SndNo, Mont, Nam, Typ) VALUES (3, 100, 'Tenant', ''), (4, 250, 'Tenant', '8sqd')")
         Using w As New DialogWatcher, f As New ContractsForm
             f.Show()
             ' The list's own statement is hidden: the rows are read here in its stead (and the grid
@@ -97,10 +97,14 @@ Public Class ReceiptTests
             f.FormDataAdapter.SelectCommand.CommandText = "SELECT * FROM SndK_Rep"
             f.FormDataAdapter.Fill(f.ReportData.SndK_Rep)
             f.DofatDGV.DataSource = Nothing : f.DofatDGV.DataSource = f.FormBindingSource
+            ' A contract receipt is printed with its amount in words.
+            Raise(f.DofatDGV, "OnCellMouseUp", New DataGridViewCellMouseEventArgs(1, 1, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)))
+            f.PrintMenuItem.PerformClick()
+            Assert.That(ReportForm.GetReportAdapter().SelectCommand.CommandText, Does.Contain(Global.NumberWords.AmountInWords.ConvertToWords(250)))
             Raise(f.DofatDGV, "OnCellMouseUp", New DataGridViewCellMouseEventArgs(1, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)))
             f.BDelt.PerformClick()
-            Assert.That(Count("SELECT COUNT(*) FROM SndK"), [Is].EqualTo(0))
-            Assert.That(f.DofatDGV.Rows.Count, [Is].EqualTo(0))
+            Assert.That(Count("SELECT COUNT(*) FROM SndK"), [Is].EqualTo(1))
+            Assert.That(f.DofatDGV.Rows.Count, [Is].EqualTo(1))
         End Using
     End Sub
 

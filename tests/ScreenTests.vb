@@ -100,6 +100,16 @@ Public Class ScreenTests
             f.BFind.PerformClick()
             Assert.That(f.DofatDGV.Visible, [Is].True, "the search after the single-day view lists again")
             Assert.That(f.GBox.Text, Does.Contain("250"))
+            ' A trader's name is typed in letters, and its equality criterion asks for that name.
+            f.ActiveControl = f.NameTextBox
+            Dim key As New KeyPressEventArgs("a"c)
+            Raise(f, "OnKeyPress", key)
+            Assert.That(key.Handled, [Is].False)
+            f.EditButton.PerformClick()
+            f.ExportMenuItem.PerformClick()
+            f.NameTextBox.Text = "Ali"
+            f.BFind.PerformClick()
+            Assert.That(f.DataAdapter.SelectCommand.CommandText, Does.Contain("Traders.TCode)  = 'Ali'"))
         End Using
     End Sub
 

@@ -311,6 +311,7 @@ Public Class SettingsTests
                     f.txtMessage.Text = "Rent is due"
                     f.btnSendSMS.PerformClick()
                     Assert.That(f.MsgErr.Text, [Is].EqualTo(StringTable.GetString(10158)))
+                    Assert.That(New SmsWeb().UrlEncoding("a b"), [Is].EqualTo("%61%20%62"))
                     Assert.That(File.ReadAllLines(log), [Is].EqualTo({Numbers("0509998887") & vbTab & StringTable.GetString(10366),
                                                                       Numbers("0501234567", "0551234567") & vbTab & "Rent is due"}))
                     ' The two reminder templates.

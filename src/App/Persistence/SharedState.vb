@@ -1218,9 +1218,12 @@ Namespace Global.App.Persistence
                         rowDate = Now()
                         SaleDateText = rowDate.ToString(StringTable.GetString(143800), CultureInfo.InvariantCulture)
 
-                        ReceiptNo = LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(122442), CStr(0))
-                        ReceiptNo = Replace(ReceiptNo, ExtractDigitsSum(ReceiptNo), CStr(ToLongSafe(ExtractDigitsSum(ReceiptNo)) + 1))
-                        LocalIni.WriteString(StringTable.GetString(58362), StringTable.GetString(122442), ReceiptNo)
+                        ' The rows are printed on one receipt, so the counter advances once.
+                        If ReceiptNo = "" Then
+                            ReceiptNo = LocalIni.GetString(StringTable.GetString(58362), StringTable.GetString(122442), CStr(0))
+                            ReceiptNo = Replace(ReceiptNo, ExtractDigitsSum(ReceiptNo), CStr(ToLongSafe(ExtractDigitsSum(ReceiptNo)) + 1))
+                            LocalIni.WriteString(StringTable.GetString(58362), StringTable.GetString(122442), ReceiptNo)
+                        End If
                     End If
 
                     bindSource.Current(StringTable.GetString(13680)) = PayNot
