@@ -191,15 +191,12 @@ Partial Public Class Home
     Private Function BuildingIdLiteral(ByVal title As String) As String
         ' The building buttons carry the title, and the statements compare ID_B: this is the ID_B
         ' of the property's building with that title.
-        Dim idCommand As New OleDbCommand("SELECT ID_B FROM Buildings WHERE ID_Aqr = ? AND Titl = ?", SharedState.AccessConnection)
-        idCommand.Parameters.AddWithValue("?", ID_Aqar)
-        idCommand.Parameters.AddWithValue("?", title)
-        SharedState.AccessConnection.Open()
-        Try
-            Return SqlLiteral(CStr(idCommand.ExecuteScalar()))
-        Finally
-            SharedState.AccessConnection.Close()
-        End Try
+        CurrentQuery.Cmd.Parameters.Clear()
+        CurrentQuery.Cmd.Parameters.AddWithValue("?", ID_Aqar)
+        CurrentQuery.Cmd.Parameters.AddWithValue("?", title)
+        Dim buildingId = CurrentQuery.GetText("SELECT ID_B FROM Buildings WHERE ID_Aqr = ? AND Titl = ?", False)
+        CurrentQuery.Cmd.Parameters.Clear()
+        Return SqlLiteral(buildingId)
     End Function
     Private Sub OnBuildingActionClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try

@@ -82,36 +82,39 @@ Public Class HomeTests
         TestSupport.Sql("INSERT INTO Buildings (ID_Aqr, Titl, typAqr, amel, typStopot) VALUES (0, 'Tower', '', 'a', 1), (0, 'Block', '', 'b', 0), (0, 'Other', 'x', 'c', 0)")
         TestSupport.Sql("INSERT INTO Units VALUES (0, 1, 3, 1, 1000, 400), (0, 2, 2, 0, 500, 500)")
         Dim kept = SharedState.DisplayOption
-        Using w As New DialogWatcher, f = OpenHome(False)
-            PressKey(f, Keys.F7)
-            Assert.That(f.FlpPanel.Visible, [Is].True)
-            Assert.That(f.FLPnl.Controls.Cast(Of Control).Skip(1).Select(Function(c) c.Text), [Is].EqualTo({"Block", "Tower"}))
-            Dim replaced = f.FLPnl.Controls(1)
-            f.findTx.Text = "Tow"
-            Assert.That(f.FLPnl.Controls.Count, [Is].EqualTo(2))
-            Assert.That(replaced.IsDisposed, [Is].True)
-            ' The tiles' order is the sort preference, a hidden column name by default.
-            SharedState.DisplayOption = "Titl"
-            CType(f.FLPnl.Controls(0), Button).PerformClick()
-            Assert.That(f.PnlShqa.Visible And Not f.FlpPanel.Visible, [Is].True)
-            Dim tiles = f.FLShqa.Controls.OfType(Of Buiding).ToList()
-            Assert.That(tiles.Select(Function(b) b.Titl.Text), [Is].EqualTo({"Block", "Other", "Tower"}))
-            Assert.That(tiles(2).PanelColor, [Is].EqualTo(Drawing.Color.Green))
-            Assert.That(tiles(2).Bakd.Visible, [Is].False)
-            Assert.That({f.UntLb.Text, f.MontT.Text, f.MontP.Text, f.Montb.Text}, [Is].EqualTo({"5", FormatNumber(1500, 2), FormatNumber(600, 2), FormatNumber(900, 2)}))
-            f.ButBack.PerformClick()
-            Assert.That(f.FlpPanel.Visible And Not f.PnlShqa.Visible, [Is].True)
-            ' A building's button shows its own tile and counts its own occupied and vacant units;
-            ' the tile's view goes to a contract in that building.
-            TestSupport.Sql("INSERT INTO Units VALUES (0, 1, 1, 1, 0, 0), (0, 1, 1, 0, 0, 0)")
-            f.FLPnl.Controls.OfType(Of Button).Single(Function(b) b.Text = "Tower").PerformClick()
-            Assert.That(f.FLShqa.Controls.OfType(Of Buiding).Select(Function(b) b.Titl.Text), [Is].EqualTo({"Tower"}))
-            Assert.That({f.UntLb.Text, f.ManagerLinkFirst.Text, f.ManagerLinkSecond.Text}, [Is].EqualTo({"5", "2", "1"}))
-            AddContract(f, 0)
-            f.FLShqa.Controls.OfType(Of Buiding).Single().Bview.PerformClick()
-            Assert.That(f.PnlShqa.Visible, [Is].False, String.Join(vbLf, w.Shown))
-        End Using
-        SharedState.DisplayOption = kept
+        Try
+            Using w As New DialogWatcher, f = OpenHome(False)
+                PressKey(f, Keys.F7)
+                Assert.That(f.FlpPanel.Visible, [Is].True)
+                Assert.That(f.FLPnl.Controls.Cast(Of Control).Skip(1).Select(Function(c) c.Text), [Is].EqualTo({"Block", "Tower"}))
+                Dim replaced = f.FLPnl.Controls(1)
+                f.findTx.Text = "Tow"
+                Assert.That(f.FLPnl.Controls.Count, [Is].EqualTo(2))
+                Assert.That(replaced.IsDisposed, [Is].True)
+                ' The tiles' order is the sort preference, a hidden column name by default.
+                SharedState.DisplayOption = "Titl"
+                CType(f.FLPnl.Controls(0), Button).PerformClick()
+                Assert.That(f.PnlShqa.Visible And Not f.FlpPanel.Visible, [Is].True)
+                Dim tiles = f.FLShqa.Controls.OfType(Of Buiding).ToList()
+                Assert.That(tiles.Select(Function(b) b.Titl.Text), [Is].EqualTo({"Block", "Other", "Tower"}))
+                Assert.That(tiles(2).PanelColor, [Is].EqualTo(Drawing.Color.Green))
+                Assert.That(tiles(2).Bakd.Visible, [Is].False)
+                Assert.That({f.UntLb.Text, f.MontT.Text, f.MontP.Text, f.Montb.Text}, [Is].EqualTo({"5", FormatNumber(1500, 2), FormatNumber(600, 2), FormatNumber(900, 2)}))
+                f.ButBack.PerformClick()
+                Assert.That(f.FlpPanel.Visible And Not f.PnlShqa.Visible, [Is].True)
+                ' A building's button shows its own tile and counts its own occupied and vacant units;
+                ' the tile's view goes to a contract in that building.
+                TestSupport.Sql("INSERT INTO Units VALUES (0, 1, 1, 1, 0, 0), (0, 1, 1, 0, 0, 0)")
+                f.FLPnl.Controls.OfType(Of Button).Single(Function(b) b.Text = "Tower").PerformClick()
+                Assert.That(f.FLShqa.Controls.OfType(Of Buiding).Select(Function(b) b.Titl.Text), [Is].EqualTo({"Tower"}))
+                Assert.That({f.UntLb.Text, f.ManagerLinkFirst.Text, f.ManagerLinkSecond.Text}, [Is].EqualTo({"5", "2", "1"}))
+                AddContract(f, 0)
+                f.FLShqa.Controls.OfType(Of Buiding).Single().Bview.PerformClick()
+                Assert.That(f.PnlShqa.Visible, [Is].False, String.Join(vbLf, w.Shown))
+            End Using
+        Finally
+            SharedState.DisplayOption = kept
+        End Try
     End Sub
 
     <Test>
